@@ -1,0 +1,4 @@
+Partial Class Expenses
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class K9Main
+    Inherits System.Windows.Forms.Form
+
+End Class

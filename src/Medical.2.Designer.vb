@@ -1,0 +1,61 @@
+Partial Class Medical
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents SplitContainer1 As System.Windows.Forms.SplitContainer
+    Friend WithEvents WELDEFENDataSet As WELDEFEN.WELDEFENDataSet
+    Friend WithEvents VettreatmentBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents VettreatmentTableAdapter As WELDEFEN.WELDEFENDataSetTableAdapters.vettreatmentTableAdapter
+    Friend WithEvents VettreatmentBindingNavigator As System.Windows.Forms.BindingNavigator
+    Friend WithEvents BindingNavigatorCountItem As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents BindingNavigatorMoveFirstItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMovePreviousItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorPositionItem As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents BindingNavigatorSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorMoveNextItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMoveLastItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents VettreatmentBindingNavigatorSaveItem As System.Windows.Forms.ToolStripButton
+
+    Friend WithEvents VettreatmentDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents VetRecord_IDTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents VetRecord_DateTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents VetRecord_MedsTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents VetRecord_ExpRecExistsCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents VetRecord_InstrTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents VetRecord_ExpenseIdTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents VetRecord_NextVisitTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
+    Friend WithEvents VetRecord_NotesTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents VetRecord_TypeComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents btnAddMedical As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnDelete As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ColorWithAlpha1 As BlueActivity.Controls.ColorWithAlpha
+    Friend WithEvents ColorWithAlpha2 As BlueActivity.Controls.ColorWithAlpha
+    Friend WithEvents btnExit As System.Windows.Forms.ToolStripButton
+    Friend WithEvents VetRecord_VetComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents btnUdateCal As System.Windows.Forms.Button
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents btnCancel As System.Windows.Forms.Button
+    Friend WithEvents BbtnOk As System.Windows.Forms.Button
+    Friend WithEvents MonthCalendar1 As System.Windows.Forms.MonthCalendar
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents ErrorProvider1 As System.Windows.Forms.ErrorProvider
+    Friend WithEvents VetRecord_K9TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents VetRecord_HandlerTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents rbWrapOff As System.Windows.Forms.RadioButton
+    Friend WithEvents rbWrapOn As System.Windows.Forms.RadioButton
+    Friend WithEvents btnReport As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ReportViewer1 As Microsoft.Reporting.WinForms.ReportViewer
+    Friend WithEvents AgencyInfoBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents AgencyInfoTableAdapter As WELDEFEN.WELDEFENDataSetTableAdapters.AgencyInfoTableAdapter
+End Class

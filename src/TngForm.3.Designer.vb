@@ -1,0 +1,55 @@
+Partial Class TngForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents btnGrammerCheck As System.Windows.Forms.Button
+    Friend WithEvents btnSpellChecker As System.Windows.Forms.Button
+    Friend WithEvents TabPage6 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents TNG_TempTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ErrorProvider1 As System.Windows.Forms.ErrorProvider
+    Friend WithEvents btnExit As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents btnTngReport As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ReportViewer1 As Microsoft.Reporting.WinForms.ReportViewer
+    Friend WithEvents DataTable1BindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents DsTngReport As WELDEFEN.DsTngReport
+    Friend WithEvents DataTable1TableAdapter As WELDEFEN.DsTngReportTableAdapters.DataTable1TableAdapter
+    Friend WithEvents btnNewAct As System.Windows.Forms.Button
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents TNG_DistrictTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents TNG_K9TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents TNG_HandlerTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents TNG_TypeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents TNG_Weather2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents TNG_Weather1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents TNG_GroundCondTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents TNG_WindDirComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents btnCtimeCal As System.Windows.Forms.Button
+    Friend WithEvents btnAtimeCal As System.Windows.Forms.Button
+    Friend WithEvents TNG_DateTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents TNG_TotalTimeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents TNG_FinishTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents TNG_StartTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents btnTngDate As System.Windows.Forms.Button
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents MaskedTextBox1 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents MaskedTextBox2 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents btnCancel As System.Windows.Forms.Button
+    Friend WithEvents BbtnOk As System.Windows.Forms.Button
+    Friend WithEvents MonthCalendar1 As System.Windows.Forms.MonthCalendar
+    Friend WithEvents btnClipBoard As System.Windows.Forms.Button
+    Friend WithEvents DataGridViewTextBoxColumn4 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn5 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TngAct_Performance As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn12 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn17 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
+End Class

@@ -1,0 +1,53 @@
+Partial Class Training
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents WELDEFENDataSet As WELDEFEN.WELDEFENDataSet
+    Friend WithEvents TrainingBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents TrainingTableAdapter As WELDEFEN.WELDEFENDataSetTableAdapters.trainingTableAdapter
+    Friend WithEvents TrainingBindingNavigator As System.Windows.Forms.BindingNavigator
+    Friend WithEvents BindingNavigatorCountItem As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents BindingNavigatorMoveFirstItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMovePreviousItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorPositionItem As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents BindingNavigatorMoveNextItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMoveLastItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents TrainingDataGridView As System.Windows.Forms.DataGridView
+        Friend WithEvents btnNewTng As System.Windows.Forms.ToolStripButton
+        Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+        Friend WithEvents rbWrapOff As System.Windows.Forms.RadioButton
+        Friend WithEvents rbWrapOn As System.Windows.Forms.RadioButton
+        Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents ColorWithAlpha1 As BlueActivity.Controls.ColorWithAlpha
+    Friend WithEvents ColorWithAlpha2 As BlueActivity.Controls.ColorWithAlpha
+        Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+        Friend WithEvents btnExit As System.Windows.Forms.ToolStripButton
+        Friend WithEvents ReportViewer1 As Microsoft.Reporting.WinForms.ReportViewer
+        Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
+        Friend WithEvents ListingOfTrainingRecordsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+        Friend WithEvents AgencyInfoBindingSource As System.Windows.Forms.BindingSource
+        Friend WithEvents AgencyInfoTableAdapter As WELDEFEN.WELDEFENDataSetTableAdapters.AgencyInfoTableAdapter
+        Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents TngMenuStrip As System.Windows.Forms.MenuStrip
+    Friend WithEvents ChangeFilterToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cboSecondList As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents CboSelList As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents ShowAllToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ByHandlerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ByK9ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ByToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ByTodaysDateToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuAllShowAll As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuAllAllThisMonth As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuAllSelectedMonth As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuAllSelectedYear As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuHandlerAll As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuHandlerThisMonth As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuHandlerSelMonth As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuHandlerSelYear As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuK9All As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuK9ThisMonth As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuK9SelMonth As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuK9SelYear As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuTypeAll As System.Windows.Forms.ToolStripMenuItem
+End Class

@@ -1,0 +1,52 @@
+Partial Class Usage
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents WELDEFENDataSet As WELDEFEN.WELDEFENDataSet
+    Friend WithEvents USEMainBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents USEMainTableAdapter As WELDEFEN.WELDEFENDataSetTableAdapters.USEMainTableAdapter
+    Friend WithEvents USEMainBindingNavigator As System.Windows.Forms.BindingNavigator
+    Friend WithEvents BindingNavigatorCountItem As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents BindingNavigatorMoveFirstItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMovePreviousItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorPositionItem As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents BindingNavigatorMoveNextItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMoveLastItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents USEMainDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents btnAddNewUsage As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnDelUsage As System.Windows.Forms.ToolStripButton
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents ApplyFilterToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mmnuAllMain As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuAllRecords As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuAllRecordsThisMonth As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuAllRecordsSelMonth As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuAllRecordeSelYear As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mmmnuK9Main As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuK9ShowAll As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuK9ShoeThisMonth As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuK9ShowSelMonth As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mmnuAllTypeRecordsMain As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mmnuAllRecordsToday As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuK9ShowSelYear As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuTypeShowAll As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuTypeThisMonth As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuTypeShowSelMonth As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuTypeShowSelYear As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents rbWrapOff As System.Windows.Forms.RadioButton
+    Friend WithEvents rbWrapOn As System.Windows.Forms.RadioButton
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents ColorWithAlpha1 As BlueActivity.Controls.ColorWithAlpha
+    Friend WithEvents ColorWithAlpha2 As BlueActivity.Controls.ColorWithAlpha
+    Friend WithEvents CboSelList As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents DeleteSelectedRecordToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents btnExit As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ReportViewer1 As Microsoft.Reporting.WinForms.ReportViewer
+    Friend WithEvents AgencyInfoBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents AgencyInfoTableAdapter As WELDEFEN.WELDEFENDataSetTableAdapters.AgencyInfoTableAdapter
+    Friend WithEvents cboSecondList As System.Windows.Forms.ToolStripComboBox
+End Class

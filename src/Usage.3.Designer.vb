@@ -1,0 +1,54 @@
+Partial Class Usage
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ByHandlerOfficerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SubShowAll As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents subHandlerThisMonth As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents subByHandlerSelMonth As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents subByHandlerSelYear As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents btnSynchHome As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExportNewRecordsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SelectBlankRecordsForDeletionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mMnuByEnteredDate As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents subEnteredDateAll As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents subEnteredDateByHandler As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents btnPreview As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents ReportViewer2 As Microsoft.Reporting.WinForms.ReportViewer
+    Friend WithEvents ReportViewer3 As Microsoft.Reporting.WinForms.ReportViewer
+    Friend WithEvents ReportViewer4 As Microsoft.Reporting.WinForms.ReportViewer
+    Friend WithEvents ReportViewer5 As Microsoft.Reporting.WinForms.ReportViewer
+    Friend WithEvents ReportViewer6 As Microsoft.Reporting.WinForms.ReportViewer
+    Friend WithEvents ReportViewer7 As Microsoft.Reporting.WinForms.ReportViewer
+    Friend WithEvents UsageReportDataBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents DsTngReport As WELDEFEN.DsTngReport
+    Friend WithEvents UsageReportDataTableAdapter As WELDEFEN.DsTngReportTableAdapters.UsageReportDataTableAdapter
+    Friend WithEvents UsageActsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents UsageActsTableAdapter As WELDEFEN.DsTngReportTableAdapters.UsageActsTableAdapter
+    Friend WithEvents UsageRelatedReportsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuUseSummary1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuUsageSummary2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuUsageSummaryTimeGraph As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UsageActivyRelatedReportsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuUseActSummary As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuUseActSummaryGraph As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuUseActTotalsGraph As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuUseActAlertEval As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UsageActMaintenanceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ReportViewer8 As Microsoft.Reporting.WinForms.ReportViewer
+    Friend WithEvents UsageActivityWeightsValuesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ReportViewer9 As Microsoft.Reporting.WinForms.ReportViewer
+    Friend WithEvents UsageByRequestingAgencyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents lblLastMonth As System.Windows.Forms.Label
+    Friend WithEvents lblTngYear As System.Windows.Forms.Label
+    Friend WithEvents lblTngMonth As System.Windows.Forms.Label
+    Friend WithEvents ExportAndOverwriteAllToOracleToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cboThirdList As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents Go As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents DataGridViewTextBoxColumn3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn9 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn7 As System.Windows.Forms.DataGridViewTextBoxColumn
+End Class

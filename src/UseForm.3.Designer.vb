@@ -1,0 +1,54 @@
+Partial Class UseForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents DataGridViewTextBoxColumn31 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn18 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn16 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn17 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents UsageactsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents UsageactsTableAdapter As WELDEFEN.WELDEFENDataSetTableAdapters.usageactsTableAdapter
+    Friend WithEvents USE_GroundCondTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents USE_Weather2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents USE_Weather1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents USE_WindComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents UsageactsDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents USE_TotTimeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents btnCtimeCal As System.Windows.Forms.Button
+    Friend WithEvents btnAtimeCal As System.Windows.Forms.Button
+    Friend WithEvents btnUdateCal As System.Windows.Forms.Button
+    Friend WithEvents USE_ArriveTimeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents USE_DepartTimeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents USE_DateTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents USE_ClearTimeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents UsageReportDataBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents DsTngReport As WELDEFEN.DsTngReport
+    Friend WithEvents UsageReportDataTableAdapter As WELDEFEN.DsTngReportTableAdapters.UsageReportDataTableAdapter
+    Friend WithEvents btnReport As System.Windows.Forms.ToolStripButton
+    Friend WithEvents AgencyInfoBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents AgencyInfoTableAdapter As WELDEFEN.WELDEFENDataSetTableAdapters.AgencyInfoTableAdapter
+    Friend WithEvents btnUseDate As System.Windows.Forms.Button
+    Friend WithEvents MaskedTextBox2 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents MaskedTextBox1 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents btnClipBoard As System.Windows.Forms.Button
+    Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents mnuDeleteUseAct As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ViwActivityRecordsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cboCity As System.Windows.Forms.ComboBox
+    Friend WithEvents cboReqAgency As System.Windows.Forms.ComboBox
+    Friend WithEvents cboReqFor As System.Windows.Forms.ComboBox
+    Friend WithEvents cboReqOfficer As System.Windows.Forms.ComboBox
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents btnPictures As System.Windows.Forms.ToolStripButton
+    Friend WithEvents lnkUpdate As System.Windows.Forms.LinkLabel
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents DataGridViewTextBoxColumn15 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn13 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn4 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn7 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn8 As System.Windows.Forms.DataGridViewTextBoxColumn
+End Class

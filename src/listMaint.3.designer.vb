@@ -1,0 +1,4 @@
+Partial Class listMaint
+    Inherits System.Windows.Forms.Form
+
+End Class
