@@ -1,0 +1,272 @@
+''' <summary>
+''' Form for the K-9 certification records and the certification types of each. While open it is
+''' reachable through the global frmCerts, which LookUp writes its K-9 and handler picks into.
+''' </summary>
+Public Class CertForm
+    ''' <summary>
+    ''' Zero allows a save and lets Close proceed. Any other value blocks both.
+    ''' </summary>
+    Dim errLevel As Integer = 0
+
+    Private Sub CertsBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CertsBindingNavigatorSaveItem.Click
+        Try
+            ' Allowed when the current user is the record's handler, when the handler is still
+            ' blank on a new row, or when AgyInfo(4) is "3".
+            If AgyInfo(3) = Cert_HandlerTextBox.Text Or Cert_HandlerTextBox.Text = "" Or AgyInfo(4) = "3" Then
+                If CertsBindingSource.Count >= 1 Then
+                    ValidateCert()
+                    If errLevel = 0 Then
+                        UpdateDB()
+                    End If
+                End If
+            Else
+                K9Main.lblStatus.Text = "Save action cancelled. User not authorized."
+                K9Main.lblStatus.ForeColor = Color.Blue
+            End If
+        Catch ex As Exception
+            MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    Private Sub CertForm_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        Try
+            ' Clears the global so LookUp does not write into a closed form.
+            frmCerts = Nothing
+            K9Main.mnuView.Enabled = True
+            K9Main.mnuTools.Enabled = True
+        Catch ex As Exception
+            MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    Private Sub CertForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Try
+            frmCerts = Me
+            hideInfoBar()
+            ' The connection strings must be set before any Fill. fillMe runs in Shown.
+            Me.CertsTableAdapter.Connection.ConnectionString = My.Settings.K9ConnString
+            Me.CerttypesTableAdapter.Connection.ConnectionString = My.Settings.K9ConnString
+            K9Main.lblStatus.Text = "K-9 Certification records"
+            Me.ToolTip1.IsBalloon = True
+            Me.ToolTip1.BackColor = My.Settings.InfoBarPanelColor
+            Me.ToolTip1.ForeColor = My.Settings.linksColor
+        Catch ex As Exception
+            MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    Private Sub CertForm_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+        Try
+            ' Loading comes first so the empty check below sees the real row count.
+            fillMe()
+            K9Main.Panel1.Width = 0
+            Me.WindowState = FormWindowState.Maximized
+            AgyInfo(18) = "CertForm"
+            frmK9Main.lstInfoBar.SelectedIndex = 9
+            frmK9Main.lblInfbarForm.Text = "K-9 Certifications"
+            If CertsBindingSource.Count = 0 Then
+                Dim response As String
+                response = MessageBox.Show("There are currently no Certification records showing. Would you like to create a new Certification record now?", "** Create New Record? **", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
+                If response = vbYes Then
+                    btnAddCert.PerformClick()
+                End If
+            End If
+        Catch ex As Exception
+            MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    Private Sub fillMe()
+        Try
+            Me.CertsTableAdapter.Fill(Me.WELDEFENDataSet.certs)
+            Me.CerttypesTableAdapter.Fill(Me.WELDEFENDataSet.certtypes)
+            InitializeDataGridView(CertsDataGridView)
+            ' Records are removed only through Delete, which checks the user first.
+            CertsDataGridView.AllowUserToDeleteRows = False
+        Catch ex As Exception
+            MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    Private Sub btnAddCert_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddCert.Click
+        Try
+            ' When AgyInfo(7) is "NO", no more rows can be added once five are showing.
+            If CertsBindingSource.Count >= 5 And AgyInfo(7) = "NO" Then
+                MessageBox.Show("DEMO mode limits the number of entries that can be made. Addition aborted. Please Register for full software functionality.", "**DEMO LIMIT REACHED**", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
+            End If
+            ' AddNew must come first so the text boxes below are bound to the new row.
+            CertsBindingSource.AddNew()
+            Cert_IDTextBox.Text = System.Guid.NewGuid.ToString
+            Cert_DateTextBox.Text = Format(Now, "Short Date")
+            Cert_HandlerTextBox.Text = AgyInfo(3)
+            Cert_K9nameTextBox.Text = AgyInfo(5)
+            Cert_ForTextBox.Focus()
+        Catch ex As Exception
+            MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
+        Try
+            If CertsBindingSource.Count = 0 Then Exit Sub
+            If AgyInfo(3) = Cert_HandlerTextBox.Text Or Cert_HandlerTextBox.Text = "" Or AgyInfo(4) = "3" Then
+                Dim result As DialogResult = MessageBox.Show("Are you sure you want to delete this record?", "**DELETION WARNING**", MessageBoxButtons.YesNo, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2)
+                If result = DialogResult.Yes Then
+                    ' The record's certification types go with it. Both deletions reach the
+                    ' database on the next save.
+                    For Each typeRow As DataRow In CType(CertsBindingSource.Current, DataRowView).Row.GetChildRows("certs_certtypes")
+                        typeRow.Delete()
+                    Next
+                    CertsBindingSource.RemoveCurrent()
+                    errLevel = 0
+                Else
+                    MessageBox.Show("Deletion aborted!", "CYDERIA 2006")
+                End If
+            Else
+                MessageBox.Show("Deletion denied! Only the handler associated with the record or a supervisor can delete a record.", "CYDERIA 2006")
+            End If
+        Catch ex As Exception
+            MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
+        Try
+            checkForBlank()
+            CertsBindingNavigatorSaveItem.PerformClick()
+            ' A failed validation leaves the form open with its edits.
+            If errLevel = 0 Then
+                K9Main.lblStatus.Text = "Select a task from the menu... "
+                K9Main.lblStatus.ForeColor = Color.Blue
+                K9Main.Panel1.Width = 200
+                K9Main.MnuStripMain.Visible = True
+                AgyInfo(18) = "Control"
+                frmK9Main.lstInfoBar.SelectedIndex = 0
+                frmK9Main.lblInfbarForm.Text = "Main Menu"
+                Me.Close()
+            End If
+        Catch ex As Exception
+            MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    Private Sub UpdateDB()
+        ' Validate and EndEdit push the edit still in the boxes and grid into the tables.
+        Me.Validate()
+        Me.CertsBindingSource.EndEdit()
+        Me.CerttypesBindingSource.EndEdit()
+        Try
+            Me.CertsTableAdapter.Update(Me.WELDEFENDataSet.certs)
+            Me.CerttypesTableAdapter.Update(Me.WELDEFENDataSet.certtypes)
+            K9Main.lblStatus.Text = "Certification records saved."
+        Catch concEx As DBConcurrencyException
+            MessageBox.Show("A concurrency violation has occurred during the save process. The information may not have been correctly saved!", "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Catch ex As Exception
+            MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    Private Sub ValidateCert()
+        Try
+            ' Reset on every run, so one clean pass clears an earlier failure.
+            errLevel = 0
+            If Cert_K9nameTextBox.Text = "" Then
+                ErrorProvider1.SetError(Cert_K9nameTextBox, "The K-9 field cannot be blank!")
+                errLevel = 1
+            Else
+                ErrorProvider1.SetError(Cert_K9nameTextBox, "")
+            End If
+            If Not IsDate(Cert_DateTextBox.Text) Then
+                ErrorProvider1.SetError(Cert_DateTextBox, "Certification Date must be a date!")
+                Cert_DateTextBox.Focus()
+                errLevel = 1
+            Else
+                ErrorProvider1.SetError(Cert_DateTextBox, "")
+            End If
+            If errLevel > 0 Then
+                K9Main.lblStatus.Text = "There are validation errors. Please correct existing errors and re-save when finished."
+                K9Main.lblStatus.ForeColor = Color.Red
+            Else
+                K9Main.lblStatus.Text = "Validation successful."
+                K9Main.lblStatus.ForeColor = Color.Blue
+            End If
+        Catch ex As Exception
+            MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    Private Sub checkForBlank()
+        'this function deletes an unused blank record before the exit save.
+        Try
+            If CertsBindingSource.Count >= 1 Then
+                If Cert_IDTextBox.Text <> "" And Cert_ForTextBox.Text = "" And Cert_OrgTextBox.Text = "" Then
+                    Dim result As DialogResult
+                    result = MessageBox.Show("The system indicates that some key fields are blank. Do you want to delete this record?", "**EMPTY RECORD DELETION**", MessageBoxButtons.YesNo, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2)
+                    If result = DialogResult.Yes Then
+                        CertsBindingSource.RemoveCurrent()
+                        errLevel = 0
+                    End If
+                End If
+            End If
+        Catch ex As Exception
+            MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    Private Sub CertsBindingSource_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CertsBindingSource.PositionChanged
+        ' Keeps error icons from one record from showing on another.
+        ErrorProvider1.Clear()
+    End Sub
+
+    Private Sub CertsBindingSource_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.BindingManagerDataErrorEventArgs) Handles CertsBindingSource.DataError
+        Try
+
+        Catch ex As Exception
+            MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    Private Sub CerttypesDataGridView_DefaultValuesNeeded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles CerttypesDataGridView.DefaultValuesNeeded
+        Try
+            ' Cert_ID comes from the current certification through the relation; the type row
+            ' needs its own id.
+            e.Row.Cells("DataGridViewTextBoxColumn10").Value = System.Guid.NewGuid().ToString()
+        Catch ex As Exception
+            MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    Private Sub CerttypesDataGridView_UserDeletingRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowCancelEventArgs) Handles CerttypesDataGridView.UserDeletingRow
+        Try
+            Dim response As String
+            response = MessageBox.Show("Are you sure you want to delete the selected record?", "**DELETION WARNING**", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
+            If response = vbNo Then
+                e.Cancel = True
+            End If
+        Catch ex As Exception
+            MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    Private Sub Cert_K9nameTextBox_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Cert_K9nameTextBox.DoubleClick, Cert_K9nameTextBox.Enter
+        Try
+            ' Gpass tells LookUp which field it is filling; it writes back through frmCerts.
+            Gpass = "Cert_K9nameTextBox"
+            Dim frmTmp As New LookUp
+            frmTmp.ShowDialog()
+        Catch ex As Exception
+            MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    Private Sub Cert_HandlerTextBox_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Cert_HandlerTextBox.DoubleClick, Cert_HandlerTextBox.Enter
+        Try
+            Gpass = "Cert_HandlerTextBox"
+            Dim frmTmp As New LookUp
+            frmTmp.ShowDialog()
+        Catch ex As Exception
+            MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+End Class

@@ -1,0 +1,108 @@
+-- NameBase.mdb: the schema of the typed DataSet DsNameBase (DsNameBase*.vb), as a SQLite database the build makes
+-- with sqlite3. Names, keys and text sizes are the DataSet's; Jet Memo text (MaxLength 536870910) is MEMO.
+-- Text compares without regard to case, as Jet does.
+
+CREATE TABLE Address (
+    Address_ID TEXT(50) COLLATE NOCASE NOT NULL,
+    Address_Address1 TEXT(100) COLLATE NOCASE,
+    Address_Address2 TEXT(100) COLLATE NOCASE,
+    Address_City TEXT(35) COLLATE NOCASE,
+    Address_State TEXT(2) COLLATE NOCASE,
+    Address_Zip TEXT(10) COLLATE NOCASE,
+    Address_Type TEXT(20) COLLATE NOCASE,
+    Address_Stamp DATETIME,
+    Address_Country TEXT(35) COLLATE NOCASE,
+    Main_ID TEXT(50) COLLATE NOCASE,
+    PRIMARY KEY (Address_ID)
+);
+CREATE TABLE tblMain (
+    Main_ID TEXT(50) COLLATE NOCASE NOT NULL,
+    Main_LastName TEXT(35) COLLATE NOCASE,
+    Main_FirstName TEXT(35) COLLATE NOCASE,
+    Main_MiddleName TEXT(35) COLLATE NOCASE,
+    Main_DOB DATETIME,
+    Main_SSN TEXT(11) COLLATE NOCASE,
+    Main_Gender TEXT(1) COLLATE NOCASE,
+    Main_Race TEXT(20) COLLATE NOCASE,
+    Main_Hgt TEXT(5) COLLATE NOCASE,
+    Main_Wgt TEXT(5) COLLATE NOCASE,
+    Main_EyeColor TEXT(7) COLLATE NOCASE,
+    Main_HairColor TEXT(7) COLLATE NOCASE,
+    Main_HairLength TEXT(7) COLLATE NOCASE,
+    Main_FacialHair TEXT(10) COLLATE NOCASE,
+    Main_Teeth TEXT(7) COLLATE NOCASE,
+    Main_Build TEXT(7) COLLATE NOCASE,
+    Main_Skin TEXT(10) COLLATE NOCASE,
+    Main_Complexion TEXT(10) COLLATE NOCASE,
+    Main_New TEXT(50) COLLATE NOCASE,
+    Main_Deceased BIT,
+    Main_Surname TEXT(10) COLLATE NOCASE,
+    PRIMARY KEY (Main_ID)
+);
+CREATE TABLE Employers (
+    Employer_ID TEXT(50) COLLATE NOCASE NOT NULL,
+    Employer_Name TEXT(50) COLLATE NOCASE,
+    Employer_Address TEXT(100) COLLATE NOCASE,
+    Employer_City TEXT(35) COLLATE NOCASE,
+    Employer_State TEXT(2) COLLATE NOCASE,
+    Employer_Zip TEXT(10) COLLATE NOCASE,
+    Employer_Phone TEXT(20) COLLATE NOCASE,
+    Employer_Type TEXT(20) COLLATE NOCASE,
+    Main_ID TEXT(50) COLLATE NOCASE,
+    PRIMARY KEY (Employer_ID)
+);
+CREATE TABLE Phone (
+    Phone_Id TEXT(50) COLLATE NOCASE NOT NULL,
+    Phone_Number TEXT(20) COLLATE NOCASE,
+    Phone_ListType TEXT(15) COLLATE NOCASE,
+    Phone_Stamp DATETIME,
+    Main_Id TEXT(50) COLLATE NOCASE,
+    PRIMARY KEY (Phone_Id)
+);
+CREATE TABLE tblAgency (
+    AGY_ID INTEGER PRIMARY KEY AUTOINCREMENT,
+    AGY_AgencyName TEXT(50) COLLATE NOCASE,
+    AGY_Address1 TEXT(100) COLLATE NOCASE,
+    AGY_URL TEXT(50) COLLATE NOCASE,
+    AGY_Email TEXT(50) COLLATE NOCASE,
+    AGY_Phone TEXT(20) COLLATE NOCASE,
+    AGY_FAX TEXT(20) COLLATE NOCASE,
+    AGY_Administrator TEXT(50) COLLATE NOCASE,
+    AGY_REG1 TEXT(50) COLLATE NOCASE,
+    AGY_REG2 TEXT(50) COLLATE NOCASE,
+    AGY_REG3 TEXT(50) COLLATE NOCASE,
+    AGY_REG4 TEXT(50) COLLATE NOCASE,
+    AGY_REG5 TEXT(50) COLLATE NOCASE,
+    AGY_CurrentDate DATETIME,
+    AGY_Registered TEXT(10) COLLATE NOCASE,
+    AGY_Uses REAL,
+    AGY_BudgetYR TEXT(50) COLLATE NOCASE,
+    AGY_TempRegDate DATETIME,
+    AGY_FinalREG TEXT(50) COLLATE NOCASE,
+    AGY_BAKPathName TEXT(255) COLLATE NOCASE
+);
+CREATE TABLE tblAlias (
+    Alias_ID TEXT(50) COLLATE NOCASE NOT NULL,
+    Alias_Name TEXT(50) COLLATE NOCASE,
+    Alias_DOB DATETIME,
+    Alias_SSN TEXT(11) COLLATE NOCASE,
+    Main_ID TEXT(50) COLLATE NOCASE,
+    PRIMARY KEY (Alias_ID)
+);
+CREATE TABLE tblFlags (
+    Flags_ID TEXT(50) COLLATE NOCASE NOT NULL,
+    Flags_Flag TEXT(35) COLLATE NOCASE,
+    Main_ID TEXT(50) COLLATE NOCASE,
+    PRIMARY KEY (Flags_ID)
+);
+CREATE TABLE tblNumTypes (
+    NumTypes_ID INTEGER PRIMARY KEY AUTOINCREMENT,
+    NumTypes_Type TEXT(20) COLLATE NOCASE
+);
+CREATE TABLE tblVarNums (
+    VarNums_ID TEXT(50) COLLATE NOCASE NOT NULL,
+    VarNums_Number TEXT(30) COLLATE NOCASE,
+    VarNums_Type TEXT(50) COLLATE NOCASE,
+    Main_ID TEXT(50) COLLATE NOCASE,
+    PRIMARY KEY (VarNums_ID)
+);

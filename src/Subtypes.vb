@@ -1,0 +1,69 @@
+''' <summary>
+''' The subcategories (tblSubTypes) of one expense or income category. listMaint opens it with the
+''' category's TYPE_ID in myGuid and the category name in the title.
+''' </summary>
+Public Class Subtypes
+
+    Private Sub Subtypes_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Try
+            Me.TblSubTypesTableAdapter.Connection.ConnectionString = My.Settings.K9ExpenseConnString
+            Me.TblSubTypesTableAdapter.Fill(Me.K9ExpenseDataSet.tblSubTypes)
+            ' Only the subcategories of the category passed in myGuid are shown.
+            Me.TblSubTypesBindingSource.Filter = "SUBTYPE_ParentID = " & CStr(Val(myGuid))
+
+            ' The same locks as the lists in listMaint.
+            With Me.TblSubTypesDataGridView
+                If AgyInfo(4) = "1" Then
+                    .AllowUserToAddRows = False
+                    .AllowUserToDeleteRows = False
+                    .ReadOnly = True
+                    Label2.Text = "LIST CHANGES DISABLED-SUPERVISORY RIGHTS REQUIRED"
+                ElseIf (Val(AgyInfo(15)) >= 50 And AgyInfo(7) = "NO") Then
+                    .AllowUserToAddRows = False
+                    .AllowUserToDeleteRows = False
+                    .ReadOnly = True
+                    Label2.Text = "LIST CHANGES DISABLED-PLEASE REGISTER TO ENABLE CHANGES"
+                End If
+                .AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
+            End With
+        Catch ex As Exception
+            MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    Private Sub TblSubTypesDataGridView_DefaultValuesNeeded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles TblSubTypesDataGridView.DefaultValuesNeeded
+        Try
+            ' A new subcategory belongs to the category shown; SUBTYPE_ID is numbered by the
+            ' database.
+            e.Row.Cells("DataGridViewTextBoxColumn4").Value = CInt(Val(myGuid))
+            e.Row.Cells("DataGridViewCheckBoxColumn1").Value = False
+        Catch ex As Exception
+            MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    Private Sub TblSubTypesDataGridView_UserDeletingRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowCancelEventArgs) Handles TblSubTypesDataGridView.UserDeletingRow
+        Try
+            Dim response As String
+            response = MessageBox.Show("Are you sure you want to delete the selected record?", "**DELETION WARNING**", _
+                           MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
+            If response = DialogResult.No Then
+                e.Cancel = True
+            End If
+        Catch ex As Exception
+            MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
+        Try
+            ' Validate commits the cell still being edited before Update reads the table.
+            Me.Validate()
+            Me.TblSubTypesBindingSource.EndEdit()
+            Me.TblSubTypesTableAdapter.Update(Me.K9ExpenseDataSet.tblSubTypes)
+            Me.Close()
+        Catch ex As Exception
+            MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+End Class

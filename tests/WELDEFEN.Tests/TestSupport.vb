@@ -1,0 +1,169 @@
+Imports System.IO
+Imports System.Threading
+Imports System.Collections.Concurrent
+Imports Mono.Data.Sqlite
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Shared support for the tests: one UI thread for every form, a fresh copy of the program's
+''' databases, the program's own login, and answers for the dialogs a job shows.
+''' </summary>
+Public Module TestSupport
+
+    ''' <summary>The text of each message box (and the type name of each other dialog) shown since FreshData.</summary>
+    Public ReadOnly Shown As New List(Of String)
+    Private ReadOnly answers As New Queue(Of DialogResult)
+    Private ReadOnly dialogActions As New List(Of KeyValuePair(Of Type, Action(Of Form)))
+    Private ReadOnly work As New BlockingCollection(Of Action)
+    Private uiThread As Thread
+    Private watcher As System.Windows.Forms.Timer
+    Private ReadOnly handling As New HashSet(Of Form)
+    Private dialogFailure As Exception
+
+    ''' <summary>Runs a test body on the one UI thread that holds every form, and rethrows its failure.</summary>
+    Public Sub Run(ByVal body As Action)
+        If uiThread Is Nothing Then
+            uiThread = New Thread(Sub()
+                                      For Each a As Action In work.GetConsumingEnumerable()
+                                          a()
+                                      Next
+                                  End Sub)
+            uiThread.IsBackground = True
+            uiThread.SetApartmentState(ApartmentState.STA)
+            uiThread.Start()
+        End If
+        Dim failure As Exception = Nothing
+        Dim done As New ManualResetEventSlim()
+        work.Add(Sub()
+                     Try
+                         If watcher Is Nothing Then
+                             watcher = New System.Windows.Forms.Timer With {.Interval = 50}
+                             AddHandler watcher.Tick, AddressOf AnswerDialogs
+                             watcher.Start()
+                         End If
+                         dialogFailure = Nothing
+                         body()
+                         If dialogFailure IsNot Nothing Then failure = dialogFailure
+                     Catch ex As Exception
+                         failure = ex
+                     Finally
+                         done.Set()
+                     End Try
+                 End Sub)
+        If Not done.Wait(TimeSpan.FromMinutes(3)) Then Throw New TimeoutException("test body did not finish")
+        If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
+    End Sub
+
+    ''' <summary>
+    ''' Closes every open form, copies the built databases into a new temporary folder and points
+    ''' the program's settings at it through Module1.setDefaultDbPaths. Returns the folder.
+    ''' </summary>
+    Public Function FreshData() As String
+        For Each f As Form In OpenForms()
+            f.Dispose()
+        Next
+        Shown.Clear()
+        answers.Clear()
+        dialogActions.Clear()
+        Dim dir As String = Path.Combine(Path.GetTempPath(), "weldefen-tests", Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(Path.Combine(dir, "Pictures"))
+        For Each db As String In {"WELDEFEN.mdb", "NameBase.mdb", "DailyLog.mdb", "K9Expense.mdb", "zipbase.mdb"}
+            File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, db), Path.Combine(dir, db))
+        Next
+        WELDEFEN.My.MySettings.Default.defaultDataRoot = dir
+        WELDEFEN.Module1.setDefaultDbPaths()
+        Return dir
+    End Function
+
+    ''' <summary>Logs in through the program's login form and returns the main window it opens.</summary>
+    Public Function Login(ByVal user As String, ByVal pass As String) As WELDEFEN.K9Main
+        Dim splash As WELDEFEN.SplashScreen1 = WELDEFEN.My.MyProject.Forms.SplashScreen1
+        splash.Show()
+        Pump()
+        splash.Acct_UsernameComboBox.Text = user
+        splash.Acct_PassTextBox.Text = pass
+        splash.btnLogin.PerformClick()
+        Pump()
+        Return WELDEFEN.My.MyProject.Forms.K9Main
+    End Function
+
+    ''' <summary>Queues the answers for the next message boxes, in order.</summary>
+    Public Sub Answer(ByVal ParamArray results As DialogResult())
+        For Each r As DialogResult In results
+            answers.Enqueue(r)
+        Next
+    End Sub
+
+    ''' <summary>Runs action on the next dialog of type T once it is shown modally.</summary>
+    Public Sub WhenShown(Of T As Form)(ByVal action As Action(Of T))
+        dialogActions.Add(New KeyValuePair(Of Type, Action(Of Form))(GetType(T), Sub(f) action(CType(f, T))))
+    End Sub
+
+    ''' <summary>Lets queued window messages and timers run.</summary>
+    Public Sub Pump(Optional ByVal times As Integer = 10)
+        For i As Integer = 1 To times
+            Application.DoEvents()
+            Thread.Sleep(10)
+        Next
+    End Sub
+
+    ''' <summary>Reads one value back from a database file of the data folder.</summary>
+    Public Function Query(ByVal dbFile As String, ByVal sql As String, ByVal ParamArray args As Object()) As Object
+        Using cn As New SqliteConnection("Data Source=" & dbFile)
+            cn.Open()
+            Using cmd As New SqliteCommand(sql, cn)
+                For Each a As Object In args
+                    cmd.Parameters.Add(New SqliteParameter With {.Value = a})
+                Next
+                Return cmd.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
+    Public Function OpenForms() As List(Of Form)
+        Dim list As New List(Of Form)
+        For Each f As Form In Application.OpenForms
+            list.Add(f)
+        Next
+        Return list
+    End Function
+
+    ''' <summary>
+    ''' Answers the topmost modal dialog: a message box takes the next queued answer (or its default
+    ''' button), another dialog runs its registered action (or is cancelled). Each is recorded in Shown.
+    ''' </summary>
+    Private Sub AnswerDialogs(ByVal sender As Object, ByVal e As EventArgs)
+        Dim forms As List(Of Form) = OpenForms()
+        For i As Integer = forms.Count - 1 To 0 Step -1
+            Dim f As Form = forms(i)
+            If Not f.Modal OrElse Not f.Visible Then Continue For
+            If handling.Contains(f) Then Exit For
+            If f.GetType().Name = "MessageBoxForm" Then
+                Dim text As Object = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)
+                Shown.Add(CStr(text))
+                f.DialogResult = If(answers.Count > 0, answers.Dequeue(), DialogResult.OK)
+            Else
+                Dim k As Integer = dialogActions.FindIndex(Function(p) p.Key.IsInstanceOfType(f))
+                If k >= 0 Then
+                    Dim act As Action(Of Form) = dialogActions(k).Value
+                    dialogActions.RemoveAt(k)
+                    handling.Add(f)
+                    Try
+                        act(f)
+                    Catch ex As Exception
+                        dialogFailure = ex
+                        f.DialogResult = DialogResult.Cancel
+                    Finally
+                        handling.Remove(f)
+                    End Try
+                Else
+                    Shown.Add(f.GetType().Name)
+                    f.DialogResult = DialogResult.Cancel
+                End If
+            End If
+            Exit For
+        Next
+    End Sub
+
+End Module
