@@ -8,7 +8,7 @@ Partial Public Class Handlers
     Friend WithEvents btnPhotos As System.Windows.Forms.Button
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
 
-    Private Sub btnPhotos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnPhotos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPhotos.Click
         Try
             currForm = "Handler"
             ' Both values are assigned before the viewer opens and stay set after it closes.
@@ -43,7 +43,7 @@ Partial Public Class Handlers
         End Try
     End Sub
 
-    Private Sub LinkLabel1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LinkLabel1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LinkLabel1.Click
         Try
             Panel1.Visible = True
             Panel1.Height = 150
@@ -53,7 +53,7 @@ Partial Public Class Handlers
         End Try
     End Sub
 
-    Private Sub lnkClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lnkClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lnkClose.Click
         Try
             Panel1.Visible = False
             ' Collapsed height 17 pairs with the expanded 150 set in LinkLabel1_Click.

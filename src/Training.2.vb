@@ -128,21 +128,6 @@ Partial Public Class Training
         End Try
     End Sub
 
-    Private Sub TrainingBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Try
-            ' Validate and EndEdit push the pending cell edit into the row. Without them, Update
-            ' would not write the edit still open in the grid.
-            Me.Validate()
-            Me.TrainingBindingSource.EndEdit()
-            ' Update writes only the rows changed in the training table, and only through
-            ' TrainingTableAdapter.
-            Me.TrainingTableAdapter.Update(Me.WELDEFENDataSet.training)
-        Catch ex As Exception
-            MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
-
-        End Try
-    End Sub
-
     Private Sub Training_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         Try
             ' The grid is filled here rather than in Load, so the combo values restored in Load

@@ -82,7 +82,7 @@ Partial Public Class UOF
         End Try
     End Sub 'UOFBindingNavigatorSaveItem_Click
 
-    Private Sub UOF_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub UOF_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Try
             ' Clearing frmUOF on close keeps that variable from pointing at a form that has
             ' already been closed.

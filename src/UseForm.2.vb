@@ -180,7 +180,7 @@ Partial Public Class UseForm
     End Try
   End Sub
 
-  Private Sub UsageactsBindingSource_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+  Private Sub UsageactsBindingSource_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles UsageactsBindingSource.PositionChanged
     'This rill work for all recordtypes
     Try
       ' Val returns 0 for blank or non-numeric text, so no radio button changes. Setting Checked

@@ -313,10 +313,10 @@ Partial Public Class UseForm
         Try
             'show useact form
             Dim actForm As New UseAct
-            actForm.ShowDialog()
-            actForm.ShowInTaskbar = False
             'pass use guid
             myGuid = USE_IDTextBox.Text
+            actForm.ShowDialog()
+            actForm.ShowInTaskbar = False
             'set focus
             actForm.BtnBeginEdit.Focus()
         Catch ex As Exception
@@ -416,7 +416,7 @@ Partial Public Class UseForm
     ''' Any other value leaves the radio buttons as they were. Error markers are cleared so they do
     ''' not carry over to the record now shown.
     ''' </summary>
-    Private Sub UsageBindingSource_PositionChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub UsageBindingSource_PositionChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles USEMainBindingSource.PositionChanged
         Try
             Dim dutyStat As Double
             dutyStat = Val(USE_DutyStatTextBox.Text)

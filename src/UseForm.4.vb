@@ -530,9 +530,9 @@ Partial Public Class UseForm
         Try
 
             Dim addact As New UseAct
+            myGuid = Me.USE_IDTextBox.Text
             addact.ShowDialog()
             addact.ShowInTaskbar = False
-            myGuid = Me.USE_IDTextBox.Text
             addact.BtnBeginEdit.Focus()
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -299,11 +299,11 @@ Partial Public Class UseForm
     Private Sub ViwActivityRecordsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ViwActivityRecordsToolStripMenuItem.Click
         Try
             Dim openActs As New UseAct
+            myGuid = USE_IDTextBox.Text
             ' ShowDialog blocks until UseAct closes, so the lines below run only after it is
             ' dismissed.
             openActs.ShowDialog()
             openActs.ShowInTaskbar = False
-            myGuid = USE_IDTextBox.Text
             openActs.BtnBeginEdit.Focus()
 
         Catch exc As System.Exception

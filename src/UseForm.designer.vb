@@ -1484,6 +1484,7 @@ Partial Class UseForm
         '
         'USE_DutyStatTextBox
         '
+        Me.USE_DutyStatTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.USEMainBindingSource, "USE_DutyStat", True))
         Me.USE_DutyStatTextBox.Enabled = False
         Me.USE_DutyStatTextBox.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.USE_DutyStatTextBox.Location = New System.Drawing.Point(235, 110)

@@ -28,6 +28,9 @@ Partial Public Class UseForm
     ''' </summary>
     Public Sub New()
         InitializeComponent()
+        ' Mono's Binding ignores the designer's formattingEnabled; without it a blank USE_NumArrests
+        ' (DBNull) cannot be shown in the up-down box and the error escapes the form.
+        NumericUpDown2.DataBindings("Value").FormattingEnabled = True
     End Sub
 
     'Form overrides dispose to clean up the component list.

@@ -35,7 +35,7 @@ CREATE TABLE tblMain (
     Main_Skin TEXT(10) COLLATE NOCASE,
     Main_Complexion TEXT(10) COLLATE NOCASE,
     Main_New TEXT(50) COLLATE NOCASE,
-    Main_Deceased BIT,
+    Main_Deceased BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
     Main_Surname TEXT(10) COLLATE NOCASE,
     PRIMARY KEY (Main_ID)
 );

@@ -14,7 +14,7 @@ CREATE TABLE accountnames (
 );
 CREATE TABLE activitycodes (
     ACT_Type TEXT(50) COLLATE NOCASE NOT NULL,
-    ACT_IsNew BIT,
+    ACT_IsNew BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
     ACT_Stamp DATETIME,
     PRIMARY KEY (ACT_Type)
 );
@@ -49,7 +49,7 @@ CREATE TABLE AgencyInfo (
 CREATE TABLE aidtypes (
     Aidtype_ID TEXT(50) COLLATE NOCASE NOT NULL,
     aidtype TEXT(25) COLLATE NOCASE,
-    Aidtype_IsNew BIT,
+    Aidtype_IsNew BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
     Aidtype_Stamp DATETIME,
     PRIMARY KEY (Aidtype_ID)
 );
@@ -64,7 +64,7 @@ CREATE TABLE certs (
     Cert_Status TEXT(15) COLLATE NOCASE,
     Cert_Team TEXT(50) COLLATE NOCASE,
     Cert_For TEXT(50) COLLATE NOCASE,
-    Cert_IsNew BIT,
+    Cert_IsNew BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
     Cert_Stamp DATETIME,
     PRIMARY KEY (Cert_ID)
 );
@@ -72,13 +72,13 @@ CREATE TABLE certtypes (
     CertType_ID TEXT(50) COLLATE NOCASE NOT NULL,
     CertType_Type TEXT(50) COLLATE NOCASE,
     Cert_ID TEXT(50) COLLATE NOCASE,
-    CertType_IsNew BIT,
+    CertType_IsNew BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
     CertType_Stamp DATETIME,
     PRIMARY KEY (CertType_ID)
 );
 CREATE TABLE Contactkeyword (
     keyword TEXT(50) COLLATE NOCASE NOT NULL,
-    ContKey_IsNew BIT,
+    ContKey_IsNew BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
     ContKey_Stamp TEXT(50) COLLATE NOCASE,
     PRIMARY KEY (keyword)
 );
@@ -98,21 +98,21 @@ CREATE TABLE contacts (
     Contact_Cname2 TEXT(50) COLLATE NOCASE,
     Contact_Handler TEXT(50) COLLATE NOCASE,
     Contact_Email TEXT(50) COLLATE NOCASE,
-    Contact_IsNew BIT,
+    Contact_IsNew BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
     Contact_Stamp DATETIME,
     PRIMARY KEY (Contact_Name)
 );
 CREATE TABLE districts (
     districtID TEXT(50) COLLATE NOCASE NOT NULL,
     districtexpl TEXT(50) COLLATE NOCASE,
-    Dist_IsNew BIT,
+    Dist_IsNew BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
     Dist_Stamp DATETIME,
     PRIMARY KEY (districtID)
 );
 CREATE TABLE groundcond (
     Ground_ID TEXT(50) COLLATE NOCASE NOT NULL,
     Ground_Condition TEXT(50) COLLATE NOCASE,
-    Ground_IsNew BIT,
+    Ground_IsNew BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
     Ground_Stamp DATETIME,
     PRIMARY KEY (Ground_ID)
 );
@@ -125,7 +125,7 @@ CREATE TABLE handlerinfo (
     Handler_StartDate DATETIME,
     Handler_Pic BLOB,
     Handler_Hphone TEXT(50) COLLATE NOCASE,
-    Handler_IsOfficer BIT,
+    Handler_IsOfficer BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
     Handler_CertState TEXT(75) COLLATE NOCASE,
     Handler_Address TEXT(50) COLLATE NOCASE,
     Handler_City TEXT(50) COLLATE NOCASE,
@@ -148,7 +148,7 @@ CREATE TABLE handlerinfo (
 );
 CREATE TABLE hideloc (
     hidelocsel TEXT(50) COLLATE NOCASE NOT NULL,
-    HideLoc_IsNew BIT,
+    HideLoc_IsNew BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
     HideLoc_Stamp DATETIME,
     PRIMARY KEY (hidelocsel)
 );
@@ -169,7 +169,7 @@ CREATE TABLE k9info (
     K9_Vet TEXT(50) COLLATE NOCASE,
     K9_VetPhone TEXT(50) COLLATE NOCASE,
     K9_Notes MEMO COLLATE NOCASE,
-    K9_Fixed BIT,
+    K9_Fixed BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
     K9_Active TEXT(50) COLLATE NOCASE,
     K9_Gender TEXT(50) COLLATE NOCASE,
     K9Info_TypeTraining TEXT(50) COLLATE NOCASE,
@@ -182,13 +182,13 @@ CREATE TABLE resumeentries (
     Resume_Entry MEMO COLLATE NOCASE,
     Resume_Handler TEXT(50) COLLATE NOCASE,
     Resume_K9 TEXT(50) COLLATE NOCASE,
-    Resume_IsNew BIT,
+    Resume_IsNew BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
     Resume_Stamp DATETIME,
     PRIMARY KEY (Resume_ID)
 );
 CREATE TABLE sessiontype (
     sessiontype TEXT(50) COLLATE NOCASE NOT NULL,
-    Session_IsNew BIT,
+    Session_IsNew BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
     Session_Stamp DATETIME,
     PRIMARY KEY (sessiontype)
 );
@@ -216,8 +216,8 @@ CREATE TABLE suspects (
     SUS_Arrested TEXT(3) COLLATE NOCASE,
     SUS_Charges TEXT(255) COLLATE NOCASE,
     SUS_DateOfOcc DATETIME,
-    SUS_HasParent BIT,
-    SUS_IsNew BIT,
+    SUS_HasParent BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
+    SUS_IsNew BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
     SUS_Stamp DATETIME,
     SUS_Type TEXT(50) COLLATE NOCASE,
     PRIMARY KEY (SUS_ID)
@@ -237,8 +237,8 @@ CREATE TABLE trainingacts (
     TngAct_WgtUnit TEXT(20) COLLATE NOCASE,
     TngAct_WgtLbs DECIMAL,
     TngAct_BakeTime TEXT(50) COLLATE NOCASE,
-    TngAct_Located BIT,
-    TngAct_Released BIT,
+    TngAct_Located BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
+    TngAct_Released BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
     TngAct_EngProperly TEXT(35) COLLATE NOCASE,
     TngAct_HideLoc TEXT(50) COLLATE NOCASE,
     TngAct_NarcLoc TEXT(50) COLLATE NOCASE,
@@ -246,14 +246,14 @@ CREATE TABLE trainingacts (
     TngAct_Hgt TEXT(20) COLLATE NOCASE,
     TngAct_Depth TEXT(20) COLLATE NOCASE,
     TngAct_Note MEMO COLLATE NOCASE,
-    TngAct_HasParent BIT,
-    TngAct_IsNew BIT,
+    TngAct_HasParent BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
+    TngAct_IsNew BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
     TngAct_Stamp DATETIME,
     TngAct_SearchEval INTEGER,
     TngAct_IndicateEval INTEGER,
     TngAct_DifficultyEval INTEGER,
     TngAct_TrackDistFt DECIMAL,
-    TngAct_TrackScentItemUsed BIT,
+    TngAct_TrackScentItemUsed BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
     TngAct_TrackScentItem TEXT(50) COLLATE NOCASE,
     TngAct_DistractionExpl TEXT(50) COLLATE NOCASE,
     TngAct_TrackDistType TEXT(25) COLLATE NOCASE,
@@ -279,7 +279,7 @@ CREATE TABLE trainingaids (
     TngAids_Active TEXT(50) COLLATE NOCASE,
     extra1 TEXT(50) COLLATE NOCASE,
     extra2 TEXT(50) COLLATE NOCASE,
-    TngAids_IsNew BIT,
+    TngAids_IsNew BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
     TngAids_Stamp DATETIME,
     PRIMARY KEY (TngAids_ID)
 );
@@ -287,7 +287,7 @@ CREATE TABLE trainingtypes (
     TngTypes_Type TEXT(50) COLLATE NOCASE NOT NULL,
     TngTypes_Expl TEXT(50) COLLATE NOCASE,
     TngTypes_NarcBite TEXT(50) COLLATE NOCASE,
-    TngTypes_IsNew BIT,
+    TngTypes_IsNew BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
     TngTypes_Stamp DATETIME,
     PRIMARY KEY (TngTypes_Type)
 );
@@ -300,20 +300,20 @@ CREATE TABLE trainsched (
     trainspons TEXT(50) COLLATE NOCASE,
     trainstarttime DATETIME,
     trainendtime DATETIME,
-    TngSched_IsNew BIT,
+    TngSched_IsNew BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
     TngSched_Stamp DATETIME,
     PRIMARY KEY (trainschedID)
 );
 CREATE TABLE treatmenttypes (
     TreatTypes_Type TEXT(50) COLLATE NOCASE NOT NULL,
     TreatTypes_Expl TEXT(50) COLLATE NOCASE,
-    TreatTypes_IsNew BIT,
+    TreatTypes_IsNew BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
     TreatTypes_Stamp DATETIME,
     PRIMARY KEY (TreatTypes_Type)
 );
 CREATE TABLE Unittable (
     unittype TEXT(50) COLLATE NOCASE NOT NULL,
-    Unit_IsNew BIT,
+    Unit_IsNew BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
     Unit_Stamp DATETIME,
     PRIMARY KEY (unittype)
 );
@@ -363,7 +363,7 @@ CREATE TABLE UOF (
     UOF_Vet TEXT(50) COLLATE NOCASE,
     UOF_WaiveTreatment TEXT(50) COLLATE NOCASE,
     USE_ID TEXT(50) COLLATE NOCASE,
-    UOF_IsNew BIT,
+    UOF_IsNew BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
     UOF_Stamp DATETIME,
     PRIMARY KEY (UOF_ID)
 );
@@ -371,8 +371,8 @@ CREATE TABLE UOFofficers (
     UOFoff_ID TEXT(50) COLLATE NOCASE NOT NULL,
     UOFoff_Name TEXT(50) COLLATE NOCASE,
     UOF_ID TEXT(50) COLLATE NOCASE,
-    UOFoff_HasParent BIT,
-    UOFoff_IsNew BIT,
+    UOFoff_HasParent BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
+    UOFoff_IsNew BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
     UOFoff_Stamp DATETIME,
     PRIMARY KEY (UOFoff_ID)
 );
@@ -392,15 +392,15 @@ CREATE TABLE usageacts (
     UseAct_FindType TEXT(30) COLLATE NOCASE,
     UseAct_PropertyNum TEXT(50) COLLATE NOCASE,
     UseAct_Amount INTEGER,
-    UseAct_ProperRelease BIT,
-    UseAct_HasParent BIT,
-    UseAct_IsNew BIT,
+    UseAct_ProperRelease BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
+    UseAct_HasParent BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
+    UseAct_IsNew BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
     UseAct_Stamp DATETIME,
     UseAct_SearchEval INTEGER,
     UseAct_IndicateEval INTEGER,
     UseAct_DifficultyEval INTEGER,
     UseAct_TrackDistFt DECIMAL,
-    UseAct_TrackScentItemUsed BIT,
+    UseAct_TrackScentItemUsed BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
     UseAct_TrackScentItem TEXT(50) COLLATE NOCASE,
     UseAct_TrackDistType TEXT(25) COLLATE NOCASE,
     UseAct_TrackDistCommon TEXT(15) COLLATE NOCASE,
@@ -408,14 +408,14 @@ CREATE TABLE usageacts (
 );
 CREATE TABLE usagefindtypes (
     findtype TEXT(50) COLLATE NOCASE NOT NULL,
-    UseFindType_IsNew BIT,
+    UseFindType_IsNew BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
     UseFindType_Stamp DATETIME,
     PRIMARY KEY (findtype)
 );
 CREATE TABLE usagetypes (
     UseType_Type TEXT(50) COLLATE NOCASE NOT NULL,
     UseType_Expl TEXT(50) COLLATE NOCASE,
-    UseType_IsNew BIT,
+    UseType_IsNew BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
     UseType_Stamp DATETIME,
     PRIMARY KEY (UseType_Type)
 );
@@ -435,8 +435,8 @@ CREATE TABLE vehicles (
     VEH_VIN TEXT(18) COLLATE NOCASE,
     VEH_Color1 TEXT(10) COLLATE NOCASE,
     VEH_Color2 TEXT(10) COLLATE NOCASE,
-    VEH_HasParent BIT,
-    VEH_IsNew BIT,
+    VEH_HasParent BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
+    VEH_IsNew BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
     VEH_Stamp DATETIME,
     PRIMARY KEY (VEH_ID)
 );
@@ -446,21 +446,21 @@ CREATE TABLE vettreatment (
     VetRecord_Date DATETIME,
     VetRecord_Type TEXT(50) COLLATE NOCASE,
     VetRecord_Meds TEXT(255) COLLATE NOCASE,
-    VetRecord_ExpRecExists BIT,
+    VetRecord_ExpRecExists BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
     VetRecord_Notes MEMO COLLATE NOCASE,
     VetRecord_Instr MEMO COLLATE NOCASE,
     VetRecord_ExpenseId TEXT(50) COLLATE NOCASE,
     VetRecord_Handler TEXT(50) COLLATE NOCASE,
     VetRecord_NextVisit DATETIME,
     VetRecord_Vet TEXT(50) COLLATE NOCASE,
-    Vet_IsNew BIT,
+    Vet_IsNew BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
     Vet_Stamp DATETIME,
     PRIMARY KEY (VetRecord_ID)
 );
 CREATE TABLE weather (
     weatherID TEXT(50) COLLATE NOCASE NOT NULL,
     weathercond TEXT(50) COLLATE NOCASE,
-    Weather_IsNew BIT,
+    Weather_IsNew BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
     Weather_Stamp DATETIME,
     PRIMARY KEY (weatherID)
 );
@@ -493,10 +493,10 @@ CREATE TABLE USEMain (
     USE_Team TEXT(50) COLLATE NOCASE,
     USE_UOF TEXT(3) COLLATE NOCASE,
     USE_ReqMethod TEXT(25) COLLATE NOCASE,
-    USE_Callout BIT,
+    USE_Callout BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
     USE_Warrant TEXT(3) COLLATE NOCASE,
     USE_WarrantNum TEXT(25) COLLATE NOCASE,
-    USE_WarrantByk9 BIT,
+    USE_WarrantByk9 BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
     USE_DutyStat TEXT(25) COLLATE NOCASE,
     USE_GroundCond TEXT(50) COLLATE NOCASE,
     USE_Weather1 TEXT(50) COLLATE NOCASE,
@@ -508,14 +508,14 @@ CREATE TABLE USEMain (
     USE_CompTime DECIMAL,
     USE_UnCompTime DECIMAL,
     USE_Narrative MEMO COLLATE NOCASE,
-    USE_ActPresent BIT,
-    USE_IsNew BIT,
+    USE_ActPresent BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
+    USE_IsNew BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
     USE_Stamp DATETIME,
     PRIMARY KEY (USE_ID)
 );
 CREATE TABLE aggressacts (
     aggressionaction TEXT(50) COLLATE NOCASE NOT NULL,
-    AgActs_IsNew BIT,
+    AgActs_IsNew BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
     AgActs_Stamp DATETIME,
     PRIMARY KEY (aggressionaction)
 );
@@ -543,17 +543,17 @@ CREATE TABLE training (
     TNG_Temp INTEGER,
     TNG_WindDir TEXT(10) COLLATE NOCASE,
     TNG_DutyStat INTEGER,
-    TNG_HandlerTraining BIT,
+    TNG_HandlerTraining BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
     TNG_Type TEXT(50) COLLATE NOCASE,
     TNG_TeamID TEXT(35) COLLATE NOCASE,
     TNG_CompTime DECIMAL,
     TNG_NonComp DECIMAL,
     TNG_ClassName TEXT(50) COLLATE NOCASE,
     TNG_Classinfo MEMO COLLATE NOCASE,
-    TNG_ClassToResume BIT,
+    TNG_ClassToResume BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
     TNG_AgyNumber TEXT(20) COLLATE NOCASE,
-    TNG_ActPresent BIT,
-    TNG_IsNew BIT,
+    TNG_ActPresent BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
+    TNG_IsNew BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
     TNG_Stamp DATETIME,
     PRIMARY KEY (TNG_ID)
 );
