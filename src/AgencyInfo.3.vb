@@ -128,7 +128,7 @@ Partial Public Class AgencyInfo
     End Sub
     Private Sub btnResetBackup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnResetBackup.Click
         Try
-            Me.AGY_BAKPathNameTextBox.Text = "C:\Program Files\CYDERIA06 Backup"
+            Me.AGY_BAKPathNameTextBox.Text = localFolder("C:\Program Files\CYDERIA06 Backup")
             My.Settings.Save()
             ' CreateDBbbackupFile catches and reports its own errors, so this Catch only sees
             ' failures from the lines above it.

@@ -277,7 +277,7 @@ Incomplete:
         Dim FolderName As String
         Dim oldDBPath As String = My.Settings.DBPath
 
-        Dim DataFolder As String = "C:\Program files\K-9 Trainers Files" & "\" & Format(Date.Now, "yyyy") & "\"
+        Dim DataFolder As String = localFolder("C:\Program files\K-9 Trainers Files") & "\" & Format(Date.Now, "yyyy") & "\"
         Try
 
             Dim PromptString As String

@@ -217,6 +217,7 @@ Partial Class Aids
         '
         'TrainingaidsDataGridView
         '
+        Me.TrainingaidsDataGridView.AllowUserToAddRows = False
         Me.TrainingaidsDataGridView.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.TrainingaidsDataGridView.AutoGenerateColumns = False
         Me.TrainingaidsDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn6})

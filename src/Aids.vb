@@ -19,9 +19,10 @@ Public Class Aids
             errLevel = 0
             If TrainingaidsBindingSource.Count >= 1 Then
                 validateAid()
-                If errLevel = 0 Then
-                    UpdateDB()
-                End If
+            End If
+            ' Also runs with no rows left, so deleting the last aid is saved.
+            If errLevel = 0 Then
+                UpdateDB()
             End If
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -44,6 +45,9 @@ Public Class Aids
             Call hideInfoBar()
             ' The connection string must be set before any Fill or Update on this adapter.
             TrainingaidsTableAdapter.Connection.ConnectionString = My.Settings.K9ConnString
+            For Each box As TextBox In New TextBox() {TngAids_WgtTextBox, TngAids_ContainerWgtTextBox, TngAids_FinWgtTextBox, TngAids_DateRecTextBox, TngAids_DateRetTextBox}
+                AddHandler box.DataBindings("Text").Parse, AddressOf emptyDateOrNumber_Parse
+            Next
             Me.ToolTip1.IsBalloon = True
             Me.ToolTip1.BackColor = My.Settings.InfoBarPanelColor
             Me.ToolTip1.ForeColor = My.Settings.linksColor
@@ -167,6 +171,8 @@ Public Class Aids
 
     Private Sub UpdateDB()
         Me.Validate()
+        ' Takes over what code and LookUp wrote into the bound boxes.
+        writeBoundValues(Me.TrainingaidsBindingSource)
         Me.TrainingaidsBindingSource.EndEdit()
         Try
             Me.TrainingaidsTableAdapter.Update(Me.WELDEFENDataSet.trainingaids)
@@ -209,5 +215,12 @@ Public Class Aids
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
+    End Sub
+
+    Private Sub emptyDateOrNumber_Parse(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        ' An emptied date or number box clears its column. Mono converts "" with the column
+        ' type's converter instead: 0001-01-01 for a date, and an error for a number, which
+        ' also keeps the form from closing.
+        If TypeOf e.Value Is String AndAlso CStr(e.Value) = "" Then e.Value = DBNull.Value
     End Sub
 End Class

@@ -20,12 +20,12 @@ Partial Class CertForm
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
-        Dim Cert_K9nameLabel As System.Windows.Forms.Label
-        Dim Cert_HandlerLabel As System.Windows.Forms.Label
-        Dim Cert_TeamLabel As System.Windows.Forms.Label
         Dim Cert_ForLabel As System.Windows.Forms.Label
         Dim Cert_OrgLabel As System.Windows.Forms.Label
         Dim Cert_LocLabel As System.Windows.Forms.Label
+        Dim Cert_TeamLabel As System.Windows.Forms.Label
+        Dim Cert_K9nameLabel As System.Windows.Forms.Label
+        Dim Cert_HandlerLabel As System.Windows.Forms.Label
         Dim Cert_DateLabel As System.Windows.Forms.Label
         Dim Cert_ExpLabel As System.Windows.Forms.Label
         Dim Cert_StatusLabel As System.Windows.Forms.Label
@@ -55,18 +55,18 @@ Partial Class CertForm
         Me.DataGridViewTextBoxColumn6 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DataGridViewTextBoxColumn7 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DataGridViewTextBoxColumn8 = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Cert_K9nameLabel = New System.Windows.Forms.Label()
-        Me.Cert_K9nameTextBox = New System.Windows.Forms.TextBox()
-        Cert_HandlerLabel = New System.Windows.Forms.Label()
-        Me.Cert_HandlerTextBox = New System.Windows.Forms.TextBox()
-        Cert_TeamLabel = New System.Windows.Forms.Label()
-        Me.Cert_TeamTextBox = New System.Windows.Forms.TextBox()
         Cert_ForLabel = New System.Windows.Forms.Label()
         Me.Cert_ForTextBox = New System.Windows.Forms.TextBox()
         Cert_OrgLabel = New System.Windows.Forms.Label()
         Me.Cert_OrgTextBox = New System.Windows.Forms.TextBox()
         Cert_LocLabel = New System.Windows.Forms.Label()
         Me.Cert_LocTextBox = New System.Windows.Forms.TextBox()
+        Cert_TeamLabel = New System.Windows.Forms.Label()
+        Me.Cert_TeamTextBox = New System.Windows.Forms.TextBox()
+        Cert_K9nameLabel = New System.Windows.Forms.Label()
+        Me.Cert_K9nameTextBox = New System.Windows.Forms.TextBox()
+        Cert_HandlerLabel = New System.Windows.Forms.Label()
+        Me.Cert_HandlerTextBox = New System.Windows.Forms.TextBox()
         Cert_DateLabel = New System.Windows.Forms.Label()
         Me.Cert_DateTextBox = New System.Windows.Forms.TextBox()
         Cert_ExpLabel = New System.Windows.Forms.Label()
@@ -95,18 +95,18 @@ Partial Class CertForm
         'SplitContainer1
         '
         Me.SplitContainer1.Panel1.Controls.Add(Me.CertsDataGridView)
-        Me.SplitContainer1.Panel2.Controls.Add(Cert_K9nameLabel)
-        Me.SplitContainer1.Panel2.Controls.Add(Me.Cert_K9nameTextBox)
-        Me.SplitContainer1.Panel2.Controls.Add(Cert_HandlerLabel)
-        Me.SplitContainer1.Panel2.Controls.Add(Me.Cert_HandlerTextBox)
-        Me.SplitContainer1.Panel2.Controls.Add(Cert_TeamLabel)
-        Me.SplitContainer1.Panel2.Controls.Add(Me.Cert_TeamTextBox)
         Me.SplitContainer1.Panel2.Controls.Add(Cert_ForLabel)
         Me.SplitContainer1.Panel2.Controls.Add(Me.Cert_ForTextBox)
         Me.SplitContainer1.Panel2.Controls.Add(Cert_OrgLabel)
         Me.SplitContainer1.Panel2.Controls.Add(Me.Cert_OrgTextBox)
         Me.SplitContainer1.Panel2.Controls.Add(Cert_LocLabel)
         Me.SplitContainer1.Panel2.Controls.Add(Me.Cert_LocTextBox)
+        Me.SplitContainer1.Panel2.Controls.Add(Cert_TeamLabel)
+        Me.SplitContainer1.Panel2.Controls.Add(Me.Cert_TeamTextBox)
+        Me.SplitContainer1.Panel2.Controls.Add(Cert_K9nameLabel)
+        Me.SplitContainer1.Panel2.Controls.Add(Me.Cert_K9nameTextBox)
+        Me.SplitContainer1.Panel2.Controls.Add(Cert_HandlerLabel)
+        Me.SplitContainer1.Panel2.Controls.Add(Me.Cert_HandlerTextBox)
         Me.SplitContainer1.Panel2.Controls.Add(Cert_DateLabel)
         Me.SplitContainer1.Panel2.Controls.Add(Me.Cert_DateTextBox)
         Me.SplitContainer1.Panel2.Controls.Add(Cert_ExpLabel)
@@ -136,8 +136,8 @@ Partial Class CertForm
         '
         'CerttypesBindingSource
         '
-        Me.CerttypesBindingSource.DataMember = "certs_certtypes"
-        Me.CerttypesBindingSource.DataSource = Me.CertsBindingSource
+        Me.CerttypesBindingSource.DataMember = "certtypes"
+        Me.CerttypesBindingSource.DataSource = Me.WELDEFENDataSet
         '
         'CertsTableAdapter
         '
@@ -255,6 +255,7 @@ Partial Class CertForm
         '
         'CertsDataGridView
         '
+        Me.CertsDataGridView.AllowUserToAddRows = False
         Me.CertsDataGridView.AutoGenerateColumns = False
         Me.CertsDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn6, Me.DataGridViewTextBoxColumn7, Me.DataGridViewTextBoxColumn8})
         Me.CertsDataGridView.DataSource = Me.CertsBindingSource
@@ -313,119 +314,119 @@ Partial Class CertForm
         Me.DataGridViewTextBoxColumn8.Name = "DataGridViewTextBoxColumn8"
         Me.DataGridViewTextBoxColumn8.Visible = False
         '
-        'Cert_K9nameLabel
-        '
-        Cert_K9nameLabel.AutoSize = True
-        Cert_K9nameLabel.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Cert_K9nameLabel.Location = New System.Drawing.Point(10, 18)
-        Cert_K9nameLabel.Name = "Cert_K9nameLabel"
-        Cert_K9nameLabel.Size = New System.Drawing.Size(100, 14)
-        Cert_K9nameLabel.TabIndex = 101
-        Cert_K9nameLabel.Text = "K-9"
-        '
-        'Cert_K9nameTextBox
-        '
-        Me.Cert_K9nameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CertsBindingSource, "Cert_K9name", True))
-        Me.Cert_K9nameTextBox.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Cert_K9nameTextBox.Location = New System.Drawing.Point(120, 15)
-        Me.Cert_K9nameTextBox.Name = "Cert_K9nameTextBox"
-        Me.Cert_K9nameTextBox.Size = New System.Drawing.Size(200, 20)
-        Me.Cert_K9nameTextBox.TabIndex = 1
-        '
-        'Cert_HandlerLabel
-        '
-        Cert_HandlerLabel.AutoSize = True
-        Cert_HandlerLabel.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Cert_HandlerLabel.Location = New System.Drawing.Point(10, 44)
-        Cert_HandlerLabel.Name = "Cert_HandlerLabel"
-        Cert_HandlerLabel.Size = New System.Drawing.Size(100, 14)
-        Cert_HandlerLabel.TabIndex = 102
-        Cert_HandlerLabel.Text = "Handler"
-        '
-        'Cert_HandlerTextBox
-        '
-        Me.Cert_HandlerTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CertsBindingSource, "Cert_Handler", True))
-        Me.Cert_HandlerTextBox.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Cert_HandlerTextBox.Location = New System.Drawing.Point(120, 41)
-        Me.Cert_HandlerTextBox.Name = "Cert_HandlerTextBox"
-        Me.Cert_HandlerTextBox.Size = New System.Drawing.Size(200, 20)
-        Me.Cert_HandlerTextBox.TabIndex = 2
-        '
-        'Cert_TeamLabel
-        '
-        Cert_TeamLabel.AutoSize = True
-        Cert_TeamLabel.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Cert_TeamLabel.Location = New System.Drawing.Point(10, 70)
-        Cert_TeamLabel.Name = "Cert_TeamLabel"
-        Cert_TeamLabel.Size = New System.Drawing.Size(100, 14)
-        Cert_TeamLabel.TabIndex = 103
-        Cert_TeamLabel.Text = "Team"
-        '
-        'Cert_TeamTextBox
-        '
-        Me.Cert_TeamTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CertsBindingSource, "Cert_Team", True))
-        Me.Cert_TeamTextBox.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Cert_TeamTextBox.Location = New System.Drawing.Point(120, 67)
-        Me.Cert_TeamTextBox.Name = "Cert_TeamTextBox"
-        Me.Cert_TeamTextBox.Size = New System.Drawing.Size(200, 20)
-        Me.Cert_TeamTextBox.TabIndex = 3
-        '
         'Cert_ForLabel
         '
         Cert_ForLabel.AutoSize = True
         Cert_ForLabel.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Cert_ForLabel.Location = New System.Drawing.Point(10, 96)
+        Cert_ForLabel.Location = New System.Drawing.Point(10, 18)
         Cert_ForLabel.Name = "Cert_ForLabel"
         Cert_ForLabel.Size = New System.Drawing.Size(100, 14)
-        Cert_ForLabel.TabIndex = 104
+        Cert_ForLabel.TabIndex = 101
         Cert_ForLabel.Text = "Certified For"
         '
         'Cert_ForTextBox
         '
         Me.Cert_ForTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CertsBindingSource, "Cert_For", True))
         Me.Cert_ForTextBox.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Cert_ForTextBox.Location = New System.Drawing.Point(120, 93)
+        Me.Cert_ForTextBox.Location = New System.Drawing.Point(120, 15)
         Me.Cert_ForTextBox.Name = "Cert_ForTextBox"
         Me.Cert_ForTextBox.Size = New System.Drawing.Size(200, 20)
-        Me.Cert_ForTextBox.TabIndex = 4
+        Me.Cert_ForTextBox.TabIndex = 1
         '
         'Cert_OrgLabel
         '
         Cert_OrgLabel.AutoSize = True
         Cert_OrgLabel.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Cert_OrgLabel.Location = New System.Drawing.Point(10, 122)
+        Cert_OrgLabel.Location = New System.Drawing.Point(10, 44)
         Cert_OrgLabel.Name = "Cert_OrgLabel"
         Cert_OrgLabel.Size = New System.Drawing.Size(100, 14)
-        Cert_OrgLabel.TabIndex = 105
+        Cert_OrgLabel.TabIndex = 102
         Cert_OrgLabel.Text = "Organization"
         '
         'Cert_OrgTextBox
         '
         Me.Cert_OrgTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CertsBindingSource, "Cert_Org", True))
         Me.Cert_OrgTextBox.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Cert_OrgTextBox.Location = New System.Drawing.Point(120, 119)
+        Me.Cert_OrgTextBox.Location = New System.Drawing.Point(120, 41)
         Me.Cert_OrgTextBox.Name = "Cert_OrgTextBox"
         Me.Cert_OrgTextBox.Size = New System.Drawing.Size(200, 20)
-        Me.Cert_OrgTextBox.TabIndex = 5
+        Me.Cert_OrgTextBox.TabIndex = 2
         '
         'Cert_LocLabel
         '
         Cert_LocLabel.AutoSize = True
         Cert_LocLabel.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Cert_LocLabel.Location = New System.Drawing.Point(10, 148)
+        Cert_LocLabel.Location = New System.Drawing.Point(10, 70)
         Cert_LocLabel.Name = "Cert_LocLabel"
         Cert_LocLabel.Size = New System.Drawing.Size(100, 14)
-        Cert_LocLabel.TabIndex = 106
+        Cert_LocLabel.TabIndex = 103
         Cert_LocLabel.Text = "Location"
         '
         'Cert_LocTextBox
         '
         Me.Cert_LocTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CertsBindingSource, "Cert_Loc", True))
         Me.Cert_LocTextBox.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Cert_LocTextBox.Location = New System.Drawing.Point(120, 145)
+        Me.Cert_LocTextBox.Location = New System.Drawing.Point(120, 67)
         Me.Cert_LocTextBox.Name = "Cert_LocTextBox"
         Me.Cert_LocTextBox.Size = New System.Drawing.Size(200, 20)
-        Me.Cert_LocTextBox.TabIndex = 6
+        Me.Cert_LocTextBox.TabIndex = 3
+        '
+        'Cert_TeamLabel
+        '
+        Cert_TeamLabel.AutoSize = True
+        Cert_TeamLabel.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Cert_TeamLabel.Location = New System.Drawing.Point(10, 96)
+        Cert_TeamLabel.Name = "Cert_TeamLabel"
+        Cert_TeamLabel.Size = New System.Drawing.Size(100, 14)
+        Cert_TeamLabel.TabIndex = 104
+        Cert_TeamLabel.Text = "Team"
+        '
+        'Cert_TeamTextBox
+        '
+        Me.Cert_TeamTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CertsBindingSource, "Cert_Team", True))
+        Me.Cert_TeamTextBox.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Cert_TeamTextBox.Location = New System.Drawing.Point(120, 93)
+        Me.Cert_TeamTextBox.Name = "Cert_TeamTextBox"
+        Me.Cert_TeamTextBox.Size = New System.Drawing.Size(200, 20)
+        Me.Cert_TeamTextBox.TabIndex = 4
+        '
+        'Cert_K9nameLabel
+        '
+        Cert_K9nameLabel.AutoSize = True
+        Cert_K9nameLabel.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Cert_K9nameLabel.Location = New System.Drawing.Point(10, 122)
+        Cert_K9nameLabel.Name = "Cert_K9nameLabel"
+        Cert_K9nameLabel.Size = New System.Drawing.Size(100, 14)
+        Cert_K9nameLabel.TabIndex = 105
+        Cert_K9nameLabel.Text = "K-9"
+        '
+        'Cert_K9nameTextBox
+        '
+        Me.Cert_K9nameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CertsBindingSource, "Cert_K9name", True))
+        Me.Cert_K9nameTextBox.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Cert_K9nameTextBox.Location = New System.Drawing.Point(120, 119)
+        Me.Cert_K9nameTextBox.Name = "Cert_K9nameTextBox"
+        Me.Cert_K9nameTextBox.Size = New System.Drawing.Size(200, 20)
+        Me.Cert_K9nameTextBox.TabIndex = 5
+        '
+        'Cert_HandlerLabel
+        '
+        Cert_HandlerLabel.AutoSize = True
+        Cert_HandlerLabel.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Cert_HandlerLabel.Location = New System.Drawing.Point(10, 148)
+        Cert_HandlerLabel.Name = "Cert_HandlerLabel"
+        Cert_HandlerLabel.Size = New System.Drawing.Size(100, 14)
+        Cert_HandlerLabel.TabIndex = 106
+        Cert_HandlerLabel.Text = "Handler"
+        '
+        'Cert_HandlerTextBox
+        '
+        Me.Cert_HandlerTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CertsBindingSource, "Cert_Handler", True))
+        Me.Cert_HandlerTextBox.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Cert_HandlerTextBox.Location = New System.Drawing.Point(120, 145)
+        Me.Cert_HandlerTextBox.Name = "Cert_HandlerTextBox"
+        Me.Cert_HandlerTextBox.Size = New System.Drawing.Size(200, 20)
+        Me.Cert_HandlerTextBox.TabIndex = 6
         '
         'Cert_DateLabel
         '
@@ -488,13 +489,12 @@ Partial Class CertForm
         '
         Me.Cert_IDTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CertsBindingSource, "Cert_ID", True))
         Me.Cert_IDTextBox.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Cert_IDTextBox.Location = New System.Drawing.Point(450, 93)
+        Me.Cert_IDTextBox.Location = New System.Drawing.Point(575, 15)
         Me.Cert_IDTextBox.Name = "Cert_IDTextBox"
         Me.Cert_IDTextBox.ReadOnly = True
-        Me.Cert_IDTextBox.Size = New System.Drawing.Size(120, 20)
+        Me.Cert_IDTextBox.Size = New System.Drawing.Size(10, 20)
         Me.Cert_IDTextBox.TabIndex = 10
         Me.Cert_IDTextBox.TabStop = False
-        Me.Cert_IDTextBox.Visible = False
         '
         'Label1
         '
@@ -595,12 +595,12 @@ Partial Class CertForm
     Friend WithEvents DataGridViewTextBoxColumn6 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn7 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn8 As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents Cert_K9nameTextBox As System.Windows.Forms.TextBox
-    Friend WithEvents Cert_HandlerTextBox As System.Windows.Forms.TextBox
-    Friend WithEvents Cert_TeamTextBox As System.Windows.Forms.TextBox
     Friend WithEvents Cert_ForTextBox As System.Windows.Forms.TextBox
     Friend WithEvents Cert_OrgTextBox As System.Windows.Forms.TextBox
     Friend WithEvents Cert_LocTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Cert_TeamTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Cert_K9nameTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Cert_HandlerTextBox As System.Windows.Forms.TextBox
     Friend WithEvents Cert_DateTextBox As System.Windows.Forms.TextBox
     Friend WithEvents Cert_ExpTextBox As System.Windows.Forms.TextBox
     Friend WithEvents Cert_StatusTextBox As System.Windows.Forms.TextBox

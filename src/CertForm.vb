@@ -13,11 +13,13 @@ Public Class CertForm
             ' Allowed when the current user is the record's handler, when the handler is still
             ' blank on a new row, or when AgyInfo(4) is "3".
             If AgyInfo(3) = Cert_HandlerTextBox.Text Or Cert_HandlerTextBox.Text = "" Or AgyInfo(4) = "3" Then
+                errLevel = 0
                 If CertsBindingSource.Count >= 1 Then
                     ValidateCert()
-                    If errLevel = 0 Then
-                        UpdateDB()
-                    End If
+                End If
+                ' Also runs with no rows left, so deleting the last record is saved.
+                If errLevel = 0 Then
+                    UpdateDB()
                 End If
             Else
                 K9Main.lblStatus.Text = "Save action cancelled. User not authorized."
@@ -46,6 +48,10 @@ Public Class CertForm
             ' The connection strings must be set before any Fill. fillMe runs in Shown.
             Me.CertsTableAdapter.Connection.ConnectionString = My.Settings.K9ConnString
             Me.CerttypesTableAdapter.Connection.ConnectionString = My.Settings.K9ConnString
+            AddHandler Me.WELDEFENDataSet.certtypes.TableNewRow, AddressOf certtypes_TableNewRow
+            For Each box As TextBox In New TextBox() {Cert_DateTextBox, Cert_ExpTextBox}
+                AddHandler box.DataBindings("Text").Parse, AddressOf emptyDateOrNumber_Parse
+            Next
             K9Main.lblStatus.Text = "K-9 Certification records"
             Me.ToolTip1.IsBalloon = True
             Me.ToolTip1.BackColor = My.Settings.InfoBarPanelColor
@@ -59,8 +65,6 @@ Public Class CertForm
         Try
             ' Loading comes first so the empty check below sees the real row count.
             fillMe()
-            K9Main.Panel1.Width = 0
-            Me.WindowState = FormWindowState.Maximized
             AgyInfo(18) = "CertForm"
             frmK9Main.lstInfoBar.SelectedIndex = 9
             frmK9Main.lblInfbarForm.Text = "K-9 Certifications"
@@ -98,6 +102,7 @@ Public Class CertForm
             ' AddNew must come first so the text boxes below are bound to the new row.
             CertsBindingSource.AddNew()
             Cert_IDTextBox.Text = System.Guid.NewGuid.ToString
+            showCertTypes(Cert_IDTextBox.Text)
             Cert_DateTextBox.Text = Format(Now, "Short Date")
             Cert_HandlerTextBox.Text = AgyInfo(3)
             Cert_K9nameTextBox.Text = AgyInfo(5)
@@ -113,12 +118,17 @@ Public Class CertForm
             If AgyInfo(3) = Cert_HandlerTextBox.Text Or Cert_HandlerTextBox.Text = "" Or AgyInfo(4) = "3" Then
                 Dim result As DialogResult = MessageBox.Show("Are you sure you want to delete this record?", "**DELETION WARNING**", MessageBoxButtons.YesNo, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2)
                 If result = DialogResult.Yes Then
-                    ' The record's certification types go with it. Both deletions reach the
-                    ' database on the next save.
-                    For Each typeRow As DataRow In CType(CertsBindingSource.Current, DataRowView).Row.GetChildRows("certs_certtypes")
-                        typeRow.Delete()
-                    Next
+                    ' The record's certification types (the rows the type grid shows) go with it.
+                    ' Both deletions reach the database on the next save. The type grid is told
+                    ' only at the end, since Mono's grid adds a row whenever it lands on its new
+                    ' row meanwhile.
+                    CerttypesBindingSource.RaiseListChangedEvents = False
+                    Do While CerttypesBindingSource.Count > 0
+                        CerttypesBindingSource.RemoveAt(0)
+                    Loop
                     CertsBindingSource.RemoveCurrent()
+                    CerttypesBindingSource.RaiseListChangedEvents = True
+                    CerttypesBindingSource.ResetBindings(False)
                     errLevel = 0
                 Else
                     MessageBox.Show("Deletion aborted!", "CYDERIA 2006")
@@ -154,9 +164,15 @@ Public Class CertForm
     Private Sub UpdateDB()
         ' Validate and EndEdit push the edit still in the boxes and grid into the tables.
         Me.Validate()
+        ' Takes over what code and LookUp wrote into the bound boxes.
+        writeBoundValues(Me.CertsBindingSource)
         Me.CertsBindingSource.EndEdit()
         Me.CerttypesBindingSource.EndEdit()
         Try
+            ' A new type row left empty in the grid is dropped, not saved.
+            For Each typeRow As DataRow In Me.WELDEFENDataSet.certtypes.Select("CertType_Type IS NULL", "", DataViewRowState.Added)
+                typeRow.Delete()
+            Next
             Me.CertsTableAdapter.Update(Me.WELDEFENDataSet.certs)
             Me.CerttypesTableAdapter.Update(Me.WELDEFENDataSet.certtypes)
             K9Main.lblStatus.Text = "Certification records saved."
@@ -215,8 +231,23 @@ Public Class CertForm
     End Sub
 
     Private Sub CertsBindingSource_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CertsBindingSource.PositionChanged
-        ' Keeps error icons from one record from showing on another.
-        ErrorProvider1.Clear()
+        Try
+            ' Keeps error icons from one record from showing on another.
+            ErrorProvider1.Clear()
+            Dim pos As Integer = CertsBindingSource.Position
+            If pos >= 0 And pos < CertsBindingSource.Count Then
+                showCertTypes(CType(CertsBindingSource.List(pos), DataRowView)("Cert_ID").ToString)
+            End If
+        Catch ex As Exception
+            MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The type grid shows only the types of the certification shown (certtypes.Cert_ID).
+    ''' </summary>
+    Private Sub showCertTypes(ByVal certId As String)
+        CerttypesBindingSource.Filter = "Cert_ID = '" & Replace(certId, "'", "''") & "'"
     End Sub
 
     Private Sub CertsBindingSource_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.BindingManagerDataErrorEventArgs) Handles CertsBindingSource.DataError
@@ -227,11 +258,12 @@ Public Class CertForm
         End Try
     End Sub
 
-    Private Sub CerttypesDataGridView_DefaultValuesNeeded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles CerttypesDataGridView.DefaultValuesNeeded
+    Private Sub certtypes_TableNewRow(ByVal sender As Object, ByVal e As System.Data.DataTableNewRowEventArgs)
         Try
-            ' Cert_ID comes from the current certification through the relation; the type row
-            ' needs its own id.
-            e.Row.Cells("DataGridViewTextBoxColumn10").Value = System.Guid.NewGuid().ToString()
+            ' A new type (the grid's new row) gets its own id and belongs to the certification
+            ' shown. Rows read by Fill get their stored values after this.
+            e.Row("CertType_ID") = System.Guid.NewGuid().ToString()
+            e.Row("Cert_ID") = Cert_IDTextBox.Text
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -268,5 +300,12 @@ Public Class CertForm
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
+    End Sub
+
+    Private Sub emptyDateOrNumber_Parse(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        ' An emptied date or number box clears its column. Mono converts "" with the column
+        ' type's converter instead: 0001-01-01 for a date, and an error for a number, which
+        ' also keeps the form from closing.
+        If TypeOf e.Value Is String AndAlso CStr(e.Value) = "" Then e.Value = DBNull.Value
     End Sub
 End Class

@@ -17,11 +17,19 @@ Partial Public Class Handlers
         Try
             frmHandler = Me
             hideInfoBar()
+            ' Mono lays out an auto-sized maximized child over and over (tens of seconds).
+            Me.AutoSize = False
+            With Me.Handler_IsOfficerCheckBox.DataBindings("CheckState")
+                AddHandler .Format, AddressOf IsOfficer_Format
+                AddHandler .Parse, AddressOf IsOfficer_Parse
+            End With
+            InitializeDataGridView(HandlerinfoDataGridView)
             Me.AgencyInfoTableAdapter.Connection.ConnectionString = My.Settings.K9ConnString
             Me.HandlerinfoTableAdapter.Connection.ConnectionString = My.Settings.K9ConnString
             Me.AgencyInfoTableAdapter.Fill(Me.WELDEFENDataSet.AgencyInfo)
             Me.HandlerinfoTableAdapter.Fill(Me.WELDEFENDataSet.handlerinfo)
-            InitializeDataGridView(HandlerinfoDataGridView)
+            ' Mono's grid, bound before the fill, shows the filled rows only once told to.
+            Me.HandlerinfoBindingSource.ResetBindings(False)
             ' A level 1 user sees only the own profile; every user starts on the own profile.
             If AgyInfo(4) = "1" Then
                 Me.HandlerinfoBindingSource.Filter = "Handler_Info = '" & Replace(AgyInfo(3), "'", "''") & "'"
@@ -39,6 +47,18 @@ Partial Public Class Handlers
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' The Boolean column shown as the box's CheckState and written back (Mono's Binding converts
+    ''' neither way): no value shows unchecked.
+    ''' </summary>
+    Private Sub IsOfficer_Format(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        e.Value = If(TypeOf e.Value Is Boolean AndAlso CBool(e.Value), CheckState.Checked, CheckState.Unchecked)
+    End Sub
+
+    Private Sub IsOfficer_Parse(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        e.Value = (CType(e.Value, CheckState) = CheckState.Checked)
     End Sub
 
     Private Sub Handlers_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
@@ -66,6 +86,7 @@ Partial Public Class Handlers
     Private Sub UpdateDB()
         Try
             Me.Validate()
+            writeBoundValues(Me.HandlerinfoBindingSource)
             Me.HandlerinfoBindingSource.EndEdit()
             Me.HandlerinfoTableAdapter.Update(Me.WELDEFENDataSet.handlerinfo)
         Catch concEx As System.Data.DBConcurrencyException
@@ -135,9 +156,10 @@ Partial Public Class Handlers
                 MessageBox.Show("Level 2 user permissions are required for this function.", "** Administrative Permissions Required **", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
             End If
-            ' AddNew first, so the boxes below write into the new row. A new user gets the
-            ' password 9999 (changed at the first login) and level 2.
-            Me.HandlerinfoBindingSource.AddNew()
+            ' The new row is made current first (Mono's AddNew leaves the position where it was),
+            ' so the boxes below write into it. A new user gets the password 9999 (changed at the
+            ' first login) and level 2.
+            Me.HandlerinfoBindingSource.Position = Me.HandlerinfoBindingSource.IndexOf(Me.HandlerinfoBindingSource.AddNew())
             Me.Acct_PassTextBox.Text = "9999"
             Me.Acct_LevelComboBox.Text = "2"
             Me.TabControl1.SelectedTab = Me.TabPage1

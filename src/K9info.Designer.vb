@@ -277,6 +277,7 @@ Partial Class K9info
         '
         'K9infoDataGridView
         '
+        Me.K9infoDataGridView.AllowUserToAddRows = False
         Me.K9infoDataGridView.AutoGenerateColumns = False
         Me.K9infoDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5})
         Me.K9infoDataGridView.DataSource = Me.K9infoBindingSource

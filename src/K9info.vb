@@ -13,9 +13,10 @@ Public Class K9info
             errLevel = 0
             If K9infoBindingSource.Count >= 1 Then
                 ValidateK9()
-                If errLevel = 0 Then
-                    UpdateDB()
-                End If
+            End If
+            ' Also runs with no rows left, so deleting the last record is saved.
+            If errLevel = 0 Then
+                UpdateDB()
             End If
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -39,6 +40,9 @@ Public Class K9info
             hideInfoBar()
             ' The connection string must be set before any Fill. fillMe runs in Shown.
             Me.K9infoTableAdapter.Connection.ConnectionString = My.Settings.K9ConnString
+            For Each box As TextBox In New TextBox() {K9_DOBTextBox, K9_StartDateTextBox, K9_RetireDateTextBox}
+                AddHandler box.DataBindings("Text").Parse, AddressOf emptyDateOrNumber_Parse
+            Next
             K9Main.lblStatus.Text = "K-9 Information"
             Me.ToolTip1.IsBalloon = True
             Me.ToolTip1.BackColor = My.Settings.InfoBarPanelColor
@@ -51,8 +55,6 @@ Public Class K9info
     Private Sub K9info_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         Try
             fillMe()
-            K9Main.Panel1.Width = 0
-            Me.WindowState = FormWindowState.Maximized
             AgyInfo(18) = "K9Info"
             frmK9Main.lstInfoBar.SelectedIndex = 19
             frmK9Main.lblInfbarForm.Text = "K-9 Information"
@@ -144,6 +146,8 @@ Public Class K9info
 
     Private Sub UpdateDB()
         Me.Validate()
+        ' Takes over what code and LookUp wrote into the bound boxes.
+        writeBoundValues(Me.K9infoBindingSource)
         Me.K9infoBindingSource.EndEdit()
         Try
             Me.K9infoTableAdapter.Update(Me.WELDEFENDataSet.k9info)
@@ -176,5 +180,12 @@ Public Class K9info
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
+    End Sub
+
+    Private Sub emptyDateOrNumber_Parse(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        ' An emptied date or number box clears its column. Mono converts "" with the column
+        ' type's converter instead: 0001-01-01 for a date, and an error for a number, which
+        ' also keeps the form from closing.
+        If TypeOf e.Value Is String AndAlso CStr(e.Value) = "" Then e.Value = DBNull.Value
     End Sub
 End Class

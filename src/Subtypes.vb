@@ -8,6 +8,7 @@ Public Class Subtypes
         Try
             Me.TblSubTypesTableAdapter.Connection.ConnectionString = My.Settings.K9ExpenseConnString
             Me.TblSubTypesTableAdapter.Fill(Me.K9ExpenseDataSet.tblSubTypes)
+            AddHandler Me.K9ExpenseDataSet.tblSubTypes.TableNewRow, AddressOf tblSubTypes_TableNewRow
             ' Only the subcategories of the category passed in myGuid are shown.
             Me.TblSubTypesBindingSource.Filter = "SUBTYPE_ParentID = " & CStr(Val(myGuid))
 
@@ -31,12 +32,12 @@ Public Class Subtypes
         End Try
     End Sub
 
-    Private Sub TblSubTypesDataGridView_DefaultValuesNeeded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles TblSubTypesDataGridView.DefaultValuesNeeded
+    Private Sub tblSubTypes_TableNewRow(ByVal sender As Object, ByVal e As System.Data.DataTableNewRowEventArgs)
         Try
-            ' A new subcategory belongs to the category shown; SUBTYPE_ID is numbered by the
-            ' database.
-            e.Row.Cells("DataGridViewTextBoxColumn4").Value = CInt(Val(myGuid))
-            e.Row.Cells("DataGridViewCheckBoxColumn1").Value = False
+            ' A new subcategory (the grid's new row) belongs to the category shown; SUBTYPE_ID is
+            ' numbered by the database. Rows read by Fill get their stored values after this.
+            e.Row("SUBTYPE_ParentID") = CInt(Val(myGuid))
+            e.Row("SUBTYPE_Deductable") = False
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -60,6 +61,10 @@ Public Class Subtypes
             ' Validate commits the cell still being edited before Update reads the table.
             Me.Validate()
             Me.TblSubTypesBindingSource.EndEdit()
+            ' A new row left empty in the grid is dropped, not saved.
+            For Each subRow As DataRow In Me.K9ExpenseDataSet.tblSubTypes.Select("SUBTYPE_Type IS NULL", "", DataViewRowState.Added)
+                subRow.Delete()
+            Next
             Me.TblSubTypesTableAdapter.Update(Me.K9ExpenseDataSet.tblSubTypes)
             Me.Close()
         Catch ex As Exception

@@ -128,12 +128,15 @@ Partial Class TngActList
         '
         'TrainingactsDataGridView
         '
+        Me.TrainingactsDataGridView.AllowUserToAddRows = False
+        Me.TrainingactsDataGridView.AllowUserToDeleteRows = False
         Me.TrainingactsDataGridView.AutoGenerateColumns = False
         Me.TrainingactsDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn7, Me.DataGridViewTextBoxColumn8, Me.DataGridViewTextBoxColumn9, Me.DataGridViewTextBoxColumn10, Me.DataGridViewTextBoxColumn11, Me.DataGridViewTextBoxColumn12, Me.DataGridViewTextBoxColumn13, Me.DataGridViewTextBoxColumn14, Me.DataGridViewTextBoxColumn15, Me.DataGridViewTextBoxColumn17, Me.DataGridViewTextBoxColumn18, Me.DataGridViewTextBoxColumn19, Me.DataGridViewTextBoxColumn20, Me.DataGridViewTextBoxColumn21, Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2})
         Me.TrainingactsDataGridView.DataSource = Me.TrainingactsBindingSource
         Me.TrainingactsDataGridView.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.TrainingactsDataGridView.Location = New System.Drawing.Point(0, 132)
         Me.TrainingactsDataGridView.Name = "TrainingactsDataGridView"
+        Me.TrainingactsDataGridView.ReadOnly = True
         Me.TrainingactsDataGridView.Size = New System.Drawing.Size(632, 185)
         Me.TrainingactsDataGridView.TabIndex = 1
         '

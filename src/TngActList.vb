@@ -11,10 +11,6 @@ Public Class TngActList
             ' connection.
             Me.TrainingactsTableAdapter.Connection.ConnectionString = My.Settings.K9ConnString
             Call fillList()
-            ' The grid is read-only, so records change only through Maintain.
-            Me.TrainingactsDataGridView.AllowUserToAddRows = False
-            Me.TrainingactsDataGridView.AllowUserToDeleteRows = False
-            Me.TrainingactsDataGridView.ReadOnly = True
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try

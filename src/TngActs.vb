@@ -550,6 +550,7 @@ Public Class TngActs
 
     Private Sub UpdateDB()
         'Update database
+        writeBoundValues(Me.TrainingactsBindingSource)
         Me.Validate()
         Me.TrainingactsBindingSource.EndEdit()
         'Make dataset to deal with deleted and add new rows

@@ -48,6 +48,7 @@ Partial Public Class TngForm
             Me.TrainingactsTableAdapter.Connection.ConnectionString = My.Settings.K9ConnString
             Me.DataTable1TableAdapter.Connection.ConnectionString = My.Settings.K9ConnString
             InitializeDataGridView(TrainingactsDataGridView)
+            emptyBoxesToNull(Me)
             'Setup tooltips
             ToolTip1.IsBalloon = True
             ToolTip1.BackColor = My.Settings.InfoBarPanelColor
@@ -56,6 +57,25 @@ Partial Public Class TngForm
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' An emptied number or date box means no value. Mono's binding cannot read "" as a number or
+    ''' date and then refuses to let the box (and the form) be left or closed.
+    ''' </summary>
+    Private Sub emptyBoxesToNull(ByVal parent As Control)
+        For Each c As Control In parent.Controls
+            For Each b As Binding In c.DataBindings
+                AddHandler b.Parse, AddressOf emptyToNull
+            Next
+            emptyBoxesToNull(c)
+        Next
+    End Sub
+
+    Private Sub emptyToNull(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        If TypeOf e.Value Is String AndAlso CStr(e.Value) = "" AndAlso e.DesiredType IsNot GetType(String) Then
+            e.Value = DBNull.Value
+        End If
     End Sub
 
     Private Sub TngForm_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
@@ -76,6 +96,10 @@ Partial Public Class TngForm
     ''' </summary>
     Private Sub FillMe()
         Try
+            ' Each tab is shown once so its bound boxes are live and take the record's values.
+            For Each page As TabPage In New TabPage() {TabPage3, TabPage4, TabPage5, TabPage6, TabPage1}
+                TabControl1.SelectedTab = page
+            Next
             Select Case InfoPass
                 Case "new"
                     ' Switched first, so a later FillMe loads instead of adding again.
@@ -144,11 +168,13 @@ Partial Public Class TngForm
                 Or AgyInfo(4) = "3" _
                 Or FirstSave = True Then
                 If TrainingBindingSource.Count >= 1 Then
-                    TNG_ActPresentCheckBox.Checked = TrainingactsBindingSource.Count >= 1
                     ValidateTng()
                     If errLevel = 0 Then
                         ' Validate and EndEdit push the pending cell edit into the row. Without them, Update
                         ' would not write the edit still open in the grid.
+                        writeBoundValues(Me.TrainingBindingSource)
+                        ' Act Present is kept on the row itself: its box is hidden.
+                        CType(Me.TrainingBindingSource.Current, DataRowView)("TNG_ActPresent") = Me.TrainingactsBindingSource.Count >= 1
                         Me.Validate()
                         Me.TrainingBindingSource.EndEdit()
                         ' Update writes only the rows changed in the training table, and only through

@@ -57,7 +57,9 @@ Partial Public Class UOF
     End Sub
 
     Private Sub UpdateDB()
+        Console.WriteLine("DBG UpdateDB " & Environment.StackTrace)
         Me.Validate()
+        writeBoundValues(Me.UOFBindingSource)
         Me.UOFBindingSource.EndEdit()
         Dim myDT_Deleted As WELDEFENDataSet.UOFDataTable = CType(Me.WELDEFENDataSet.UOF.GetChanges(DataRowState.Deleted), WELDEFENDataSet.UOFDataTable)
         Dim myDT_New As WELDEFENDataSet.UOFDataTable = CType(Me.WELDEFENDataSet.UOF.GetChanges(DataRowState.Added), WELDEFENDataSet.UOFDataTable)
@@ -128,6 +130,23 @@ Partial Public Class UOF
         Next
     End Sub
 
+    ''' <summary>
+    ''' Mono's BindingSource neither picks up nor follows the current report through the relation
+    ''' UOFUOFofficers; naming the relation again points the officers at the current report. The
+    ''' grid is let go meanwhile, or Mono's grid loses its columns' bound fields.
+    ''' </summary>
+    Private Sub UOFBindingSource_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles UOFBindingSource.CurrentChanged
+        Try
+            UOFofficersDataGridView.DataSource = Nothing
+            UOFofficersBindingSource.DataMember = ""
+            UOFofficersBindingSource.DataMember = "UOFUOFofficers"
+            UOFofficersDataGridView.DataSource = UOFofficersBindingSource
+        Catch ex As Exception
+            Console.WriteLine("DBG CurrentChanged " & ex.ToString)
+            MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
     Private Sub btnAddUOF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddUOF.Click
         Try
             UOFBindingSource.AddNew()
@@ -135,10 +154,6 @@ Partial Public Class UOF
             UOF_IDTextBox.Text = System.Guid.NewGuid.ToString()
             USE_IDTextBox.Text = useID
             UOF_RptDateTextBox.Text = Format(Date.Now, "General Date")
-            ' The occurrence date is taken from the usage's dispatch time.
-            If frmUsage IsNot Nothing AndAlso IsDate(frmUsage.USE_DepartTimeTextBox.Text) Then
-                UOF_OccDateTextBox.Text = frmUsage.USE_DepartTimeTextBox.Text
-            End If
             UOF_HandlerTextBox.Text = AgyInfo(3)
             UOF_K9TextBox.Text = AgyInfo(5)
             UOF_LocTextBox.Focus()
@@ -189,7 +204,9 @@ Partial Public Class UOF
             ' The report is saved first, so the officer has a stored report to belong to.
             UOFBindingNavigatorSaveItem.PerformClick()
             If UOFBindingSource.Count < 1 Or errLevel <> 0 Then Exit Sub
-            UOFofficersBindingSource.AddNew()
+            ' Mono's AddNew leaves the position where it was, so the new row is made current here.
+            Dim newOfficer As Object = UOFofficersBindingSource.AddNew()
+            UOFofficersBindingSource.Position = UOFofficersBindingSource.IndexOf(newOfficer)
             UOFoff_IDTextBox.Text = System.Guid.NewGuid.ToString()
             UOF_IDTextBox1.Text = UOF_IDTextBox.Text
             UOFoff_NameTextBox.Enabled = True
@@ -202,8 +219,11 @@ Partial Public Class UOF
     Private Sub btnSaveOfficer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveOfficer.Click
         Try
             Me.Validate()
+            writeBoundValues(Me.UOFofficersBindingSource)
             Me.UOFofficersBindingSource.EndEdit()
             Me.UOFofficersTableAdapter.Update(Me.WELDEFENDataSet.UOFofficers)
+            ' Mono's grid shows a committed new row twice until its list is reset.
+            Me.UOFofficersBindingSource.ResetBindings(False)
             UOFoff_NameTextBox.Enabled = False
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -26,6 +26,8 @@ Partial Public Class UseForm
       Me.UsageReportDataTableAdapter.Connection.ConnectionString = My.Settings.K9ConnString
       InitializeDataGridView(SuspectsDataGridView)
       InitializeDataGridView(VehiclesDataGridView)
+      ' Before FillMe adds a record: under Mono a grid that still allows user-added rows cancels it.
+      InitializeDataGridView(UsageactsDataGridView)
       'Setup tooltips
       ToolTip1.IsBalloon = True
       ToolTip1.BackColor = My.Settings.InfoBarPanelColor
@@ -80,7 +82,6 @@ Partial Public Class UseForm
       fillUseAddressList()
       'Fill any children records    
       FillMe()
-      InitializeDataGridView(UsageactsDataGridView)
       'Anchors splitter distance
       SplitContainer1.SplitterDistance = 300
       K9Main.Panel1.Width = 0

@@ -331,6 +331,7 @@ Partial Public Class UseForm
     ''' </summary>
     Private Sub UpdateDB()
         Me.Validate()
+        writeBoundValues(Me.USEMainBindingSource)
         Me.USEMainBindingSource.EndEdit()
         ' GetChanges returns Nothing when no row has that state, so each table is checked before
         ' Update and again before Dispose.
