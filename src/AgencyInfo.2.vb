@@ -103,7 +103,8 @@ Partial Public Class AgencyInfo
             K9Main.Panel1.Width = 200
             K9Main.lblStatus.Text = "Select a task from the menu... "
             AgyInfo(18) = "Control"
-            frmK9Main.lstInfoBar.SelectedIndex = 0
+            'the InfoBar list is still empty when this form is opened from the login's Select Database link
+            If frmK9Main.lstInfoBar.Items.Count > 0 Then frmK9Main.lstInfoBar.SelectedIndex = 0
             frmK9Main.lblInfbarForm.Text = "Main Menu"
             Me.Close()
         Catch ex As Exception

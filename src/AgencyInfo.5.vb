@@ -45,7 +45,7 @@ Partial Public Class AgencyInfo
     ''' A folder the code names on drive C:. Where paths are not Windows paths it is the same folder
     ''' under the user's home, as My.Settings does for its drive-letter defaults.
     ''' </summary>
-    Friend Shared Function localFolder(ByVal folder As String) As String
+    Private Shared Function localFolder(ByVal folder As String) As String
         If Path.DirectorySeparatorChar = "\"c Then Return folder
         Return Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), folder.Substring(3).Replace("\"c, Path.DirectorySeparatorChar))
     End Function
@@ -101,7 +101,8 @@ Partial Public Class AgencyInfo
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
-            My.Settings.PicturePath = My.Settings.defaultDataRoot & "\Pictures"
+            Me.txtPicPath.Text = My.Settings.defaultDataRoot & "\Pictures"
+            My.Settings.PicturePath = Me.txtPicPath.Text
             My.Settings.Save()
             MessageBox.Show("Picture path has been set to the default picture folder.")
         Catch ex As Exception

@@ -510,6 +510,7 @@ Partial Class CertForm
         'CerttypesDataGridView
         '
         Me.CerttypesDataGridView.AutoGenerateColumns = False
+        Me.CerttypesDataGridView.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
         Me.CerttypesDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn9, Me.DataGridViewTextBoxColumn10, Me.DataGridViewTextBoxColumn11})
         Me.CerttypesDataGridView.DataSource = Me.CerttypesBindingSource
         Me.CerttypesDataGridView.Location = New System.Drawing.Point(340, 137)

@@ -34,8 +34,6 @@ Public Class CertForm
         Try
             ' Clears the global so LookUp does not write into a closed form.
             frmCerts = Nothing
-            K9Main.mnuView.Enabled = True
-            K9Main.mnuTools.Enabled = True
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try

@@ -35,7 +35,7 @@ Public Class Cites
 
 
 
-    Private Sub CiteBindingSource_DataError(ByVal sender As System.Object, ByVal e As System.Windows.Forms.BindingManagerDataErrorEventArgs)
+    Private Sub CiteBindingSource_DataError(ByVal sender As System.Object, ByVal e As System.Windows.Forms.BindingManagerDataErrorEventArgs) Handles CiteBindingSource.DataError
 
         Try
 

@@ -78,6 +78,15 @@ Public Class CityLookup
 
     End Sub
 
+    Private Sub btnViewAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnViewAll.Click
+        Try
+            ' An empty city matches every listing.
+            Me.ZIPCODESTableAdapter.Fill(Me.ZipbaseDataSet.ZIPCODES, "")
+        Catch ex As System.Exception
+            System.Windows.Forms.MessageBox.Show("CYDERIA 2006 has encountered an error!- " & " " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         Try
 

@@ -307,7 +307,7 @@ Public Class Contacts
         End Try
     End Sub
 
-    Private Sub NAME_TypeComboBox_DropDown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub NAME_TypeComboBox_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles NAME_TypeComboBox.DropDown
         Try
             fillEntryType()
         Catch ex As Exception

@@ -139,7 +139,7 @@ Partial Public Class DailyLog
         End Try
     End Sub
 
-    Private Sub LogBindingSource_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.BindingManagerDataErrorEventArgs)
+    Private Sub LogBindingSource_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.BindingManagerDataErrorEventArgs) Handles LogBindingSource.DataError
         Try
 
         Catch ex As Exception

@@ -218,6 +218,7 @@ Partial Public Class DailyLog
     ''' </summary>
     Private Sub UpdateDB()
         Me.Validate()
+        writeBoundValues(Me.LogBindingSource)
         Me.LogBindingSource.EndEdit()
         ' GetChanges returns Nothing when no row has that state, hence the checks before each
         ' Update.

@@ -807,6 +807,7 @@ Partial Class DailyLog
         '
         'LogDataGridView
         '
+        Me.LogDataGridView.AllowUserToAddRows = False
         Me.LogDataGridView.AutoGenerateColumns = False
         Me.LogDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn6, Me.DataGridViewTextBoxColumn8, Me.DataGridViewTextBoxColumn9, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn1})
         Me.LogDataGridView.DataSource = Me.LogBindingSource

@@ -363,7 +363,7 @@ Partial Public Class Expenses
             MessageBox.Show("(CYDERIA 2006Error) " + ex.ToString())
         End Try
     End Sub
-    Private Sub TYPE_IDComboBox_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TYPE_IDComboBox_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles TYPE_IDComboBox.SelectionChangeCommitted
         Try
             Me.LOG_SubTypeTextBox.Text = ""
         Catch ex As Exception

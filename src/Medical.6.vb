@@ -282,6 +282,16 @@ Partial Public Class Medical
         End Try
     End Sub
 
+    Private Sub ExportNewRecordsToOracleToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExportNewRecordsToOracleToolStripMenuItem.Click
+        Try
+            Call exportBackup()
+            exportMessage = "** Export New Medical Records **"
+            Call exportOracle("new")
+        Catch ex As Exception
+            MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
     Private Sub btnSynchHome_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSynchHome.Click
         Try
             ' The menu item is only ever shown here. It is never hidden again in this form.

@@ -36,6 +36,10 @@ Public Class Names
             NameTableTableAdapter.Connection.ConnectionString = My.Settings.NBConnStr
             AddressTableAdapter.Connection.ConnectionString = My.Settings.NBConnStr
             TblMainTableAdapter.Connection.ConnectionString = My.Settings.NBConnStr
+            ' Mono's BindingSource does not follow the relation tblMainAddress, so the addresses are
+            ' bound to their table and filtered by the current person (TblMainBindingSource_CurrentItemChanged).
+            AddressBindingSource.DataMember = ""
+            AddressBindingSource.DataSource = DsNameBase.Address
             Call InitializeDataGridView(TblMainDataGridView)
             ToolTip1.IsBalloon = True
             ToolTip1.BackColor = My.Settings.InfoBarPanelColor
@@ -55,6 +59,9 @@ Public Class Names
             If Main_LastNameTextBox.Text <> "" Or Main_FirstNameTextBox.Text <> "" Then
                 ' Validate the last name ans first name field. This lets a data check then goes the to update code
                 Me.Validate()
+                ' Takes over what code, LookUp and CityLookup wrote into the bound boxes.
+                writeBoundValues(Me.TblMainBindingSource)
+                writeBoundValues(Me.AddressBindingSource)
                 ' Name rows are written before address rows, because each address row carries the
                 ' Main_ID of its name row.
                 Me.TblMainBindingSource.EndEdit()
@@ -108,7 +115,8 @@ Public Class Names
     End Sub
     Private Sub btnAddName_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddName.Click
         Try
-            TblMainBindingSource.AddNew()
+            ' The new row is made current (Mono's AddNew leaves the position where it was).
+            TblMainBindingSource.Position = TblMainBindingSource.IndexOf(TblMainBindingSource.AddNew())
             ' The new person's key is a GUID string written through the bound Main_ID box.
             Dim idInput As String = Guid.NewGuid.ToString
             Main_IDTextBox.Text = idInput
@@ -476,6 +484,23 @@ Public Class Names
             End If
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message & "(TblMainBindingSource_CurrentChanged)", "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+    Private Sub TblMainBindingSource_CurrentItemChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TblMainBindingSource.CurrentItemChanged
+        Try
+            Dim mainId As String = ""
+            If TblMainBindingSource.Current IsNot Nothing Then mainId = TblMainBindingSource.Current("Main_ID").ToString
+            If AddressBindingSource.Filter <> "Main_ID = '" & mainId & "'" Then AddressBindingSource.Filter = "Main_ID = '" & mainId & "'"
+            ' Mono leaves the boxes of an emptied list showing the last row.
+            For Each bs As BindingSource In New BindingSource() {TblMainBindingSource, AddressBindingSource}
+                If bs.Count = 0 Then
+                    For Each b As Binding In bs.CurrencyManager.Bindings
+                        b.Control.Text = ""
+                    Next
+                End If
+            Next
+        Catch ex As Exception
+            MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message & "(TblMainBindingSource_CurrentItemChanged)", "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     Private Sub TblMainBindingSource_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TblMainBindingSource.PositionChanged

@@ -12,11 +12,13 @@ Public Class ResumeForm
         Try
             ' Allowed for the record's own handler, a blank handler, or AgyInfo(4) "3".
             If AgyInfo(3) = Resume_HandlerTextBox.Text Or Resume_HandlerTextBox.Text = "" Or AgyInfo(4) = "3" Then
+                errLevel = 0
                 If ResumeentriesBindingSource.Count >= 1 Then
                     Call ValidateResume()
-                    If errLevel = 0 Then
-                        Call UpdateDB()
-                    End If
+                End If
+                ' Also runs with no rows left, so deleting the last entry is written too.
+                If errLevel = 0 Then
+                    Call UpdateDB()
                 End If
             Else
                 K9Main.lblStatus.Text = "Save action cancelled. User not authorized."

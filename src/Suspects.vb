@@ -5,9 +5,8 @@
 Public Class Suspects
     Private Sub SuspectsBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SuspectsBindingNavigatorSaveItem.Click
         Try
-            If Me.SuspectsBindingSource.Count >= 1 Then
-                UpdateDB()
-            End If
+            ' Also runs with no rows left, so deleting the last subject is written too.
+            UpdateDB()
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try

@@ -301,10 +301,14 @@ Partial Public Class TngForm
     End Sub
 
     ''' <summary>
-    ''' Shows the duty status of the record now current, clears old error marks and counts its files.
+    ''' Shows the record now current in every bound box (Mono fills only the boxes of the tab in
+    ''' view), its duty status, no old error marks, and its file count.
     ''' </summary>
     Private Sub TrainingBindingSource_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TrainingBindingSource.PositionChanged
         Try
+            For Each b As Binding In TrainingBindingSource.CurrencyManager.Bindings
+                b.ReadValue()
+            Next
             Select Case Val(TNG_DutyStatTextBox.Text)
                 Case 1
                     RbOnduty.Checked = True

@@ -48,7 +48,7 @@ Partial Public Class TngForm
             Me.TrainingactsTableAdapter.Connection.ConnectionString = My.Settings.K9ConnString
             Me.DataTable1TableAdapter.Connection.ConnectionString = My.Settings.K9ConnString
             InitializeDataGridView(TrainingactsDataGridView)
-            emptyBoxesToNull(Me)
+            setBindingConversions(Me)
             'Setup tooltips
             ToolTip1.IsBalloon = True
             ToolTip1.BackColor = My.Settings.InfoBarPanelColor
@@ -60,21 +60,35 @@ Partial Public Class TngForm
     End Sub
 
     ''' <summary>
-    ''' An emptied number or date box means no value. Mono's binding cannot read "" as a number or
-    ''' date and then refuses to let the box (and the form) be left or closed.
+    ''' Conversions Mono's binding lacks: an emptied number or date box means no value (Mono cannot
+    ''' read "" as one and then refuses to let the box, and the form, be left or closed), and a
+    ''' Yes/No column shows in its check box.
     ''' </summary>
-    Private Sub emptyBoxesToNull(ByVal parent As Control)
+    Private Sub setBindingConversions(ByVal parent As Control)
         For Each c As Control In parent.Controls
             For Each b As Binding In c.DataBindings
                 AddHandler b.Parse, AddressOf emptyToNull
+                AddHandler b.Format, AddressOf yesNoToCheckState
             Next
-            emptyBoxesToNull(c)
+            setBindingConversions(c)
         Next
     End Sub
 
     Private Sub emptyToNull(ByVal sender As Object, ByVal e As ConvertEventArgs)
         If TypeOf e.Value Is String AndAlso CStr(e.Value) = "" AndAlso e.DesiredType IsNot GetType(String) Then
             e.Value = DBNull.Value
+        End If
+    End Sub
+
+    Private Sub yesNoToCheckState(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        If e.DesiredType Is GetType(CheckState) And Not TypeOf e.Value Is CheckState Then
+            If IsDBNull(e.Value) Then
+                e.Value = CheckState.Indeterminate
+            ElseIf CBool(e.Value) Then
+                e.Value = CheckState.Checked
+            Else
+                e.Value = CheckState.Unchecked
+            End If
         End If
     End Sub
 
@@ -173,6 +187,8 @@ Partial Public Class TngForm
                         ' Validate and EndEdit push the pending cell edit into the row. Without them, Update
                         ' would not write the edit still open in the grid.
                         writeBoundValues(Me.TrainingBindingSource)
+                        ' writeBoundValues passes over a box without a caption.
+                        Me.TNG_ClassToResumeCheckBox.DataBindings("CheckState").WriteValue()
                         ' Act Present is kept on the row itself: its box is hidden.
                         CType(Me.TrainingBindingSource.Current, DataRowView)("TNG_ActPresent") = Me.TrainingactsBindingSource.Count >= 1
                         Me.Validate()

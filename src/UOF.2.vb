@@ -57,7 +57,6 @@ Partial Public Class UOF
     End Sub
 
     Private Sub UpdateDB()
-        Console.WriteLine("DBG UpdateDB " & Environment.StackTrace)
         Me.Validate()
         writeBoundValues(Me.UOFBindingSource)
         Me.UOFBindingSource.EndEdit()
@@ -102,6 +101,14 @@ Partial Public Class UOF
             Me.UOFreportTableAdapter.Connection.ConnectionString = My.Settings.K9ConnString
             ' UseForm puts its USE_ID in myGuid before it opens this form.
             useID = myGuid
+            ' Mono's BindingSource neither picks up nor follows the current report through the
+            ' relation UOFUOFofficers, so the officers are bound to their table and filtered by the
+            ' current report. The grid is let go meanwhile, or Mono's grid loses its bound columns.
+            UOFofficersDataGridView.DataSource = Nothing
+            UOFofficersBindingSource.DataSource = Nothing
+            UOFofficersBindingSource.DataMember = ""
+            UOFofficersBindingSource.DataSource = Me.WELDEFENDataSet.UOFofficers
+            UOFofficersDataGridView.DataSource = UOFofficersBindingSource
             FillMe()
             Me.AgencyInfoTableAdapter.Fill(Me.WELDEFENDataSet.AgencyInfo)
             InitializeDataGridView(UOFofficersDataGridView)
@@ -131,25 +138,23 @@ Partial Public Class UOF
     End Sub
 
     ''' <summary>
-    ''' Mono's BindingSource neither picks up nor follows the current report through the relation
-    ''' UOFUOFofficers; naming the relation again points the officers at the current report. The
-    ''' grid is let go meanwhile, or Mono's grid loses its columns' bound fields.
+    ''' Shows the officers of the current report (see UOF_Load).
     ''' </summary>
     Private Sub UOFBindingSource_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles UOFBindingSource.CurrentChanged
         Try
-            UOFofficersDataGridView.DataSource = Nothing
-            UOFofficersBindingSource.DataMember = ""
-            UOFofficersBindingSource.DataMember = "UOFUOFofficers"
-            UOFofficersDataGridView.DataSource = UOFofficersBindingSource
+            Dim uofID As String = ""
+            If UOFBindingSource.Current IsNot Nothing Then uofID = CType(UOFBindingSource.Current, DataRowView)("UOF_ID").ToString
+            UOFofficersBindingSource.Filter = "UOF_ID = '" & uofID & "'"
         Catch ex As Exception
-            Console.WriteLine("DBG CurrentChanged " & ex.ToString)
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
     Private Sub btnAddUOF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddUOF.Click
         Try
-            UOFBindingSource.AddNew()
+            ' Mono's AddNew leaves the position where it was, so the new row is made current here.
+            Dim newReport As Object = UOFBindingSource.AddNew()
+            UOFBindingSource.Position = UOFBindingSource.IndexOf(newReport)
             TabControl1.SelectedTab = TabPage1
             UOF_IDTextBox.Text = System.Guid.NewGuid.ToString()
             USE_IDTextBox.Text = useID

@@ -77,7 +77,7 @@ Partial Public Class UOF
             ' record clashed.
             msg = msg & CStr(dbx.Row(0))
             MessageBox.Show(msg)
-        Catch ex As Exception : Console.WriteLine("DBG UOFvb " & ex.ToString)
+        Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub 'UOFBindingNavigatorSaveItem_Click
@@ -87,7 +87,7 @@ Partial Public Class UOF
             ' Clearing frmUOF on close keeps that variable from pointing at a form that has
             ' already been closed.
             frmUOF = Nothing
-        Catch ex As Exception : Console.WriteLine("DBG UOFvb " & ex.ToString)
+        Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub 'UOF_FormClosed

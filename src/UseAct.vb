@@ -44,10 +44,11 @@ Public Class UseAct
                 If UseAct_IndicateEvalTextBox.Text = "" Then
                     UseAct_IndicateEvalTextBox.Text = "0"
                 End If
+            End If
 
-                If errLevel = 0 Then
-                    UpdateDB()
-                End If
+            ' Also runs with no rows left, so deleting the last activity is written too.
+            If errLevel = 0 Then
+                UpdateDB()
             End If
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)

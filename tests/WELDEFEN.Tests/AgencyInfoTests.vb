@@ -43,6 +43,27 @@ Public Class AgencyInfoTests
         Return other
     End Function
 
+    ''' <summary>
+    ''' Runs body with the program's shipped files beside the running host (Application.StartupPath,
+    ''' where the program copies them from; under the test runner that is the runner's folder), then
+    ''' removes the ones it put there.
+    ''' </summary>
+    Private Shared Sub WithShippedFiles(ByVal body As Action)
+        Dim added As New List(Of String)
+        Try
+            For Each name As String In {"WELDEFEN.mdb", "BlankWELDEFEN.mdb", "NameBase.mdb", "DailyLog.mdb", "K9Expense.mdb", "zipbase.mdb", "Updater.mde", "UPDATER INTRUCTIONS.doc"}
+                Dim target As String = Path.Combine(Application.StartupPath, name)
+                If Not File.Exists(target) Then
+                    File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, name), target)
+                    added.Add(target)
+                End If
+            Next
+            body()
+        Finally
+            added.ForEach(AddressOf File.Delete)
+        End Try
+    End Sub
+
     ''' <summary>Runs a test body and puts the saved settings back to their defaults afterwards.</summary>
     Private Shared Sub RunAndReset(ByVal body As Action)
         Run(Sub()
@@ -96,6 +117,10 @@ Public Class AgencyInfoTests
                         Assert.Equal(dir & "\WELDEFEN.mdb", Settings.DBPath)
                         Assert.Equal(dir & "\NameBase.mdb", Settings.NbDbPath)
                         Assert.Contains("Database paths have been set to the default database location.", Shown)
+                        'the "set all database paths" box is saved as it changes
+                        form.CheckBox5.Checked = False
+                        Settings.Reload()
+                        Assert.False(Settings.SetAllDBPaths)
                     End Sub)
     End Sub
 
@@ -108,7 +133,7 @@ Public Class AgencyInfoTests
                         Dim form = OpenAgencyInfo(main, "TabPage4")
                         'the label unlocks the path field beside it
                         Assert.True(form.txtNbPath.ReadOnly)
-                        form.GetType().GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form.Label37, {EventArgs.Empty})
+                        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form.Label37, {EventArgs.Empty})
                         Assert.False(form.txtNbPath.ReadOnly)
                         PickFile(other & "/NameBase.mdb")
                         form.btnSetNbPath.PerformClick()
@@ -209,7 +234,7 @@ Public Class AgencyInfoTests
                         Settings.Reload()
                         Assert.Equal(dir & "/bak", Settings.BackupPath)
                         'the reset copies the four databases into the default backup folder
-                        Dim defaultBackup As String = AgencyInfo.localFolder("C:\Program Files\CYDERIA06 Backup")
+                        Dim defaultBackup As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "Program Files/CYDERIA06 Backup")
                         Dim existed As Boolean = Directory.Exists(defaultBackup)
                         Try
                             form.btnResetBackup.PerformClick()
@@ -232,7 +257,7 @@ Public Class AgencyInfoTests
                         Dim main = Login("admin", "9999")
                         Dim form = OpenAgencyInfo(main, "TabPage6")
                         Answer(DialogResult.Yes)
-                        form.btnRestoreDBs.PerformClick()
+                        WithShippedFiles(AddressOf form.btnRestoreDBs.PerformClick)
                         Assert.Contains("All databases used by CYDERIA 2006 have now been copied to " & dir & ". Any existing databases in this directory have been overwritten.", Shown)
                         Assert.Equal(0L, Query(dir & "/NameBase.mdb", "SELECT count(*) FROM sqlite_master WHERE name = 'marker'"))
                         Assert.True(File.Exists(dir & "/Updater/WELDEFEN.mdb"))
@@ -295,23 +320,25 @@ Public Class AgencyInfoTests
         RunAndReset(Sub()
                         Dim dir = FreshData()
                         Query(dir & "/WELDEFEN.mdb", "INSERT INTO weather (weatherID, weathercond) VALUES ('W1', 'Sleet')")
+                        'the shipped database already holds the admin account, so a trainer's own account is copied
+                        Query(dir & "/WELDEFEN.mdb", "INSERT INTO handlerinfo (Handler_Info, Acct_Username, Acct_Pass, Acct_Level) VALUES ('Trainer', 'trainer', '1234', '3')")
                         Dim name As String = "Arco" & Guid.NewGuid().ToString("N").Substring(0, 6)
-                        Dim folder As String = AgencyInfo.localFolder("C:\Program files\K-9 Trainers Files") & "/" & Format(Date.Now, "yyyy") & "/" & name
+                        Dim folder As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "Program files/K-9 Trainers Files", Format(Date.Now, "yyyy"), name)
                         Try
-                            Dim main = Login("admin", "9999")
+                            Dim main = Login("trainer", "1234")
                             Dim form = OpenAgencyInfo(main, "TabPage10")
                             WhenShown(Of Form)(Sub(f)
                                                    f.Controls.OfType(Of TextBox)().First().Text = name
                                                    f.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
                                                End Sub)
                             Answer(DialogResult.OK, DialogResult.Yes)
-                            form.btnNewKpDb.PerformClick()
+                            WithShippedFiles(AddressOf form.btnNewKpDb.PerformClick)
                             Pump()
                             Dim db As String = folder & "/" & name & ".mdb"
                             Assert.True(File.Exists(db), String.Join(" | ", Shown))
                             Assert.Equal(db, Settings.DBPath.Replace("\", "/"))
                             Assert.Equal(name, Query(db, "SELECT K9_Name FROM k9info"))
-                            Assert.Equal(name, Query(db, "SELECT Handler_DefaultK9 FROM handlerinfo WHERE Acct_Username = 'admin'"))
+                            Assert.Equal(name, Query(db, "SELECT Handler_DefaultK9 FROM handlerinfo WHERE Acct_Username = 'trainer'"))
                             Assert.Equal("Sleet", Query(db, "SELECT weathercond FROM weather"))
                             Assert.Single(OpenForms().OfType(Of K9info)())
                             Assert.Empty(OpenForms().OfType(Of AgencyInfo)())
@@ -360,10 +387,14 @@ Public Class AgencyInfoTests
                         WhenShown(Of AgencyInfo)(Sub(f)
                                                      Assert.Same(f.TabPage3, f.TabControl1.SelectedTab)
                                                      PickFile(other & "/WELDEFEN.mdb")
-                                                     f.btnSetk9path.PerformClick()
-                                                     f.btnExitAgyInfo.PerformClick()
+                                                     'after this answer returns, so that the file dialog gets its own
+                                                     f.BeginInvoke(Sub()
+                                                                      f.btnSetk9path.PerformClick()
+                                                                      f.btnExitAgyInfo.PerformClick()
+                                                                  End Sub)
                                                  End Sub)
                         splash.lnkSelectDB.GetType().GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(splash.lnkSelectDB, {New LinkLabelLinkClickedEventArgs(splash.lnkSelectDB.Links(0))})
+                        Assert.DoesNotContain("AgencyInfo", Shown)
                         Assert.Equal(other & "/WELDEFEN.mdb", splash.lblDBPath.Text)
                         Assert.Contains("trainer", splash.Acct_UsernameComboBox.Items.Cast(Of String)())
                     End Sub)

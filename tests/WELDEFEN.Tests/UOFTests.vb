@@ -71,6 +71,13 @@ Public Class UOFTests
                 Assert.True(IsDate(Query(dbFile, "SELECT UOF_RptDate FROM UOF WHERE UOF_ID = ?", id)))
                 Assert.Equal("Ofc. Brown|Ofc. Smith", Officers(id))
                 Assert.Equal(2, u.UOFofficersDataGridView.Rows.Count)
+
+                ' A second report for the same usage leaves the first and its officers as they were.
+                AddReport(u, "2 Oak Ave")
+                Assert.Equal(0, u.UOFofficersDataGridView.Rows.Count)
+                Assert.Equal("12 Main St|2 Oak Ave", CStr(Query(dbFile, "SELECT group_concat(UOF_Loc, '|') FROM (SELECT UOF_Loc FROM UOF WHERE USE_ID = ? ORDER BY UOF_Loc)", uf.USE_IDTextBox.Text)))
+                u.BindingNavigatorMoveFirstItem.PerformClick()
+                Assert.Equal(2, u.UOFofficersDataGridView.Rows.Count)
             End Sub)
     End Sub
 

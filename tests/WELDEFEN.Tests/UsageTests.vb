@@ -128,14 +128,15 @@ Public Class UsageTests
                             TestSupport.Pump()
                             Calendar(f, f.btnAtimeCal, Date.Today, "10:15")
                             Calendar(f, f.btnCtimeCal, Date.Today, "12:45")
+                            f.TabControl1.SelectedTab = f.TabPage5
                             f.USE_BegMilesTextBox.Text = "100"
                             f.USE_EndMilesTextBox.Text = "142"
-                            f.RbOnduty.Checked = True
+                            f.RbOffComp.Checked = True
                             Dim id As String = f.USE_IDTextBox.Text
                             f.UsageBindingNavigatorSaveItem.PerformClick()
 
                             Assert.Equal(1, Count("SELECT COUNT(*) FROM USEMain WHERE USE_ID = ? AND USE_Type = 'Track' AND USE_K9 = 'Rex' AND USE_Handler = 'Administrator'", id))
-                            Assert.Equal("2.5|2.5|42|1", Value("SELECT USE_TotTime || '|' || USE_CompTime || '|' || USE_TotMiles || '|' || USE_DutyStat FROM USEMain"))
+                            Assert.Equal("2.5|2.5|42|2", Value("SELECT USE_TotTime || '|' || USE_CompTime || '|' || USE_TotMiles || '|' || USE_DutyStat FROM USEMain"))
                             Dim logDb As String = Path.Combine(dataDir, "DailyLog.mdb")
                             Assert.Equal("Performed K-9 Usage- Track", CStr(TestSupport.Query(logDb, "SELECT Log_Entry FROM Log WHERE Log_TngNum = ?", id)))
                             ' A second save is no first save: no second log entry.
@@ -156,6 +157,7 @@ Public Class UsageTests
                             Dim f As UseForm = WaitFor(Of UseForm)()
                             Assert.Equal(id, f.USE_IDTextBox.Text)
                             Assert.Equal("Track", f.USE_TypeTextBox.Text)
+                            f.TabControl1.SelectedTab = f.TabPage3
                             f.USE_NarrativeTextBox.Text = "Tracked 300 yards to the suspect."
                             f.btnExit.PerformClick()
                             WaitFor(Of Usage)()
@@ -199,6 +201,7 @@ Public Class UsageTests
                             Assert.Contains(TestSupport.Shown, Function(m) m.StartsWith("Deletion denied!"))
                             Raise(list.USEMainDataGridView, "OnDoubleClick")
                             Dim f As UseForm = WaitFor(Of UseForm)()
+                            f.TabControl1.SelectedTab = f.TabPage3
                             f.USE_NarrativeTextBox.Text = "changed by Smith"
                             f.UsageBindingNavigatorSaveItem.PerformClick()
                             Assert.Contains(TestSupport.Shown, Function(m) m.StartsWith("The save action was cancelled."))
@@ -215,6 +218,64 @@ Public Class UsageTests
                             TestSupport.Answer(DialogResult.Yes)
                             list.btnDelUsage.PerformClick()
                             Assert.Equal(0, Count("SELECT COUNT(*) FROM USEMain"))
+                        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheListFiltersByHandlerK9TypeAndDateWithItsCounts()
+        TestSupport.Run(Sub()
+                            Start()
+                            Dim lastYear As Date = Date.Today.AddYears(-1)
+                            EnterRecord("Track", Date.Today)
+                            EnterRecord("Building", Date.Today)
+                            EnterRecord("Track", Date.Today, "Smith")
+                            EnterRecord("Track", lastYear)
+                            Dim l As Usage = WaitFor(Of Usage)()
+                            Dim rows As Func(Of Integer) = Function() l.USEMainDataGridView.Rows.Count
+                            Dim thisMonth As String = Date.Today.Month & "-" & Date.Today.Year
+                            ' The list opens on the user's own records, with his counts.
+                            Assert.Equal(3, rows())
+                            Assert.Equal("This Month- 2|This Year- 2|Last Month- 0", l.lblTngMonth.Text & "|" & l.lblTngYear.Text & "|" & l.lblLastMonth.Text)
+
+                            l.mnuAllRecords.PerformClick() : Assert.Equal(4, rows())
+                            l.mnuAllRecordsThisMonth.PerformClick() : Assert.Equal(3, rows())
+                            l.mnuAllRecordsSelMonth.PerformClick() : Assert.Equal(3, rows())
+                            l.cboSecondList.Text = lastYear.Month & "-" & lastYear.Year : Assert.Equal(1, rows())
+                            l.mnuAllRecordeSelYear.PerformClick() : Assert.Equal(3, rows())
+                            l.cboSecondList.Text = CStr(lastYear.Year) : Assert.Equal(1, rows())
+
+                            l.SubShowAll.PerformClick() : Assert.Equal(3, rows())
+                            l.CboSelList.SelectedItem = "Smith" : Assert.Equal(1, rows())
+                            l.CboSelList.SelectedItem = "All Users" : Assert.Equal(4, rows())
+                            l.subHandlerThisMonth.PerformClick() : Assert.Equal(2, rows())
+                            l.subByHandlerSelMonth.PerformClick() : Assert.Equal(2, rows())
+                            l.subByHandlerSelYear.PerformClick() : Assert.Equal(2, rows())
+                            l.cboSecondList.SelectedItem = lastYear.Year : Assert.Equal(1, rows())
+
+                            l.mnuK9ShowAll.PerformClick() : Assert.Equal(4, rows())
+                            l.mnuK9ShoeThisMonth.PerformClick() : Assert.Equal(3, rows())
+                            l.mnuK9ShowSelMonth.PerformClick() : l.cboSecondList.Text = thisMonth : Assert.Equal(3, rows())
+                            l.mnuK9ShowSelYear.PerformClick() : l.cboSecondList.SelectedItem = lastYear.Year : Assert.Equal(1, rows())
+
+                            l.mnuTypeShowAll.PerformClick() : l.CboSelList.SelectedItem = "Track" : Assert.Equal(2, rows())
+                            l.cboSecondList.SelectedItem = "All Users" : Assert.Equal(3, rows())
+                            l.mnuTypeThisMonth.PerformClick() : l.CboSelList.SelectedItem = "Track" : Assert.Equal(1, rows())
+                            l.cboSecondList.SelectedItem = "All Users" : Assert.Equal(2, rows())
+                            l.mnuTypeShowSelMonth.PerformClick() : l.CboSelList.SelectedItem = "Track" : Assert.Equal(1, rows())
+                            l.cboThirdList.SelectedItem = "All Users" : Assert.Equal(2, rows())
+                            l.mnuTypeShowSelYear.PerformClick() : l.CboSelList.SelectedItem = "Track" : Assert.Equal(1, rows())
+                            l.cboThirdList.SelectedItem = "All Users" : Assert.Equal(2, rows())
+
+                            l.mmnuAllRecordsToday.PerformClick() : Assert.Equal(3, rows())
+                            l.subEnteredDateAll.PerformClick() : l.cboSecondList.Text = lastYear.ToShortDateString() : Assert.Equal(1, rows())
+                            l.subEnteredDateByHandler.PerformClick() : l.cboSecondList.Text = Date.Today.ToShortDateString() : Assert.Equal(2, rows())
+                            l.CboSelList.SelectedItem = "Smith" : Assert.Equal(1, rows())
+
+                            ' The filter chosen last is where the list opens next time.
+                            l.btnExit.PerformClick()
+                            l = OpenList()
+                            Assert.Equal("Smith", l.CboSelList.Text)
+                            Assert.Equal(1, rows())
                         End Sub)
     End Sub
 

@@ -1,0 +1,177 @@
+Imports System.IO
+Imports WELDEFEN
+
+''' <summary>
+''' The LE NameBase (Names), opened from K9Main's NameBase menu item, with its ID numbers
+''' (VariousNumbers), city lookup (CityLookup), report and files count; the insert of a person into
+''' the form that opened it; and the import of a suspension file (CsvImport).
+''' </summary>
+Public Class NamesTests
+
+    Private dir As String
+    Private nb As String
+
+    ''' <summary>Fresh data with two people (Smith with an address), the login, and the main window.</summary>
+    Private Function Start() As K9Main
+        dir = TestSupport.FreshData()
+        nb = Path.Combine(dir, "NameBase.mdb")
+        TestSupport.Query(nb, "INSERT INTO tblMain (Main_ID, Main_LastName, Main_FirstName, Main_MiddleName) VALUES ('m1', 'Smith', 'Ann', 'B')")
+        TestSupport.Query(nb, "INSERT INTO tblMain (Main_ID, Main_LastName, Main_FirstName, Main_MiddleName) VALUES ('m2', 'Jones', 'Bob', 'C')")
+        TestSupport.Query(nb, "INSERT INTO Address (Address_ID, Main_ID, Address_Address1, Address_City, Address_State) VALUES ('a1', 'm1', '1 Elm St', 'Ames', 'IA')")
+        Return TestSupport.Login("admin", "9999")
+    End Function
+
+    ''' <summary>The NameBase opened from the menu; its offer to add a name (no one is listed yet) is declined.</summary>
+    Private Function OpenNameBase() As Names
+        Dim main As K9Main = Start()
+        TestSupport.Answer(DialogResult.No)
+        main.mnuNameBase.PerformClick()
+        TestSupport.Pump()
+        Return Module1.frmNameLookup
+    End Function
+
+    Private Sub Search(ByVal f As Names, ByVal text As String, Optional ByVal byFirst As Boolean = False)
+        f.RadioButton2.Checked = byFirst
+        f.RadioButton1.Checked = Not byFirst
+        f.txtNameSelect.Text = text
+        f.btnSearch.PerformClick()
+        TestSupport.Pump()
+    End Sub
+
+    <Fact>
+    Public Sub AddsAPersonWithAnAddress()
+        TestSupport.Run(Sub()
+                            Dim f As Names = OpenNameBase()
+                            Assert.Contains("There are currently no Name Entries showing. Would you like to create a new Name Entry now?", TestSupport.Shown)
+                            f.btnViewAll.PerformClick()
+                            f.btnAddName.PerformClick()
+                            Assert.True(f.Main_LastNameTextBox.Enabled)
+                            f.Main_LastNameTextBox.Text = "Doe"
+                            f.Main_FirstNameTextBox.Text = "John"
+                            f.Main_DOBTextBox.Text = "3/4/1980"
+                            f.Main_HgtTextBox.Text = "510"
+                            f.Main_WgtTextBox.Text = "180"
+                            f.TblMainBindingNavigatorSaveItem.PerformClick()
+                            ' The address: state from the pick list, then city, state and ZIP from the city lookup.
+                            f.btnAddAddress.PerformClick()
+                            f.Address_Address1TextBox.Text = "5 Oak Ave"
+                            TestSupport.WhenShown(Of LookUp)(Sub(l)
+                                                                 l.ListBox1.SelectedIndex = l.ListBox1.FindStringExact("IA-Iowa")
+                                                                 l.btnAccept.PerformClick()
+                                                             End Sub)
+                            f.btnFillStates.PerformClick()
+                            Assert.Equal("IA", f.Address_StateComboBox.Text)
+                            TestSupport.WhenShown(Of CityLookup)(Sub(c)
+                                                                     c.txtCitySelect.Text = "oma"
+                                                                     c.ZIPCODESDataGridView.CurrentCell = c.ZIPCODESDataGridView.Rows(1).Cells(0)
+                                                                     c.btnInsertZipInfo.PerformClick()
+                                                                 End Sub)
+                            f.CityLookup.PerformClick()
+                            f.TblMainBindingNavigatorSaveItem.PerformClick()
+                            Dim id As String = CStr(TestSupport.Query(nb, "SELECT Main_ID FROM tblMain WHERE Main_LastName = 'Doe'"))
+                            Assert.Equal(36, id.Length)
+                            Assert.Equal("John|510|180|1980-03-04", TestSupport.Query(nb, "SELECT Main_FirstName || '|' || Main_Hgt || '|' || Main_Wgt || '|' || substr(Main_DOB, 1, 10) FROM tblMain WHERE Main_ID = ?", id))
+                            Assert.Equal("5 Oak Ave|Omaha|NE|68104|Primary address", TestSupport.Query(nb, "SELECT Address_Address1 || '|' || Address_City || '|' || Address_State || '|' || Address_Zip || '|' || Address_Type FROM Address WHERE Main_ID = ?", id))
+                            ' The others are untouched.
+                            Assert.Equal(3L, TestSupport.Query(nb, "SELECT COUNT(*) FROM tblMain"))
+                            Assert.Equal("1 Elm St", TestSupport.Query(nb, "SELECT Address_Address1 FROM Address WHERE Main_ID = 'm1'"))
+                        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SearchesEditsAndDeletes()
+        TestSupport.Run(Sub()
+                            Dim f As Names = OpenNameBase()
+                            Search(f, "smi")
+                            Assert.Equal(1, f.TblMainBindingSource.Count)
+                            Assert.Equal("Ann", f.Main_FirstNameTextBox.Text)
+                            Assert.Equal("1 Elm St", f.Address_Address1TextBox.Text)
+                            Assert.Equal("Enter Last Name to fill Names list", f.GroupBox1.Text)
+                            Search(f, "bo", True)
+                            Assert.Equal("Enter First Name to fill Names list", f.GroupBox1.Text)
+                            Assert.Equal(1, f.TblMainBindingSource.Count)
+                            Assert.Equal("Jones", f.Main_LastNameTextBox.Text)
+                            Assert.Equal("", f.Address_Address1TextBox.Text)
+                            ' Edit: the fields are locked until Edit Name is pressed.
+                            Assert.False(f.Main_SSNTextBox.Enabled)
+                            f.btnEditName.PerformClick()
+                            Assert.True(f.Main_SSNTextBox.Enabled)
+                            f.Main_SSNTextBox.Text = "123-45-6789"
+                            f.TblMainBindingNavigatorSaveItem.PerformClick()
+                            Assert.Equal("123-45-6789", TestSupport.Query(nb, "SELECT Main_SSN FROM tblMain WHERE Main_ID = 'm2'"))
+                            Search(f, "zzz")
+                            Assert.Equal("", f.Main_LastNameTextBox.Text)
+                            ' Show all lists both; the address follows the person shown.
+                            f.btnViewAll.PerformClick()
+                            Assert.Equal(2, f.TblMainBindingSource.Count)
+                            f.TblMainBindingSource.Position = f.TblMainBindingSource.Find("Main_ID", "m1")
+                            Assert.Equal("Ames", f.Address_CityComboBox.Text)
+                            ' Delete (confirmed) is written at the next save or close.
+                            TestSupport.Answer(DialogResult.Yes)
+                            f.btnDeleteName.PerformClick()
+                            f.btnExit.PerformClick()
+                            Assert.Equal(0L, TestSupport.Query(nb, "SELECT COUNT(*) FROM tblMain WHERE Main_ID = 'm1'"))
+                            Assert.Equal(1L, TestSupport.Query(nb, "SELECT COUNT(*) FROM tblMain"))
+                            ' Close from the main menu puts the menu back.
+                            Assert.True(WELDEFEN.My.MyProject.Forms.K9Main.MnuStripMain.Visible)
+                        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub KeepsIdNumbers()
+        TestSupport.Run(Sub()
+                            Dim f As Names = OpenNameBase()
+                            Search(f, "jones")
+                            TestSupport.WhenShown(Of VariousNumbers)(Sub(v)
+                                                                         Assert.Equal("Various ID #'s for Bob Jones", v.Text)
+                                                                         v.btnNew.PerformClick()
+                                                                         v.VarNums_TypeComboBox.Text = "FBI #"
+                                                                         v.VarNums_NumberTextBox.Text = "F-778"
+                                                                         v.btnClose.PerformClick()
+                                                                     End Sub)
+                            f.Button1.PerformClick()
+                            Assert.Equal("FBI #|F-778", TestSupport.Query(nb, "SELECT VarNums_Type || '|' || VarNums_Number FROM tblVarNums WHERE Main_ID = 'm2'"))
+                            ' Reopened, the number is listed and can be deleted.
+                            TestSupport.WhenShown(Of VariousNumbers)(Sub(v)
+                                                                         Assert.Equal(1, v.TblVarNumsBindingSource.Count)
+                                                                         TestSupport.Answer(DialogResult.Yes)
+                                                                         v.ToolStripButton1.PerformClick()
+                                                                         v.btnClose.PerformClick()
+                                                                     End Sub)
+                            f.Button1.PerformClick()
+                            Assert.Equal(0L, TestSupport.Query(nb, "SELECT COUNT(*) FROM tblVarNums"))
+                        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ShowsAgeReportAndFilesCount()
+        TestSupport.Run(Sub()
+                            Dim f As Names = Nothing
+                            Start()
+                            Dim k9 As String = Path.Combine(dir, "WELDEFEN.mdb")
+                            TestSupport.Query(k9, "INSERT INTO PicInfo (Pic_ID, Pic_Process, Pic_Misc) VALUES ('p1', 'People', 'm1')")
+                            TestSupport.Query(k9, "INSERT INTO PicInfo (Pic_ID, Pic_Process, Pic_Misc) VALUES ('p2', 'People', 'm1')")
+                            TestSupport.Query(nb, "UPDATE tblMain SET Main_DOB = ? WHERE Main_ID = 'm2'", Date.Today.AddYears(-30).AddDays(-1))
+                            f = OpenNameBase()
+                            f.btnViewAll.PerformClick()
+                            f.TblMainBindingSource.Position = f.TblMainBindingSource.Find("Main_ID", "m1")
+                            Assert.Equal("Files (2)", f.btnPhotos.Text)
+                            f.TblMainBindingSource.Position = f.TblMainBindingSource.Find("Main_ID", "m2")
+                            Assert.Equal("Files (0)", f.btnPhotos.Text)
+                            Assert.StartsWith("30", f.txtAge.Text)
+                            ' The report shows the person shown.
+                            f.btnNameReport.PerformClick()
+                            Assert.Equal("Close Report", f.btnNameReport.Text)
+                            Assert.True(f.ReportViewer1.Visible)
+                            Assert.Equal(1, f.DsTngReport.NameTable.Rows.Count)
+                            Assert.Equal("Jones", f.DsTngReport.NameTable.Rows(0)("Main_LastName"))
+                            f.btnNameReport.PerformClick()
+                            Assert.False(f.ReportViewer1.Visible)
+                            ' The files button opens the files attached to the person.
+                            f.btnPhotos.PerformClick()
+                            Assert.Contains("ImageViewer", TestSupport.Shown)
+                            Assert.Equal("People|m2", Module1.currForm & "|" & Module1.myGuid)
+                        End Sub)
+    End Sub
+
+End Class
