@@ -87,9 +87,10 @@ Public Class Aids
 
     Private Sub btnNewAid_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNewAid.Click
         Try
-            ' AddNew makes the new row current, so the values below land in it. The aid ID is the
-            ' name the training activity form lists, so the user types it.
-            TrainingaidsBindingSource.AddNew()
+            ' The new row is made current (Mono's AddNew leaves the position), so the values below
+            ' land in it. The aid ID is the name the training activity form lists, so the user
+            ' types it.
+            TrainingaidsBindingSource.Position = TrainingaidsBindingSource.IndexOf(TrainingaidsBindingSource.AddNew())
             TngAids_DateRecTextBox.Text = Format(Now, "Short Date")
             TngAids_ActiveComboBox.Text = "Yes"
             TngAids_IDTextBox.Focus()

@@ -50,7 +50,8 @@ Public Class Cites
             If Not IsDBNull(DailyLog.Log_IDTextBox) Then
                 ' AddNew comes first so the text box assignments below land in the new row through
                 ' their bindings.
-                CiteBindingSource.AddNew()
+                ' Mono's AddNew leaves the position where it was, so the new row is made current here.
+                CiteBindingSource.Position = CiteBindingSource.IndexOf(CiteBindingSource.AddNew())
                 ' Cite_ID is a new GUID string, so new rows need no key from the database.
                 Dim myCiteId As String = System.Guid.NewGuid.ToString
                 Cite_IDTextBox.Text = myCiteId
@@ -160,6 +161,7 @@ Public Class Cites
                 validateCite()
                 If errLevel = 0 Then
                     Me.Validate()
+                    writeBoundValues(Me.CiteBindingSource)
                     ' EndEdit must run before Update: until then a row begun with AddNew or edited
                     ' in the text boxes may not be committed to DsDailyLog.Cite, and Update would
                     ' not write it. Validate first pushes the focused control's pending text into

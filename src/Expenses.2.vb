@@ -55,6 +55,7 @@ Partial Public Class Expenses
             ' below touch them.
             TblMaintLogTableAdapter.Connection.ConnectionString = My.Settings.K9ExpenseConnString
             TblTypesTableAdapter.Connection.ConnectionString = My.Settings.K9ExpenseConnString
+            bindCheckStates(Me.TblMaintLogBindingSource)
 
             Call InitializeDataGridView(TblMaintLogDataGridView)
 

@@ -161,7 +161,8 @@ Partial Public Class Expenses
 
             ' AddNew must come first so the defaults below are written through the bindings into
             ' the new row.
-            TblMaintLogBindingSource.AddNew()
+            ' Mono's AddNew leaves the position where it was, so the new row is made current here.
+            TblMaintLogBindingSource.Position = TblMaintLogBindingSource.IndexOf(TblMaintLogBindingSource.AddNew())
             Dim NewID As String
             NewID = System.Guid.NewGuid.ToString()
             LOG_IDTextBox.Text = NewID
@@ -232,6 +233,7 @@ Partial Public Class Expenses
     End Sub
     Private Sub UpdateDB()
         Me.Validate()
+        writeBoundValues(Me.TblMaintLogBindingSource)
         Me.TblMaintLogBindingSource.EndEdit()
         ' Validate and EndEdit have run first, so an edit still open in a text box is already in
         ' the table when the pending changes are split into deleted, added and modified sets.

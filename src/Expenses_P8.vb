@@ -79,7 +79,7 @@ Partial Public Class Expenses
                                 K9Main.lblStatus.Text = "Exporting Item # " & TblMaintLogBindingNavigator.BindingSource.Position.ToString & "."
                                 Application.DoEvents()
                                 'Connect to access database & select *
-                                ConnectToLogDB()
+                                ConnectToExpense()
                                 exCmd.Connection = OleDbConnection5
                                 exCmd.Parameters.Clear()
                                 exCmd.CommandText = "Select * FROM tblMaintLog WHERE LOG_ID = ? "

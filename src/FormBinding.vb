@@ -16,4 +16,26 @@ Module FormBinding
             End If
         Next
     End Sub
+
+    ''' <summary>
+    ''' Lets the check boxes bound by CheckState to a Yes/No column of the binding source show and
+    ''' write it. Mono's Binding converts neither way, and an empty value (a new row) throws; it
+    ''' shows unchecked.
+    ''' </summary>
+    Friend Sub bindCheckStates(ByVal bs As BindingSource)
+        For Each b As Binding In bs.CurrencyManager.Bindings
+            If b.PropertyName = "CheckState" Then
+                AddHandler b.Format, AddressOf checkStateFormat
+                AddHandler b.Parse, AddressOf checkStateParse
+            End If
+        Next
+    End Sub
+
+    Private Sub checkStateFormat(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        e.Value = If(TypeOf e.Value Is Boolean AndAlso CBool(e.Value), CheckState.Checked, CheckState.Unchecked)
+    End Sub
+
+    Private Sub checkStateParse(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        e.Value = (CType(e.Value, CheckState) = CheckState.Checked)
+    End Sub
 End Module

@@ -1336,7 +1336,6 @@ Partial Class K9Main
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 14.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.AutoSize = True
         Me.BackColor = System.Drawing.Color.WhiteSmoke
         Me.CancelButton = Me.btnExit
         Me.ClientSize = New System.Drawing.Size(681, 455)

@@ -59,7 +59,8 @@ Partial Public Class Medical
 
             ' AddNew must come first so the text boxes below are bound to the new row when they
             ' are filled.
-            VettreatmentBindingSource.AddNew()
+            ' Mono's AddNew leaves the position where it was, so the new row is made current here.
+            VettreatmentBindingSource.Position = VettreatmentBindingSource.IndexOf(VettreatmentBindingSource.AddNew())
 
             ' A fresh GUID string becomes the record ID, so IDs never depend on a database
             ' counter.
@@ -366,6 +367,7 @@ Partial Public Class Medical
         ' Validate and EndEdit push any edit still in the text boxes into the table; without them
         ' GetChanges would miss the current row.
         Me.Validate()
+        writeBoundValues(Me.VettreatmentBindingSource)
         Me.VettreatmentBindingSource.EndEdit()
 
         Dim deletedRecords As WELDEFENDataSet.vettreatmentDataTable = CType(WELDEFENDataSet.vettreatment.GetChanges(DataRowState.Deleted), WELDEFENDataSet.vettreatmentDataTable)

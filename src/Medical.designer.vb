@@ -740,6 +740,7 @@ Partial Class Medical
         'VettreatmentDataGridView
         '
         DataGridViewCellStyle1.BackColor = System.Drawing.Color.SteelBlue
+        Me.VettreatmentDataGridView.AllowUserToAddRows = False
         Me.VettreatmentDataGridView.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle1
         Me.VettreatmentDataGridView.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
                     Or System.Windows.Forms.AnchorStyles.Left) _

@@ -475,8 +475,18 @@ Public Class Names
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message & "(LockAll)", "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
+    ''' <summary>
+    ''' Mono raises the binding source's events before its bound boxes show the new current person.
+    ''' </summary>
+    Private Sub showCurrent()
+        If TblMainBindingSource.Count = 0 Then Exit Sub
+        For Each b As Binding In TblMainBindingSource.CurrencyManager.Bindings
+            b.ReadValue()
+        Next
+    End Sub
     Private Sub TblMainBindingSource_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TblMainBindingSource.CurrentChanged
         Try
+            showCurrent()
             If IsDate(Main_DOBTextBox.Text) Then
                 ' Age is recomputed whenever another person becomes current, but only when the DOB
                 ' text parses as a date.
@@ -486,11 +496,11 @@ Public Class Names
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message & "(TblMainBindingSource_CurrentChanged)", "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
-    Private Sub TblMainBindingSource_CurrentItemChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TblMainBindingSource.CurrentItemChanged
+    Private Sub TblMainBindingSource_CurrentItemChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TblMainBindingSource.CurrentItemChanged, TblMainBindingSource.ListChanged
         Try
             Dim mainId As String = ""
             If TblMainBindingSource.Current IsNot Nothing Then mainId = TblMainBindingSource.Current("Main_ID").ToString
-            If AddressBindingSource.Filter <> "Main_ID = '" & mainId & "'" Then AddressBindingSource.Filter = "Main_ID = '" & mainId & "'"
+            If AddressBindingSource.Filter <> "Main_ID = '" & mainId & "'" And Not TypeOf e Is System.ComponentModel.ListChangedEventArgs Then AddressBindingSource.Filter = "Main_ID = '" & mainId & "'"
             ' Mono leaves the boxes of an emptied list showing the last row.
             For Each bs As BindingSource In New BindingSource() {TblMainBindingSource, AddressBindingSource}
                 If bs.Count = 0 Then
@@ -647,8 +657,9 @@ Public Class Names
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
-    Private Sub NameTableBindingSource_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NameTableBindingSource.CurrentChanged
+    Private Sub NameTableBindingSource_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TblMainBindingSource.CurrentChanged
         Try
+            showCurrent()
             countItems()
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)

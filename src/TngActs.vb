@@ -82,6 +82,7 @@ Public Class TngActs
 
             ' The connection string must be set before any Fill or Update on this adapter.
             TrainingactsTableAdapter.Connection.ConnectionString = My.Settings.K9ConnString
+            bindCheckStates(Me.TrainingactsBindingSource)
 
             Me.ToolTip1.IsBalloon = True
             Me.ToolTip1.BackColor = My.Settings.InfoBarPanelColor
@@ -158,9 +159,9 @@ Public Class TngActs
 
     Private Sub btnNewAct_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNewAct.Click
         Try
-            ' AddNew makes the new row current. The Text values set below are therefore written
-            ' into that row through the bindings.
-            TrainingactsBindingSource.AddNew()
+            ' The new row is made current (Mono's AddNew leaves the position). The Text values set
+            ' below are therefore written into that row through the bindings.
+            TrainingactsBindingSource.Position = TrainingactsBindingSource.IndexOf(TrainingactsBindingSource.AddNew())
             Dim actGuid As String = System.Guid.NewGuid.ToString
             TngAct_IDTextBox.Text = actGuid
             TngAct_DateTextBox.Text = Format(Now, "Short Date")

@@ -163,9 +163,6 @@ Partial Public Class TngForm
             Else
                 TNG_TotalTimeTextBox.Text = "0"
             End If
-            ' The tab is shown so its bound boxes take the values.
-            Dim currTab As TabPage = TabControl1.SelectedTab
-            TabControl1.SelectedTab = TabPage4
             If RbOffNonComp.Checked Then
                 TNG_CompTimeTextBox.Text = "0"
                 TNG_NonCompTextBox.Text = TNG_TotalTimeTextBox.Text
@@ -173,7 +170,6 @@ Partial Public Class TngForm
                 TNG_CompTimeTextBox.Text = TNG_TotalTimeTextBox.Text
                 TNG_NonCompTextBox.Text = "0"
             End If
-            TabControl1.SelectedTab = currTab
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -301,14 +297,10 @@ Partial Public Class TngForm
     End Sub
 
     ''' <summary>
-    ''' Shows the record now current in every bound box (Mono fills only the boxes of the tab in
-    ''' view), its duty status, no old error marks, and its file count.
+    ''' Shows the duty status of the record now current, clears old error marks and counts its files.
     ''' </summary>
     Private Sub TrainingBindingSource_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TrainingBindingSource.PositionChanged
         Try
-            For Each b As Binding In TrainingBindingSource.CurrencyManager.Bindings
-                b.ReadValue()
-            Next
             Select Case Val(TNG_DutyStatTextBox.Text)
                 Case 1
                     RbOnduty.Checked = True

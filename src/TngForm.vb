@@ -49,6 +49,7 @@ Partial Public Class TngForm
             Me.DataTable1TableAdapter.Connection.ConnectionString = My.Settings.K9ConnString
             InitializeDataGridView(TrainingactsDataGridView)
             setBindingConversions(Me)
+            bindCheckStates(Me.TrainingBindingSource)
             'Setup tooltips
             ToolTip1.IsBalloon = True
             ToolTip1.BackColor = My.Settings.InfoBarPanelColor
@@ -60,15 +61,17 @@ Partial Public Class TngForm
     End Sub
 
     ''' <summary>
-    ''' Conversions Mono's binding lacks: an emptied number or date box means no value (Mono cannot
-    ''' read "" as one and then refuses to let the box, and the form, be left or closed), and a
-    ''' Yes/No column shows in its check box.
+    ''' What Mono's binding lacks besides check boxes (bindCheckStates): it binds a box only once the
+    ''' box has a window, which boxes on tabs not yet shown lack, and it cannot read an emptied number
+    ''' or date box as no value (it then refuses to let the box, and the form, be left or closed).
     ''' </summary>
     Private Sub setBindingConversions(ByVal parent As Control)
         For Each c As Control In parent.Controls
+            If c.DataBindings.Count > 0 Then
+                Dim h As IntPtr = c.Handle
+            End If
             For Each b As Binding In c.DataBindings
                 AddHandler b.Parse, AddressOf emptyToNull
-                AddHandler b.Format, AddressOf yesNoToCheckState
             Next
             setBindingConversions(c)
         Next
@@ -77,18 +80,6 @@ Partial Public Class TngForm
     Private Sub emptyToNull(ByVal sender As Object, ByVal e As ConvertEventArgs)
         If TypeOf e.Value Is String AndAlso CStr(e.Value) = "" AndAlso e.DesiredType IsNot GetType(String) Then
             e.Value = DBNull.Value
-        End If
-    End Sub
-
-    Private Sub yesNoToCheckState(ByVal sender As Object, ByVal e As ConvertEventArgs)
-        If e.DesiredType Is GetType(CheckState) And Not TypeOf e.Value Is CheckState Then
-            If IsDBNull(e.Value) Then
-                e.Value = CheckState.Indeterminate
-            ElseIf CBool(e.Value) Then
-                e.Value = CheckState.Checked
-            Else
-                e.Value = CheckState.Unchecked
-            End If
         End If
     End Sub
 
@@ -110,10 +101,6 @@ Partial Public Class TngForm
     ''' </summary>
     Private Sub FillMe()
         Try
-            ' Each tab is shown once so its bound boxes are live and take the record's values.
-            For Each page As TabPage In New TabPage() {TabPage3, TabPage4, TabPage5, TabPage6, TabPage1}
-                TabControl1.SelectedTab = page
-            Next
             Select Case InfoPass
                 Case "new"
                     ' Switched first, so a later FillMe loads instead of adding again.
@@ -154,16 +141,12 @@ Partial Public Class TngForm
             myGuid = System.Guid.NewGuid.ToString()
             TNG_IDTextBox.Text = myGuid
             TNG_DateTextBox.Text = Format(Date.Now, "Short Date")
-            TNG_HandlerTrainingCheckBox.Checked = False
             TNG_HandlerTextBox.Text = AgyInfo(3)
             TNG_K9TextBox.Text = AgyInfo(5)
-            ' Each tab is selected before its bound controls are written.
-            TabControl1.SelectedTab = TabPage4
             RbOnduty.Checked = True
             TNG_DutyStatTextBox.Text = "1"
             TNG_StartMilesTextBox.Text = "0"
             TNG_EndMilesTextBox.Text = "0"
-            TabControl1.SelectedTab = TabPage1
             TNG_AgyNumberTextBox.Focus()
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -184,13 +167,13 @@ Partial Public Class TngForm
                 If TrainingBindingSource.Count >= 1 Then
                     ValidateTng()
                     If errLevel = 0 Then
-                        ' Validate and EndEdit push the pending cell edit into the row. Without them, Update
-                        ' would not write the edit still open in the grid.
                         writeBoundValues(Me.TrainingBindingSource)
                         ' writeBoundValues passes over a box without a caption.
                         Me.TNG_ClassToResumeCheckBox.DataBindings("CheckState").WriteValue()
                         ' Act Present is kept on the row itself: its box is hidden.
                         CType(Me.TrainingBindingSource.Current, DataRowView)("TNG_ActPresent") = Me.TrainingactsBindingSource.Count >= 1
+                        ' Validate and EndEdit push the pending cell edit into the row. Without them, Update
+                        ' would not write the edit still open in the grid.
                         Me.Validate()
                         Me.TrainingBindingSource.EndEdit()
                         ' Update writes only the rows changed in the training table, and only through

@@ -103,14 +103,14 @@ Partial Public Class Training
                     CboSelList.Text = AgyInfo(20)
                 Case Is = "BySelYear"
                     Call setupBySelYear()
-                    Me.cboSecondList.Text = AgyInfo(20)
+                    Me.cboSecondList.Text = AgyInfo(21)
                 Case Is = "ShowAll"
                     Call setupShowAllRecords()
                 Case Is = "All current month"
                     Call setupAllThisMonth()
                 Case Is = "BySelMonth"
                     Call setupAllSelMonth()
-                    Me.cboSecondList.Text = AgyInfo(20)
+                    Me.cboSecondList.Text = AgyInfo(21)
                 ' An unknown or unset mode falls back to the signed-in user's records, the same as
                 ' the Case Else in fillTngDatagridview.
                 Case Else
@@ -137,7 +137,7 @@ Partial Public Class Training
             Me.WindowState = FormWindowState.Maximized
             ' Saves this screen's name in AgyInfo(18) for the main form's info bar.
             AgyInfo(18) = "TrainingList"
-            frmK9Main.lstInfoBar.SelectedIndex = 7
+            frmK9Main.lstInfoBar.SelectedIndex = 6
             frmK9Main.lblInfbarForm.Text = "Listing of K-9 Training Reports"
             Call SetTotals()
             Me.GroupBox2.Visible = True
@@ -348,7 +348,9 @@ Partial Public Class Training
             frmTng.WindowState = FormWindowState.Maximized
             frmTng.MdiParent = K9Main
             frmTng.Show()
-            Me.Close()
+            ' Closed after the grid's own double-click handling: Mono's grid still reads the mouse
+            ' position after this handler, which fails once the form is disposed.
+            Me.BeginInvoke(New MethodInvoker(AddressOf Me.Close))
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
 

@@ -579,7 +579,7 @@ Partial Public Class Training
                     End If
 
                 Case "BySelYear"
-                    AgyInfo(20) = cboSecondList.Text
+                    AgyInfo(21) = cboSecondList.Text
                     Call bySelYear()
 
             End Select

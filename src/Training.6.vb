@@ -131,11 +131,11 @@ Partial Public Class Training
                     Me.DataTable1TableAdapter.FillByDate(Me.DsTngReport.DataTable1, Date.Now.Date)
                 Case "BySelMonth"
                     Dim intMyDate As Date = Nothing
-                    If IsDate(AgyInfo(20)) = False Then Exit Sub
-                    intMyDate = CDate(AgyInfo(20))
+                    If IsDate(AgyInfo(21)) = False Then Exit Sub
+                    intMyDate = CDate(AgyInfo(21))
                     Me.DataTable1TableAdapter.FillByMonthYear(Me.DsTngReport.DataTable1, Month(intMyDate), Year(intMyDate))
                 Case "BySelYear"
-                    Me.DataTable1TableAdapter.FillByYear(Me.DsTngReport.DataTable1, AgyInfo(20))
+                    Me.DataTable1TableAdapter.FillByYear(Me.DsTngReport.DataTable1, AgyInfo(21))
                 Case "ByEnteredDate"
                     Dim theDate As Date = Nothing
                     If IsDate(AgyInfo(21)) = False Then Exit Sub

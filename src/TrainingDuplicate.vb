@@ -506,11 +506,13 @@ Public Class TrainingDuplicate
         Try
             ' This must be set before Fill so the handler list loads from the configured database.
             Me.HandlerinfoTableAdapter.Connection.ConnectionString = My.Settings.K9ConnString
+            ' The grid is set up before it is filled: a grid still offering a new row would add
+            ' one (Mono) as the rows arrive.
+            InitializeDataGridView(HandlerinfoDataGridView)
             ' ClearBeforeFill is set in the designer, so a refill replaces the rows rather than
             ' appending to them.
             Me.HandlerinfoTableAdapter.Fill(Me.WELDEFENDataSet.handlerinfo)
 
-            InitializeDataGridView(HandlerinfoDataGridView)
             ' The grid is only for ticking existing handlers, so it shows no blank row for adding
             ' one.
             HandlerinfoDataGridView.AllowUserToAddRows = False
@@ -521,5 +523,14 @@ Public Class TrainingDuplicate
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " + ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
+    End Sub
+
+    Private Sub HandlerinfoDataGridView_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles HandlerinfoDataGridView.CellFormatting
+        ' A handler without a photo shows none. Mono's grid would hand the empty value to the
+        ' image converter, which throws.
+        If IsDBNull(e.Value) And e.DesiredType Is GetType(Image) Then
+            e.Value = Nothing
+            e.FormattingApplied = True
+        End If
     End Sub
 End Class

@@ -18,11 +18,12 @@ Public Class UseActList
             ' The connection string must be set before fillList, since Fill uses the adapter's
             ' connection.
             Me.UsageactsTableAdapter.Connection.ConnectionString = My.Settings.K9ConnString
-            Call fillList()
-            ' The grid is read-only, so records change only through Maintain.
+            ' The grid is read-only, so records change only through Maintain. (Set before the fill:
+            ' under Mono a grid still open to user-added rows adds an empty row to the list.)
             Me.UsageactsDataGridView.AllowUserToAddRows = False
             Me.UsageactsDataGridView.AllowUserToDeleteRows = False
             Me.UsageactsDataGridView.ReadOnly = True
+            Call fillList()
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try

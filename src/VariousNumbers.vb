@@ -5,6 +5,8 @@ Public Class VariousNumbers
     Private Sub TblVarNumsBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TblVarNumsBindingNavigatorSaveItem.Click
         Try
             Me.Validate()
+            ' Takes over the key and Main_ID btnNew wrote into the bound boxes.
+            writeBoundValues(Me.TblVarNumsBindingSource)
             Me.TblVarNumsBindingSource.EndEdit()
             Me.TblVarNumsTableAdapter.Update(Me.DsNameBase.tblVarNums)
 
@@ -19,8 +21,9 @@ Public Class VariousNumbers
             TblVarNumsTableAdapter.Connection.ConnectionString = My.Settings.NBConnStr
             ' MainFromNames must be set before the form loads, since it is the key the rows are
             ' filled by. ClearBeforeFill drops rows left from any earlier fill.
-            TblVarNumsTableAdapter.FillByMainID(DsNameBase.tblVarNums, MainFromNames.Text)
+            ' Before the fill: under Mono a grid that still allows user-added rows adds one itself.
             InitializeDataGridView(TblVarNumsDataGridView)
+            TblVarNumsTableAdapter.FillByMainID(DsNameBase.tblVarNums, MainFromNames.Text)
         Catch ex As System.Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -47,7 +50,8 @@ Public Class VariousNumbers
 
             ' AddNew comes first so the bound text boxes point at the new row before the row's key
             ' and Main_ID are written.
-            Me.TblVarNumsBindingSource.AddNew()
+            ' The new row is made current (Mono's AddNew leaves the position where it was).
+            Me.TblVarNumsBindingSource.Position = Me.TblVarNumsBindingSource.IndexOf(Me.TblVarNumsBindingSource.AddNew())
             Me.VarNumGuid = System.Guid.NewGuid.ToString()
             Me.VarNums_IDTextBox.Text = Me.VarNumGuid
             Me.Main_IDTextBox.Text = Me.MainFromNames.Text

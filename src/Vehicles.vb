@@ -58,7 +58,8 @@ Public Class Vehicles
             ' AddNew must come first, because the ID text boxes are bound to the current row.
             ' Writing them afterwards puts a fresh GUID in the new row's VEH_ID and the usage's
             ' myGuid in its USE_ID.
-            Me.VehiclesBindingSource.AddNew()
+            ' Mono's AddNew leaves the position where it was, so the new row is made current here.
+            Me.VehiclesBindingSource.Position = Me.VehiclesBindingSource.IndexOf(Me.VehiclesBindingSource.AddNew())
             Dim vehGuid As String = System.Guid.NewGuid.ToString
             Me.VEH_IDTextBox.Text = vehGuid
             Me.USE_IDTextBox.Text = myGuid
@@ -282,6 +283,7 @@ Public Class Vehicles
     Private Sub UpdateDB()
         ' Commits the edit still pending in the bound controls. Without it, GetChanges would miss
         ' the current row's changes.
+        writeBoundValues(Me.VehiclesBindingSource)
         Me.VehiclesBindingSource.EndEdit()
         ' Create three new DataTable instances.
         Dim deletedRecords As WELDEFENDataSet.vehiclesDataTable = _

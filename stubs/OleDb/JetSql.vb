@@ -12,6 +12,7 @@ Namespace Global.System.Data.OleDb
         Private Shared ReadOnly DeleteStar As New Regex("^\s*DELETE\s+(\w+\.)?\*\s+FROM\b", RegexOptions.IgnoreCase)
         Private Shared ReadOnly OtherFile As New Regex("\[\s*;\s*DATABASE\s*=\s*([^;\]]*)[^\]]*\]\.", RegexOptions.IgnoreCase)
         Private Shared ReadOnly AddColumns As New Regex("^\s*ALTER\s+TABLE\s+(\S+)\s+ADD\s+COLUMN\s+(.*?)[\s;]*$", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
+        Private Shared ReadOnly AppendQuery As New Regex("^\s*INSERT\s+INTO(?=\s+[^\s(]+\s*(\([^)]*\)\s*)?SELECT\b)", RegexOptions.IgnoreCase)
         Private Shared ReadOnly AlterColumn As New Regex("^\s*ALTER\s+TABLE\s+(\S+)\s+ALTER\s+COLUMN\s+(\S+)\s.*$", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
         Private Shared ReadOnly QuotedNumber As New Regex("(\b(Month|Year)\s*\([^()]*\)\s*(=|<>|<=|>=|<|>)\s*)'(\d+)'", RegexOptions.IgnoreCase)
         Private Shared ReadOnly StoredDate() As String = {"yyyy-MM-dd HH:mm:ss", "yyyy-MM-dd HH:mm:ss.FFFFFFF", "yyyy-MM-dd"}
@@ -31,7 +32,12 @@ Namespace Global.System.Data.OleDb
             If m.Success Then
                 attachFile = OleDbConnection.LocalPath(m.Groups(1).Value)
                 text = text.Remove(m.Index, m.Length).Insert(m.Index, "jetfile.")
+                ' Jet appends the rows it can and leaves out those whose key is already there.
+                text = Regex.Replace(text, "^\s*INSERT\s+INTO\b", "INSERT OR IGNORE INTO", RegexOptions.IgnoreCase)
             End If
+            ' INSERT INTO T SELECT …: a Jet append query leaves out, without an error, the rows whose
+            ' key is already in T.
+            text = AppendQuery.Replace(text, "INSERT OR IGNORE INTO")
             ' ALTER TABLE T ADD COLUMN a TEXT(50), b TEXT(250): one ALTER per column.
             m = AddColumns.Match(text)
             If m.Success Then

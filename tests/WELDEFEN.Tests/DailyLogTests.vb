@@ -23,6 +23,8 @@ Public Class DailyLogTests
         WELDEFEN.My.MySettings.Default.LogExternalDB = Path.Combine(dataDir, "Home", "DailyLog.mdb")
         TestSupport.Query(Path.Combine(dataDir, "WELDEFEN.mdb"), "INSERT INTO handlerinfo (Handler_Info, Acct_Username, Acct_Pass, Acct_Level) VALUES ('Smith', 'smith', '1234', '1')")
         main = TestSupport.Login(user, pass)
+        ' What the login showed is not this screen's.
+        TestSupport.Shown.Clear()
     End Sub
 
     Private Shared Function WaitFor(Of T As Form)() As T
@@ -181,7 +183,7 @@ Public Class DailyLogTests
                             f.BySelectedReferenceToolStripMenuItem.PerformClick()
                             f.cboLogSelect.SelectedItem = "CASE 2"
                             f.btnPreview.PerformClick()
-                            Assert.True(f.CaseRelatedReportToolStripMenuItem.Visible)
+                            Assert.True(f.CaseRelatedReportToolStripMenuItem.Available)
                             f.CaseRelatedReportToolStripMenuItem.PerformClick()
                             Assert.True(f.ReportViewer3.Visible)
                             Assert.Equal(1, ReportRows(f.ReportViewer3, "DsDailyLog_Log"))
@@ -189,11 +191,9 @@ Public Class DailyLogTests
                         End Sub)
     End Sub
 
-    ''' <summary>The rows a report viewer shows for one of its data sources.</summary>
-    Private Shared Function ReportRows(ByVal viewer As Control, ByVal source As String) As Integer
-        Dim tabs As TabControl = viewer.Controls.OfType(Of TabControl)().First()
-        Dim page As TabPage = tabs.TabPages.Cast(Of TabPage)().First(Function(p) p.Text = source)
-        Return page.Controls.OfType(Of DataGridView)().First().Rows.Count
+    ''' <summary>The rows a report viewer was handed in one of its data sources.</summary>
+    Private Shared Function ReportRows(ByVal viewer As Microsoft.Reporting.WinForms.ReportViewer, ByVal source As String) As Integer
+        Return CType(viewer.LocalReport.DataSources.First(Function(d) d.Name = source).Value, BindingSource).Count
     End Function
 
     <Fact>
@@ -218,7 +218,7 @@ Public Class DailyLogTests
                             Dim id As String = Enter(f, "Break", "LUNCH", "Lunch break")
                             Enter(f, "Call response", "CASE 2", "Alarm call")
                             TestSupport.Query(Db, "INSERT INTO Cite (Cite_ID, Log_ID, Cite_Type, Cite_Charge, Cite_Name) VALUES ('c1', ?, 'Warning', 'Speeding', 'Doe,John ')", id)
-                            TestSupport.Answer(DialogResult.OK)
+                            TestSupport.Answer(DialogResult.Cancel, DialogResult.OK)
                             f.ExportNewRecordsToolStripMenuItem.PerformClick()
                             Assert.Contains("(2) Records exported to " & home, TestSupport.Shown)
                             Assert.Equal(2, Count(home, "SELECT COUNT(*) FROM Log"))
@@ -227,10 +227,10 @@ Public Class DailyLogTests
                             f.LogBindingSource.Position = f.LogBindingSource.Find("Log_ID", id)
                             f.Log_EntryTextBox.Text = "Long lunch break"
                             f.LogBindingNavigatorSaveItem.PerformClick()
-                            TestSupport.Answer(DialogResult.OK)
+                            TestSupport.Answer(DialogResult.Cancel, DialogResult.OK)
                             f.ExportNewRecordsToolStripMenuItem.PerformClick()
                             Assert.Contains("(0) Records exported to " & home, TestSupport.Shown)
-                            TestSupport.Answer(DialogResult.OK)
+                            TestSupport.Answer(DialogResult.Cancel, DialogResult.OK)
                             f.ExportToolStripMenuItem.PerformClick()
                             Assert.Equal(2, Count(home, "SELECT COUNT(*) FROM Log"))
                             Assert.Equal(1, Count(home, "SELECT COUNT(*) FROM Log WHERE Log_Entry = 'Long lunch break'"))
@@ -252,8 +252,8 @@ Public Class DailyLogTests
                             Dim id As String = Enter(f, "Break", "LUNCH", "Lunch break")
                             Enter(f, "Call response", "CASE 2", "Alarm call")
                             f.btnSynchHome.PerformClick()
-                            Assert.True(f.ExportAndOverwriteAllToOracleToolStripMenuItem.Visible)
-                            TestSupport.Answer(DialogResult.OK)
+                            Assert.True(f.ExportAndOverwriteAllToOracleToolStripMenuItem.Available)
+                            TestSupport.Answer(DialogResult.Cancel, DialogResult.OK)
                             f.ExportAndOverwriteAllToOracleToolStripMenuItem.PerformClick()
                             Assert.Equal(2, Count(oracle, "SELECT COUNT(*) FROM Log"))
                             Assert.Equal(1, Count(oracle, "SELECT COUNT(*) FROM Log WHERE Log_ID = ? AND Log_Entry = 'Lunch break' AND Log_Start IS NOT NULL", id))
@@ -278,8 +278,8 @@ Public Class DailyLogTests
                                                                  End Sub)
                             f.btnPhotos.PerformClick()
                             Assert.Equal(1, Count(Path.Combine(dataDir, "WELDEFEN.mdb"), "SELECT COUNT(*) FROM PicInfo WHERE Pic_Process = 'Log' AND Pic_Misc = ?", id))
-                            f.BindingNavigatorMoveFirstItem.PerformClick()
-                            Assert.Equal("Files (1)", f.btnPhotos.Text)
+                            f.btnExit.PerformClick()
+                            Assert.Equal("Files (1)", OpenLog().btnPhotos.Text)
                             NoErrors()
                         End Sub)
     End Sub

@@ -22,8 +22,9 @@ Public Class NamesTests
     End Function
 
     ''' <summary>The NameBase opened from the menu; its offer to add a name (no one is listed yet) is declined.</summary>
-    Private Function OpenNameBase() As Names
+    Private Function OpenNameBase(Optional ByVal seed As Action = Nothing) As Names
         Dim main As K9Main = Start()
+        If seed IsNot Nothing Then seed()
         TestSupport.Answer(DialogResult.No)
         main.mnuNameBase.PerformClick()
         TestSupport.Pump()
@@ -146,13 +147,12 @@ Public Class NamesTests
     <Fact>
     Public Sub ShowsAgeReportAndFilesCount()
         TestSupport.Run(Sub()
-                            Dim f As Names = Nothing
-                            Start()
-                            Dim k9 As String = Path.Combine(dir, "WELDEFEN.mdb")
-                            TestSupport.Query(k9, "INSERT INTO PicInfo (Pic_ID, Pic_Process, Pic_Misc) VALUES ('p1', 'People', 'm1')")
-                            TestSupport.Query(k9, "INSERT INTO PicInfo (Pic_ID, Pic_Process, Pic_Misc) VALUES ('p2', 'People', 'm1')")
-                            TestSupport.Query(nb, "UPDATE tblMain SET Main_DOB = ? WHERE Main_ID = 'm2'", Date.Today.AddYears(-30).AddDays(-1))
-                            f = OpenNameBase()
+                            Dim f As Names = OpenNameBase(Sub()
+                                                              Dim k9 As String = Path.Combine(dir, "WELDEFEN.mdb")
+                                                              TestSupport.Query(k9, "INSERT INTO PicInfo (Pic_ID, Pic_Process, Pic_Misc) VALUES ('p1', 'People', 'm1')")
+                                                              TestSupport.Query(k9, "INSERT INTO PicInfo (Pic_ID, Pic_Process, Pic_Misc) VALUES ('p2', 'People', 'm1')")
+                                                              TestSupport.Query(nb, "UPDATE tblMain SET Main_DOB = ? WHERE Main_ID = 'm2'", Date.Today.AddYears(-30).AddDays(-1))
+                                                          End Sub)
                             f.btnViewAll.PerformClick()
                             f.TblMainBindingSource.Position = f.TblMainBindingSource.Find("Main_ID", "m1")
                             Assert.Equal("Files (2)", f.btnPhotos.Text)
@@ -171,6 +171,108 @@ Public Class NamesTests
                             f.btnPhotos.PerformClick()
                             Assert.Contains("ImageViewer", TestSupport.Shown)
                             Assert.Equal("People|m2", Module1.currForm & "|" & Module1.myGuid)
+                        End Sub)
+    End Sub
+
+    ''' <summary>Picks a person in the NameBase dialog the next caller opens: search by last name, Insert Subject.</summary>
+    Private Sub PickNext(ByVal lastName As String)
+        TestSupport.Answer(DialogResult.No)
+        TestSupport.WhenShown(Of Names)(Sub(n)
+                                            n.txtNameSelect.Text = lastName
+                                            n.btnSearch.PerformClick()
+                                            n.btnAccept.PerformClick()
+                                        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub InsertsThePersonIntoTheFormThatOpenedIt()
+        TestSupport.Run(Sub()
+                            Dim main As K9Main = Start()
+                            TestSupport.Query(nb, "UPDATE tblMain SET Main_LastName = 'Montgomery-Smith', Main_FirstName = 'Alexander', Main_MiddleName = 'Fitzgerald', Main_DOB = '1970-05-06 00:00:00', Main_SSN = '111-22-3333', Main_Gender = 'M' WHERE Main_ID = 'm1'")
+                            ' Vehicles: owner and operator, each cut to 25 characters.
+                            main.mnuAlllVehicles.PerformClick()
+                            TestSupport.Pump()
+                            PickNext("jones")
+                            Module1.frmVehicles.btnNameInsert.PerformClick()
+                            Assert.Equal("Jones,Bob C", Module1.frmVehicles.VEH_OwnerTextBox.Text)
+                            PickNext("montgomery")
+                            Module1.frmVehicles.btnNameInsert2.PerformClick()
+                            Assert.Equal("Montgomery-Smith,A.", Module1.frmVehicles.VEH_OtherOperatorTextBox.Text)
+                            ' Bolo: a new entry is made and the person picked for it.
+                            main.BoloPeople.PerformClick()
+                            TestSupport.Pump()
+                            PickNext("montgomery")
+                            Module1.frmBolo.btnAddBolo.PerformClick()
+                            Assert.Equal("Montgomery-Smith,A.|111-22-3333|M|1 Elm St Ames IA", Module1.frmBolo.Bolo_NameTextBox.Text & "|" & Module1.frmBolo.Bolo_SSNTextBox.Text & "|" & Module1.frmBolo.Bolo_GenderTextBox.Text & "|" & Module1.frmBolo.Bolo_NotesTextBox.Text)
+                            Assert.Equal(New Date(1970, 5, 6), CDate(Module1.frmBolo.Bolo_DOBTextBox.Text))
+                        End Sub)
+    End Sub
+
+    ''' <summary>A suspension file as the import reads it: three header lines, the rows, a trailer.</summary>
+    Private Function SuspensionFile(ByVal ParamArray rows As String()) As String
+        Dim file As String = Path.Combine(dir, "1.txt")
+        Dim lines As New List(Of String) From {"IOWA DOT SUSPENSIONS", "RUN 2024-01-05", """LAST"",""FIRST"",""MIDDLE"",""SUR"",""DOB"",""SEX"",""RACE"",""HGT"",""WGT"",""ADDRESS"",""CITY"",""ZIP"",""COUNTY"",""DLNO"",""REASON"",""SUSP"",""AFILE"""}
+        lines.AddRange(rows)
+        lines.Add("TOTAL RECORDS " & rows.Length)
+        System.IO.File.WriteAllLines(file, lines.ToArray())
+        Return file
+    End Function
+
+    ''' <summary>Runs the import from K9Main's Import item on the file.</summary>
+    Private Function Import(ByVal main As K9Main, ByVal file As String) As Integer
+        Dim shownRows As Integer = -1
+        TestSupport.WhenShown(Of CsvImport)(Sub(c)
+                                                c.txtPath.Text = file
+                                                c.btnImport.PerformClick()
+                                                shownRows = CType(c.DataGridView1.DataSource, DataTable).Rows.Count
+                                                Assert.Equal("Import Process Complete.", c.Label3.Text)
+                                                c.Close()
+                                            End Sub)
+        main.ImportNamesFromIADOTSuspCDToolStripMenuItem.PerformClick()
+        Return shownRows
+    End Function
+
+    <Fact>
+    Public Sub ImportsASuspensionFile()
+        TestSupport.Run(Sub()
+                            Dim main As K9Main = Start()
+                            Dim file As String = SuspensionFile("""DOE"",""JANE"",""A"","""",""19851203"",""F"",""W"",""505"",""130"",""12 MAIN ST"",""DES MOINES"",""50309"",""POLK"",""123ZZ4567"",""OWI"",""20231201"",""A1""")
+                            Assert.Equal(1, Import(main, file))
+                            Dim id As String = CStr(TestSupport.Query(nb, "SELECT Main_ID FROM tblMain WHERE Main_LastName = 'DOE'"))
+                            Assert.Equal("JANE|A|F|W|505|130|123ZZ4567", TestSupport.Query(nb, "SELECT Main_FirstName || '|' || Main_MiddleName || '|' || Main_Gender || '|' || Main_Race || '|' || Main_Hgt || '|' || Main_Wgt || '|' || Main_SSN FROM tblMain WHERE Main_ID = ?", id))
+                            Assert.Equal("12 MAIN ST|DES MOINES|50309", TestSupport.Query(nb, "SELECT Address_Address1 || '|' || Address_City || '|' || Address_Zip FROM Address WHERE Main_ID = ?", id))
+                            Assert.Equal("Drivers License|123ZZ4567", TestSupport.Query(nb, "SELECT VarNums_Type || '|' || VarNums_Number FROM tblVarNums WHERE Main_ID = ?", id))
+                            ' The imported person is found in the NameBase.
+                            TestSupport.Answer(DialogResult.No)
+                            main.mnuNameBase.PerformClick()
+                            TestSupport.Pump()
+                            Search(Module1.frmNameLookup, "doe")
+                            Assert.Equal("JANE", Module1.frmNameLookup.Main_FirstNameTextBox.Text)
+                            Assert.Equal("12 MAIN ST", Module1.frmNameLookup.Address_Address1TextBox.Text)
+                            Assert.Equal(New Date(1985, 12, 3), CDate(Module1.frmNameLookup.Main_DOBTextBox.Text))
+                        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ImportMapsBlanksAndSkipsNamesAlreadyThere()
+        TestSupport.Run(Sub()
+                            Dim main As K9Main = Start()
+                            ' Blank middle, suffix, sex, race, address, city and ZIP; a DOB of zeros.
+                            Dim blank As String = """ROE"",""RAY"","""","""",""00000000"","""","""",""600"",""200"","""","""","""",""POLK"",""999"",""X"",""Y"",""Z"""
+                            ' Smith Ann B is there already (another DOB does not matter); Jones Bob with another middle name is not.
+                            Dim known As String = """Smith"",""Ann"",""B"","""",""19900101"",""F"",""W"",""500"",""120"",""9 Pine"",""Ames"",""50010"",""STORY"",""555"",""X"",""Y"",""Z"""
+                            Dim other As String = """Jones"",""Bob"",""D"","""",""19900101"",""M"",""W"",""500"",""120"",""9 Pine"",""Ames"",""50010"",""STORY"",""556"",""X"",""Y"",""Z"""
+                            Assert.Equal(3, Import(main, SuspensionFile(blank, known, other)))
+                            Assert.Equal(4L, TestSupport.Query(nb, "SELECT COUNT(*) FROM tblMain"))
+                            Assert.Equal(" | |U|N/A|999", TestSupport.Query(nb, "SELECT Main_MiddleName || '|' || Main_Surname || '|' || Main_Gender || '|' || Main_Race || '|' || Main_SSN FROM tblMain WHERE Main_LastName = 'ROE'"))
+                            Assert.Equal(#1/1/1900#, CDate(TestSupport.Query(nb, "SELECT '' || Main_DOB FROM tblMain WHERE Main_LastName = 'ROE'")))
+                            Assert.Equal("N/A|| ", TestSupport.Query(nb, "SELECT Address_Address1 || '|' || ifnull(Address_City, '') || '|' || Address_Zip FROM Address WHERE Main_ID = (SELECT Main_ID FROM tblMain WHERE Main_LastName = 'ROE')"))
+                            Assert.Equal(1L, TestSupport.Query(nb, "SELECT COUNT(*) FROM tblMain WHERE Main_LastName = 'Smith'"))
+                            Assert.Equal(2L, TestSupport.Query(nb, "SELECT COUNT(*) FROM tblMain WHERE Main_LastName = 'Jones'"))
+                            ' The same file again adds no one.
+                            Assert.Equal(3, Import(main, SuspensionFile(blank, known, other)))
+                            Assert.Equal(4L, TestSupport.Query(nb, "SELECT COUNT(*) FROM tblMain"))
+                            Assert.Equal(2L, TestSupport.Query(nb, "SELECT COUNT(*) FROM tblVarNums"))
                         End Sub)
     End Sub
 

@@ -149,14 +149,18 @@ Public Module TestSupport
                     Dim act As Action(Of Form) = dialogActions(k).Value
                     dialogActions.RemoveAt(k)
                     handling.Add(f)
-                    Try
-                        act(f)
-                    Catch ex As Exception
-                        dialogFailure = ex
-                        f.DialogResult = DialogResult.Cancel
-                    Finally
-                        handling.Remove(f)
-                    End Try
+                    ' run from the dialog's message loop, not inside this tick, so that a dialog
+                    ' the action opens is answered by a later tick
+                    f.BeginInvoke(New MethodInvoker(Sub()
+                                                        Try
+                                                            act(f)
+                                                        Catch ex As Exception
+                                                            dialogFailure = ex
+                                                            f.DialogResult = DialogResult.Cancel
+                                                        Finally
+                                                            handling.Remove(f)
+                                                        End Try
+                                                    End Sub))
                 Else
                     Shown.Add(f.GetType().Name)
                     f.DialogResult = DialogResult.Cancel

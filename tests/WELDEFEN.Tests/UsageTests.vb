@@ -36,7 +36,7 @@ Public Class UsageTests
             If f IsNot Nothing AndAlso f.Visible Then Return f
             TestSupport.Pump(1)
         Next
-        Throw New Exception(GetType(T).Name & " did not open; shown: " & String.Join(" | ", TestSupport.Shown))
+        Throw New Exception(GetType(T).Name & " did not open; shown: " & String.Join(" | ", TestSupport.Shown) & "; status: " & main.lblStatus.Text)
     End Function
 
     Private Shared Function OpenList() As Usage
@@ -96,6 +96,27 @@ Public Class UsageTests
         TestSupport.Pump()
         WaitFor(Of Usage)()
         Return id
+    End Function
+
+    ''' <summary>A new record entered and saved from the list; the editor stays open on it.</summary>
+    Private Shared Function SavedRecord() As UseForm
+        OpenList().btnAddNewUsage.PerformClick()
+        Dim f As UseForm = WaitFor(Of UseForm)()
+        Pick("Track")
+        f.USE_TypeTextBox.Focus()
+        TestSupport.Pump()
+        Calendar(f, f.btnAtimeCal, Date.Today, "10:15")
+        Calendar(f, f.btnCtimeCal, Date.Today, "12:45")
+        f.TabControl1.SelectedTab = f.TabPage3
+        f.USE_NarrativeTextBox.Text = "Track to the river."
+        f.UsageBindingNavigatorSaveItem.PerformClick()
+        Assert.Equal(1, Count("SELECT COUNT(*) FROM USEMain WHERE USE_ID = ?", f.USE_IDTextBox.Text))
+        Return f
+    End Function
+
+    ''' <summary>The rows a report viewer was handed under the given data source name.</summary>
+    Private Shared Function ReportRows(ByVal viewer As Microsoft.Reporting.WinForms.ReportViewer, ByVal source As String) As Integer
+        Return CType(viewer.LocalReport.DataSources.First(Function(d) d.Name = source).Value, BindingSource).Count
     End Function
 
     ''' <summary>A usage record put straight into the database (for the rule tests).</summary>
@@ -276,6 +297,208 @@ Public Class UsageTests
                             l = OpenList()
                             Assert.Equal("Smith", l.CboSelList.Text)
                             Assert.Equal(1, rows())
+                        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheListReportsShowTheFilteredRecords()
+        TestSupport.Run(Sub()
+                            Start()
+                            Dim id As String = EnterRecord("Track", Date.Today)
+                            TestSupport.Query(Db, "INSERT INTO usageacts (UseAct_ID, USE_ID, UseAct_Type, UseAct_Wgt, UseAct_WgtUnit, UseAct_WgtLbs) VALUES ('act-1', ?, 'Narcotics', 2, 'LBS', 2)", id)
+                            Dim l As Usage = WaitFor(Of Usage)()
+                            Dim reports As New List(Of Tuple(Of ToolStripMenuItem, Microsoft.Reporting.WinForms.ReportViewer, String)) From {
+                                Tuple.Create(l.mnuUseSummary1, l.ReportViewer1, "WELDEFENDataSet_USEMain"),
+                                Tuple.Create(l.mnuUsageSummary2, l.ReportViewer2, "WELDEFENDataSet_USEMain"),
+                                Tuple.Create(l.mnuUsageSummaryTimeGraph, l.ReportViewer3, "WELDEFENDataSet_USEMain"),
+                                Tuple.Create(l.mnuUseActSummary, l.ReportViewer4, "DsTngReport_UsageActs"),
+                                Tuple.Create(l.mnuUseActSummaryGraph, l.ReportViewer5, "DsTngReport_UsageReportData"),
+                                Tuple.Create(l.mnuUseActTotalsGraph, l.ReportViewer6, "DsTngReport_UsageReportData"),
+                                Tuple.Create(l.mnuUseActAlertEval, l.ReportViewer7, "DsTngReport_UsageActs"),
+                                Tuple.Create(l.UsageActivityWeightsValuesToolStripMenuItem, l.ReportViewer8, "DsTngReport_UsageActs"),
+                                Tuple.Create(l.UsageByRequestingAgencyToolStripMenuItem, l.ReportViewer9, "WELDEFENDataSet_USEMain"),
+                                Tuple.Create(l.UsageCompensationBreakdownToolStripMenuItem, l.ReportViewer10, "WELDEFENDataSet_USEMain")}
+                            For Each r In reports
+                                TestSupport.Answer(DialogResult.Yes)   ' the finds report asks whether to show weighed finds only
+                                r.Item1.PerformClick()
+                                Assert.True(r.Item2.Visible, r.Item1.Text)
+                                Assert.False(l.USEMainDataGridView.Visible)
+                                Assert.Equal(1, ReportRows(r.Item2, r.Item3))
+                                l.btnPreview.PerformClick()
+                                Assert.False(r.Item2.Visible)
+                                Assert.True(l.USEMainDataGridView.Visible)
+                            Next
+                        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheListExportsToTheHomeDatabase()
+        TestSupport.Run(Sub()
+                            Start()
+                            Dim home As String = Path.Combine(dataDir, "Home.mdb")
+                            File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "BlankWELDEFEN.mdb"), home)
+                            Module1.AgyInfo(11) = home
+                            Dim id As String = EnterRecord("Track", Date.Today)
+                            Dim l As Usage = WaitFor(Of Usage)()
+                            TestSupport.Answer(DialogResult.OK)
+                            l.ExportNewRecordsToolStripMenuItem.PerformClick()
+                            Assert.Contains(TestSupport.Shown, Function(m) m.StartsWith("(1) Records exported"))
+                            Assert.Equal(1L, CLng(TestSupport.Query(home, "SELECT COUNT(*) FROM USEMain WHERE USE_ID = ?", id)))
+                            ' Export and overwrite replaces the home copy with the changed record.
+                            TestSupport.Query(Db, "UPDATE USEMain SET USE_Narrative = 'second pass'")
+                            TestSupport.Answer(DialogResult.OK)
+                            l.ExportToolStripMenuItem.PerformClick()
+                            Assert.Equal("second pass|1", CStr(TestSupport.Query(home, "SELECT USE_Narrative || '|' || COUNT(*) FROM USEMain")))
+                        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheListExportsToOracle()
+        TestSupport.Run(Sub()
+                            Start()
+                            Dim oracle As String = Path.Combine(dataDir, "OracleStandIn.db")
+                            File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "OracleStandIn.db"), oracle)
+                            WELDEFEN.My.MySettings.Default.OrDsource = oracle
+                            WELDEFEN.My.MySettings.Default.OrUserId = "k9"
+                            WELDEFEN.My.MySettings.Default.OrPass = "k9"
+                            WELDEFEN.My.MySettings.Default.ShowOracleFunc = True
+                            Dim id As String = EnterRecord("Track", Date.Today)
+                            Dim l As Usage = WaitFor(Of Usage)()
+                            l.btnSynchHome.PerformClick()
+                            Assert.True(l.ExportAndOverwriteAllToOracleToolStripMenuItem.Available)
+                            TestSupport.Answer(DialogResult.OK)
+                            l.ExportAndOverwriteAllToOracleToolStripMenuItem.PerformClick()
+                            Assert.Contains(TestSupport.Shown, Function(m) m.StartsWith("(1) Records exported"))
+                            Assert.Equal("Track", CStr(TestSupport.Query(oracle, "SELECT USE_Type FROM USEMain WHERE USE_ID = ?", id)))
+                        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RecordMaintenanceCleansActivitiesAndBlankRecords()
+        TestSupport.Run(Sub()
+                            Start()
+                            EnterRecord("Track", Date.Today)
+                            TestSupport.Query(Db, "INSERT INTO USEMain (USE_ID, USE_Handler) VALUES ('blank-1', 'Administrator')")
+                            TestSupport.Query(Db, "INSERT INTO usageacts (UseAct_ID, USE_ID, UseAct_Type, UseAct_Wgt, UseAct_WgtUnit) VALUES ('act-1', 'x', 'Narcotics', 24, 'OZ.')")
+                            Dim l As Usage = WaitFor(Of Usage)()
+                            TestSupport.WhenShown(Of UseActList)(Sub(m) m.BeginInvoke(New MethodInvoker(Sub()
+                                                                                                                m.btnMaint.PerformClick()
+                                                                                                                m.btnExit.PerformClick()
+                                                                                                            End Sub)))
+                            l.UsageActMaintenanceToolStripMenuItem.PerformClick()
+                            Assert.Equal(1.5, CDbl(TestSupport.Query(Db, "SELECT UseAct_WgtLbs FROM usageacts")))
+                            Assert.Equal("N/A", CStr(TestSupport.Query(Db, "SELECT UseAct_PropertyNum FROM usageacts")))
+
+                            TestSupport.Answer(DialogResult.Yes)
+                            l.SelectBlankRecordsForDeletionToolStripMenuItem.PerformClick()
+                            Assert.Contains(TestSupport.Shown, Function(m) m = "Deleted 1 records.")
+                            Assert.Equal(0, Count("SELECT COUNT(*) FROM USEMain WHERE USE_ID = 'blank-1'"))
+                            Assert.Equal(1, Count("SELECT COUNT(*) FROM USEMain"))
+                        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheEditorAddsActivities()
+        TestSupport.Run(Sub()
+                            Start()
+                            Dim f As UseForm = SavedRecord()
+                            TestSupport.Answer(DialogResult.Yes)   ' no activities yet: create one now?
+                            TestSupport.WhenShown(Of UseAct)(Sub(a) a.BeginInvoke(New MethodInvoker(Sub()
+                                                                                                       a.UseAct_TypeTextBox.Text = "Narcotics"
+                                                                                                       a.UseAct_TrackDistFtTextBox.Text = "0"
+                                                                                                       a.UsageactsBindingNavigatorSaveItem.PerformClick()
+                                                                                                       a.Close()
+                                                                                                   End Sub)))
+                            f.TabControl1.SelectedTab = f.TabPage2
+                            f.btnAddAct.PerformClick()
+                            Assert.Equal("Narcotics", CStr(TestSupport.Query(Db, "SELECT UseAct_Type FROM usageacts WHERE USE_ID = ?", f.USE_IDTextBox.Text)))
+                        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheEditorAddsSubjectsAndVehicles()
+        TestSupport.Run(Sub()
+                            Start()
+                            Dim f As UseForm = SavedRecord()
+                            Dim id As String = f.USE_IDTextBox.Text
+                            f.TabControl1.SelectedTab = f.TabPage7
+                            TestSupport.Answer(DialogResult.No)    ' no subjects yet: create one now?
+                            f.btnSuspects.PerformClick()
+                            Dim s As Suspects = WaitFor(Of Suspects)()
+                            s.btnAddSuspect.PerformClick()         ' the person is picked in NameBase, here typed
+                            s.SUS_LastTextBox.Text = "Doe"
+                            s.SuspectsBindingNavigatorSaveItem.PerformClick()
+                            s.btnExit.PerformClick()
+                            Assert.Equal("Doe", CStr(TestSupport.Query(Db, "SELECT SUS_Last FROM suspects WHERE USE_ID = ?", id)))
+
+                            f.TabControl1.SelectedTab = f.TabPage8
+                            f.btnEditVehicle.PerformClick()
+                            Dim v As Vehicles = WaitFor(Of Vehicles)()
+                            v.btnNewVeh.PerformClick()
+                            v.VEH_LICnumTextBox.Text = "ABC123"
+                            v.VehiclesBindingNavigatorSaveItem.PerformClick()
+                            v.btnExit.PerformClick()
+                            Assert.Equal("ABC123", CStr(TestSupport.Query(Db, "SELECT VEH_LICnum FROM vehicles WHERE USE_ID = ?", id)))
+                        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheEditorOpensTheUseOfForceReport()
+        TestSupport.Run(Sub()
+                            Start()
+                            Dim f As UseForm = SavedRecord()
+                            f.TabControl1.SelectedTab = f.TabPage7
+                            f.btnUOF.PerformClick()
+                            Dim u As UOF = WaitFor(Of UOF)()
+                            u.btnAddUOF.PerformClick()
+                            Assert.Equal(f.USE_IDTextBox.Text, u.USE_IDTextBox.Text)
+                            Assert.Equal("Track to the river.", Clipboard.GetText())
+                        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheEditorChecksTheNarrativeAndCopiesIt()
+        TestSupport.Run(Sub()
+                            Start()
+                            Dim f As UseForm = SavedRecord()
+                            f.btnSpellChecker.PerformClick()
+                            f.btnGrammerCheck.PerformClick()
+                            Assert.Equal(2, TestSupport.Shown.Where(Function(m) m = "The spelling check is complete.").Count())
+                            Assert.Equal("Track to the river.", f.USE_NarrativeTextBox.Text)
+                            f.btnClipBoard.PerformClick()
+                            Assert.Equal("Track to the river.", Clipboard.GetText())
+                        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheEditorAttachesFiles()
+        TestSupport.Run(Sub()
+                            Start()
+                            Dim f As UseForm = SavedRecord()
+                            Dim file As String = Path.Combine(dataDir, "scene.txt")
+                            IO.File.WriteAllText(file, "scene notes")
+                            TestSupport.WhenShown(Of ImageViewer)(Sub(iv) iv.BeginInvoke(New MethodInvoker(Sub()
+                                                                                                              iv.btnAddFile.PerformClick()
+                                                                                                              iv.txtFileName.Text = file
+                                                                                                              iv.txtDescription.Text = "Scene"
+                                                                                                              iv.btnAccept.PerformClick()
+                                                                                                              iv.Close()
+                                                                                                          End Sub)))
+                            f.btnPictures.PerformClick()
+                            Assert.Equal(1, Count("SELECT COUNT(*) FROM PicInfo WHERE Pic_Process = 'usage' AND Pic_Misc = ?", f.USE_IDTextBox.Text))
+                        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheEditorShowsTheRecordReport()
+        TestSupport.Run(Sub()
+                            Start()
+                            Dim f As UseForm = SavedRecord()
+                            f.btnReport.PerformClick()
+                            Assert.True(f.ReportViewer1.Visible)
+                            Assert.Equal(1, ReportRows(f.ReportViewer1, "DsTngReport_UsageReportData"))
+                            f.btnReport.PerformClick()
+                            Assert.False(f.ReportViewer1.Visible)
                         End Sub)
     End Sub
 

@@ -1,0 +1,248 @@
+Imports System.IO
+Imports WELDEFEN
+
+''' <summary>
+''' The expense ledger (K9Main's Expenses button), with its payees from Contacts.
+''' </summary>
+Public Class ExpensesTests
+
+    Private Shared dataDir As String
+    Private Shared main As K9Main
+
+    Private Shared ReadOnly Property Db As String
+        Get
+            Return Path.Combine(dataDir, "K9Expense.mdb")
+        End Get
+    End Property
+
+    ''' <summary>Fresh data with two categories and their subcategories, a Home database, and admin logged in.</summary>
+    Private Shared Sub Start()
+        dataDir = TestSupport.FreshData()
+        Directory.CreateDirectory(Path.Combine(dataDir, "Home"))
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "K9Expense.mdb"), Path.Combine(dataDir, "Home", "K9Expense.mdb"))
+        WELDEFEN.My.MySettings.Default.ExpExternalDB = Path.Combine(dataDir, "Home", "K9Expense.mdb")
+        TestSupport.Query(Db, "INSERT INTO tblTypes (TYPE_ID, TYPE_Type) VALUES (1, 'Food')")
+        TestSupport.Query(Db, "INSERT INTO tblTypes (TYPE_ID, TYPE_Type) VALUES (2, 'Vet')")
+        TestSupport.Query(Db, "INSERT INTO tblSubTypes (SUBTYPE_Type, SUBTYPE_ParentID) VALUES ('Dry food', 1)")
+        TestSupport.Query(Db, "INSERT INTO tblSubTypes (SUBTYPE_Type, SUBTYPE_ParentID) VALUES ('Shots', 2)")
+        TestSupport.Query(Path.Combine(dataDir, "WELDEFEN.mdb"), "INSERT INTO k9info (K9_Name) VALUES ('Rex')")
+        TestSupport.Query(Path.Combine(dataDir, "WELDEFEN.mdb"), "UPDATE handlerinfo SET Handler_DefaultK9 = 'Rex' WHERE Acct_Username = 'admin'")
+        main = TestSupport.Login("admin", "9999")
+        ' What the login showed is not this screen's.
+        TestSupport.Shown.Clear()
+    End Sub
+
+    Private Shared Function WaitFor(Of T As Form)() As T
+        For i As Integer = 1 To 300
+            Dim f As T = TestSupport.OpenForms().OfType(Of T)().LastOrDefault()
+            If f IsNot Nothing AndAlso f.Visible Then Return f
+            TestSupport.Pump(1)
+        Next
+        Throw New Exception(GetType(T).Name & " did not open; shown: " & String.Join(" | ", TestSupport.Shown))
+    End Function
+
+    Private Shared Function OpenLedger(Optional ByVal addNew As Boolean = False) As Expenses
+        If addNew Then TestSupport.Answer(DialogResult.Yes)
+        main.btnExpenses.PerformClick()
+        TestSupport.Pump()
+        Return WaitFor(Of Expenses)()
+    End Function
+
+    ''' <summary>Answers the next LookUp with the given item.</summary>
+    Private Shared Sub Pick(ByVal item As String)
+        TestSupport.WhenShown(Of LookUp)(Sub(l)
+                                              l.ListBox1.SelectedItem = item
+                                              l.btnAccept.PerformClick()
+                                          End Sub)
+    End Sub
+
+    ''' <summary>Adds an entry with the Add button and saves it; the payee is typed in. Returns its ID.</summary>
+    Private Shared Function Enter(ByVal f As Expenses, ByVal category As Integer, ByVal subcategory As String, ByVal payee As String, ByVal cost As String, Optional ByVal day As Date = Nothing) As String
+        f.btnAddExpense.PerformClick()
+        If day <> Nothing Then f.LOG_DateTextBox.Text = day.ToShortDateString()
+        f.TYPE_IDComboBox.SelectedValue = category
+        f.LOG_SubTypeTextBox.Text = subcategory
+        f.LOG_PayeeTextBox.Text = payee
+        f.LOG_CostTextBox.Text = cost
+        Dim id As String = f.LOG_IDTextBox.Text
+        f.TblMaintLogBindingNavigatorSaveItem.PerformClick()
+        TestSupport.Pump()
+        Return id
+    End Function
+
+    Private Shared Function Count(ByVal file As String, ByVal sql As String, ByVal ParamArray args As Object()) As Integer
+        Return CInt(TestSupport.Query(file, sql, args))
+    End Function
+
+    ''' <summary>The entries the list shows, as their payees.</summary>
+    Private Shared Function Listed(ByVal f As Expenses) As String
+        Return String.Join("|", f.K9ExpenseDataSet.tblMaintLog.Cast(Of K9ExpenseDataSet.tblMaintLogRow)().Where(Function(r) r.RowState <> DataRowState.Deleted).Select(Function(r) CStr(r.LOG_Payee)).OrderBy(Function(s) s).ToArray())
+    End Function
+
+    Private Shared Sub NoErrors()
+        Assert.Empty(TestSupport.Shown.Where(Function(s) s.Contains("error")))
+    End Sub
+
+    <Fact>
+    Public Sub EntryIsAddedWithCategoryAndPayeeFromContacts()
+        TestSupport.Run(Sub()
+                            Start()
+                            Dim f As Expenses = OpenLedger(True)
+                            Assert.Equal("Debit", f.LOG_TransTypeComboBox.Text)
+                            Assert.Equal("Rex", f.LOG_AssigneeTextBox.Text)
+                            Dim id As String = f.LOG_IDTextBox.Text
+                            f.TYPE_IDComboBox.SelectedValue = 1
+                            Pick("Dry food")
+                            f.LOG_SubTypeTextBox.Focus()
+                            TestSupport.Pump()
+                            Assert.Equal("Dry food", f.LOG_SubTypeTextBox.Text)
+                            ' The payee comes from Contacts: a new contact, inserted into the entry.
+                            TestSupport.WhenShown(Of Contacts)(Sub(c)
+                                                                  c.btnAdd.PerformClick()
+                                                                  c.NAME_PersonsNameTextBox.Text = "Pet Store"
+                                                                  c.NAME_PhoneNumTextBox.Text = "555-0100"
+                                                                  c.btnInsert.PerformClick()
+                                                              End Sub)
+                            f.LOG_PayeeTextBox.Focus()
+                            TestSupport.Pump()
+                            Assert.Equal("Pet Store", f.LOG_PayeeTextBox.Text)
+                            f.LOG_CostTextBox.Text = "-42.50"
+                            f.btnClose.PerformClick()
+                            TestSupport.Pump()
+                            Assert.Equal(1, Count(Db, "SELECT COUNT(*) FROM tblMaintLog WHERE LOG_ID = ? AND TYPE_ID = 1 AND LOG_SubType = 'Dry food' AND LOG_Payee = 'Pet Store' AND LOG_Cost = -42.5 AND LOG_TransType = 'Debit' AND LOG_Assignee = 'Rex' AND LOG_Date IS NOT NULL", id))
+                            Assert.Equal(1, Count(Db, "SELECT COUNT(*) FROM tblNameList WHERE NAME_PersonsName = 'Pet Store' AND NAME_PhoneNum = '555-0100'"))
+                            Assert.Equal("Pet Store", Listed(OpenLedger()))
+                            NoErrors()
+                        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ChangingTheCategoryClearsTheSubcategory()
+        TestSupport.Run(Sub()
+                            Start()
+                            Dim f As Expenses = OpenLedger(True)
+                            f.TYPE_IDComboBox.SelectedValue = 1
+                            f.LOG_SubTypeTextBox.Text = "Dry food"
+                            f.TYPE_IDComboBox.SelectedValue = 2
+                            f.TYPE_IDComboBox.GetType().GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.TYPE_IDComboBox, {EventArgs.Empty})
+                            Assert.Equal("", f.LOG_SubTypeTextBox.Text)
+                            ' The subcategories offered are those of the category chosen.
+                            Pick("Shots")
+                            f.LOG_SubTypeTextBox.Focus()
+                            TestSupport.Pump()
+                            Assert.Equal("Shots", f.LOG_SubTypeTextBox.Text)
+                        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub EntryIsDeleted()
+        TestSupport.Run(Sub()
+                            Start()
+                            Dim f As Expenses = OpenLedger()
+                            Dim id As String = Enter(f, 1, "Dry food", "Pet Store", "-40")
+                            Enter(f, 2, "Shots", "Vet Clinic", "-80")
+                            f.TblMaintLogBindingSource.Position = f.TblMaintLogBindingSource.Find("LOG_ID", id)
+                            TestSupport.Answer(DialogResult.Yes)
+                            f.btnDeleteExpense.PerformClick()
+                            f.TblMaintLogBindingNavigatorSaveItem.PerformClick()
+                            Assert.Equal(0, Count(Db, "SELECT COUNT(*) FROM tblMaintLog WHERE LOG_ID = ?", id))
+                            Assert.Equal("Vet Clinic", Listed(f))
+                            NoErrors()
+                        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TotalsAndFiltersFollowTheListedEntries()
+        TestSupport.Run(Sub()
+                            Start()
+                            Dim lastMonth As Date = Date.Today.AddMonths(-1)
+                            Dim f As Expenses = OpenLedger()
+                            Enter(f, 1, "Dry food", "Pet Store", "-40")
+                            Enter(f, 2, "Shots", "Vet Clinic", "-80", lastMonth)
+                            Dim id As String = Enter(f, 1, "Dry food", "County", "100")
+                            Assert.Equal("Total amount showing " & Format(-20.0, "$##.00"), f.Label4.Text)
+                            Assert.Equal("Debits showing " & Format(-120.0, "$##.00"), f.Label2.Text)
+                            Assert.Equal("Credits showing " & Format(100.0, "$##.00"), f.Label3.Text)
+                            ' By category.
+                            f.subExpTypeAllRecords.PerformClick()
+                            f.cboTypeSel.SelectedValue = 2
+                            Assert.Equal("Vet Clinic", Listed(f))
+                            Assert.Equal("Total amount showing " & Format(-80.0, "$##.00"), f.Label4.Text)
+                            ' By month.
+                            f.subExpAllSelMonth.PerformClick()
+                            f.cboSecondList.Text = Date.Today.Month & "/" & Date.Today.Year
+                            Assert.Equal("County|Pet Store", Listed(f))
+                            ' By payee.
+                            f.subExpPaidtoAll.PerformClick()
+                            f.cboSelList.SelectedItem = "County"
+                            Assert.Equal("County", Listed(f))
+                            f.subExpAllRecs.PerformClick()
+                            Assert.Equal("County|Pet Store|Vet Clinic", Listed(f))
+                            NoErrors()
+                        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ReportShowsTheListedEntries()
+        TestSupport.Run(Sub()
+                            Start()
+                            Dim f As Expenses = OpenLedger()
+                            Enter(f, 1, "Dry food", "Pet Store", "-40")
+                            Enter(f, 2, "Shots", "Vet Clinic", "-80")
+                            f.btnPreview.PerformClick()
+                            Assert.True(f.ReportViewer1.Visible)
+                            Assert.Equal(2, CType(f.ReportViewer1.LocalReport.DataSources.First(Function(d) d.Name = "K9ExpenseDataSet_tblMaintLog").Value, BindingSource).Count)
+                            f.btnPreview.PerformClick()
+                            Assert.False(f.ReportViewer1.Visible)
+                            NoErrors()
+                        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ExportsToTheHomeDatabaseAndOracle()
+        TestSupport.Run(Sub()
+                            Start()
+                            Dim home As String = WELDEFEN.My.MySettings.Default.ExpExternalDB
+                            Dim oracle As String = Path.Combine(dataDir, "OracleStandIn.db")
+                            File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "OracleStandIn.db"), oracle)
+                            WELDEFEN.My.MySettings.Default.OrDsource = oracle
+                            WELDEFEN.My.MySettings.Default.OrUserId = "k9"
+                            WELDEFEN.My.MySettings.Default.OrPass = "k9pass"
+                            WELDEFEN.My.MySettings.Default.ShowOracleFunc = True
+                            Dim f As Expenses = OpenLedger()
+                            Dim id As String = Enter(f, 1, "Dry food", "Pet Store", "-40")
+                            Enter(f, 2, "Shots", "Vet Clinic", "-80")
+                            TestSupport.Answer(DialogResult.Cancel, DialogResult.OK)
+                            f.ExportNewRecordsToolStripMenuItem.PerformClick()
+                            Assert.Equal(2, Count(home, "SELECT COUNT(*) FROM tblMaintLog"))
+                            Assert.Equal(1, Count(home, "SELECT COUNT(*) FROM tblMaintLog WHERE LOG_ID = ? AND LOG_Payee = 'Pet Store'", id))
+                            TestSupport.Answer(DialogResult.Cancel, DialogResult.OK)
+                            f.ExportToolStripMenuItem.PerformClick()
+                            Assert.Equal(2, Count(home, "SELECT COUNT(*) FROM tblMaintLog"))
+                            f.btnSynchHome.PerformClick()
+                            Assert.True(f.ExportAndOverwriteAllToOracleToolStripMenuItem.Available)
+                            TestSupport.Answer(DialogResult.Cancel, DialogResult.OK)
+                            f.ExportAndOverwriteAllToOracleToolStripMenuItem.PerformClick()
+                            Assert.Equal(2, Count(oracle, "SELECT COUNT(*) FROM tblMaintLog"))
+                            Assert.Equal(1, Count(oracle, "SELECT COUNT(*) FROM tblMaintLog WHERE LOG_ID = ? AND LOG_Payee = 'Pet Store' AND LOG_Cost = -40 AND Log_Date IS NOT NULL", id))
+                            NoErrors()
+                        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DemoCopyStopsAtFifteenEntries()
+        TestSupport.Run(Sub()
+                            Start()
+                            For i As Integer = 1 To 14
+                                TestSupport.Query(Db, "INSERT INTO tblMaintLog (LOG_ID, TYPE_ID, LOG_Payee, LOG_Cost) VALUES (?, 1, 'Old', -1)", "e" & i)
+                            Next
+                            Dim f As Expenses = OpenLedger()
+                            Enter(f, 1, "Dry food", "Fifteenth", "-1")
+                            f.btnAddExpense.PerformClick()
+                            Assert.Contains("DEMO mode limits the number of entries that can be made. Addition aborted. Please Register for full software functionality.", TestSupport.Shown)
+                            Assert.Equal(15, Count(Db, "SELECT COUNT(*) FROM tblMaintLog"))
+                            Assert.Equal(15, f.TblMaintLogBindingSource.Count)
+                        End Sub)
+    End Sub
+
+End Class
