@@ -310,7 +310,8 @@ Partial Public Class TngForm
                     RbOffNonComp.Checked = True
             End Select
             ErrorProvider1.Clear()
-            countItems()
+            'not while Module1 builds its copy of the form, before the database paths are set
+            If Me.IsHandleCreated Then countItems()
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try

@@ -102,10 +102,12 @@ Public Class TrainingTests
     Private Shared Sub AddActivity(ByVal f As TngForm, ByVal fill As Action(Of TngActs))
         f.TabControl1.SelectedTab = f.TabPage2
         TestSupport.Pump()
-        If f.TrainingactsBindingSource.Count = 0 Then TestSupport.Answer(DialogResult.Yes)
+        ' A record without activities offers a new one; otherwise New is pressed.
+        Dim hasActs As Boolean = f.TrainingactsBindingSource.Count > 0
+        If Not hasActs Then TestSupport.Answer(DialogResult.Yes)
         TestSupport.WhenShown(Of TngActs)(Sub(a)
                                               TestSupport.Pump()
-                                              If a.TrainingactsBindingSource.Count > 0 Then a.btnNewAct.PerformClick()
+                                              If hasActs Then a.btnNewAct.PerformClick()
                                               fill(a)
                                               a.btnExit.PerformClick()
                                           End Sub)

@@ -39,6 +39,15 @@ Public Class UsageTests
         Throw New Exception(GetType(T).Name & " did not open; shown: " & String.Join(" | ", TestSupport.Shown) & "; status: " & main.lblStatus.Text)
     End Function
 
+    ''' <summary>Lets the program run until it has shown a message starting with the given text.</summary>
+    Private Shared Sub WaitMessage(ByVal start As String)
+        For i As Integer = 1 To 300
+            If TestSupport.Shown.Any(Function(m) m.StartsWith(start)) Then Return
+            TestSupport.Pump(1)
+        Next
+        Throw New Exception("no message: " & start & "; shown: " & String.Join(" | ", TestSupport.Shown))
+    End Sub
+
     Private Shared Function OpenList() As Usage
         main.btnUsage.PerformClick()
         TestSupport.Pump()
@@ -422,19 +431,20 @@ Public Class UsageTests
                             Dim f As UseForm = SavedRecord()
                             Dim id As String = f.USE_IDTextBox.Text
                             f.TabControl1.SelectedTab = f.TabPage7
-                            TestSupport.Answer(DialogResult.No)    ' no subjects yet: create one now?
+                            TestSupport.Answer(DialogResult.Yes)   ' no subjects yet: create one now? (NameBase is left, the name typed)
                             f.btnSuspects.PerformClick()
                             Dim s As Suspects = WaitFor(Of Suspects)()
-                            s.btnAddSuspect.PerformClick()         ' the person is picked in NameBase, here typed
+                            WaitMessage("There are currently no Subject records")
                             s.SUS_LastTextBox.Text = "Doe"
                             s.SuspectsBindingNavigatorSaveItem.PerformClick()
                             s.btnExit.PerformClick()
                             Assert.Equal("Doe", CStr(TestSupport.Query(Db, "SELECT SUS_Last FROM suspects WHERE USE_ID = ?", id)))
 
                             f.TabControl1.SelectedTab = f.TabPage8
+                            TestSupport.Answer(DialogResult.Yes)   ' no vehicles yet: create one now?
                             f.btnEditVehicle.PerformClick()
                             Dim v As Vehicles = WaitFor(Of Vehicles)()
-                            v.btnNewVeh.PerformClick()
+                            WaitMessage("There are currently no Vehicle records")
                             v.VEH_LICnumTextBox.Text = "ABC123"
                             v.VehiclesBindingNavigatorSaveItem.PerformClick()
                             v.btnExit.PerformClick()

@@ -1,0 +1,391 @@
+Imports System.IO
+Imports System.Reflection
+Imports WELDEFEN
+
+''' <summary>
+''' The record forms opened from K9Main and from the screens that hold them: files (ImageViewer),
+''' Bolo entries, subjects (Suspects), usage activities (UseAct), resume entries, certifications,
+''' the training aid manager (Aids), K-9 setup (K9info) and expense subcategories (Subtypes).
+''' Training Act Maintenance (TngActList) is tested in TrainingTests.
+''' </summary>
+Public Class RecordFormsTests
+
+    Private dataDir As String
+    Private main As K9Main
+
+    Private ReadOnly Property Db As String
+        Get
+            Return Path.Combine(dataDir, "WELDEFEN.mdb")
+        End Get
+    End Property
+
+    Private Function Saved(ByVal sql As String, ByVal ParamArray args As Object()) As String
+        Return CStr(TestSupport.Query(Db, sql, args))
+    End Function
+
+    ''' <summary>Fresh data with a K-9, the pick lists the forms use, two more users, one NameBase person, and the login.</summary>
+    Private Sub Start(Optional ByVal user As String = "admin", Optional ByVal pass As String = "9999")
+        dataDir = TestSupport.FreshData()
+        For Each sql As String In {"INSERT INTO k9info (K9_Name) VALUES ('Rex')", "INSERT INTO usagetypes (UseType_Type) VALUES ('Track')",
+                                   "INSERT INTO aidtypes (Aidtype_ID, aidtype) VALUES ('1', 'Marijuana')", "INSERT INTO teamtypes (Teamtype) VALUES ('Patrol')",
+                                   "UPDATE handlerinfo SET Handler_DefaultK9 = 'Rex' WHERE Acct_Username = 'admin'",
+                                   "INSERT INTO handlerinfo (Handler_Info, Acct_Username, Acct_Pass, Acct_Level) VALUES ('Smith', 'smith', '1234', '2')",
+                                   "INSERT INTO handlerinfo (Handler_Info, Acct_Username, Acct_Pass, Acct_Level) VALUES ('Jones', 'jones', '1234', '1')"}
+            TestSupport.Query(Db, sql)
+        Next
+        TestSupport.Query(Path.Combine(dataDir, "NameBase.mdb"), "INSERT INTO tblMain (Main_ID, Main_LastName, Main_FirstName, Main_MiddleName, Main_SSN) VALUES ('m1', 'Doe', 'John', 'Q', '123-45-6789')")
+        TestSupport.Query(Path.Combine(dataDir, "NameBase.mdb"), "INSERT INTO Address (Address_ID, Main_ID, Address_Address1, Address_City, Address_State, Address_Zip) VALUES ('a1', 'm1', '1 Main St', 'Ames', 'IA', '50010')")
+        For i As Integer = 19 To 22
+            Module1.AgyInfo(i) = Nothing
+        Next
+        main = TestSupport.Login(user, pass)
+    End Sub
+
+    Private Function WaitFor(Of T As Form)() As T
+        For i As Integer = 1 To 300
+            Dim f As T = TestSupport.OpenForms().OfType(Of T)().LastOrDefault()
+            If f IsNot Nothing AndAlso f.Visible AndAlso Not f.IsDisposed Then Return f
+            TestSupport.Pump(1)
+        Next
+        Throw New Exception(GetType(T).Name & " did not open; shown: " & String.Join(" | ", TestSupport.Shown))
+    End Function
+
+    ''' <summary>Clicks a K9Main menu item or button and returns the screen it opens.</summary>
+    Private Function Open(Of T As Form)(ByVal item As Object) As T
+        item.PerformClick()
+        TestSupport.Pump()
+        Return WaitFor(Of T)()
+    End Function
+
+    ''' <summary>Answers the next LookUp with the item, then enters the box that opens it.</summary>
+    Private Sub Pick(ByVal box As Control, ByVal item As String)
+        TestSupport.WhenShown(Of LookUp)(Sub(l)
+                                              l.ListBox1.SelectedItem = item
+                                              l.btnAccept.PerformClick()
+                                          End Sub)
+        box.Focus()
+        TestSupport.Pump()
+    End Sub
+
+    ''' <summary>The next NameBase dialog (which offers a new name first: No) finds the person and inserts him.</summary>
+    Private Sub PickName(ByVal lastName As String)
+        TestSupport.Answer(DialogResult.No)
+        TestSupport.WhenShown(Of Names)(Sub(n)
+                                            n.txtNameSelect.Text = lastName
+                                            n.btnSearch.PerformClick()
+                                            n.btnAccept.PerformClick()
+                                        End Sub)
+    End Sub
+
+    ''' <summary>Types a value into the first cell of a grid's new row, as a user adds a row.</summary>
+    Private Sub EnterNewRow(ByVal g As DataGridView, ByVal text As String)
+        g.Focus()
+        g.CurrentCell = g.Rows(g.NewRowIndex).Cells(0)
+        g.BeginEdit(True)
+        g.EditingControl.Text = text
+        g.EndEdit()
+        g.CurrentCell = Nothing
+    End Sub
+
+    Private Sub NoErrors()
+        Assert.DoesNotContain(TestSupport.Shown, Function(s) s.Contains("has encountered an error"))
+    End Sub
+
+    ''' <summary>A usage record entered and saved from the Usage list; its editor stays open.</summary>
+    Private Function UsageRecord() As UseForm
+        Open(Of Usage)(main.btnUsage).btnAddNewUsage.PerformClick()
+        Dim f As UseForm = WaitFor(Of UseForm)()
+        Pick(f.USE_TypeTextBox, "Track")
+        For Each b As Button In {f.btnAtimeCal, f.btnCtimeCal}
+            b.PerformClick()
+            f.MaskedTextBox1.Text = Date.Today.ToShortDateString()
+            f.MaskedTextBox2.Text = If(b Is f.btnAtimeCal, "10:15", "12:45")
+            f.BbtnOk.PerformClick()
+        Next
+        f.UsageBindingNavigatorSaveItem.PerformClick()
+        Assert.Equal("1", Saved("SELECT COUNT(*) FROM USEMain WHERE USE_ID = ?", f.USE_IDTextBox.Text))
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub ImageViewerAttachesAFileToTheRecord()
+        TestSupport.Run(Sub()
+                            Start()
+                            Dim photo As String = Path.Combine(dataDir, "photo.png")
+                            Using bmp As New Drawing.Bitmap(20, 10)
+                                bmp.Save(photo, Drawing.Imaging.ImageFormat.Png)
+                            End Using
+                            TestSupport.WhenShown(Of ImageViewer)(Sub(v)
+                                                                      Assert.Same(v, Module1.frmImageViewer)
+                                                                      v.btnAddFile.PerformClick()
+                                                                      v.txtFileName.Text = photo
+                                                                      v.txtDescription.Text = "Profile photo"
+                                                                      v.btnAccept.PerformClick()
+                                                                      v.btnExit.PerformClick()
+                                                                  End Sub)
+                            main.PhotosToolStripMenuItem.PerformClick()
+                            Dim id As String = Saved("SELECT Pic_ID FROM PicInfo WHERE Pic_Process = 'Handler' AND Pic_Misc = 'Administrator' AND Pic_Description = 'Profile photo' AND Pic_Name = 'photo.png' AND Pic_FileType = '.png'")
+                            Assert.True(File.Exists(Path.Combine(dataDir, "Pictures", id & ".png")))
+                            ' Reopened: the file is listed and shown.
+                            Dim listed As Integer, shown As Boolean
+                            TestSupport.WhenShown(Of ImageViewer)(Sub(v)
+                                                                      listed = v.PicInfoBindingSource.Count
+                                                                      shown = v.PictureBox1.Image IsNot Nothing
+                                                                      v.btnExit.PerformClick()
+                                                                  End Sub)
+                            main.PhotosToolStripMenuItem.PerformClick()
+                            Assert.Equal(1, listed)
+                            Assert.True(shown)
+                            NoErrors()
+                        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub BoloEntryIsSavedWithThePersonAndAVehicle()
+        TestSupport.Run(Sub()
+                            Start()
+                            TestSupport.Answer(DialogResult.Yes)   ' no entries yet: create one now?
+                            PickName("Doe")
+                            Dim b As Bolo = Open(Of Bolo)(main.BoloPeople)
+                            Assert.Equal("Doe,John Q", b.Bolo_NameTextBox.Text)
+                            b.Bolo_ReasonTextBox.Text = "Warrant"
+                            b.TabControl1.SelectedTab = b.TabPage2
+                            b.btnAddVeh.PerformClick()
+                            b.BoloVehDataGridView.CurrentRow.Cells("VehColumn1").Value = "ABC123"
+                            b.btnExit.PerformClick()
+                            Assert.Equal("Doe,John Q|123-45-6789|Warrant|1 Main St Ames IA", Saved("SELECT Bolo_Name || '|' || Bolo_SSN || '|' || Bolo_Reason || '|' || Bolo_Notes FROM Bolo"))
+                            Assert.Equal("ABC123", Saved("SELECT BoloVeh_LICnum FROM BoloVeh"))
+                            b = Open(Of Bolo)(main.BoloPeople)
+                            Assert.Equal("Warrant", b.Bolo_ReasonTextBox.Text)
+                            Assert.Equal(1, b.BoloVehBindingSource.Count)
+                            NoErrors()
+                        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SubjectIsEnteredFromTheUsageRecordAndListedFromTheMenu()
+        TestSupport.Run(Sub()
+                            Start()
+                            Dim f As UseForm = UsageRecord()
+                            f.TabControl1.SelectedTab = f.TabPage7
+                            TestSupport.Answer(DialogResult.Yes)   ' no subjects yet: create one now?
+                            PickName("Doe")
+                            Dim s As Suspects = Open(Of Suspects)(f.btnSuspects)
+                            Assert.Equal("Ames", s.SUS_CityTextBox.Text)
+                            s.SUS_ChargesTextBox.Text = "Possession"
+                            s.SuspectsBindingNavigatorSaveItem.PerformClick()
+                            s.btnExit.PerformClick()
+                            Assert.Equal("Doe|John|Q|123-45-6789|1 Main St|50010|Possession", Saved("SELECT SUS_Last || '|' || SUS_First || '|' || SUS_Middle || '|' || SUS_SSN || '|' || SUS_Address || '|' || SUS_Zip || '|' || SUS_Charges FROM suspects WHERE USE_ID = ?", f.USE_IDTextBox.Text))
+                            ' All subjects from the main menu: listed, no additions there.
+                            s = Open(Of Suspects)(main.mnuAllSuspects)
+                            Assert.Equal(1, s.SuspectsBindingSource.Count)
+                            Assert.Equal("Possession", s.SUS_ChargesTextBox.Text)
+                            Assert.False(s.btnAddSuspect.Enabled)
+                            NoErrors()
+                        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub UsageActivityIsValidatedSavedAndReadBack()
+        TestSupport.Run(Sub()
+                            Start()
+                            Dim f As UseForm = UsageRecord()
+                            Dim id As String = f.USE_IDTextBox.Text
+                            Dim blocked As String = Nothing
+                            TestSupport.Answer(DialogResult.Yes)   ' no activities yet: create one now?
+                            TestSupport.WhenShown(Of UseAct)(Sub(a)
+                                                                 For i As Integer = 1 To 100
+                                                                     If a.UsageactsBindingSource.Count > 0 Then Exit For
+                                                                     TestSupport.Pump(1)
+                                                                 Next
+                                                                 a.UseAct_TypeTextBox.Text = "Area search"
+                                                                 ' No location type: nothing is saved.
+                                                                 a.UsageactsBindingNavigatorSaveItem.PerformClick()
+                                                                 blocked = Saved("SELECT COUNT(*) FROM usageacts")
+                                                                 a.UseAct_LocTypeTextBox.Text = "Residence"
+                                                                 a.UseAct_WgtUnitComboBox.SelectedItem = "KILO(S)"
+                                                                 a.UseAct_WgtTextBox.Text = "2"
+                                                                 a.btnExit.PerformClick()
+                                                             End Sub)
+                            f.TabControl1.SelectedTab = f.TabPage2
+                            f.btnAddAct.PerformClick()
+                            Assert.Equal("0", blocked)
+                            Assert.Equal("Area search|Residence|2|KILO(S)|4.4092|N/A|1", Saved("SELECT UseAct_Type || '|' || UseAct_LocType || '|' || UseAct_Wgt || '|' || UseAct_WgtUnit || '|' || UseAct_WgtLbs || '|' || UseAct_JailLoc || '|' || UseAct_Amount FROM usageacts WHERE USE_ID = ?", id))
+                            Assert.Equal(1, f.UsageactsBindingSource.Count)
+                            ' Reopened from the record's menu: the activity is read back.
+                            Dim readBack As String = Nothing
+                            TestSupport.WhenShown(Of UseAct)(Sub(a)
+                                                                 readBack = a.UseAct_TypeTextBox.Text & "|" & a.UseAct_WgtLbsTextBox.Text
+                                                                 a.Close()
+                                                             End Sub)
+                            f.ViwActivityRecordsToolStripMenuItem.PerformClick()
+                            Assert.Equal("Area search|4.4092", readBack)
+                            NoErrors()
+                        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ResumeEntryIsSavedAndReadBack()
+        TestSupport.Run(Sub()
+                            Start()
+                            TestSupport.Answer(DialogResult.Yes)   ' no entries yet: create one now?
+                            Dim r As ResumeForm = Open(Of ResumeForm)(main.btnResume)
+                            Assert.Equal("Administrator|Rex", r.Resume_HandlerTextBox.Text & "|" & r.Resume_K9TextBox.Text)
+                            r.Resume_TitleTextBox.Text = "Warrant find"
+                            r.Resume_EntryTextBox.Text = "Alerted on the trunk."
+                            r.btnExit.PerformClick()
+                            Assert.Equal("Warrant find|Alerted on the trunk.|Administrator|Rex|1", Saved("SELECT Resume_Title || '|' || Resume_Entry || '|' || Resume_Handler || '|' || Resume_K9 || '|' || (Resume_Date IS NOT NULL) FROM resumeentries"))
+                            r = Open(Of ResumeForm)(main.btnResume)
+                            Assert.Equal("Warrant find", r.Resume_TitleTextBox.Text)
+                            NoErrors()
+                        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CertificationIsSavedWithItsTypes()
+        TestSupport.Run(Sub()
+                            Start()
+                            TestSupport.Answer(DialogResult.Yes)   ' no records yet: create one now?
+                            Dim c As CertForm = Open(Of CertForm)(main.btnCerts)
+                            Dim id As String = c.Cert_IDTextBox.Text
+                            Assert.Equal("Administrator|Rex", c.Cert_HandlerTextBox.Text & "|" & c.Cert_K9nameTextBox.Text)
+                            c.Cert_ForTextBox.Text = "Narcotics"
+                            c.Cert_OrgTextBox.Text = "NPCA"
+                            c.Cert_ExpTextBox.Text = "12/31/2030"
+                            EnterNewRow(c.CerttypesDataGridView, "Area search")
+                            c.btnExit.PerformClick()
+                            Assert.Equal("Narcotics|NPCA|Rex|2030-12-31", Saved("SELECT Cert_For || '|' || Cert_Org || '|' || Cert_K9name || '|' || date(Cert_Exp) FROM certs WHERE Cert_ID = ?", id))
+                            Assert.Equal("Area search", Saved("SELECT CertType_Type FROM certtypes WHERE Cert_ID = ?", id))
+                            c = Open(Of CertForm)(main.btnCerts)
+                            Assert.Equal("Narcotics", c.Cert_ForTextBox.Text)
+                            Assert.Equal(1, c.CerttypesBindingSource.Count)
+                            NoErrors()
+                        End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' A handler below level 3 (Smith, level 2) in an unregistered copy: no sixth certification or
+    ''' resume entry, and another handler's record is neither deleted nor saved.
+    ''' </summary>
+    <Fact>
+    Public Sub CertsAndResumesKeepTheDemoLimitAndTheirHandler()
+        TestSupport.Run(Sub()
+                            Start("smith", "1234")
+                            For i As Integer = 1 To 5
+                                TestSupport.Query(Db, "INSERT INTO certs (Cert_ID, Cert_Handler, Cert_K9name, Cert_For, Cert_Date) VALUES (?, 'Administrator', 'Rex', 'Narcotics', '2024-01-01 00:00:00')", "c" & i)
+                                TestSupport.Query(Db, "INSERT INTO resumeentries (Resume_ID, Resume_Handler, Resume_Title, Resume_Date) VALUES (?, 'Administrator', 'Find', '2024-01-01 00:00:00')", "r" & i)
+                            Next
+                            Dim c As CertForm = Open(Of CertForm)(main.btnCerts)
+                            c.btnAddCert.PerformClick()
+                            Assert.Equal(5, c.CertsBindingSource.Count)
+                            c.btnDelete.PerformClick()
+                            c.Cert_ForTextBox.Text = "Tracking"
+                            c.CertsBindingNavigatorSaveItem.PerformClick()
+                            Assert.Equal("Save action cancelled. User not authorized.", main.lblStatus.Text)
+                            c.Close()
+                            Dim r As ResumeForm = Open(Of ResumeForm)(main.btnResume)
+                            r.btnAddResume.PerformClick()
+                            Assert.Equal(5, r.ResumeentriesBindingSource.Count)
+                            r.btnDelete.PerformClick()
+                            r.Resume_TitleTextBox.Text = "Changed"
+                            r.ResumeentriesBindingNavigatorSaveItem.PerformClick()
+                            Assert.Equal("Save action cancelled. User not authorized.", main.lblStatus.Text)
+                            r.Close()
+                            Assert.Equal(2, TestSupport.Shown.Where(Function(s) s.StartsWith("DEMO mode limits the number of entries")).Count())
+                            Assert.Equal(2, TestSupport.Shown.Where(Function(s) s.StartsWith("Deletion denied!")).Count())
+                            Assert.Equal("5|0|5|0", Saved("SELECT (SELECT COUNT(*) FROM certs) || '|' || (SELECT COUNT(*) FROM certs WHERE Cert_For <> 'Narcotics') || '|' || (SELECT COUNT(*) FROM resumeentries) || '|' || (SELECT COUNT(*) FROM resumeentries WHERE Resume_Title <> 'Find')"))
+                        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AidIsSavedFromTheAidManager()
+        TestSupport.Run(Sub()
+                            Start()
+                            TestSupport.Answer(DialogResult.Yes)   ' no aids yet: create one now?
+                            Dim a As Aids = Open(Of Aids)(main.mnuAidMan)
+                            a.TngAids_IDTextBox.Text = "M-1"
+                            Pick(a.TngAids_TypeTextBox, "Marijuana")
+                            a.TngAids_WgtTextBox.Text = "500"
+                            a.TngAids_WgtUnitComboBox.Text = "GM(S)"
+                            a.btnExit.PerformClick()
+                            Assert.True(a.IsDisposed)
+                            Assert.Equal(200, main.Panel1.Width)
+                            Assert.Equal("Marijuana|500|GM(S)|Yes|1", Saved("SELECT TngAids_Type || '|' || TngAids_Wgt || '|' || TngAids_WgtUnit || '|' || TngAids_Active || '|' || (TngAids_DateRec IS NOT NULL) FROM trainingaids WHERE TngAids_ID = 'M-1'"))
+                            a = Open(Of Aids)(main.mnuAidMan)
+                            Assert.Equal("M-1|Marijuana", a.TngAids_IDTextBox.Text & "|" & a.TngAids_TypeTextBox.Text)
+                            NoErrors()
+                        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub K9IsSetUp()
+        TestSupport.Run(Sub()
+                            Start()
+                            Dim k As K9info = Open(Of K9info)(main.K9SetupToolStripMenuItem)
+                            k.btnAddK9.PerformClick()
+                            k.K9_NameTextBox.Text = "Ace"
+                            k.K9_DOBTextBox.Text = "1/2/2020"
+                            k.K9_FixedCheckBox.Checked = True
+                            Pick(k.K9Info_TypeTrainingTextBox, "Patrol")
+                            k.btnExit.PerformClick()
+                            Assert.Equal("Patrol|2020-01-02|1|Yes", Saved("SELECT K9Info_TypeTraining || '|' || date(K9_DOB) || '|' || K9_Fixed || '|' || K9_Active FROM k9info WHERE K9_Name = 'Ace'"))
+                            k = Open(Of K9info)(main.K9SetupToolStripMenuItem)
+                            Assert.Equal(2, k.K9infoBindingSource.Count)
+                            NoErrors()
+                        End Sub)
+    End Sub
+
+    ''' <summary>Selection List Maintenance's expense categories; a click in the subcategory column opens Subtypes.</summary>
+    Private Sub OpenSubtypes(ByVal action As Action(Of Subtypes))
+        Dim l As listMaint = Open(Of listMaint)(main.mnuSelList)
+        l.TabControl1.SelectedTab = l.TabPage4
+        TestSupport.Pump()
+        l.TblTypesDataGridView.CurrentCell = l.TblTypesDataGridView.Rows(0).Cells(4)
+        TestSupport.WhenShown(Of Subtypes)(action)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(l.TblTypesDataGridView, {EventArgs.Empty})
+        l.Close()
+    End Sub
+
+    <Fact>
+    Public Sub SubcategoryIsAddedToAnExpenseCategory()
+        TestSupport.Run(Sub()
+                            Start()
+                            Dim xdb As String = Path.Combine(dataDir, "K9Expense.mdb")
+                            TestSupport.Query(xdb, "INSERT INTO tblTypes (TYPE_ID, TYPE_Type, TYPE_IncOrExp) VALUES (7, 'Food', 2)")
+                            TestSupport.Query(xdb, "INSERT INTO tblSubTypes (SUBTYPE_Type, SUBTYPE_ParentID) VALUES ('Fuel', 8)")
+                            Dim title As String = Nothing
+                            OpenSubtypes(Sub(s)
+                                             title = s.Text
+                                             Assert.Equal(0, s.TblSubTypesBindingSource.Count)
+                                             EnterNewRow(s.TblSubTypesDataGridView, "Dog food")
+                                             s.btnExit.PerformClick()
+                                         End Sub)
+                            Assert.Equal("Food Subcategories (Expense)", title)
+                            Assert.Equal("7|0", CStr(TestSupport.Query(xdb, "SELECT SUBTYPE_ParentID || '|' || SUBTYPE_Deductable FROM tblSubTypes WHERE SUBTYPE_Type = 'Dog food'")))
+                            Dim listed As Integer
+                            OpenSubtypes(Sub(s)
+                                             listed = s.TblSubTypesBindingSource.Count
+                                             s.Close()
+                                         End Sub)
+                            Assert.Equal(1, listed)
+                            NoErrors()
+                        End Sub)
+    End Sub
+
+    ''' <summary>A level 1 user sees the subcategories but cannot change them.</summary>
+    <Fact>
+    Public Sub SubcategoriesAreLockedForLevelOne()
+        TestSupport.Run(Sub()
+                            Start("jones", "1234")
+                            TestSupport.Query(Path.Combine(dataDir, "K9Expense.mdb"), "INSERT INTO tblTypes (TYPE_ID, TYPE_Type, TYPE_IncOrExp) VALUES (7, 'Food', 2)")
+                            Dim locked As String = Nothing
+                            OpenSubtypes(Sub(s)
+                                             Dim g As DataGridView = s.TblSubTypesDataGridView
+                                             locked = g.ReadOnly & "|" & g.AllowUserToAddRows & "|" & g.AllowUserToDeleteRows & "|" & s.Label2.Text
+                                             s.Close()
+                                         End Sub)
+                            Assert.Equal("True|False|False|LIST CHANGES DISABLED-SUPERVISORY RIGHTS REQUIRED", locked)
+                        End Sub)
+    End Sub
+
+End Class
