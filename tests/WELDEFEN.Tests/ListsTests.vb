@@ -142,27 +142,46 @@ Public Class ListsTests
                             Dim main As K9Main = Start()
                             Dim expDb As String = Path.Combine(Path.GetDirectoryName(db), "K9Expense.mdb")
                             TestSupport.Query(expDb, "INSERT INTO tblTypes (TYPE_ID, TYPE_Type, TYPE_Expl, TYPE_IncOrExp) VALUES (1, 'Fuel', 'Gas and oil', 2)")
+                            File.AppendAllText("/tmp/names/prog.txt", "1 TestSupport.Query(expDb, 'INSE" & vbLf)
                             Dim f As listMaint = OpenListMaint(main)
+                            File.AppendAllText("/tmp/names/prog.txt", "2 Dim f As listMaint = OpenListM" & vbLf)
                             Assert.Equal("SUPERVISORY RIGHTS ENABLED", f.Label2.Text)
+                            File.AppendAllText("/tmp/names/prog.txt", "3 Assert.Equal('SUPERVISORY RIGH" & vbLf)
                             ' New items in a list keyed by its value and in one keyed by a GUID; one item deleted.
                             f.UsagetypesBindingSource.AddNew()("UseType_Type") = "Article search"
+                            File.AppendAllText("/tmp/names/prog.txt", "4 f.UsagetypesBindingSource.AddN" & vbLf)
                             f.UsagetypesBindingSource.EndEdit()
+                            File.AppendAllText("/tmp/names/prog.txt", "5 f.UsagetypesBindingSource.EndE" & vbLf)
                             f.WeatherBindingSource.AddNew()("weathercond") = "Snow"
+                            File.AppendAllText("/tmp/names/prog.txt", "6 f.WeatherBindingSource.AddNew(" & vbLf)
                             f.WeatherBindingSource.EndEdit()
+                            File.AppendAllText("/tmp/names/prog.txt", "7 f.WeatherBindingSource.EndEdit" & vbLf)
                             f.DistrictsBindingSource.RemoveAt(0)
+                            File.AppendAllText("/tmp/names/prog.txt", "8 f.DistrictsBindingSource.Remov" & vbLf)
                             ' New expense and income categories.
                             f.TabControl1.SelectedTab = f.TabPage4
+                            File.AppendAllText("/tmp/names/prog.txt", "9 f.TabControl1.SelectedTab = f." & vbLf)
                             f.btnNewExp.PerformClick()
+                            File.AppendAllText("/tmp/names/prog.txt", "10 f.btnNewExp.PerformClick()" & vbLf)
                             f.btnNewIncome.PerformClick()
+                            File.AppendAllText("/tmp/names/prog.txt", "11 f.btnNewIncome.PerformClick()" & vbLf)
                             f.btnExit.PerformClick()
+                            File.AppendAllText("/tmp/names/prog.txt", "12 f.btnExit.PerformClick()" & vbLf)
                             Assert.Equal(2L, TestSupport.Query(db, "SELECT COUNT(*) FROM usagetypes"))
+                            File.AppendAllText("/tmp/names/prog.txt", "13 Assert.Equal(2L, TestSupport.Q" & vbLf)
                             Assert.Equal(36L, TestSupport.Query(db, "SELECT length(weatherID) FROM weather WHERE weathercond = 'Snow'"))
+                            File.AppendAllText("/tmp/names/prog.txt", "14 Assert.Equal(36L, TestSupport." & vbLf)
                             Assert.Equal(0L, TestSupport.Query(db, "SELECT COUNT(*) FROM districts"))
+                            File.AppendAllText("/tmp/names/prog.txt", "15 Assert.Equal(0L, TestSupport.Q" & vbLf)
                             Assert.Equal("Fuel|Gas and oil|2", TestSupport.Query(expDb, "SELECT TYPE_Type || '|' || TYPE_Expl || '|' || TYPE_IncOrExp FROM tblTypes WHERE TYPE_ID = 1"))
+                            File.AppendAllText("/tmp/names/prog.txt", "16 Assert.Equal('Fuel|Gas and oil" & vbLf)
                             Assert.Equal("2;1", TestSupport.Query(expDb, "SELECT group_concat(TYPE_IncOrExp, ';') FROM tblTypes WHERE TYPE_Type = 'Enter Category' AND TYPE_Expl = 'Enter Explanation'"))
+                            File.AppendAllText("/tmp/names/prog.txt", "17 Assert.Equal('2;1', TestSuppor" & vbLf)
                             ' The pick list shows the new item.
                             Module1.frmUsage = New UseForm
+                            File.AppendAllText("/tmp/names/prog.txt", "18 Module1.frmUsage = New UseForm" & vbLf)
                             Module1.Gpass = "UseType"
+                            File.AppendAllText("/tmp/names/prog.txt", "19 Module1.Gpass = 'UseType'" & vbLf)
                             TestSupport.WhenShown(Of LookUp)(Sub(l)
                                                                  l.ListBox1.SelectedItem = "Article search"
                                                                  l.btnAccept.PerformClick()
