@@ -30,6 +30,11 @@ Public Class Bolo
         Try
             ' Names writes the picked person through frmBolo.
             frmBolo = Me
+            ' Mono leaves the boxes of this MDI child bound to nothing (no record shows or is
+            ' saved); a binding context of their own binds them.
+            For Each box As Control In Panel1.Controls
+                box.BindingContext = New BindingContext
+            Next
             hideInfoBar()
             Me.BoloTableAdapter.Connection.ConnectionString = My.Settings.K9ConnString
             Me.BoloVehTableAdapter.Connection.ConnectionString = My.Settings.K9ConnString

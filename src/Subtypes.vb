@@ -28,6 +28,7 @@ Public Class Subtypes
                 .AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
             End With
         Catch ex As Exception
+            Console.WriteLine("SUBEX " & ex.ToString())
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
@@ -39,6 +40,7 @@ Public Class Subtypes
             e.Row("SUBTYPE_ParentID") = CInt(Val(myGuid))
             e.Row("SUBTYPE_Deductable") = False
         Catch ex As Exception
+            Console.WriteLine("SUBEX " & ex.ToString())
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
@@ -52,6 +54,7 @@ Public Class Subtypes
                 e.Cancel = True
             End If
         Catch ex As Exception
+            Console.WriteLine("SUBEX " & ex.ToString())
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
@@ -68,6 +71,7 @@ Public Class Subtypes
             Me.TblSubTypesTableAdapter.Update(Me.K9ExpenseDataSet.tblSubTypes)
             Me.Close()
         Catch ex As Exception
+            Console.WriteLine("SUBEX " & ex.ToString())
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub

@@ -359,13 +359,13 @@ Partial Public Class Usage
                     HandlerSelectedYear()
                 Case "ByHandlerSelMonth"
                     If CboSelList.Text = "Select a Handler" Or CboSelList.Text = "" Then
-                        AgyInfo(20) = AgyInfo(3)
+                        AgyInfo(21) = AgyInfo(3)
                     Else
                         If CboSelList.Text = "All Users" Then
                             bySelMonth()
                             Exit Sub
                         Else
-                            AgyInfo(20) = CboSelList.Text
+                            AgyInfo(21) = CboSelList.Text
                         End If
                     End If
                     HandlerSelectedMonth()

@@ -6,6 +6,11 @@ Partial Public Class listMaint
 
         Try
             Cursor.Current = Cursors.WaitCursor
+            ' Mono's grid never raises DefaultValuesNeeded (listMaint.2.vb), so the lists keyed by a
+            ' GUID get it when their new row is made, also the row Mono's grid adds while they fill.
+            AddHandler Me.WELDEFENDataSet.aidtypes.TableNewRow, AddressOf newListRow
+            AddHandler Me.WELDEFENDataSet.groundcond.TableNewRow, AddressOf newListRow
+            AddHandler Me.WELDEFENDataSet.weather.TableNewRow, AddressOf newListRow
 
             ' Each adapter's connection string is read from the settings at run time, so it must
             ' be set before Fill. All WELDEFENDataSet tables share K9ConnString.
@@ -139,6 +144,10 @@ Partial Public Class listMaint
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         End Try
+    End Sub
+
+    Private Sub newListRow(ByVal sender As Object, ByVal e As System.Data.DataTableNewRowEventArgs)
+        e.Row(e.Row.Table.PrimaryKey(0)) = System.Guid.NewGuid().ToString()
     End Sub
 
     ''' <summary>

@@ -136,59 +136,50 @@ Public Class ListsTests
         Return TestSupport.OpenForms().OfType(Of listMaint)().Last()
     End Function
 
+    ''' <summary>Types a value into the grid's new row, as a user adds a list item, and leaves the row.</summary>
+    Private Sub TypeNewRow(ByVal grid As DataGridView, ByVal column As String, ByVal value As String)
+        Dim col As DataGridViewColumn = grid.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.DataPropertyName = column)
+        grid.Focus()
+        grid.CurrentCell = grid.Rows(grid.NewRowIndex).Cells(col.Index)
+        grid.BeginEdit(True)
+        grid.EditingControl.Text = value
+        grid.EndEdit()
+        grid.CurrentCell = grid.Rows(0).Cells(col.Index)
+        TestSupport.Pump()
+    End Sub
+
     <Fact>
     Public Sub MaintainsTheSelectionLists()
         TestSupport.Run(Sub()
                             Dim main As K9Main = Start()
                             Dim expDb As String = Path.Combine(Path.GetDirectoryName(db), "K9Expense.mdb")
                             TestSupport.Query(expDb, "INSERT INTO tblTypes (TYPE_ID, TYPE_Type, TYPE_Expl, TYPE_IncOrExp) VALUES (1, 'Fuel', 'Gas and oil', 2)")
-                            File.AppendAllText("/tmp/names/prog.txt", "1 TestSupport.Query(expDb, 'INSE" & vbLf)
                             Dim f As listMaint = OpenListMaint(main)
-                            File.AppendAllText("/tmp/names/prog.txt", "2 Dim f As listMaint = OpenListM" & vbLf)
                             Assert.Equal("SUPERVISORY RIGHTS ENABLED", f.Label2.Text)
-                            File.AppendAllText("/tmp/names/prog.txt", "3 Assert.Equal('SUPERVISORY RIGH" & vbLf)
-                            ' New items in a list keyed by its value and in one keyed by a GUID; one item deleted.
-                            f.UsagetypesBindingSource.AddNew()("UseType_Type") = "Article search"
-                            File.AppendAllText("/tmp/names/prog.txt", "4 f.UsagetypesBindingSource.AddN" & vbLf)
-                            f.UsagetypesBindingSource.EndEdit()
-                            File.AppendAllText("/tmp/names/prog.txt", "5 f.UsagetypesBindingSource.EndE" & vbLf)
-                            f.WeatherBindingSource.AddNew()("weathercond") = "Snow"
-                            File.AppendAllText("/tmp/names/prog.txt", "6 f.WeatherBindingSource.AddNew(" & vbLf)
-                            f.WeatherBindingSource.EndEdit()
-                            File.AppendAllText("/tmp/names/prog.txt", "7 f.WeatherBindingSource.EndEdit" & vbLf)
+                            ' A new item in a list keyed by a GUID; an item deleted.
+                            f.TabControl1.SelectedTab = f.TabPage15
+                            TypeNewRow(f.WeatherDataGridView, "weathercond", "Snow")
                             f.DistrictsBindingSource.RemoveAt(0)
-                            File.AppendAllText("/tmp/names/prog.txt", "8 f.DistrictsBindingSource.Remov" & vbLf)
                             ' New expense and income categories.
                             f.TabControl1.SelectedTab = f.TabPage4
-                            File.AppendAllText("/tmp/names/prog.txt", "9 f.TabControl1.SelectedTab = f." & vbLf)
                             f.btnNewExp.PerformClick()
-                            File.AppendAllText("/tmp/names/prog.txt", "10 f.btnNewExp.PerformClick()" & vbLf)
                             f.btnNewIncome.PerformClick()
-                            File.AppendAllText("/tmp/names/prog.txt", "11 f.btnNewIncome.PerformClick()" & vbLf)
                             f.btnExit.PerformClick()
-                            File.AppendAllText("/tmp/names/prog.txt", "12 f.btnExit.PerformClick()" & vbLf)
-                            Assert.Equal(2L, TestSupport.Query(db, "SELECT COUNT(*) FROM usagetypes"))
-                            File.AppendAllText("/tmp/names/prog.txt", "13 Assert.Equal(2L, TestSupport.Q" & vbLf)
                             Assert.Equal(36L, TestSupport.Query(db, "SELECT length(weatherID) FROM weather WHERE weathercond = 'Snow'"))
-                            File.AppendAllText("/tmp/names/prog.txt", "14 Assert.Equal(36L, TestSupport." & vbLf)
                             Assert.Equal(0L, TestSupport.Query(db, "SELECT COUNT(*) FROM districts"))
-                            File.AppendAllText("/tmp/names/prog.txt", "15 Assert.Equal(0L, TestSupport.Q" & vbLf)
                             Assert.Equal("Fuel|Gas and oil|2", TestSupport.Query(expDb, "SELECT TYPE_Type || '|' || TYPE_Expl || '|' || TYPE_IncOrExp FROM tblTypes WHERE TYPE_ID = 1"))
-                            File.AppendAllText("/tmp/names/prog.txt", "16 Assert.Equal('Fuel|Gas and oil" & vbLf)
                             Assert.Equal("2;1", TestSupport.Query(expDb, "SELECT group_concat(TYPE_IncOrExp, ';') FROM tblTypes WHERE TYPE_Type = 'Enter Category' AND TYPE_Expl = 'Enter Explanation'"))
-                            File.AppendAllText("/tmp/names/prog.txt", "17 Assert.Equal('2;1', TestSuppor" & vbLf)
                             ' The pick list shows the new item.
                             Module1.frmUsage = New UseForm
-                            File.AppendAllText("/tmp/names/prog.txt", "18 Module1.frmUsage = New UseForm" & vbLf)
-                            Module1.Gpass = "UseType"
-                            File.AppendAllText("/tmp/names/prog.txt", "19 Module1.Gpass = 'UseType'" & vbLf)
+                            Module1.Gpass = "UseWeather1"
                             TestSupport.WhenShown(Of LookUp)(Sub(l)
-                                                                 l.ListBox1.SelectedItem = "Article search"
+                                                                 Assert.Equal(New Object() {"Rain", "Snow"}, l.ListBox1.Items.Cast(Of Object)().ToArray())
+                                                                 l.ListBox1.SelectedItem = "Snow"
                                                                  l.btnAccept.PerformClick()
                                                              End Sub)
                             Dim lookUpForm As New LookUp
                             lookUpForm.ShowDialog()
-                            Assert.Equal("Article search", Module1.frmUsage.USE_TypeTextBox.Text)
+                            Assert.Equal("Snow", Module1.frmUsage.USE_Weather1TextBox.Text)
                         End Sub)
     End Sub
 

@@ -87,6 +87,11 @@ Public Class RecordFormsTests
         g.CurrentCell = Nothing
     End Sub
 
+    ''' <summary>The values of a column in the rows a binding source lists (the grid's empty new row left out).</summary>
+    Private Function ListedIn(ByVal bs As BindingSource, ByVal column As String) As String
+        Return String.Join(",", bs.List.Cast(Of DataRowView)().Where(Function(r) Not IsDBNull(r(column))).Select(Function(r) CStr(r(column))))
+    End Function
+
     Private Sub NoErrors()
         Assert.DoesNotContain(TestSupport.Shown, Function(s) s.Contains("has encountered an error"))
     End Sub
@@ -149,83 +154,16 @@ Public Class RecordFormsTests
                             Dim b As Bolo = Open(Of Bolo)(main.BoloPeople)
                             Assert.Equal("Doe,John Q", b.Bolo_NameTextBox.Text)
                             b.Bolo_ReasonTextBox.Text = "Warrant"
-                            Console.WriteLine("d0: binds " & b.BoloBindingSource.CurrencyManager.Bindings.Count & " vis " & b.Bolo_IDTextBox.Visible & " ctx " & (b.Bolo_IDTextBox.DataBindings(0).BindingManagerBase Is b.BoloBindingSource.CurrencyManager))
-                            Console.WriteLine("d1: pos " & b.BoloBindingSource.Position & " id=" & CType(b.BoloBindingSource.Current, DataRowView)("Bolo_ID").ToString & " name=" & CType(b.BoloBindingSource.Current, DataRowView)("Bolo_Name").ToString & " rowstate " & CType(b.BoloBindingSource.Current, DataRowView).Row.RowState.ToString & " rows " & b.WELDEFENDataSet.Bolo.Rows.Count)
                             b.TabControl1.SelectedTab = b.TabPage2
-                            Console.WriteLine("d1b: binds " & b.BoloBindingSource.CurrencyManager.Bindings.Count & " vis " & b.Bolo_IDTextBox.Visible & " ctx " & (b.Bolo_IDTextBox.DataBindings(0).BindingManagerBase Is b.BoloBindingSource.CurrencyManager))
-                            Console.WriteLine("d2: pos " & b.BoloBindingSource.Position & " rows " & b.WELDEFENDataSet.Bolo.Rows.Count & " shown " & String.Join(" / ", TestSupport.Shown))
                             b.btnAddVeh.PerformClick()
-                            Console.WriteLine("d3: pos " & b.BoloBindingSource.Position & " rows " & b.WELDEFENDataSet.Bolo.Rows.Count & " shown " & String.Join(" / ", TestSupport.Shown) & " veh " & b.WELDEFENDataSet.BoloVeh.Rows.Count)
                             b.BoloVehDataGridView.CurrentRow.Cells("VehColumn1").Value = "ABC123"
-                            Try
-                                b.Validate()
-                                Console.WriteLine("s1 " & b.WELDEFENDataSet.Bolo.Rows.Count)
-                                For Each bd As Binding In b.BoloBindingSource.CurrencyManager.Bindings
-                                    Console.WriteLine("  bind " & bd.Control.Name & "=" & bd.Control.Text)
-                                    If bd.Control.Text <> "" Then bd.WriteValue()
-                                    Console.WriteLine("   rows " & b.WELDEFENDataSet.Bolo.Rows.Count & " cur " & CType(b.BoloBindingSource.Current, DataRowView).Row.RowState.ToString)
-                                Next
-                            Catch ex As Exception
-                                Console.WriteLine("EX " & ex.ToString)
-                            End Try
-                            Console.WriteLine("pre: " & b.BoloBindingSource.Count & " id " & b.Bolo_IDTextBox.Text & " shown " & String.Join(" / ", TestSupport.Shown))
                             b.btnExit.PerformClick()
-                            Console.WriteLine("post: " & TestSupport.Query(Db, "SELECT count(*) FROM Bolo").ToString & " veh " & TestSupport.Query(Db, "SELECT count(*) FROM BoloVeh").ToString & String.Join(" / ", TestSupport.Shown))
-                            Console.WriteLine("BOLO: " & TestSupport.Query(Db, "SELECT count(*) FROM Bolo").ToString & Saved("SELECT group_concat(ifnull(Bolo_Name,'-') || '|' || ifnull(Bolo_SSN,'-') || '|' || ifnull(Bolo_Reason,'-') || '|' || ifnull(Bolo_Notes,'-'), ';') FROM Bolo") & " shown " & String.Join(" / ", TestSupport.Shown))
                             Assert.Equal("Doe,John Q|123-45-6789|Warrant|1 Main St Ames IA", Saved("SELECT Bolo_Name || '|' || Bolo_SSN || '|' || Bolo_Reason || '|' || Bolo_Notes FROM Bolo"))
                             Assert.Equal("ABC123", Saved("SELECT BoloVeh_LICnum FROM BoloVeh"))
                             b = Open(Of Bolo)(main.BoloPeople)
                             Assert.Equal("Warrant", b.Bolo_ReasonTextBox.Text)
                             Assert.Equal(1, b.BoloVehBindingSource.Count)
                             NoErrors()
-                        End Sub)
-    End Sub
-
-    <Fact>
-    Public Sub BoloTmp()
-        TestSupport.Run(Sub()
-                            Start()
-                            TestSupport.Query(Db, "INSERT INTO Bolo (Bolo_ID, Bolo_Name) VALUES ('x', 'Y')")
-                            Dim b As Bolo = Open(Of Bolo)(main.BoloPeople)
-                            Console.WriteLine("T0: binds " & b.BoloBindingSource.CurrencyManager.Bindings.Count & " ctx " & (b.Bolo_IDTextBox.DataBindings(0).BindingManagerBase Is b.BoloBindingSource.CurrencyManager) & " id " & b.Bolo_IDTextBox.Text)
-                            Dim b2 As New Bolo
-                            b2.Show()
-                            TestSupport.Pump()
-                            Console.WriteLine("T1: binds " & b2.BoloBindingSource.CurrencyManager.Bindings.Count & " ctx " & (b2.Bolo_IDTextBox.DataBindings(0).BindingManagerBase Is b2.BoloBindingSource.CurrencyManager) & " id " & b2.Bolo_IDTextBox.Text)
-                            Dim b3 As New Suspects
-                            b3.MdiParent = main
-                            b3.Show()
-                            TestSupport.Pump()
-                            Console.WriteLine("T2: binds " & b3.SuspectsBindingSource.CurrencyManager.Bindings.Count)
-                            Dim b4 As New Bolo
-                            b4.MdiParent = main
-                            b4.Show()
-                            TestSupport.Pump()
-                            Console.WriteLine("T3: binds " & b4.BoloBindingSource.CurrencyManager.Bindings.Count & " id " & b4.Bolo_IDTextBox.Text)
-                            Dim bd As Binding = b4.Bolo_IDTextBox.DataBindings(0)
-                            Console.WriteLine("T3b: ctxform " & (b4.Bolo_IDTextBox.BindingContext Is b4.BindingContext) & " tab " & (b4.TabPage1.BindingContext Is b4.BindingContext) & " panel " & (b4.Panel1.BindingContext Is b4.BindingContext) & " mgr " & If(bd.BindingManagerBase Is Nothing, "null", bd.BindingManagerBase.GetType().Name & " cnt " & bd.BindingManagerBase.Count) & " ok " & bd.IsBinding & " name " & b4.Bolo_NameTextBox.DataBindings.Count & " ctxmain " & (b4.BindingContext Is main.BindingContext))
-                            Dim walk As Action(Of Control) = Nothing
-                            walk = Sub(c)
-                                       For Each x As Binding In c.DataBindings
-                                           Console.WriteLine("   B " & c.Name & "." & x.PropertyName & " <- " & x.BindingMemberInfo.BindingField & " bound " & x.IsBinding)
-                                       Next
-                                       For Each cc As Control In c.Controls
-                                           walk(cc)
-                                       Next
-                                   End Sub
-                            walk(b4)
-                            Dim b5 As New Bolo
-                            b5.MdiParent = main
-                            b5.WindowState = FormWindowState.Maximized
-                            b5.Show()
-                            TestSupport.Pump()
-                            Console.WriteLine("T4: binds " & b5.BoloBindingSource.CurrencyManager.Bindings.Count & " id " & b5.Bolo_IDTextBox.Text)
-                            Dim r As New ResumeForm
-                            r.MdiParent = main
-                            r.WindowState = FormWindowState.Maximized
-                            r.Show()
-                            TestSupport.Pump()
-                            Console.WriteLine("T5: binds " & r.ResumeentriesBindingSource.CurrencyManager.Bindings.Count)
                         End Sub)
     End Sub
 
@@ -298,7 +236,6 @@ Public Class RecordFormsTests
                             TestSupport.Answer(DialogResult.Yes)   ' no entries yet: create one now?
                             Dim r As ResumeForm = Open(Of ResumeForm)(main.btnResume)
                             Assert.Equal("Administrator|Rex", r.Resume_HandlerTextBox.Text & "|" & r.Resume_K9TextBox.Text)
-                            Console.WriteLine("R0: binds " & r.ResumeentriesBindingSource.CurrencyManager.Bindings.Count & " ctx " & (r.Resume_IDTextBox.DataBindings(0).BindingManagerBase Is r.ResumeentriesBindingSource.CurrencyManager))
                             r.Resume_TitleTextBox.Text = "Warrant find"
                             r.Resume_EntryTextBox.Text = "Alerted on the trunk."
                             r.btnExit.PerformClick()
@@ -309,12 +246,14 @@ Public Class RecordFormsTests
                         End Sub)
     End Sub
 
+    ''' <summary>A second certification beside one on file, with a type entered in its grid.</summary>
     <Fact>
     Public Sub CertificationIsSavedWithItsTypes()
         TestSupport.Run(Sub()
                             Start()
-                            TestSupport.Answer(DialogResult.Yes)   ' no records yet: create one now?
+                            TestSupport.Query(Db, "INSERT INTO certs (Cert_ID, Cert_Handler, Cert_K9name, Cert_For, Cert_Date) VALUES ('c1', 'Administrator', 'Rex', 'Patrol', '2024-01-01 00:00:00')")
                             Dim c As CertForm = Open(Of CertForm)(main.btnCerts)
+                            c.btnAddCert.PerformClick()
                             Dim id As String = c.Cert_IDTextBox.Text
                             Assert.Equal("Administrator|Rex", c.Cert_HandlerTextBox.Text & "|" & c.Cert_K9nameTextBox.Text)
                             c.Cert_ForTextBox.Text = "Narcotics"
@@ -323,11 +262,12 @@ Public Class RecordFormsTests
                             EnterNewRow(c.CerttypesDataGridView, "Area search")
                             c.btnExit.PerformClick()
                             Assert.Equal("Narcotics|NPCA|Rex|2030-12-31", Saved("SELECT Cert_For || '|' || Cert_Org || '|' || Cert_K9name || '|' || date(Cert_Exp) FROM certs WHERE Cert_ID = ?", id))
-                            Console.WriteLine("CT: " & Saved("SELECT group_concat(ifnull(CertType_Type,'-') || '/' || Cert_ID, ';') FROM certtypes"))
-                            Assert.Equal("Area search", Saved("SELECT CertType_Type FROM certtypes WHERE Cert_ID = ?", id))
+                            Assert.Equal("Patrol", Saved("SELECT Cert_For FROM certs WHERE Cert_ID = 'c1'"))
+                            Assert.Equal("Area search", Saved("SELECT group_concat(CertType_Type) FROM certtypes WHERE Cert_ID = ?", id))
                             c = Open(Of CertForm)(main.btnCerts)
+                            c.CertsBindingSource.Position = c.CertsBindingSource.Find("Cert_ID", id)
                             Assert.Equal("Narcotics", c.Cert_ForTextBox.Text)
-                            Assert.Equal(1, c.CerttypesBindingSource.Count)
+                            Assert.Equal("Area search", ListedIn(c.CerttypesBindingSource, "CertType_Type"))
                             NoErrors()
                         End Sub)
     End Sub
@@ -397,7 +337,6 @@ Public Class RecordFormsTests
                             k.K9_FixedCheckBox.Checked = True
                             Pick(k.K9Info_TypeTrainingTextBox, "Patrol")
                             k.btnExit.PerformClick()
-                            Console.WriteLine("K9: " & Saved("SELECT group_concat(K9_Name, ';') FROM k9info"))
                             Assert.Equal("Patrol|2020-01-02|1|Yes", Saved("SELECT K9Info_TypeTraining || '|' || date(K9_DOB) || '|' || K9_Fixed || '|' || K9_Active FROM k9info WHERE K9_Name = 'Ace'"))
                             k = Open(Of K9info)(main.K9SetupToolStripMenuItem)
                             Assert.Equal(2, k.K9infoBindingSource.Count)
@@ -407,13 +346,18 @@ Public Class RecordFormsTests
 
     ''' <summary>Selection List Maintenance's expense categories; a click in the subcategory column opens Subtypes.</summary>
     Private Sub OpenSubtypes(ByVal action As Action(Of Subtypes))
+        Dim sw = Diagnostics.Stopwatch.StartNew()
         Dim l As listMaint = Open(Of listMaint)(main.mnuSelList)
+        Console.WriteLine("TT open " & sw.ElapsedMilliseconds & String.Join(" / ", TestSupport.Shown))
         l.TabControl1.SelectedTab = l.TabPage4
         TestSupport.Pump()
+        Console.WriteLine("TT tab " & sw.ElapsedMilliseconds & String.Join(" / ", TestSupport.Shown))
         l.TblTypesDataGridView.CurrentCell = l.TblTypesDataGridView.Rows(0).Cells(4)
         TestSupport.WhenShown(Of Subtypes)(action)
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(l.TblTypesDataGridView, {EventArgs.Empty})
+        Console.WriteLine("TT sub " & sw.ElapsedMilliseconds & String.Join(" / ", TestSupport.Shown))
         l.Close()
+        Console.WriteLine("TT close " & sw.ElapsedMilliseconds & " " & String.Join(" / ", TestSupport.Shown))
     End Sub
 
     <Fact>
@@ -431,14 +375,13 @@ Public Class RecordFormsTests
                                              s.btnExit.PerformClick()
                                          End Sub)
                             Assert.Equal("Food Subcategories (Expense)", title)
-                            Console.WriteLine("SUB: " & CStr(TestSupport.Query(xdb, "SELECT group_concat(SUBTYPE_Type || '/' || SUBTYPE_ParentID, ';') FROM tblSubTypes")))
-                            Assert.Equal("7|0", CStr(TestSupport.Query(xdb, "SELECT SUBTYPE_ParentID || '|' || SUBTYPE_Deductable FROM tblSubTypes WHERE SUBTYPE_Type = 'Dog food'")))
-                            Dim listed As Integer
+                            Assert.Equal("7|0", CStr(TestSupport.Query(xdb, "SELECT group_concat(SUBTYPE_ParentID || '|' || SUBTYPE_Deductable) FROM tblSubTypes WHERE SUBTYPE_Type = 'Dog food'")))
+                            Dim listed As String = Nothing
                             OpenSubtypes(Sub(s)
-                                             listed = s.TblSubTypesBindingSource.Count
+                                             listed = ListedIn(s.TblSubTypesBindingSource, "SUBTYPE_Type")
                                              s.Close()
                                          End Sub)
-                            Assert.Equal(1, listed)
+                            Assert.Equal("Dog food", listed)
                             NoErrors()
                         End Sub)
     End Sub

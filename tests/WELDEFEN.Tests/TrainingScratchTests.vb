@@ -55,6 +55,26 @@ Public Class TrainingScratchTests
     End Sub
 
     <Fact>
+    Public Sub OpenTiming()
+        TestSupport.Run(Sub()
+                            SeedAll()
+                            For k As Integer = 1 To 30
+                                Seed("z" & k, "Administrator", "Rex", "Narcotics", Date.Today)
+                            Next
+                            Dim main As K9Main = TestSupport.Login("admin", "9999")
+                            For k As Integer = 1 To 3
+                                Dim sw = Diagnostics.Stopwatch.StartNew()
+                                main.btnTraining.PerformClick()
+                                TestSupport.Pump()
+                                Dim t As Training = WaitFor(Of Training)()
+                                Console.WriteLine("TIME open " & sw.ElapsedMilliseconds & " rows " & t.TrainingBindingSource.Count)
+                                t.btnExit.PerformClick()
+                                TestSupport.Pump()
+                            Next
+                        End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Misc()
         TestSupport.Run(Sub()
                             SeedAll()

@@ -33,7 +33,9 @@ Public Class TrainingTests
         For i As Integer = 19 To 22
             Module1.AgyInfo(i) = Nothing
         Next
+        Tm("login")
         main = TestSupport.Login(user, pass)
+        Tm("logged in")
     End Sub
 
     Private Shared Function WaitFor(Of T As Form)() As T
@@ -52,7 +54,12 @@ Public Class TrainingTests
     End Function
 
     ''' <summary>Answers the next LookUp with the item, then enters the box that opens it.</summary>
+    Public Shared SW As Diagnostics.Stopwatch = Diagnostics.Stopwatch.StartNew()
+    Public Shared Sub Tm(ByVal what As String)
+        Console.WriteLine("T " & SW.ElapsedMilliseconds & " " & what)
+    End Sub
     Private Shared Sub Pick(ByVal box As Control, ByVal item As String)
+        Tm("pick " & item)
         TestSupport.WhenShown(Of LookUp)(Sub(l)
                                               l.ListBox1.SelectedItem = item
                                               l.btnAccept.PerformClick()
@@ -75,8 +82,10 @@ Public Class TrainingTests
     Private Shared Function EnterRecord(ByVal type As String, Optional ByVal withActivity As Boolean = False) As String
         Dim list As Training = TestSupport.OpenForms().OfType(Of Training)().LastOrDefault()
         If list Is Nothing Then list = OpenList()
+        Tm("list open")
         list.btnNewTng.PerformClick()
         Dim f As TngForm = WaitFor(Of TngForm)()
+        Tm("form open")
         Calendar(f, f.btnAtimeCal, "09:30")
         Calendar(f, f.btnCtimeCal, "11:45")
         Pick(f.TNG_TypeTextBox, type)
@@ -92,9 +101,12 @@ Public Class TrainingTests
                            End Sub)
         End If
         Dim id As String = f.TNG_IDTextBox.Text
+        Tm("exit")
         f.btnExit.PerformClick()
+        Tm("exited")
         TestSupport.Pump()
         WaitFor(Of Training)()
+        Tm("list")
         Return id
     End Function
 
@@ -326,7 +338,9 @@ Public Class TrainingTests
                             EnterRecord("Tracking")
                             Dim t As Training = WaitFor(Of Training)()
                             TestSupport.Answer(DialogResult.OK)
+                            Tm("export")
                             t.ExportNewRecordsToolStripMenuItem.PerformClick()
+                            Tm("exported")
                             Assert.Equal("(2) Records exported to " & home, TestSupport.Shown.Last())
                             Assert.Equal(2, Count(home, "SELECT COUNT(*) FROM training"))
                             Assert.Equal(1, Count(home, "SELECT COUNT(*) FROM trainingacts WHERE TNG_ID = ?", id))
@@ -335,7 +349,9 @@ Public Class TrainingTests
                             t.ExportNewRecordsToolStripMenuItem.PerformClick()
                             Assert.Equal("(0) Records exported to " & home, TestSupport.Shown.Last())
                             TestSupport.Answer(DialogResult.OK)
+                            Tm("export2")
                             t.ExportToolStripMenuItem.PerformClick()
+                            Tm("exported2")
                             Assert.Equal("(2) Records exported to " & home, TestSupport.Shown.Last())
                             Assert.Equal("Vehicle search", CStr(TestSupport.Query(home, "SELECT TNG_Summary FROM training WHERE TNG_ID = ?", id)))
                             Assert.Equal(1, Count(home, "SELECT COUNT(*) FROM trainingacts"))

@@ -42,7 +42,10 @@ Public Class UsageTests
     ''' <summary>Lets the program run until it has shown a message starting with the given text.</summary>
     Private Shared Sub WaitMessage(ByVal start As String)
         For i As Integer = 1 To 300
-            If TestSupport.Shown.Any(Function(m) m.StartsWith(start)) Then Return
+            If TestSupport.Shown.Any(Function(m) m.StartsWith(start)) Then
+                TestSupport.Pump()
+                Return
+            End If
             TestSupport.Pump(1)
         Next
         Throw New Exception("no message: " & start & "; shown: " & String.Join(" | ", TestSupport.Shown))
@@ -199,8 +202,8 @@ Public Class UsageTests
     Public Sub RecordIsDeletedFromTheListAndFromTheEditor()
         TestSupport.Run(Sub()
                             Start()
+                            Seed("b-1", "Administrator", Date.Today, "Building")
                             EnterRecord("Track", Date.Today)
-                            Dim second As String = EnterRecord("Building", Date.Today)
                             Dim list As Usage = WaitFor(Of Usage)()
                             list.USEMainDataGridView.CurrentCell = list.USEMainDataGridView.Rows(0).Cells(1)
                             Dim doomed As String = CStr(list.USEMainDataGridView.CurrentRow.Cells("DataGridViewTextBoxColumn1").Value)
@@ -256,10 +259,10 @@ Public Class UsageTests
         TestSupport.Run(Sub()
                             Start()
                             Dim lastYear As Date = Date.Today.AddYears(-1)
+                            Seed("b-1", "Administrator", Date.Today, "Building")
+                            Seed("t-1", "Administrator", lastYear)
                             EnterRecord("Track", Date.Today)
-                            EnterRecord("Building", Date.Today)
                             EnterRecord("Track", Date.Today, "Smith")
-                            EnterRecord("Track", lastYear)
                             Dim l As Usage = WaitFor(Of Usage)()
                             Dim rows As Func(Of Integer) = Function() l.USEMainDataGridView.Rows.Count
                             Dim thisMonth As String = Date.Today.Month & "-" & Date.Today.Year
@@ -301,11 +304,13 @@ Public Class UsageTests
                             l.subEnteredDateByHandler.PerformClick() : l.cboSecondList.Text = Date.Today.ToShortDateString() : Assert.Equal(2, rows())
                             l.CboSelList.SelectedItem = "Smith" : Assert.Equal(1, rows())
 
-                            ' The filter chosen last is where the list opens next time.
+                            ' The filter chosen last is where the list opens next time, and it goes on working there.
+                            l.subByHandlerSelMonth.PerformClick() : l.CboSelList.SelectedItem = "Smith" : Assert.Equal(1, rows())
                             l.btnExit.PerformClick()
                             l = OpenList()
-                            Assert.Equal("Smith", l.CboSelList.Text)
+                            Assert.Equal("Smith|" & thisMonth, l.CboSelList.Text & "|" & l.cboSecondList.Text)
                             Assert.Equal(1, rows())
+                            l.CboSelList.SelectedItem = "Administrator" : Assert.Equal(2, rows())
                         End Sub)
     End Sub
 
@@ -414,9 +419,8 @@ Public Class UsageTests
                             TestSupport.Answer(DialogResult.Yes)   ' no activities yet: create one now?
                             TestSupport.WhenShown(Of UseAct)(Sub(a) a.BeginInvoke(New MethodInvoker(Sub()
                                                                                                        a.UseAct_TypeTextBox.Text = "Narcotics"
-                                                                                                       a.UseAct_TrackDistFtTextBox.Text = "0"
-                                                                                                       a.UsageactsBindingNavigatorSaveItem.PerformClick()
-                                                                                                       a.Close()
+                                                                                                       a.UseAct_LocTypeTextBox.Text = "Vehicle"
+                                                                                                       a.btnExit.PerformClick()
                                                                                                    End Sub)))
                             f.TabControl1.SelectedTab = f.TabPage2
                             f.btnAddAct.PerformClick()
