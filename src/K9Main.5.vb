@@ -157,8 +157,10 @@ Partial Public Class K9Main
         Me.Panel1.Width = 0
         Me.MnuStripMain.Visible = False
         screen.MdiParent = Me
-        screen.WindowState = FormWindowState.Maximized
+        ' Maximized once shown: under Mono a child maximized before Show repaints its frame without
+        ' end while its Load lets messages run (Usage_Load).
         screen.Show()
+        screen.WindowState = FormWindowState.Maximized
     End Sub
 
     Private Sub btnUsage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUsage.Click, mnuUsage.Click

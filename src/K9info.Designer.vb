@@ -666,7 +666,7 @@ Partial Class K9info
         'K9_FixedCheckBox
         '
         Me.K9_FixedCheckBox.AutoSize = True
-        Me.K9_FixedCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.K9infoBindingSource, "K9_Fixed", True))
+        Me.K9_FixedCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.K9infoBindingSource, "K9_Fixed", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.K9_FixedCheckBox.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.K9_FixedCheckBox.Location = New System.Drawing.Point(230, 220)
         Me.K9_FixedCheckBox.Name = "K9_FixedCheckBox"

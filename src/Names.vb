@@ -496,6 +496,10 @@ Public Class Names
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message & "(TblMainBindingSource_CurrentChanged)", "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
+    ''' <summary>
+    ''' The addresses follow the person shown (see Names_Load); a fill's list changes leave the filter
+    ''' alone. Mono tells of an emptied person list only by ListChanged.
+    ''' </summary>
     Private Sub TblMainBindingSource_CurrentItemChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TblMainBindingSource.CurrentItemChanged, TblMainBindingSource.ListChanged
         Try
             Dim mainId As String = ""

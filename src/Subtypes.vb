@@ -7,10 +7,12 @@ Public Class Subtypes
     Private Sub Subtypes_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             Me.TblSubTypesTableAdapter.Connection.ConnectionString = My.Settings.K9ExpenseConnString
+            ' Only the subcategories of the category passed in myGuid are shown. The filter comes
+            ' before the rows: Mono's grid, set on its new row by a filter that hides the rows
+            ' shown, adds a row and fails.
+            Me.TblSubTypesBindingSource.Filter = "SUBTYPE_ParentID = " & CStr(Val(myGuid))
             Me.TblSubTypesTableAdapter.Fill(Me.K9ExpenseDataSet.tblSubTypes)
             AddHandler Me.K9ExpenseDataSet.tblSubTypes.TableNewRow, AddressOf tblSubTypes_TableNewRow
-            ' Only the subcategories of the category passed in myGuid are shown.
-            Me.TblSubTypesBindingSource.Filter = "SUBTYPE_ParentID = " & CStr(Val(myGuid))
 
             ' The same locks as the lists in listMaint.
             With Me.TblSubTypesDataGridView
@@ -28,7 +30,6 @@ Public Class Subtypes
                 .AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
             End With
         Catch ex As Exception
-            Console.WriteLine("SUBEX " & ex.ToString())
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
@@ -40,7 +41,6 @@ Public Class Subtypes
             e.Row("SUBTYPE_ParentID") = CInt(Val(myGuid))
             e.Row("SUBTYPE_Deductable") = False
         Catch ex As Exception
-            Console.WriteLine("SUBEX " & ex.ToString())
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
@@ -54,7 +54,6 @@ Public Class Subtypes
                 e.Cancel = True
             End If
         Catch ex As Exception
-            Console.WriteLine("SUBEX " & ex.ToString())
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
@@ -71,7 +70,6 @@ Public Class Subtypes
             Me.TblSubTypesTableAdapter.Update(Me.K9ExpenseDataSet.tblSubTypes)
             Me.Close()
         Catch ex As Exception
-            Console.WriteLine("SUBEX " & ex.ToString())
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub

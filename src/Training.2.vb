@@ -22,12 +22,12 @@ Partial Public Class Training
 
     Private Sub Training_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
+            ' Mono lays out an auto-sized maximized child over and over (tens of seconds).
+            Me.AutoSize = False
             Me.Cursor = Cursors.WaitCursor
             ' Lets the wait cursor appear before the slower setup below runs.
             System.Windows.Forms.Application.DoEvents()
             Call hideInfoBar()
-            ' Mono lays out an auto-sized maximized child over and over (tens of seconds).
-            Me.AutoSize = False
             ' The connection strings must be set before any Fill call. Each table adapter keeps
             ' its own connection.
             Me.TrainingTableAdapter.Connection.ConnectionString = My.Settings.K9ConnString

@@ -447,9 +447,7 @@ Partial Public Class Usage
                 frm.WindowState = FormWindowState.Maximized
                 frm.MdiParent = My.Forms.K9Main
                 frm.Show()
-                ' Closed after the grid's own click handling: Mono's grid still reads its position after this
-                ' handler, which fails once the form is disposed.
-                Me.BeginInvoke(New MethodInvoker(AddressOf Me.Close))
+                Me.Close()
             End If
         Catch ex As Exception
             MessageBox.Show("There are no records showing!", "**Data Grid Information**", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -481,8 +479,8 @@ Partial Public Class Usage
             frm.WindowState = FormWindowState.Maximized
             frm.MdiParent = My.Forms.K9Main
             frm.Show()
-            ' Closed after the grid's own click handling: Mono's grid still reads its position after this
-            ' handler, which fails once the form is disposed.
+            ' Closed after the grid's own double-click handling: Mono's grid reads the mouse position
+            ' after this handler, which fails once the form is disposed.
             Me.BeginInvoke(New MethodInvoker(AddressOf Me.Close))
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)

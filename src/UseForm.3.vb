@@ -228,8 +228,10 @@ Partial Public Class UseForm
                 K9Main.lblStatus.Text = "K-9 Usage reports list."
                 Dim uForm As New Usage
                 uForm.MdiParent = K9Main
-                uForm.WindowState = FormWindowState.Maximized
+                ' Maximized once shown: under Mono a child maximized before Show repaints its frame
+                ' without end while Usage_Load lets messages run.
                 uForm.Show()
+                uForm.WindowState = FormWindowState.Maximized
                 Me.Close()
             End If
         Catch ex As Exception

@@ -7,10 +7,15 @@ Partial Public Class listMaint
         Try
             Cursor.Current = Cursors.WaitCursor
             ' Mono's grid never raises DefaultValuesNeeded (listMaint.2.vb), so the lists keyed by a
-            ' GUID get it when their new row is made, also the row Mono's grid adds while they fill.
+            ' GUID get it when their new row is made.
             AddHandler Me.WELDEFENDataSet.aidtypes.TableNewRow, AddressOf newListRow
             AddHandler Me.WELDEFENDataSet.groundcond.TableNewRow, AddressOf newListRow
             AddHandler Me.WELDEFENDataSet.weather.TableNewRow, AddressOf newListRow
+            ' Until InitializeListDataGridView: under Mono a grid that allows user-added rows adds one
+            ' itself while its list fills, and a blank row of a list keyed by its value stops the save.
+            For Each grid As DataGridView In New DataGridView() {WeatherDataGridView, UsagetypesDataGridView, UsagefindtypesDataGridView, UnittableDataGridView, TreatmenttypesDataGridView, TrainingtypesDataGridView, TeamtypesDataGridView, SessiontypeDataGridView, HidelocDataGridView, GroundcondDataGridView, DistrictsDataGridView, AidtypesDataGridView, AggressactsDataGridView, ActivitycodesDataGridView, TblTypesDataGridView}
+                grid.AllowUserToAddRows = False
+            Next
 
             ' Each adapter's connection string is read from the settings at run time, so it must
             ' be set before Fill. All WELDEFENDataSet tables share K9ConnString.

@@ -32,8 +32,6 @@ Namespace Global.System.Data.OleDb
             If m.Success Then
                 attachFile = OleDbConnection.LocalPath(m.Groups(1).Value)
                 text = text.Remove(m.Index, m.Length).Insert(m.Index, "jetfile.")
-                ' Jet appends the rows it can and leaves out those whose key is already there.
-                text = Regex.Replace(text, "^\s*INSERT\s+INTO\b", "INSERT OR IGNORE INTO", RegexOptions.IgnoreCase)
             End If
             ' INSERT INTO T SELECT …: a Jet append query leaves out, without an error, the rows whose
             ' key is already in T.

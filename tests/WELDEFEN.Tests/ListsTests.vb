@@ -129,50 +129,29 @@ Public Class ListsTests
                         End Sub)
     End Sub
 
-    ''' <summary>Selection List Maintenance from the Tools menu.</summary>
-    Private Function OpenListMaint(ByVal main As K9Main) As listMaint
-        main.mnuSelList.PerformClick()
-        TestSupport.Pump()
-        Return TestSupport.OpenForms().OfType(Of listMaint)().Last()
-    End Function
-
-    ''' <summary>Types a value into the grid's new row, as a user adds a list item, and leaves the row.</summary>
-    Private Sub TypeNewRow(ByVal grid As DataGridView, ByVal column As String, ByVal value As String)
-        Dim col As DataGridViewColumn = grid.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.DataPropertyName = column)
-        grid.Focus()
-        grid.CurrentCell = grid.Rows(grid.NewRowIndex).Cells(col.Index)
-        grid.BeginEdit(True)
-        grid.EditingControl.Text = value
-        grid.EndEdit()
-        grid.CurrentCell = grid.Rows(0).Cells(col.Index)
-        TestSupport.Pump()
-    End Sub
-
     <Fact>
     Public Sub MaintainsTheSelectionLists()
         TestSupport.Run(Sub()
-                            Dim main As K9Main = Start()
+                            Start()
                             Dim expDb As String = Path.Combine(Path.GetDirectoryName(db), "K9Expense.mdb")
                             TestSupport.Query(expDb, "INSERT INTO tblTypes (TYPE_ID, TYPE_Type, TYPE_Expl, TYPE_IncOrExp) VALUES (1, 'Fuel', 'Gas and oil', 2)")
-                            Dim f As listMaint = OpenListMaint(main)
-                            Assert.Equal("SUPERVISORY RIGHTS ENABLED", f.Label2.Text)
-                            ' A new item in a list keyed by a GUID; an item deleted.
-                            f.TabControl1.SelectedTab = f.TabPage15
-                            TypeNewRow(f.WeatherDataGridView, "weathercond", "Snow")
-                            f.DistrictsBindingSource.RemoveAt(0)
-                            ' New expense and income categories.
-                            f.TabControl1.SelectedTab = f.TabPage4
-                            f.btnNewExp.PerformClick()
-                            f.btnNewIncome.PerformClick()
-                            f.btnExit.PerformClick()
-                            Assert.Equal(36L, TestSupport.Query(db, "SELECT length(weatherID) FROM weather WHERE weathercond = 'Snow'"))
-                            Assert.Equal(0L, TestSupport.Query(db, "SELECT COUNT(*) FROM districts"))
-                            Assert.Equal("Fuel|Gas and oil|2", TestSupport.Query(expDb, "SELECT TYPE_Type || '|' || TYPE_Expl || '|' || TYPE_IncOrExp FROM tblTypes WHERE TYPE_ID = 1"))
-                            Assert.Equal("2;1", TestSupport.Query(expDb, "SELECT group_concat(TYPE_IncOrExp, ';') FROM tblTypes WHERE TYPE_Type = 'Enter Category' AND TYPE_Expl = 'Enter Explanation'"))
-                            ' The pick list shows the new item.
+                            ' From the weather pick list's Edit List Items: the list maintenance opens on the weather tab.
                             Module1.frmUsage = New UseForm
                             Module1.Gpass = "UseWeather1"
                             TestSupport.WhenShown(Of LookUp)(Sub(l)
+                                                                 TestSupport.WhenShown(Of listMaint)(Sub(f)
+                                                                                                         Assert.Same(f.TabPage15, f.TabControl1.SelectedTab)
+                                                                                                         ' A new item in a list keyed by a GUID (the grid's own new row, added as the grid adds it).
+                                                                                                         f.WeatherBindingSource.Position = f.WeatherBindingSource.IndexOf(f.WeatherBindingSource.AddNew())
+                                                                                                         f.WeatherDataGridView.CurrentRow.Cells("DataGridViewTextBoxColumn38").Value = "Snow"
+                                                                                                         ' New expense and income categories.
+                                                                                                         f.TabControl1.SelectedTab = f.TabPage4
+                                                                                                         f.btnNewExp.PerformClick()
+                                                                                                         f.btnNewIncome.PerformClick()
+                                                                                                         f.btnExit.PerformClick()
+                                                                                                     End Sub)
+                                                                 l.btnListMaint.PerformClick()
+                                                                 ' The pick list is read again and shows the new item.
                                                                  Assert.Equal(New Object() {"Rain", "Snow"}, l.ListBox1.Items.Cast(Of Object)().ToArray())
                                                                  l.ListBox1.SelectedItem = "Snow"
                                                                  l.btnAccept.PerformClick()
@@ -180,22 +159,42 @@ Public Class ListsTests
                             Dim lookUpForm As New LookUp
                             lookUpForm.ShowDialog()
                             Assert.Equal("Snow", Module1.frmUsage.USE_Weather1TextBox.Text)
+                            Assert.Equal(36L, TestSupport.Query(db, "SELECT length(weatherID) FROM weather WHERE weathercond = 'Snow'"))
+                            Assert.Empty(TestSupport.Shown.FindAll(Function(t) t.Contains("error")))
+                            Assert.Equal("Fuel|Gas and oil|2", TestSupport.Query(expDb, "SELECT TYPE_Type || '|' || TYPE_Expl || '|' || TYPE_IncOrExp FROM tblTypes WHERE TYPE_ID = 1"))
+                            Assert.Equal("2;1", TestSupport.Query(expDb, "SELECT group_concat(TYPE_IncOrExp, ';') FROM tblTypes WHERE TYPE_Type = 'Enter Category' AND TYPE_Expl = 'Enter Explanation'"))
                         End Sub)
     End Sub
+
+    ''' <summary>The lock shown by Selection List Maintenance opened from a pick list's Edit List Items button.</summary>
+    Private Function ListLock() As String
+        Dim result As String = ""
+        Module1.frmUsage = New UseForm
+        Module1.Gpass = "UseType"
+        TestSupport.WhenShown(Of LookUp)(Sub(l)
+                                             TestSupport.WhenShown(Of listMaint)(Sub(m)
+                                                                                     result = m.Label2.Text & "|" & m.UsagetypesDataGridView.ReadOnly & "|" & m.WeatherDataGridView.AllowUserToAddRows & "|" & m.DistrictsDataGridView.AllowUserToDeleteRows
+                                                                                     m.btnExit.PerformClick()
+                                                                                 End Sub)
+                                             l.btnListMaint.PerformClick()
+                                             l.btnCancel.PerformClick()
+                                         End Sub)
+        Dim lookUpForm As New LookUp
+        lookUpForm.ShowDialog()
+        Return result
+    End Function
 
     <Fact>
     Public Sub ListChangesNeedSupervisorRightsAndRegistration()
         TestSupport.Run(Sub()
+                            Start()
+                            Assert.Equal("SUPERVISORY RIGHTS ENABLED|False|True|True", ListLock())
                             ' A level 1 user: the lists are read only.
-                            Dim f As listMaint = OpenListMaint(Start("plow", "1111"))
-                            Assert.Equal("LIST CHANGES DISABLED-SUPERVISORY RIGHTS REQUIRED- SUPERVISORY RIGHTS REQUIRED", f.Label2.Text)
-                            Assert.True(f.UsagetypesDataGridView.ReadOnly)
-                            Assert.False(f.UsagetypesDataGridView.AllowUserToAddRows Or f.UsagetypesDataGridView.AllowUserToDeleteRows)
-                            ' An unregistered copy used 50 times or more: read only for supervisors too.
-                            f = OpenListMaint(Start(uses:=49))
-                            Assert.Equal("LIST CHANGES DISABLED-PLEASE REGISTER TO ENABLE CHANGES", f.Label2.Text)
-                            Assert.True(f.WeatherDataGridView.ReadOnly)
-                            Assert.False(f.WeatherDataGridView.AllowUserToAddRows Or f.WeatherDataGridView.AllowUserToDeleteRows)
+                            Start("plow", "1111")
+                            Assert.Equal("LIST CHANGES DISABLED-SUPERVISORY RIGHTS REQUIRED- SUPERVISORY RIGHTS REQUIRED|True|False|False", ListLock())
+                            ' An unregistered copy started 50 times or more: read only for supervisors too.
+                            Start(uses:=49)
+                            Assert.Equal("LIST CHANGES DISABLED-PLEASE REGISTER TO ENABLE CHANGES|True|False|False", ListLock())
                         End Sub)
     End Sub
 

@@ -344,22 +344,22 @@ Public Class RecordFormsTests
                         End Sub)
     End Sub
 
-    ''' <summary>Selection List Maintenance's expense categories; a click in the subcategory column opens Subtypes.</summary>
-    Private Sub OpenSubtypes(ByVal action As Action(Of Subtypes))
-        Dim sw = Diagnostics.Stopwatch.StartNew()
+    ''' <summary>Selection List Maintenance (Tools menu) on its expense categories.</summary>
+    Private Function OpenCategories() As listMaint
         Dim l As listMaint = Open(Of listMaint)(main.mnuSelList)
-        Console.WriteLine("TT open " & sw.ElapsedMilliseconds & String.Join(" / ", TestSupport.Shown))
         l.TabControl1.SelectedTab = l.TabPage4
         TestSupport.Pump()
-        Console.WriteLine("TT tab " & sw.ElapsedMilliseconds & String.Join(" / ", TestSupport.Shown))
+        Return l
+    End Function
+
+    ''' <summary>A click in the subcategory column of the first category opens its Subtypes dialog.</summary>
+    Private Sub OpenSubtypes(ByVal l As listMaint, ByVal action As Action(Of Subtypes))
         l.TblTypesDataGridView.CurrentCell = l.TblTypesDataGridView.Rows(0).Cells(4)
         TestSupport.WhenShown(Of Subtypes)(action)
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(l.TblTypesDataGridView, {EventArgs.Empty})
-        Console.WriteLine("TT sub " & sw.ElapsedMilliseconds & String.Join(" / ", TestSupport.Shown))
-        l.Close()
-        Console.WriteLine("TT close " & sw.ElapsedMilliseconds & " " & String.Join(" / ", TestSupport.Shown))
     End Sub
 
+    ''' <summary>A subcategory entered for a category; another category's subcategory is not listed.</summary>
     <Fact>
     Public Sub SubcategoryIsAddedToAnExpenseCategory()
         TestSupport.Run(Sub()
@@ -367,20 +367,21 @@ Public Class RecordFormsTests
                             Dim xdb As String = Path.Combine(dataDir, "K9Expense.mdb")
                             TestSupport.Query(xdb, "INSERT INTO tblTypes (TYPE_ID, TYPE_Type, TYPE_IncOrExp) VALUES (7, 'Food', 2)")
                             TestSupport.Query(xdb, "INSERT INTO tblSubTypes (SUBTYPE_Type, SUBTYPE_ParentID) VALUES ('Fuel', 8)")
+                            Dim l As listMaint = OpenCategories()
                             Dim title As String = Nothing
-                            OpenSubtypes(Sub(s)
-                                             title = s.Text
-                                             Assert.Equal(0, s.TblSubTypesBindingSource.Count)
-                                             EnterNewRow(s.TblSubTypesDataGridView, "Dog food")
-                                             s.btnExit.PerformClick()
-                                         End Sub)
+                            OpenSubtypes(l, Sub(s)
+                                                title = s.Text
+                                                Assert.Equal("", ListedIn(s.TblSubTypesBindingSource, "SUBTYPE_Type"))
+                                                EnterNewRow(s.TblSubTypesDataGridView, "Dog food")
+                                                s.btnExit.PerformClick()
+                                            End Sub)
                             Assert.Equal("Food Subcategories (Expense)", title)
                             Assert.Equal("7|0", CStr(TestSupport.Query(xdb, "SELECT group_concat(SUBTYPE_ParentID || '|' || SUBTYPE_Deductable) FROM tblSubTypes WHERE SUBTYPE_Type = 'Dog food'")))
                             Dim listed As String = Nothing
-                            OpenSubtypes(Sub(s)
-                                             listed = ListedIn(s.TblSubTypesBindingSource, "SUBTYPE_Type")
-                                             s.Close()
-                                         End Sub)
+                            OpenSubtypes(l, Sub(s)
+                                                listed = ListedIn(s.TblSubTypesBindingSource, "SUBTYPE_Type")
+                                                s.Close()
+                                            End Sub)
                             Assert.Equal("Dog food", listed)
                             NoErrors()
                         End Sub)
@@ -393,11 +394,11 @@ Public Class RecordFormsTests
                             Start("jones", "1234")
                             TestSupport.Query(Path.Combine(dataDir, "K9Expense.mdb"), "INSERT INTO tblTypes (TYPE_ID, TYPE_Type, TYPE_IncOrExp) VALUES (7, 'Food', 2)")
                             Dim locked As String = Nothing
-                            OpenSubtypes(Sub(s)
-                                             Dim g As DataGridView = s.TblSubTypesDataGridView
-                                             locked = g.ReadOnly & "|" & g.AllowUserToAddRows & "|" & g.AllowUserToDeleteRows & "|" & s.Label2.Text
-                                             s.Close()
-                                         End Sub)
+                            OpenSubtypes(OpenCategories(), Sub(s)
+                                                               Dim g As DataGridView = s.TblSubTypesDataGridView
+                                                               locked = g.ReadOnly & "|" & g.AllowUserToAddRows & "|" & g.AllowUserToDeleteRows & "|" & s.Label2.Text
+                                                               s.Close()
+                                                           End Sub)
                             Assert.Equal("True|False|False|LIST CHANGES DISABLED-SUPERVISORY RIGHTS REQUIRED", locked)
                         End Sub)
     End Sub

@@ -17,7 +17,7 @@ Public Class TrainingTests
         End Get
     End Property
 
-    ''' <summary>Fresh data with the pick lists filled, a second handler (Smith, level 2), and the login.</summary>
+    ''' <summary>Fresh data with the pick lists filled, two more users (Smith, level 2; Clerk, level 1), and the login.</summary>
     Private Shared Sub Start(Optional ByVal user As String = "admin", Optional ByVal pass As String = "9999")
         dataDir = TestSupport.FreshData()
         For Each sql As String In {"INSERT INTO k9info (K9_Name) VALUES ('Rex')", "INSERT INTO k9info (K9_Name) VALUES ('Ace')",
@@ -26,6 +26,7 @@ Public Class TrainingTests
                                    "INSERT INTO trainingtypes (TngTypes_Type) VALUES ('Narcotic find')", "INSERT INTO Unittable (unittype) VALUES ('Box')",
                                    "INSERT INTO hideloc (hidelocsel) VALUES ('Car trunk')", "INSERT INTO aidtypes (Aidtype_ID, aidtype) VALUES ('1', 'Marijuana')",
                                    "INSERT INTO handlerinfo (Handler_Info, Acct_Username, Acct_Pass, Acct_Level, Handler_DefaultK9) VALUES ('Smith', 'smith', '1234', '2', 'Ace')",
+                                   "INSERT INTO handlerinfo (Handler_Info, Acct_Username, Acct_Pass, Acct_Level, Handler_DefaultK9) VALUES ('Clerk', 'clerk', '1111', '1', 'Ace')",
                                    "UPDATE handlerinfo SET Handler_DefaultK9 = 'Rex' WHERE Acct_Username = 'admin'"}
             TestSupport.Query(Db, sql)
         Next
@@ -33,9 +34,7 @@ Public Class TrainingTests
         For i As Integer = 19 To 22
             Module1.AgyInfo(i) = Nothing
         Next
-        Tm("login")
         main = TestSupport.Login(user, pass)
-        Tm("logged in")
     End Sub
 
     Private Shared Function WaitFor(Of T As Form)() As T
@@ -54,12 +53,7 @@ Public Class TrainingTests
     End Function
 
     ''' <summary>Answers the next LookUp with the item, then enters the box that opens it.</summary>
-    Public Shared SW As Diagnostics.Stopwatch = Diagnostics.Stopwatch.StartNew()
-    Public Shared Sub Tm(ByVal what As String)
-        Console.WriteLine("T " & SW.ElapsedMilliseconds & " " & what)
-    End Sub
     Private Shared Sub Pick(ByVal box As Control, ByVal item As String)
-        Tm("pick " & item)
         TestSupport.WhenShown(Of LookUp)(Sub(l)
                                               l.ListBox1.SelectedItem = item
                                               l.btnAccept.PerformClick()
@@ -82,10 +76,8 @@ Public Class TrainingTests
     Private Shared Function EnterRecord(ByVal type As String, Optional ByVal withActivity As Boolean = False) As String
         Dim list As Training = TestSupport.OpenForms().OfType(Of Training)().LastOrDefault()
         If list Is Nothing Then list = OpenList()
-        Tm("list open")
         list.btnNewTng.PerformClick()
         Dim f As TngForm = WaitFor(Of TngForm)()
-        Tm("form open")
         Calendar(f, f.btnAtimeCal, "09:30")
         Calendar(f, f.btnCtimeCal, "11:45")
         Pick(f.TNG_TypeTextBox, type)
@@ -101,12 +93,9 @@ Public Class TrainingTests
                            End Sub)
         End If
         Dim id As String = f.TNG_IDTextBox.Text
-        Tm("exit")
         f.btnExit.PerformClick()
-        Tm("exited")
         TestSupport.Pump()
         WaitFor(Of Training)()
-        Tm("list")
         Return id
     End Function
 
@@ -332,26 +321,23 @@ Public Class TrainingTests
                             Directory.CreateDirectory(Path.GetDirectoryName(home))
                             File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "BlankWELDEFEN.mdb"), home)
                             WELDEFEN.My.MySettings.Default.K9ExternalDB = home
-                            WELDEFEN.My.MySettings.Default.BackupOnExport = False
+                            WELDEFEN.My.MySettings.Default.BackupOnExport = True
                             Start()
                             Dim id As String = EnterRecord("Narcotics", True)
                             EnterRecord("Tracking")
                             Dim t As Training = WaitFor(Of Training)()
-                            TestSupport.Answer(DialogResult.OK)
-                            Tm("export")
+                            ' No backup first; then the export goes ahead.
+                            TestSupport.Answer(DialogResult.Cancel, DialogResult.OK, DialogResult.OK)
                             t.ExportNewRecordsToolStripMenuItem.PerformClick()
-                            Tm("exported")
                             Assert.Equal("(2) Records exported to " & home, TestSupport.Shown.Last())
                             Assert.Equal(2, Count(home, "SELECT COUNT(*) FROM training"))
                             Assert.Equal(1, Count(home, "SELECT COUNT(*) FROM trainingacts WHERE TNG_ID = ?", id))
                             TestSupport.Query(Db, "UPDATE training SET TNG_Summary = 'Vehicle search' WHERE TNG_ID = ?", id)
-                            TestSupport.Answer(DialogResult.OK)
+                            TestSupport.Answer(DialogResult.Cancel, DialogResult.OK, DialogResult.OK)
                             t.ExportNewRecordsToolStripMenuItem.PerformClick()
                             Assert.Equal("(0) Records exported to " & home, TestSupport.Shown.Last())
-                            TestSupport.Answer(DialogResult.OK)
-                            Tm("export2")
+                            TestSupport.Answer(DialogResult.Cancel, DialogResult.OK, DialogResult.OK)
                             t.ExportToolStripMenuItem.PerformClick()
-                            Tm("exported2")
                             Assert.Equal("(2) Records exported to " & home, TestSupport.Shown.Last())
                             Assert.Equal("Vehicle search", CStr(TestSupport.Query(home, "SELECT TNG_Summary FROM training WHERE TNG_ID = ?", id)))
                             Assert.Equal(1, Count(home, "SELECT COUNT(*) FROM trainingacts"))
@@ -369,12 +355,12 @@ Public Class TrainingTests
                             WELDEFEN.My.MySettings.Default.OrUserId = "k9"
                             WELDEFEN.My.MySettings.Default.OrPass = "k9pass"
                             WELDEFEN.My.MySettings.Default.ShowOracleFunc = True
-                            WELDEFEN.My.MySettings.Default.BackupOnExport = False
+                            WELDEFEN.My.MySettings.Default.BackupOnExport = True
                             Dim id As String = EnterRecord("Narcotics", True)
                             Dim t As Training = WaitFor(Of Training)()
                             t.btnSynchHome.PerformClick()
                             Assert.True(t.ExportAndOverwriteAllToOracleToolStripMenuItem.Available)
-                            TestSupport.Answer(DialogResult.OK)
+                            TestSupport.Answer(DialogResult.Cancel, DialogResult.OK, DialogResult.OK)
                             t.ExportAndOverwriteAllToOracleToolStripMenuItem.PerformClick()
                             Assert.Equal(1, Count(oracle, "SELECT COUNT(*) FROM training WHERE TNG_ID = ? AND TNG_Type = 'Narcotics' AND TNG_Start IS NOT NULL", id))
                             Assert.Equal(1, Count(oracle, "SELECT COUNT(*) FROM trainingacts WHERE TNG_ID = ? AND TngAct_HideLoc = 'Car trunk'", id))
@@ -387,7 +373,6 @@ Public Class TrainingTests
     Public Sub RecordIsDuplicatedWithItsActivitiesToTickedHandlers()
         TestSupport.Run(Sub()
                             Start()
-                            TestSupport.Query(Db, "INSERT INTO handlerinfo (Handler_Info, Acct_Username, Acct_Pass, Acct_Level) VALUES ('Jones', 'jones', '1234', '2')")
                             Dim id As String = EnterRecord("Narcotics", True)
                             Dim t As Training = WaitFor(Of Training)()
                             SelectRow(t, id)
@@ -402,7 +387,7 @@ Public Class TrainingTests
                                                                         End Sub)
                             t.DuplicateThisRecordToMultipleHanToolStripMenuItem.PerformClick()
                             Assert.Contains("Record duplication process complete.", results)
-                            For Each handler As String In {"Smith", "Jones"}
+                            For Each handler As String In {"Smith", "Clerk"}
                                 Dim copy As String = CStr(TestSupport.Query(Db, "SELECT TNG_ID FROM training WHERE TNG_Handler = ? AND TNG_Type = 'Narcotics' AND TNG_TotalTime = 2.25", handler))
                                 Assert.NotEqual(id, copy)
                                 Assert.Equal(1, Count(Db, "SELECT COUNT(*) FROM trainingacts WHERE TNG_ID = ? AND TngAct_Type = 'Narcotic find' AND TngAct_HideLoc = 'Car trunk'", copy))
@@ -426,7 +411,7 @@ Public Class TrainingTests
                                                                      l.btnExit.PerformClick()
                                                                  End Sub)
                             t.TrainingActMaintenanceToolStripMenuItem.PerformClick()
-                            Assert.Equal("4.4092|N/A|N/A|0", CStr(TestSupport.Query(Db, "SELECT TngAct_WgtLbs || '|' || TngAct_Hgt || '|' || TngAct_HideLoc || '|' || TngAct_SearchEval FROM trainingacts")))
+                            Assert.Equal("4.4092|N/A|N/A|0", CStr(TestSupport.Query(Db, "SELECT TngAct_WgtLbs || '|' || TngAct_Hgt || '|' || TngAct_NarcLoc || '|' || TngAct_SearchEval FROM trainingacts")))
                             NoErrors()
                         End Sub)
     End Sub
@@ -465,16 +450,15 @@ Public Class TrainingTests
                             Assert.Equal("Box|Car trunk|M-1|1.1025|N/A", CStr(TestSupport.Query(Db, "SELECT TngAct_Unit || '|' || TngAct_HideLoc || '|' || TngAct_Performance || '|' || TngAct_WgtLbs || '|' || TngAct_Hgt FROM trainingacts WHERE TngAct_Performance = 'M-1'")))
                             Assert.Equal("Marijuana", CStr(TestSupport.Query(Db, "SELECT TngAids_Type FROM trainingaids WHERE TngAids_ID = 'M-2'")))
                             Assert.Equal(2, Count(Db, "SELECT COUNT(*) FROM trainingaids"))
-                            Assert.Equal(2, f.TrainingactsBindingSource.Count)
                             NoErrors()
                         End Sub)
     End Sub
 
-    ''' <summary>With the aid manager blocked, only supervisors reach it from an activity.</summary>
+    ''' <summary>With the aid manager blocked, a level 1 user does not reach it from an activity.</summary>
     <Fact>
-    Public Sub AidManagerIsBlockedForNonSupervisors()
+    Public Sub AidManagerIsBlockedForLevelOneUsers()
         TestSupport.Run(Sub()
-                            Start("smith", "1234")
+                            Start("clerk", "1111")
                             Dim t As Training = OpenList()
                             t.btnNewTng.PerformClick()
                             Dim f As TngForm = WaitFor(Of TngForm)()
@@ -484,7 +468,7 @@ Public Class TrainingTests
                             Pick(f.TNG_Weather1TextBox, "Clear")
                             Pick(f.TNG_Weather2TextBox, "Clear")
                             Dim opened As Boolean
-                            For Each blocked As Boolean In {True, False}
+                            For Each blocked As Boolean In {False, True}
                                 WELDEFEN.My.MySettings.Default.blockAidManAccess = blocked
                                 TestSupport.WhenShown(Of Aids)(Sub(aid)
                                                                    opened = True

@@ -15,13 +15,14 @@ Public Class UsageTests
         End Get
     End Property
 
-    ''' <summary>Fresh data with a K-9 and two usage types to pick, a second handler, and admin logged in.</summary>
+    ''' <summary>Fresh data with a K-9 and two usage types to pick, two more accounts (Smith level 2, Clerk level 1), and a user logged in.</summary>
     Private Shared Sub Start(Optional ByVal user As String = "admin", Optional ByVal pass As String = "9999")
         dataDir = TestSupport.FreshData()
         TestSupport.Query(Db, "INSERT INTO k9info (K9_Name) VALUES ('Rex')")
         TestSupport.Query(Db, "INSERT INTO usagetypes (UseType_Type) VALUES ('Track')")
         TestSupport.Query(Db, "INSERT INTO usagetypes (UseType_Type) VALUES ('Building')")
         TestSupport.Query(Db, "INSERT INTO handlerinfo (Handler_Info, Acct_Username, Acct_Pass, Acct_Level) VALUES ('Smith', 'smith', '1234', '2')")
+        TestSupport.Query(Db, "INSERT INTO handlerinfo (Handler_Info, Acct_Username, Acct_Pass, Acct_Level) VALUES ('Clerk', 'clerk', '1111', '1')")
         TestSupport.Query(Db, "UPDATE handlerinfo SET Handler_DefaultK9 = 'Rex' WHERE Acct_Username = 'admin'")
         ' A program start begins with no list filter chosen.
         For i As Integer = 19 To 22
@@ -175,6 +176,12 @@ Public Class UsageTests
                             ' A second save is no first save: no second log entry.
                             f.UsageBindingNavigatorSaveItem.PerformClick()
                             Assert.Equal(1L, CLng(TestSupport.Query(logDb, "SELECT COUNT(*) FROM Log")))
+                            ' Opened again from the list, the record shows its duty status.
+                            f.btnExit.PerformClick()
+                            list = WaitFor(Of Usage)()
+                            list.USEMainDataGridView.CurrentCell = list.USEMainDataGridView.Rows(0).Cells(1)
+                            Raise(list.USEMainDataGridView, "OnDoubleClick")
+                            Assert.True(WaitFor(Of UseForm)().RbOffComp.Checked)
                         End Sub)
     End Sub
 
@@ -212,8 +219,9 @@ Public Class UsageTests
                             Assert.Equal(0, Count("SELECT COUNT(*) FROM USEMain WHERE USE_ID = ?", doomed))
                             Assert.Equal(1, Count("SELECT COUNT(*) FROM USEMain"))
 
-                            list.USEMainDataGridView.CurrentCell = list.USEMainDataGridView.Rows(0).Cells(1)
-                            Raise(list.USEMainDataGridView, "OnDoubleClick")
+                            ' The "Go" column opens a record with one click.
+                            list.USEMainDataGridView.CurrentCell = list.USEMainDataGridView.Rows(0).Cells(0)
+                            Raise(list.USEMainDataGridView, "OnClick")
                             Dim f As UseForm = WaitFor(Of UseForm)()
                             TestSupport.Answer(DialogResult.Yes)
                             f.btnDeleteUsage.PerformClick()
@@ -251,6 +259,15 @@ Public Class UsageTests
                             TestSupport.Answer(DialogResult.Yes)
                             list.btnDelUsage.PerformClick()
                             Assert.Equal(0, Count("SELECT COUNT(*) FROM USEMain"))
+
+                            ' A clerical user (level 1) keeps to the handler filters: no "Show All", and the handler list locked.
+                            Start("clerk", "1111")
+                            list = OpenList()
+                            list.ApplyFilterToolStripMenuItem.ShowDropDown()
+                            Assert.False(list.mmnuAllMain.Available)
+                            Assert.False(list.subEnteredDateAll.Available)
+                            list.ApplyFilterToolStripMenuItem.HideDropDown()
+                            Assert.False(list.CboSelList.Enabled)
                         End Sub)
     End Sub
 
@@ -423,6 +440,7 @@ Public Class UsageTests
                                                                                                        a.btnExit.PerformClick()
                                                                                                    End Sub)))
                             f.TabControl1.SelectedTab = f.TabPage2
+                            Module1.myGuid = "id of a record another screen used"
                             f.btnAddAct.PerformClick()
                             Assert.Equal("Narcotics", CStr(TestSupport.Query(Db, "SELECT UseAct_Type FROM usageacts WHERE USE_ID = ?", f.USE_IDTextBox.Text)))
                         End Sub)
@@ -528,6 +546,14 @@ Public Class UsageTests
                             TestSupport.Pump()
                             Assert.Contains(TestSupport.Shown, Function(s) s.StartsWith("DEMO mode limits the number of entries"))
                             Assert.Empty(TestSupport.OpenForms().OfType(Of UseForm)())
+                            ' Nor does the editor's New Record add a twenty-first.
+                            TestSupport.Shown.Clear()
+                            list.USEMainDataGridView.CurrentCell = list.USEMainDataGridView.Rows(0).Cells(1)
+                            Raise(list.USEMainDataGridView, "OnDoubleClick")
+                            Dim f As UseForm = WaitFor(Of UseForm)()
+                            f.btnAddUsage.PerformClick()
+                            Assert.Contains(TestSupport.Shown, Function(s) s.StartsWith("DEMO mode limits the number of entries"))
+                            Assert.Equal(1, f.USEMainBindingSource.Count)
                             Assert.Equal(20, Count("SELECT COUNT(*) FROM USEMain"))
                         End Sub)
     End Sub
