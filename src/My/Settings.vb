@@ -14,6 +14,17 @@ Namespace My
             If Me.BackupPath = "C:\CYDERIA06 Backup" Then Me.BackupPath = System.IO.Path.Combine(home, "CYDERIA06 Backup")
         End Sub
 
+        ''' <summary>
+        ''' Mono saves a setting of a type other than String that was never assigned (a colour, a
+        ''' font) as an empty value, which reads back as Color.Empty or Nothing. Assigned its own
+        ''' value, it is written.
+        ''' </summary>
+        Private Sub MySettings_SettingsSaving(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.SettingsSaving
+            For Each p As System.Configuration.SettingsProperty In Me.Properties
+                If p.PropertyType IsNot GetType(String) Then Me(p.Name) = Me(p.Name)
+            Next
+        End Sub
+
     End Class
 
 End Namespace

@@ -166,11 +166,17 @@ Public Class UsageTests
                             f.USE_BegMilesTextBox.Text = "100"
                             f.USE_EndMilesTextBox.Text = "142"
                             f.RbOffComp.Checked = True
+                            ' Comp time above the total is cut to it; the rest of the total is uncompensated.
+                            f.USE_CompTimeTextBox.Text = "9"
+                            Raise(f.USE_CompTimeTextBox, "OnLeave")
+                            Assert.Equal("2.5|0", f.USE_CompTimeTextBox.Text & "|" & f.USE_UnCompTextBox.Text)
+                            f.USE_CompTimeTextBox.Text = "1"
+                            Raise(f.USE_CompTimeTextBox, "OnLeave")
                             Dim id As String = f.USE_IDTextBox.Text
                             f.UsageBindingNavigatorSaveItem.PerformClick()
 
                             Assert.Equal(1, Count("SELECT COUNT(*) FROM USEMain WHERE USE_ID = ? AND USE_Type = 'Track' AND USE_K9 = 'Rex' AND USE_Handler = 'Administrator'", id))
-                            Assert.Equal("2.5|2.5|42|2", Value("SELECT USE_TotTime || '|' || USE_CompTime || '|' || USE_TotMiles || '|' || USE_DutyStat FROM USEMain"))
+                            Assert.Equal("2.5|1|1.5|42|2", Value("SELECT USE_TotTime || '|' || USE_CompTime || '|' || USE_UnCompTime || '|' || USE_TotMiles || '|' || USE_DutyStat FROM USEMain"))
                             Dim logDb As String = Path.Combine(dataDir, "DailyLog.mdb")
                             Assert.Equal("Performed K-9 Usage- Track", CStr(TestSupport.Query(logDb, "SELECT Log_Entry FROM Log WHERE Log_TngNum = ?", id)))
                             ' A second save is no first save: no second log entry.
@@ -385,23 +391,32 @@ Public Class UsageTests
 
     <Fact>
     Public Sub TheListExportsToOracle()
-        TestSupport.Run(Sub()
-                            Start()
-                            Dim oracle As String = Path.Combine(dataDir, "OracleStandIn.db")
-                            File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "OracleStandIn.db"), oracle)
-                            WELDEFEN.My.MySettings.Default.OrDsource = oracle
-                            WELDEFEN.My.MySettings.Default.OrUserId = "k9"
-                            WELDEFEN.My.MySettings.Default.OrPass = "k9"
-                            WELDEFEN.My.MySettings.Default.ShowOracleFunc = True
-                            Dim id As String = EnterRecord("Track", Date.Today)
-                            Dim l As Usage = WaitFor(Of Usage)()
-                            l.btnSynchHome.PerformClick()
-                            Assert.True(l.ExportAndOverwriteAllToOracleToolStripMenuItem.Available)
-                            TestSupport.Answer(DialogResult.OK)
-                            l.ExportAndOverwriteAllToOracleToolStripMenuItem.PerformClick()
-                            Assert.Contains(TestSupport.Shown, Function(m) m.StartsWith("(1) Records exported"))
-                            Assert.Equal("Track", CStr(TestSupport.Query(oracle, "SELECT USE_Type FROM USEMain WHERE USE_ID = ?", id)))
-                        End Sub)
+        Dim settings As WELDEFEN.My.MySettings = WELDEFEN.My.MySettings.Default
+        Dim before As Object() = {settings.OrDsource, settings.OrUserId, settings.OrPass, settings.ShowOracleFunc}
+        Try
+            TestSupport.Run(Sub()
+                                Start()
+                                Dim oracle As String = Path.Combine(dataDir, "OracleStandIn.db")
+                                File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "OracleStandIn.db"), oracle)
+                                settings.OrDsource = oracle
+                                settings.OrUserId = "k9"
+                                settings.OrPass = "k9"
+                                settings.ShowOracleFunc = True
+                                Dim id As String = EnterRecord("Track", Date.Today)
+                                Dim l As Usage = WaitFor(Of Usage)()
+                                l.btnSynchHome.PerformClick()
+                                Assert.True(l.ExportAndOverwriteAllToOracleToolStripMenuItem.Available)
+                                TestSupport.Answer(DialogResult.OK)
+                                l.ExportAndOverwriteAllToOracleToolStripMenuItem.PerformClick()
+                                Assert.Contains(TestSupport.Shown, Function(m) m.StartsWith("(1) Records exported"))
+                                Assert.Equal("Track", CStr(TestSupport.Query(oracle, "SELECT USE_Type FROM USEMain WHERE USE_ID = ?", id)))
+                            End Sub)
+        Finally
+            settings.OrDsource = CStr(before(0))
+            settings.OrUserId = CStr(before(1))
+            settings.OrPass = CStr(before(2))
+            settings.ShowOracleFunc = CBool(before(3))
+        End Try
     End Sub
 
     <Fact>
