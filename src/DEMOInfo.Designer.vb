@@ -52,10 +52,12 @@ Partial Class DEMOInfo
         Me.txtDemoInfo.TabStop = False
         Me.txtDemoInfo.Text = "This copy of CYDERIA 2006 has not been registered and runs in DEMO mode. Every form can be tried, but DEMO mode limits the number of entries that can be made:" & vbCrLf & vbCrLf & _
             "- Usage reports: 20 entries" & vbCrLf & _
+            "- Training records: 20 entries" & vbCrLf & _
             "- Daily Log: 20 entries" & vbCrLf & _
             "- Expense Ledger: 15 entries" & vbCrLf & _
             "- Medical reports: 5 treatment entries" & vbCrLf & _
-            "- Contacts: 1000 entries" & vbCrLf & _
+            "- Certifications and Resume: 5 entries each" & vbCrLf & _
+            "- Contacts and BOLO: 1000 entries each" & vbCrLf & _
             "- Selection Lists become read only after the software has been started 50 times." & vbCrLf & vbCrLf & _
             "To register, obtain your agency's registration codes from your software vendor. Then open 'Tools/Settings/Agency Information', go to the 'Registration Information' tab, enter your agency name and the codes exactly as given and click 'Submit Registration'. Registration removes the DEMO limits for every user of the database."
         '

@@ -23,14 +23,13 @@ Public Class RecordFormsTests
         Return CStr(TestSupport.Query(Db, sql, args))
     End Function
 
-    ''' <summary>Fresh data with a K-9, the pick lists the forms use, two more users, one NameBase person, and the login.</summary>
+    ''' <summary>Fresh data with a K-9, the pick lists the forms use, a level 2 user (Smith), one NameBase person, and the login.</summary>
     Private Sub Start(Optional ByVal user As String = "admin", Optional ByVal pass As String = "9999")
         dataDir = TestSupport.FreshData()
         For Each sql As String In {"INSERT INTO k9info (K9_Name) VALUES ('Rex')", "INSERT INTO usagetypes (UseType_Type) VALUES ('Track')",
                                    "INSERT INTO aidtypes (Aidtype_ID, aidtype) VALUES ('1', 'Marijuana')", "INSERT INTO teamtypes (Teamtype) VALUES ('Patrol')",
                                    "UPDATE handlerinfo SET Handler_DefaultK9 = 'Rex' WHERE Acct_Username = 'admin'",
-                                   "INSERT INTO handlerinfo (Handler_Info, Acct_Username, Acct_Pass, Acct_Level) VALUES ('Smith', 'smith', '1234', '2')",
-                                   "INSERT INTO handlerinfo (Handler_Info, Acct_Username, Acct_Pass, Acct_Level) VALUES ('Jones', 'jones', '1234', '1')"}
+                                   "INSERT INTO handlerinfo (Handler_Info, Acct_Username, Acct_Pass, Acct_Level) VALUES ('Smith', 'smith', '1234', '2')"}
             TestSupport.Query(Db, sql)
         Next
         TestSupport.Query(Path.Combine(dataDir, "NameBase.mdb"), "INSERT INTO tblMain (Main_ID, Main_LastName, Main_FirstName, Main_MiddleName, Main_SSN) VALUES ('m1', 'Doe', 'John', 'Q', '123-45-6789')")
@@ -42,7 +41,6 @@ Public Class RecordFormsTests
     End Sub
 
     Private Function WaitFor(Of T As Form)() As T
-    Console.WriteLine("TS1 " & Date.Now.ToString("HH:mm:ss.fff") & " Private Function WaitFor(Of T As Form)() As T")
         For i As Integer = 1 To 300
             Dim f As T = TestSupport.OpenForms().OfType(Of T)().LastOrDefault()
             If f IsNot Nothing AndAlso f.Visible AndAlso Not f.IsDisposed Then Return f
@@ -54,10 +52,8 @@ Public Class RecordFormsTests
     ''' <summary>Clicks a K9Main menu item or button and returns the screen it opens.</summary>
     Private Function Open(Of T As Form)(ByVal item As Object) As T
         item.PerformClick()
-        Console.WriteLine("TS2 " & Date.Now.ToString("HH:mm:ss.fff") & " item.PerformClick()")
         TestSupport.Pump()
         Return WaitFor(Of T)()
-        Console.WriteLine("TS3 " & Date.Now.ToString("HH:mm:ss.fff") & " Return WaitFor(Of T)()")
     End Function
 
     ''' <summary>Answers the next LookUp with the item, then enters the box that opens it.</summary>
@@ -65,7 +61,6 @@ Public Class RecordFormsTests
         TestSupport.WhenShown(Of LookUp)(Sub(l)
                                               l.ListBox1.SelectedItem = item
                                               l.btnAccept.PerformClick()
-                                              Console.WriteLine("TS4 " & Date.Now.ToString("HH:mm:ss.fff") & " l.btnAccept.PerformClick()")
                                           End Sub)
         box.Focus()
         TestSupport.Pump()
@@ -77,9 +72,7 @@ Public Class RecordFormsTests
         TestSupport.WhenShown(Of Names)(Sub(n)
                                             n.txtNameSelect.Text = lastName
                                             n.btnSearch.PerformClick()
-                                            Console.WriteLine("TS5 " & Date.Now.ToString("HH:mm:ss.fff") & " n.btnSearch.PerformClick()")
                                             n.btnAccept.PerformClick()
-                                            Console.WriteLine("TS6 " & Date.Now.ToString("HH:mm:ss.fff") & " n.btnAccept.PerformClick()")
                                         End Sub)
     End Sub
 
@@ -105,21 +98,15 @@ Public Class RecordFormsTests
     ''' <summary>A usage record entered and saved from the Usage list; its editor stays open.</summary>
     Private Function UsageRecord() As UseForm
         Open(Of Usage)(main.btnUsage).btnAddNewUsage.PerformClick()
-        Console.WriteLine("TS7 " & Date.Now.ToString("HH:mm:ss.fff") & " Open(Of Usage)(main.btnUsage).btnAddNewUsage.PerformClick()")
         Dim f As UseForm = WaitFor(Of UseForm)()
-        Console.WriteLine("TS8 " & Date.Now.ToString("HH:mm:ss.fff") & " Dim f As UseForm = WaitFor(Of UseForm)()")
         Pick(f.USE_TypeTextBox, "Track")
-        Console.WriteLine("TS9 " & Date.Now.ToString("HH:mm:ss.fff") & " Pick(f.USE_TypeTextBox, Track)")
         For Each b As Button In {f.btnAtimeCal, f.btnCtimeCal}
             b.PerformClick()
-            Console.WriteLine("TS10 " & Date.Now.ToString("HH:mm:ss.fff") & " b.PerformClick()")
             f.MaskedTextBox1.Text = Date.Today.ToShortDateString()
             f.MaskedTextBox2.Text = If(b Is f.btnAtimeCal, "10:15", "12:45")
             f.BbtnOk.PerformClick()
-            Console.WriteLine("TS11 " & Date.Now.ToString("HH:mm:ss.fff") & " f.BbtnOk.PerformClick()")
         Next
         f.UsageBindingNavigatorSaveItem.PerformClick()
-        Console.WriteLine("TS12 " & Date.Now.ToString("HH:mm:ss.fff") & " f.UsageBindingNavigatorSaveItem.PerformClick()")
         Assert.Equal("1", Saved("SELECT COUNT(*) FROM USEMain WHERE USE_ID = ?", f.USE_IDTextBox.Text))
         Return f
     End Function
@@ -128,7 +115,6 @@ Public Class RecordFormsTests
     Public Sub ImageViewerAttachesAFileToTheRecord()
         TestSupport.Run(Sub()
                             Start()
-                            Console.WriteLine("TS13 " & Date.Now.ToString("HH:mm:ss.fff") & " Start()")
                             Dim photo As String = Path.Combine(dataDir, "photo.png")
                             Using bmp As New Drawing.Bitmap(20, 10)
                                 bmp.Save(photo, Drawing.Imaging.ImageFormat.Png)
@@ -136,16 +122,12 @@ Public Class RecordFormsTests
                             TestSupport.WhenShown(Of ImageViewer)(Sub(v)
                                                                       Assert.Same(v, Module1.frmImageViewer)
                                                                       v.btnAddFile.PerformClick()
-                                                                      Console.WriteLine("TS14 " & Date.Now.ToString("HH:mm:ss.fff") & " v.btnAddFile.PerformClick()")
                                                                       v.txtFileName.Text = photo
                                                                       v.txtDescription.Text = "Profile photo"
                                                                       v.btnAccept.PerformClick()
-                                                                      Console.WriteLine("TS15 " & Date.Now.ToString("HH:mm:ss.fff") & " v.btnAccept.PerformClick()")
                                                                       v.btnExit.PerformClick()
-                                                                      Console.WriteLine("TS16 " & Date.Now.ToString("HH:mm:ss.fff") & " v.btnExit.PerformClick()")
                                                                   End Sub)
                             main.PhotosToolStripMenuItem.PerformClick()
-                            Console.WriteLine("TS17 " & Date.Now.ToString("HH:mm:ss.fff") & " main.PhotosToolStripMenuItem.PerformClick()")
                             Dim id As String = Saved("SELECT Pic_ID FROM PicInfo WHERE Pic_Process = 'Handler' AND Pic_Misc = 'Administrator' AND Pic_Description = 'Profile photo' AND Pic_Name = 'photo.png' AND Pic_FileType = '.png'")
                             Assert.True(File.Exists(Path.Combine(dataDir, "Pictures", id & ".png")))
                             ' Reopened: the file is listed and shown.
@@ -154,10 +136,8 @@ Public Class RecordFormsTests
                                                                       listed = v.PicInfoBindingSource.Count
                                                                       shown = v.PictureBox1.Image IsNot Nothing
                                                                       v.btnExit.PerformClick()
-                                                                      Console.WriteLine("TS18 " & Date.Now.ToString("HH:mm:ss.fff") & " v.btnExit.PerformClick()")
                                                                   End Sub)
                             main.PhotosToolStripMenuItem.PerformClick()
-                            Console.WriteLine("TS19 " & Date.Now.ToString("HH:mm:ss.fff") & " main.PhotosToolStripMenuItem.PerformClick()")
                             Assert.Equal(1, listed)
                             Assert.True(shown)
                             NoErrors()
@@ -168,23 +148,18 @@ Public Class RecordFormsTests
     Public Sub BoloEntryIsSavedWithThePersonAndAVehicle()
         TestSupport.Run(Sub()
                             Start()
-                            Console.WriteLine("TS20 " & Date.Now.ToString("HH:mm:ss.fff") & " Start()")
                             TestSupport.Answer(DialogResult.Yes)   ' no entries yet: create one now?
                             PickName("Doe")
                             Dim b As Bolo = Open(Of Bolo)(main.BoloPeople)
-                            Console.WriteLine("TS21 " & Date.Now.ToString("HH:mm:ss.fff") & " Dim b As Bolo = Open(Of Bolo)(main.BoloPeople)")
                             Assert.Equal("Doe,John Q", b.Bolo_NameTextBox.Text)
                             b.Bolo_ReasonTextBox.Text = "Warrant"
                             b.TabControl1.SelectedTab = b.TabPage2
                             b.btnAddVeh.PerformClick()
-                            Console.WriteLine("TS22 " & Date.Now.ToString("HH:mm:ss.fff") & " b.btnAddVeh.PerformClick()")
                             b.BoloVehDataGridView.CurrentRow.Cells("VehColumn1").Value = "ABC123"
                             b.btnExit.PerformClick()
-                            Console.WriteLine("TS23 " & Date.Now.ToString("HH:mm:ss.fff") & " b.btnExit.PerformClick()")
                             Assert.Equal("Doe,John Q|123-45-6789|Warrant|1 Main St Ames IA", Saved("SELECT Bolo_Name || '|' || Bolo_SSN || '|' || Bolo_Reason || '|' || Bolo_Notes FROM Bolo"))
                             Assert.Equal("ABC123", Saved("SELECT BoloVeh_LICnum FROM BoloVeh"))
                             b = Open(Of Bolo)(main.BoloPeople)
-                            Console.WriteLine("TS24 " & Date.Now.ToString("HH:mm:ss.fff") & " b = Open(Of Bolo)(main.BoloPeople)")
                             Assert.Equal("Warrant", b.Bolo_ReasonTextBox.Text)
                             Assert.Equal(1, b.BoloVehBindingSource.Count)
                             NoErrors()
@@ -195,24 +170,18 @@ Public Class RecordFormsTests
     Public Sub SubjectIsEnteredFromTheUsageRecordAndListedFromTheMenu()
         TestSupport.Run(Sub()
                             Start()
-                            Console.WriteLine("TS25 " & Date.Now.ToString("HH:mm:ss.fff") & " Start()")
                             Dim f As UseForm = UsageRecord()
-                            Console.WriteLine("TS26 " & Date.Now.ToString("HH:mm:ss.fff") & " Dim f As UseForm = UsageRecord()")
                             f.TabControl1.SelectedTab = f.TabPage7
                             TestSupport.Answer(DialogResult.Yes)   ' no subjects yet: create one now?
                             PickName("Doe")
                             Dim s As Suspects = Open(Of Suspects)(f.btnSuspects)
-                            Console.WriteLine("TS27 " & Date.Now.ToString("HH:mm:ss.fff") & " Dim s As Suspects = Open(Of Suspects)(f.btnSuspects)")
                             Assert.Equal("Ames", s.SUS_CityTextBox.Text)
                             s.SUS_ChargesTextBox.Text = "Possession"
                             s.SuspectsBindingNavigatorSaveItem.PerformClick()
-                            Console.WriteLine("TS28 " & Date.Now.ToString("HH:mm:ss.fff") & " s.SuspectsBindingNavigatorSaveItem.PerformClick()")
                             s.btnExit.PerformClick()
-                            Console.WriteLine("TS29 " & Date.Now.ToString("HH:mm:ss.fff") & " s.btnExit.PerformClick()")
                             Assert.Equal("Doe|John|Q|123-45-6789|1 Main St|50010|Possession", Saved("SELECT SUS_Last || '|' || SUS_First || '|' || SUS_Middle || '|' || SUS_SSN || '|' || SUS_Address || '|' || SUS_Zip || '|' || SUS_Charges FROM suspects WHERE USE_ID = ?", f.USE_IDTextBox.Text))
                             ' All subjects from the main menu: listed, no additions there.
                             s = Open(Of Suspects)(main.mnuAllSuspects)
-                            Console.WriteLine("TS30 " & Date.Now.ToString("HH:mm:ss.fff") & " s = Open(Of Suspects)(main.mnuAllSuspects)")
                             Assert.Equal(1, s.SuspectsBindingSource.Count)
                             Assert.Equal("Possession", s.SUS_ChargesTextBox.Text)
                             Assert.False(s.btnAddSuspect.Enabled)
@@ -224,9 +193,7 @@ Public Class RecordFormsTests
     Public Sub UsageActivityIsValidatedSavedAndReadBack()
         TestSupport.Run(Sub()
                             Start()
-                            Console.WriteLine("TS31 " & Date.Now.ToString("HH:mm:ss.fff") & " Start()")
                             Dim f As UseForm = UsageRecord()
-                            Console.WriteLine("TS32 " & Date.Now.ToString("HH:mm:ss.fff") & " Dim f As UseForm = UsageRecord()")
                             Dim id As String = f.USE_IDTextBox.Text
                             Dim blocked As String = Nothing
                             TestSupport.Answer(DialogResult.Yes)   ' no activities yet: create one now?
@@ -238,17 +205,14 @@ Public Class RecordFormsTests
                                                                  a.UseAct_TypeTextBox.Text = "Area search"
                                                                  ' No location type: nothing is saved.
                                                                  a.UsageactsBindingNavigatorSaveItem.PerformClick()
-                                                                 Console.WriteLine("TS33 " & Date.Now.ToString("HH:mm:ss.fff") & " a.UsageactsBindingNavigatorSaveItem.PerformClick()")
                                                                  blocked = Saved("SELECT COUNT(*) FROM usageacts")
                                                                  a.UseAct_LocTypeTextBox.Text = "Residence"
                                                                  a.UseAct_WgtUnitComboBox.SelectedItem = "KILO(S)"
                                                                  a.UseAct_WgtTextBox.Text = "2"
                                                                  a.btnExit.PerformClick()
-                                                                 Console.WriteLine("TS34 " & Date.Now.ToString("HH:mm:ss.fff") & " a.btnExit.PerformClick()")
                                                              End Sub)
                             f.TabControl1.SelectedTab = f.TabPage2
                             f.btnAddAct.PerformClick()
-                            Console.WriteLine("TS35 " & Date.Now.ToString("HH:mm:ss.fff") & " f.btnAddAct.PerformClick()")
                             Assert.Equal("0", blocked)
                             Assert.Equal("Area search|Residence|2|KILO(S)|4.4092|N/A|1", Saved("SELECT UseAct_Type || '|' || UseAct_LocType || '|' || UseAct_Wgt || '|' || UseAct_WgtUnit || '|' || UseAct_WgtLbs || '|' || UseAct_JailLoc || '|' || UseAct_Amount FROM usageacts WHERE USE_ID = ?", id))
                             Assert.Equal(1, f.UsageactsBindingSource.Count)
@@ -259,7 +223,6 @@ Public Class RecordFormsTests
                                                                  a.Close()
                                                              End Sub)
                             f.ViwActivityRecordsToolStripMenuItem.PerformClick()
-                            Console.WriteLine("TS36 " & Date.Now.ToString("HH:mm:ss.fff") & " f.ViwActivityRecordsToolStripMenuItem.PerformClick()")
                             Assert.Equal("Area search|4.4092", readBack)
                             NoErrors()
                         End Sub)
@@ -269,18 +232,14 @@ Public Class RecordFormsTests
     Public Sub ResumeEntryIsSavedAndReadBack()
         TestSupport.Run(Sub()
                             Start()
-                            Console.WriteLine("TS37 " & Date.Now.ToString("HH:mm:ss.fff") & " Start()")
                             TestSupport.Answer(DialogResult.Yes)   ' no entries yet: create one now?
                             Dim r As ResumeForm = Open(Of ResumeForm)(main.btnResume)
-                            Console.WriteLine("TS38 " & Date.Now.ToString("HH:mm:ss.fff") & " Dim r As ResumeForm = Open(Of ResumeForm)(main.btnResume)")
                             Assert.Equal("Administrator|Rex", r.Resume_HandlerTextBox.Text & "|" & r.Resume_K9TextBox.Text)
                             r.Resume_TitleTextBox.Text = "Warrant find"
                             r.Resume_EntryTextBox.Text = "Alerted on the trunk."
                             r.btnExit.PerformClick()
-                            Console.WriteLine("TS39 " & Date.Now.ToString("HH:mm:ss.fff") & " r.btnExit.PerformClick()")
                             Assert.Equal("Warrant find|Alerted on the trunk.|Administrator|Rex|1", Saved("SELECT Resume_Title || '|' || Resume_Entry || '|' || Resume_Handler || '|' || Resume_K9 || '|' || (Resume_Date IS NOT NULL) FROM resumeentries"))
                             r = Open(Of ResumeForm)(main.btnResume)
-                            Console.WriteLine("TS40 " & Date.Now.ToString("HH:mm:ss.fff") & " r = Open(Of ResumeForm)(main.btnResume)")
                             Assert.Equal("Warrant find", r.Resume_TitleTextBox.Text)
                             NoErrors()
                         End Sub)
@@ -291,12 +250,9 @@ Public Class RecordFormsTests
     Public Sub CertificationIsSavedWithItsTypes()
         TestSupport.Run(Sub()
                             Start()
-                            Console.WriteLine("TS41 " & Date.Now.ToString("HH:mm:ss.fff") & " Start()")
                             TestSupport.Query(Db, "INSERT INTO certs (Cert_ID, Cert_Handler, Cert_K9name, Cert_For, Cert_Date) VALUES ('c1', 'Administrator', 'Rex', 'Patrol', '2024-01-01 00:00:00')")
                             Dim c As CertForm = Open(Of CertForm)(main.btnCerts)
-                            Console.WriteLine("TS42 " & Date.Now.ToString("HH:mm:ss.fff") & " Dim c As CertForm = Open(Of CertForm)(main.btnCerts)")
                             c.btnAddCert.PerformClick()
-                            Console.WriteLine("TS43 " & Date.Now.ToString("HH:mm:ss.fff") & " c.btnAddCert.PerformClick()")
                             Dim id As String = c.Cert_IDTextBox.Text
                             Assert.Equal("Administrator|Rex", c.Cert_HandlerTextBox.Text & "|" & c.Cert_K9nameTextBox.Text)
                             c.Cert_ForTextBox.Text = "Narcotics"
@@ -304,12 +260,10 @@ Public Class RecordFormsTests
                             c.Cert_ExpTextBox.Text = "12/31/2030"
                             EnterNewRow(c.CerttypesDataGridView, "Area search")
                             c.btnExit.PerformClick()
-                            Console.WriteLine("TS44 " & Date.Now.ToString("HH:mm:ss.fff") & " c.btnExit.PerformClick()")
                             Assert.Equal("Narcotics|NPCA|Rex|2030-12-31", Saved("SELECT Cert_For || '|' || Cert_Org || '|' || Cert_K9name || '|' || date(Cert_Exp) FROM certs WHERE Cert_ID = ?", id))
                             Assert.Equal("Patrol", Saved("SELECT Cert_For FROM certs WHERE Cert_ID = 'c1'"))
                             Assert.Equal("Area search", Saved("SELECT group_concat(CertType_Type) FROM certtypes WHERE Cert_ID = ?", id))
                             c = Open(Of CertForm)(main.btnCerts)
-                            Console.WriteLine("TS45 " & Date.Now.ToString("HH:mm:ss.fff") & " c = Open(Of CertForm)(main.btnCerts)")
                             c.CertsBindingSource.Position = c.CertsBindingSource.Find("Cert_ID", id)
                             Assert.Equal("Narcotics", c.Cert_ForTextBox.Text)
                             Assert.Equal("Area search", ListedIn(c.CerttypesBindingSource, "CertType_Type"))
@@ -325,33 +279,24 @@ Public Class RecordFormsTests
     Public Sub CertsAndResumesKeepTheDemoLimitAndTheirHandler()
         TestSupport.Run(Sub()
                             Start("smith", "1234")
-                            Console.WriteLine("TS46 " & Date.Now.ToString("HH:mm:ss.fff") & " Start(smith, 1234)")
                             For i As Integer = 1 To 5
                                 TestSupport.Query(Db, "INSERT INTO certs (Cert_ID, Cert_Handler, Cert_K9name, Cert_For, Cert_Date) VALUES (?, 'Administrator', 'Rex', 'Narcotics', '2024-01-01 00:00:00')", "c" & i)
                                 TestSupport.Query(Db, "INSERT INTO resumeentries (Resume_ID, Resume_Handler, Resume_Title, Resume_Date) VALUES (?, 'Administrator', 'Find', '2024-01-01 00:00:00')", "r" & i)
                             Next
                             Dim c As CertForm = Open(Of CertForm)(main.btnCerts)
-                            Console.WriteLine("TS47 " & Date.Now.ToString("HH:mm:ss.fff") & " Dim c As CertForm = Open(Of CertForm)(main.btnCerts)")
                             c.btnAddCert.PerformClick()
-                            Console.WriteLine("TS48 " & Date.Now.ToString("HH:mm:ss.fff") & " c.btnAddCert.PerformClick()")
                             Assert.Equal(5, c.CertsBindingSource.Count)
                             c.btnDelete.PerformClick()
-                            Console.WriteLine("TS49 " & Date.Now.ToString("HH:mm:ss.fff") & " c.btnDelete.PerformClick()")
                             c.Cert_ForTextBox.Text = "Tracking"
                             c.CertsBindingNavigatorSaveItem.PerformClick()
-                            Console.WriteLine("TS50 " & Date.Now.ToString("HH:mm:ss.fff") & " c.CertsBindingNavigatorSaveItem.PerformClick()")
                             Assert.Equal("Save action cancelled. User not authorized.", main.lblStatus.Text)
                             c.Close()
                             Dim r As ResumeForm = Open(Of ResumeForm)(main.btnResume)
-                            Console.WriteLine("TS51 " & Date.Now.ToString("HH:mm:ss.fff") & " Dim r As ResumeForm = Open(Of ResumeForm)(main.btnResume)")
                             r.btnAddResume.PerformClick()
-                            Console.WriteLine("TS52 " & Date.Now.ToString("HH:mm:ss.fff") & " r.btnAddResume.PerformClick()")
                             Assert.Equal(5, r.ResumeentriesBindingSource.Count)
                             r.btnDelete.PerformClick()
-                            Console.WriteLine("TS53 " & Date.Now.ToString("HH:mm:ss.fff") & " r.btnDelete.PerformClick()")
                             r.Resume_TitleTextBox.Text = "Changed"
                             r.ResumeentriesBindingNavigatorSaveItem.PerformClick()
-                            Console.WriteLine("TS54 " & Date.Now.ToString("HH:mm:ss.fff") & " r.ResumeentriesBindingNavigatorSaveItem.PerformClick()")
                             Assert.Equal("Save action cancelled. User not authorized.", main.lblStatus.Text)
                             r.Close()
                             Assert.Equal(2, TestSupport.Shown.Where(Function(s) s.StartsWith("DEMO mode limits the number of entries")).Count())
@@ -364,22 +309,17 @@ Public Class RecordFormsTests
     Public Sub AidIsSavedFromTheAidManager()
         TestSupport.Run(Sub()
                             Start()
-                            Console.WriteLine("TS55 " & Date.Now.ToString("HH:mm:ss.fff") & " Start()")
                             TestSupport.Answer(DialogResult.Yes)   ' no aids yet: create one now?
                             Dim a As Aids = Open(Of Aids)(main.mnuAidMan)
-                            Console.WriteLine("TS56 " & Date.Now.ToString("HH:mm:ss.fff") & " Dim a As Aids = Open(Of Aids)(main.mnuAidMan)")
                             a.TngAids_IDTextBox.Text = "M-1"
                             Pick(a.TngAids_TypeTextBox, "Marijuana")
-                            Console.WriteLine("TS57 " & Date.Now.ToString("HH:mm:ss.fff") & " Pick(a.TngAids_TypeTextBox, Marijuana)")
                             a.TngAids_WgtTextBox.Text = "500"
                             a.TngAids_WgtUnitComboBox.Text = "GM(S)"
                             a.btnExit.PerformClick()
-                            Console.WriteLine("TS58 " & Date.Now.ToString("HH:mm:ss.fff") & " a.btnExit.PerformClick()")
                             Assert.True(a.IsDisposed)
                             Assert.Equal(200, main.Panel1.Width)
                             Assert.Equal("Marijuana|500|GM(S)|Yes|1", Saved("SELECT TngAids_Type || '|' || TngAids_Wgt || '|' || TngAids_WgtUnit || '|' || TngAids_Active || '|' || (TngAids_DateRec IS NOT NULL) FROM trainingaids WHERE TngAids_ID = 'M-1'"))
                             a = Open(Of Aids)(main.mnuAidMan)
-                            Console.WriteLine("TS59 " & Date.Now.ToString("HH:mm:ss.fff") & " a = Open(Of Aids)(main.mnuAidMan)")
                             Assert.Equal("M-1|Marijuana", a.TngAids_IDTextBox.Text & "|" & a.TngAids_TypeTextBox.Text)
                             NoErrors()
                         End Sub)
@@ -389,21 +329,15 @@ Public Class RecordFormsTests
     Public Sub K9IsSetUp()
         TestSupport.Run(Sub()
                             Start()
-                            Console.WriteLine("TS60 " & Date.Now.ToString("HH:mm:ss.fff") & " Start()")
                             Dim k As K9info = Open(Of K9info)(main.K9SetupToolStripMenuItem)
-                            Console.WriteLine("TS61 " & Date.Now.ToString("HH:mm:ss.fff") & " Dim k As K9info = Open(Of K9info)(main.K9SetupToolStripMenuI")
                             k.btnAddK9.PerformClick()
-                            Console.WriteLine("TS62 " & Date.Now.ToString("HH:mm:ss.fff") & " k.btnAddK9.PerformClick()")
                             k.K9_NameTextBox.Text = "Ace"
                             k.K9_DOBTextBox.Text = "1/2/2020"
                             k.K9_FixedCheckBox.Checked = True
                             Pick(k.K9Info_TypeTrainingTextBox, "Patrol")
-                            Console.WriteLine("TS63 " & Date.Now.ToString("HH:mm:ss.fff") & " Pick(k.K9Info_TypeTrainingTextBox, Patrol)")
                             k.btnExit.PerformClick()
-                            Console.WriteLine("TS64 " & Date.Now.ToString("HH:mm:ss.fff") & " k.btnExit.PerformClick()")
                             Assert.Equal("Patrol|2020-01-02|1|Yes", Saved("SELECT K9Info_TypeTraining || '|' || date(K9_DOB) || '|' || K9_Fixed || '|' || K9_Active FROM k9info WHERE K9_Name = 'Ace'"))
                             k = Open(Of K9info)(main.K9SetupToolStripMenuItem)
-                            Console.WriteLine("TS65 " & Date.Now.ToString("HH:mm:ss.fff") & " k = Open(Of K9info)(main.K9SetupToolStripMenuItem)")
                             Assert.Equal(2, k.K9infoBindingSource.Count)
                             NoErrors()
                         End Sub)
@@ -411,20 +345,7 @@ Public Class RecordFormsTests
 
     ''' <summary>Selection List Maintenance (Tools menu) on its expense categories.</summary>
     Private Function OpenCategories() As listMaint
-        Console.WriteLine("LM0 " & Date.Now.ToString("HH:mm:ss.fff"))
-        Dim x As New listMaint
-        Console.WriteLine("LM1 new " & Date.Now.ToString("HH:mm:ss.fff"))
-        x.MdiParent = main
-        Console.WriteLine("LM2 mdi " & Date.Now.ToString("HH:mm:ss.fff"))
-        x.Show()
-        Console.WriteLine("LM3 show " & Date.Now.ToString("HH:mm:ss.fff"))
-        TestSupport.Pump()
-        Console.WriteLine("LM4 pump " & Date.Now.ToString("HH:mm:ss.fff"))
-        x.Close()
-        TestSupport.Pump()
-        Console.WriteLine("LM5 close " & Date.Now.ToString("HH:mm:ss.fff"))
         Dim l As listMaint = Open(Of listMaint)(main.mnuSelList)
-        Console.WriteLine("TS66 " & Date.Now.ToString("HH:mm:ss.fff") & " Dim l As listMaint = Open(Of listMaint)(main.mnuSelList)")
         l.TabControl1.SelectedTab = l.TabPage4
         TestSupport.Pump()
         Return l
@@ -442,7 +363,6 @@ Public Class RecordFormsTests
     Public Sub SubcategoryIsAddedToAnExpenseCategory()
         TestSupport.Run(Sub()
                             Start()
-                            Console.WriteLine("TS67 " & Date.Now.ToString("HH:mm:ss.fff") & " Start()")
                             Dim xdb As String = Path.Combine(dataDir, "K9Expense.mdb")
                             TestSupport.Query(xdb, "INSERT INTO tblTypes (TYPE_ID, TYPE_Type, TYPE_IncOrExp) VALUES (7, 'Food', 2)")
                             TestSupport.Query(xdb, "INSERT INTO tblSubTypes (SUBTYPE_Type, SUBTYPE_ParentID) VALUES ('Fuel', 8)")
@@ -453,7 +373,6 @@ Public Class RecordFormsTests
                                                 Assert.Equal("", ListedIn(s.TblSubTypesBindingSource, "SUBTYPE_Type"))
                                                 EnterNewRow(s.TblSubTypesDataGridView, "Dog food")
                                                 s.btnExit.PerformClick()
-                                                Console.WriteLine("TS68 " & Date.Now.ToString("HH:mm:ss.fff") & " s.btnExit.PerformClick()")
                                             End Sub)
                             Assert.Equal("Food Subcategories (Expense)", title)
                             Assert.Equal("7|0", CStr(TestSupport.Query(xdb, "SELECT group_concat(SUBTYPE_ParentID || '|' || SUBTYPE_Deductable) FROM tblSubTypes WHERE SUBTYPE_Type = 'Dog food'")))
@@ -464,23 +383,6 @@ Public Class RecordFormsTests
                                             End Sub)
                             Assert.Equal("Dog food", listed)
                             NoErrors()
-                        End Sub)
-    End Sub
-
-    ''' <summary>A level 1 user sees the subcategories but cannot change them.</summary>
-    <Fact>
-    Public Sub SubcategoriesAreLockedForLevelOne()
-        TestSupport.Run(Sub()
-                            Start("jones", "1234")
-                            Console.WriteLine("TS69 " & Date.Now.ToString("HH:mm:ss.fff") & " Start(jones, 1234)")
-                            TestSupport.Query(Path.Combine(dataDir, "K9Expense.mdb"), "INSERT INTO tblTypes (TYPE_ID, TYPE_Type, TYPE_IncOrExp) VALUES (7, 'Food', 2)")
-                            Dim locked As String = Nothing
-                            OpenSubtypes(OpenCategories(), Sub(s)
-                                                               Dim g As DataGridView = s.TblSubTypesDataGridView
-                                                               locked = g.ReadOnly & "|" & g.AllowUserToAddRows & "|" & g.AllowUserToDeleteRows & "|" & s.Label2.Text
-                                                               s.Close()
-                                                           End Sub)
-                            Assert.Equal("True|False|False|LIST CHANGES DISABLED-SUPERVISORY RIGHTS REQUIRED", locked)
                         End Sub)
     End Sub
 

@@ -15,7 +15,7 @@ Public Module TestSupport
     Public ReadOnly Shown As New List(Of String)
     Private ReadOnly answers As New Queue(Of DialogResult)
     Private ReadOnly dialogActions As New List(Of KeyValuePair(Of Type, Action(Of Form)))
-    Private ReadOnly work As New BlockingCollection(Of Action)
+    Private work As BlockingCollection(Of Action)
     Private uiThread As Thread
     Private watcher As System.Windows.Forms.Timer
     Private ReadOnly handling As New HashSet(Of Form)
@@ -24,8 +24,10 @@ Public Module TestSupport
     ''' <summary>Runs a test body on the one UI thread that holds every form, and rethrows its failure.</summary>
     Public Sub Run(ByVal body As Action)
         If uiThread Is Nothing Then
+            Dim queue As New BlockingCollection(Of Action)
+            work = queue
             uiThread = New Thread(Sub()
-                                      For Each a As Action In work.GetConsumingEnumerable()
+                                      For Each a As Action In queue.GetConsumingEnumerable()
                                           a()
                                       Next
                                   End Sub)
@@ -51,7 +53,13 @@ Public Module TestSupport
                          done.Set()
                      End Try
                  End Sub)
-        If Not done.Wait(TimeSpan.FromMinutes(3)) Then Throw New TimeoutException("test body did not finish")
+        If Not done.Wait(TimeSpan.FromSeconds(90)) Then
+            ' leave the stuck thread behind; the next test starts on a new one
+            uiThread = Nothing
+            watcher = Nothing
+            handling.Clear()
+            Throw New TimeoutException("test body did not finish")
+        End If
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
     End Sub
 
@@ -61,6 +69,7 @@ Public Module TestSupport
     ''' </summary>
     Public Function FreshData() As String
         For Each f As Form In OpenForms()
+            If f.InvokeRequired Then Continue For
             f.Dispose()
         Next
         Shown.Clear()
@@ -134,9 +143,11 @@ Public Module TestSupport
     ''' button), another dialog runs its registered action (or is cancelled). Each is recorded in Shown.
     ''' </summary>
     Private Sub AnswerDialogs(ByVal sender As Object, ByVal e As EventArgs)
+        If sender IsNot watcher Then Return
         Dim forms As List(Of Form) = OpenForms()
         For i As Integer = forms.Count - 1 To 0 Step -1
             Dim f As Form = forms(i)
+            If f.InvokeRequired Then Continue For
             If Not f.Modal OrElse Not f.Visible Then Continue For
             If handling.Contains(f) Then Exit For
             If f.GetType().Name = "MessageBoxForm" Then
