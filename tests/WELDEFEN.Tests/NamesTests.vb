@@ -62,12 +62,17 @@ Public Class NamesTests
                                                              End Sub)
                             f.btnFillStates.PerformClick()
                             Assert.Equal("IA", f.Address_StateComboBox.Text)
+                            TestSupport.Query(Path.Combine(dir, "zipbase.mdb"), "INSERT INTO ZIPCODES (ZIP, CITY, STATE, COUNTY) VALUES ('50010', 'AMES', 'IA', 'STORY')")
+                            Dim allListed As Integer = 0
                             TestSupport.WhenShown(Of CityLookup)(Sub(c)
+                                                                     c.btnViewAll.PerformClick()
+                                                                     allListed = c.ZIPCODESBindingSource.Count
                                                                      c.txtCitySelect.Text = "oma"
                                                                      c.ZIPCODESDataGridView.CurrentCell = c.ZIPCODESDataGridView.Rows(1).Cells(0)
                                                                      c.btnInsertZipInfo.PerformClick()
                                                                  End Sub)
                             f.CityLookup.PerformClick()
+                            Assert.Equal(3, allListed)
                             f.TblMainBindingNavigatorSaveItem.PerformClick()
                             Dim id As String = CStr(TestSupport.Query(nb, "SELECT Main_ID FROM tblMain WHERE Main_LastName = 'Doe'"))
                             Assert.Equal(36, id.Length)
