@@ -87,10 +87,9 @@ Public Class Aids
 
     Private Sub btnNewAid_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNewAid.Click
         Try
-            ' The new row is made current (Mono's AddNew leaves the position), so the values below
-            ' land in it. The aid ID is the name the training activity form lists, so the user
-            ' types it.
-            TrainingaidsBindingSource.Position = TrainingaidsBindingSource.IndexOf(TrainingaidsBindingSource.AddNew())
+            ' The new row is made current, so the values below land in it. The aid ID is the name
+            ' the training activity form lists, so the user types it.
+            addCurrentRow(TrainingaidsBindingSource)
             TngAids_DateRecTextBox.Text = Format(Now, "Short Date")
             TngAids_ActiveComboBox.Text = "Yes"
             TngAids_IDTextBox.Focus()

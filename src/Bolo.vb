@@ -80,9 +80,8 @@ Public Class Bolo
                 MessageBox.Show("DEMO mode limits the number of entries that can be made. Addition aborted. Please Register for full software functionality.", "**DEMO LIMIT REACHED**", MessageBoxButtons.OK, MessageBoxIcon.Stop)
             Else
                 TabControl1.SelectedTab = TabPage1
-                ' The new row is made current first (Mono's AddNew leaves the position where it
-                ' was), so the boxes write into it.
-                Me.BoloBindingSource.Position = Me.BoloBindingSource.IndexOf(Me.BoloBindingSource.AddNew())
+                ' The new row is made current first, so the boxes write into it.
+                addCurrentRow(Me.BoloBindingSource)
                 Me.Bolo_IDTextBox.Text = System.Guid.NewGuid.ToString
                 ' The person is picked from NameBase (or entered there as a new name) and written
                 ' back into this record through frmBolo.
@@ -101,8 +100,7 @@ Public Class Bolo
             If BoloVehBindingSource.Count >= 1000 And Module1.AgyInfo(7) = "NO" Then
                 MessageBox.Show("DEMO mode limits the number of entries that can be made. Addition aborted. Please Register for full software functionality.", "**DEMO LIMIT REACHED**", MessageBoxButtons.OK, MessageBoxIcon.Stop)
             Else
-                Dim newVeh As DataRowView = CType(Me.BoloVehBindingSource.AddNew(), DataRowView)
-                Me.BoloVehBindingSource.Position = Me.BoloVehBindingSource.IndexOf(newVeh)
+                Dim newVeh As DataRowView = addCurrentRow(Me.BoloVehBindingSource)
                 newVeh("BoloVeh_ID") = System.Guid.NewGuid.ToString
                 Me.BoloVehBindingSource.EndEdit()
                 Me.BoloVehDataGridView.Focus()

@@ -97,9 +97,8 @@ Public Class CertForm
                 MessageBox.Show("DEMO mode limits the number of entries that can be made. Addition aborted. Please Register for full software functionality.", "**DEMO LIMIT REACHED**", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
             End If
-            ' AddNew must come first and its row be made current (Mono's AddNew leaves the position
-            ' where it was) so the text boxes below are bound to the new row.
-            CertsBindingSource.Position = CertsBindingSource.IndexOf(CertsBindingSource.AddNew())
+            ' The new row must come first and be current so the text boxes below are bound to it.
+            addCurrentRow(CertsBindingSource)
             Cert_IDTextBox.Text = System.Guid.NewGuid.ToString
             showCertTypes(Cert_IDTextBox.Text)
             Cert_DateTextBox.Text = Format(Now, "Short Date")

@@ -50,8 +50,7 @@ Public Class Cites
             If Not IsDBNull(DailyLog.Log_IDTextBox) Then
                 ' AddNew comes first so the text box assignments below land in the new row through
                 ' their bindings.
-                ' Mono's AddNew leaves the position where it was, so the new row is made current here.
-                CiteBindingSource.Position = CiteBindingSource.IndexOf(CiteBindingSource.AddNew())
+                addCurrentRow(CiteBindingSource)
                 ' Cite_ID is a new GUID string, so new rows need no key from the database.
                 Dim myCiteId As String = System.Guid.NewGuid.ToString
                 Cite_IDTextBox.Text = myCiteId

@@ -176,8 +176,7 @@ Public Class Contacts
             If TblNameListBindingSource.Count >= 1000 And Module1.AgyInfo(7) = "NO" Then
                 MessageBox.Show("DEMO mode limits the number of entries that can be made. Addition aborted. Please Register for full software functionality.", "**DEMO LIMIT REACHED**", MessageBoxButtons.OK, MessageBoxIcon.Stop)
             Else
-                ' Mono's AddNew leaves the position where it was, so the new row is made current here.
-                Me.TblNameListBindingSource.Position = Me.TblNameListBindingSource.IndexOf(Me.TblNameListBindingSource.AddNew())
+                addCurrentRow(Me.TblNameListBindingSource)
                 ' This goes through the bound text box, so the new row stores the date as a short
                 ' date string in the current culture.
                 Me.NAME_DateCreatedTextBox.Text = Format(Now, "Short Date")

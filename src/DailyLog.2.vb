@@ -324,8 +324,7 @@ Partial Public Class DailyLog
 
                 Exit Sub
             End If
-            ' Mono's AddNew leaves the position where it was, so the new row is made current here.
-            LogBindingSource.Position = LogBindingSource.IndexOf(LogBindingSource.AddNew())
+            addCurrentRow(LogBindingSource)
             ' Each new entry gets a fresh GUID string as its ID, so entries never depend on a
             ' database-generated key.
             Dim myGuid As String = Guid.NewGuid.ToString()

@@ -161,8 +161,7 @@ Partial Public Class Expenses
 
             ' AddNew must come first so the defaults below are written through the bindings into
             ' the new row.
-            ' Mono's AddNew leaves the position where it was, so the new row is made current here.
-            TblMaintLogBindingSource.Position = TblMaintLogBindingSource.IndexOf(TblMaintLogBindingSource.AddNew())
+            addCurrentRow(TblMaintLogBindingSource)
             Dim NewID As String
             NewID = System.Guid.NewGuid.ToString()
             LOG_IDTextBox.Text = NewID

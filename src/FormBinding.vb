@@ -1,5 +1,5 @@
 ''' <summary>
-''' Used by the record forms before they end an edit and save.
+''' Used by the record forms as they add a row, show it and save it.
 ''' </summary>
 Module FormBinding
 
@@ -16,6 +16,16 @@ Module FormBinding
             End If
         Next
     End Sub
+
+    ''' <summary>
+    ''' Adds a row to the binding source and makes it current, so that what is written into the
+    ''' bound boxes lands in it (Mono's AddNew leaves the position where it was). Returns the row.
+    ''' </summary>
+    Friend Function addCurrentRow(ByVal bs As BindingSource) As DataRowView
+        Dim row As DataRowView = CType(bs.AddNew(), DataRowView)
+        bs.Position = bs.IndexOf(row)
+        Return row
+    End Function
 
     ''' <summary>
     ''' Lets the check boxes bound by CheckState to a Yes/No column of the binding source show and

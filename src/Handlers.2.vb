@@ -156,10 +156,9 @@ Partial Public Class Handlers
                 MessageBox.Show("Level 2 user permissions are required for this function.", "** Administrative Permissions Required **", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
             End If
-            ' The new row is made current first (Mono's AddNew leaves the position where it was),
-            ' so the boxes below write into it. A new user gets the password 9999 (changed at the
+            ' The new row is made current first, so the boxes below write into it. A new user gets the password 9999 (changed at the
             ' first login) and level 2.
-            Me.HandlerinfoBindingSource.Position = Me.HandlerinfoBindingSource.IndexOf(Me.HandlerinfoBindingSource.AddNew())
+            addCurrentRow(Me.HandlerinfoBindingSource)
             Me.Acct_PassTextBox.Text = "9999"
             Me.Acct_LevelComboBox.Text = "2"
             Me.TabControl1.SelectedTab = Me.TabPage1

@@ -74,9 +74,8 @@ Public Class K9info
 
     Private Sub btnAddK9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddK9.Click
         Try
-            ' The new row is made current (Mono's AddNew leaves the position where it was), so the
-            ' values below land in it.
-            K9infoBindingSource.Position = K9infoBindingSource.IndexOf(K9infoBindingSource.AddNew())
+            ' The new row is made current, so the values below land in it.
+            addCurrentRow(K9infoBindingSource)
             K9_ActiveComboBox.Text = "Yes"
             K9_StartDateTextBox.Text = Format(Now, "Short Date")
             K9_NameTextBox.Focus()

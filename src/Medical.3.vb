@@ -59,8 +59,7 @@ Partial Public Class Medical
 
             ' AddNew must come first so the text boxes below are bound to the new row when they
             ' are filled.
-            ' Mono's AddNew leaves the position where it was, so the new row is made current here.
-            VettreatmentBindingSource.Position = VettreatmentBindingSource.IndexOf(VettreatmentBindingSource.AddNew())
+            addCurrentRow(VettreatmentBindingSource)
 
             ' A fresh GUID string becomes the record ID, so IDs never depend on a database
             ' counter.

@@ -115,8 +115,7 @@ Public Class Names
     End Sub
     Private Sub btnAddName_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddName.Click
         Try
-            ' The new row is made current (Mono's AddNew leaves the position where it was).
-            TblMainBindingSource.Position = TblMainBindingSource.IndexOf(TblMainBindingSource.AddNew())
+            addCurrentRow(TblMainBindingSource)
             ' The new person's key is a GUID string written through the bound Main_ID box.
             Dim idInput As String = Guid.NewGuid.ToString
             Main_IDTextBox.Text = idInput

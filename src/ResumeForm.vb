@@ -85,9 +85,8 @@ Public Class ResumeForm
                 MessageBox.Show("DEMO mode limits the number of entries that can be made. Addition aborted. Please Register for full software functionality.", "**DEMO LIMIT REACHED**", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
             End If
-            ' The new row is made current first (Mono's AddNew leaves the position where it was),
-            ' so the boxes below write into it.
-            ResumeentriesBindingSource.Position = ResumeentriesBindingSource.IndexOf(ResumeentriesBindingSource.AddNew())
+            ' The new row is made current first, so the boxes below write into it.
+            addCurrentRow(ResumeentriesBindingSource)
             Resume_IDTextBox.Text = System.Guid.NewGuid().ToString()
             Resume_DateTextBox.Text = Format(Now, "Short Date")
             Resume_HandlerTextBox.Text = AgyInfo(3)

@@ -66,9 +66,8 @@ Public Class Suspects
 
     Private Sub btnAddSuspect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddSuspect.Click
         Try
-            ' The new row is made current first (Mono's AddNew leaves the position where it was),
-            ' so the ID boxes write into it.
-            Me.SuspectsBindingSource.Position = Me.SuspectsBindingSource.IndexOf(Me.SuspectsBindingSource.AddNew())
+            ' The new row is made current first, so the ID boxes write into it.
+            addCurrentRow(Me.SuspectsBindingSource)
             Me.SUS_IDTextBox.Text = System.Guid.NewGuid.ToString
             Me.USE_IDTextBox.Text = myGuid
             Me.SUS_DateOfOccTextBox.Text = Format(Now, "Short Date")

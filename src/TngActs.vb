@@ -159,9 +159,9 @@ Public Class TngActs
 
     Private Sub btnNewAct_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNewAct.Click
         Try
-            ' The new row is made current (Mono's AddNew leaves the position). The Text values set
-            ' below are therefore written into that row through the bindings.
-            TrainingactsBindingSource.Position = TrainingactsBindingSource.IndexOf(TrainingactsBindingSource.AddNew())
+            ' AddNew makes the new row current. The Text values set below are therefore written
+            ' into that row through the bindings.
+            addCurrentRow(TrainingactsBindingSource)
             Dim actGuid As String = System.Guid.NewGuid.ToString
             TngAct_IDTextBox.Text = actGuid
             TngAct_DateTextBox.Text = Format(Now, "Short Date")

@@ -152,9 +152,7 @@ Partial Public Class UOF
 
     Private Sub btnAddUOF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddUOF.Click
         Try
-            ' Mono's AddNew leaves the position where it was, so the new row is made current here.
-            Dim newReport As Object = UOFBindingSource.AddNew()
-            UOFBindingSource.Position = UOFBindingSource.IndexOf(newReport)
+            addCurrentRow(UOFBindingSource)
             TabControl1.SelectedTab = TabPage1
             UOF_IDTextBox.Text = System.Guid.NewGuid.ToString()
             USE_IDTextBox.Text = useID
@@ -209,9 +207,7 @@ Partial Public Class UOF
             ' The report is saved first, so the officer has a stored report to belong to.
             UOFBindingNavigatorSaveItem.PerformClick()
             If UOFBindingSource.Count < 1 Or errLevel <> 0 Then Exit Sub
-            ' Mono's AddNew leaves the position where it was, so the new row is made current here.
-            Dim newOfficer As Object = UOFofficersBindingSource.AddNew()
-            UOFofficersBindingSource.Position = UOFofficersBindingSource.IndexOf(newOfficer)
+            addCurrentRow(UOFofficersBindingSource)
             UOFoff_IDTextBox.Text = System.Guid.NewGuid.ToString()
             UOF_IDTextBox1.Text = UOF_IDTextBox.Text
             UOFoff_NameTextBox.Enabled = True

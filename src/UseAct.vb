@@ -124,9 +124,8 @@ Public Class UseAct
 
     Private Sub btnNewAct_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNewAct.Click
         Try
-            ' The new row is made current (Mono's AddNew leaves the position where it was), so the
-            ' values below go into it through the bindings.
-            UsageactsBindingSource.Position = UsageactsBindingSource.IndexOf(UsageactsBindingSource.AddNew())
+            ' The new row is made current, so the values below go into it through the bindings.
+            addCurrentRow(UsageactsBindingSource)
             UseAct_IDTextBox.Text = System.Guid.NewGuid.ToString
             UseAct_DateTextBox.Text = Format(Now, "Short Date")
 

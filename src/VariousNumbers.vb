@@ -50,8 +50,7 @@ Public Class VariousNumbers
 
             ' AddNew comes first so the bound text boxes point at the new row before the row's key
             ' and Main_ID are written.
-            ' The new row is made current (Mono's AddNew leaves the position where it was).
-            Me.TblVarNumsBindingSource.Position = Me.TblVarNumsBindingSource.IndexOf(Me.TblVarNumsBindingSource.AddNew())
+            addCurrentRow(Me.TblVarNumsBindingSource)
             Me.VarNumGuid = System.Guid.NewGuid.ToString()
             Me.VarNums_IDTextBox.Text = Me.VarNumGuid
             Me.Main_IDTextBox.Text = Me.MainFromNames.Text

@@ -58,8 +58,7 @@ Public Class Vehicles
             ' AddNew must come first, because the ID text boxes are bound to the current row.
             ' Writing them afterwards puts a fresh GUID in the new row's VEH_ID and the usage's
             ' myGuid in its USE_ID.
-            ' Mono's AddNew leaves the position where it was, so the new row is made current here.
-            Me.VehiclesBindingSource.Position = Me.VehiclesBindingSource.IndexOf(Me.VehiclesBindingSource.AddNew())
+            addCurrentRow(Me.VehiclesBindingSource)
             Dim vehGuid As String = System.Guid.NewGuid.ToString
             Me.VEH_IDTextBox.Text = vehGuid
             Me.USE_IDTextBox.Text = myGuid

@@ -165,7 +165,7 @@ Partial Public Class listMaint
             ' AddNew moves the binding position to the new item, so CurrentRow is the new row when
             ' the cells below are filled. The type "2" marks an expense and must match the
             ' "1"/other test used when opening subcategories.
-            TblTypesBindingSource.Position = TblTypesBindingSource.IndexOf(TblTypesBindingSource.AddNew())
+            addCurrentRow(TblTypesBindingSource)
             TblTypesDataGridView.CurrentRow.Cells("IncorExp").Value = "2"
             TblTypesDataGridView.CurrentRow.Cells("DataGridViewTextBoxColumn41").Value = "Enter Category"
             TblTypesDataGridView.CurrentRow.Cells("DataGridViewTextBoxColumn42").Value = "Enter Explanation"
@@ -178,7 +178,7 @@ Partial Public Class listMaint
     Private Sub btnNewIncome_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNewIncome.Click
         Try
             ' Same as the expense button, but "1" marks the category as income.
-            TblTypesBindingSource.Position = TblTypesBindingSource.IndexOf(TblTypesBindingSource.AddNew())
+            addCurrentRow(TblTypesBindingSource)
             TblTypesDataGridView.CurrentRow.Cells("IncorExp").Value = "1"
             TblTypesDataGridView.CurrentRow.Cells("DataGridViewTextBoxColumn41").Value = "Enter Category"
             TblTypesDataGridView.CurrentRow.Cells("DataGridViewTextBoxColumn42").Value = "Enter Explanation"
