@@ -27,15 +27,6 @@ Public Class DailyLogTests
         TestSupport.Shown.Clear()
     End Sub
 
-    Private Shared Function WaitFor(Of T As Form)() As T
-        For i As Integer = 1 To 300
-            Dim f As T = TestSupport.OpenForms().OfType(Of T)().LastOrDefault()
-            If f IsNot Nothing AndAlso f.Visible Then Return f
-            TestSupport.Pump(1)
-        Next
-        Throw New Exception(GetType(T).Name & " did not open; shown: " & String.Join(" | ", TestSupport.Shown))
-    End Function
-
     ''' <summary>Opens the log from the main menu, answering its offer to add an entry when the list is empty.</summary>
     Private Shared Function OpenLog(Optional ByVal addNew As Boolean = False) As DailyLog
         If addNew Then TestSupport.Answer(DialogResult.Yes)
@@ -66,10 +57,6 @@ Public Class DailyLogTests
     Private Shared Sub ClickLink(ByVal l As LinkLabel)
         Raise(l, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(Nothing))
     End Sub
-
-    Private Shared Function Count(ByVal file As String, ByVal sql As String, ByVal ParamArray args As Object()) As Integer
-        Return CInt(TestSupport.Query(file, sql, args))
-    End Function
 
     ''' <summary>The entries the list shows, as their texts.</summary>
     Private Shared Function Listed(ByVal f As DailyLog) As String

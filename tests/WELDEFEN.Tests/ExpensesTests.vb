@@ -32,15 +32,6 @@ Public Class ExpensesTests
         TestSupport.Shown.Clear()
     End Sub
 
-    Private Shared Function WaitFor(Of T As Form)() As T
-        For i As Integer = 1 To 300
-            Dim f As T = TestSupport.OpenForms().OfType(Of T)().LastOrDefault()
-            If f IsNot Nothing AndAlso f.Visible Then Return f
-            TestSupport.Pump(1)
-        Next
-        Throw New Exception(GetType(T).Name & " did not open; shown: " & String.Join(" | ", TestSupport.Shown))
-    End Function
-
     Private Shared Function OpenLedger(Optional ByVal addNew As Boolean = False) As Expenses
         If addNew Then TestSupport.Answer(DialogResult.Yes)
         main.btnExpenses.PerformClick()
@@ -68,10 +59,6 @@ Public Class ExpensesTests
         f.TblMaintLogBindingNavigatorSaveItem.PerformClick()
         TestSupport.Pump()
         Return id
-    End Function
-
-    Private Shared Function Count(ByVal file As String, ByVal sql As String, ByVal ParamArray args As Object()) As Integer
-        Return CInt(TestSupport.Query(file, sql, args))
     End Function
 
     ''' <summary>The entries the list shows, as their payees.</summary>

@@ -29,15 +29,6 @@ Public Class MedicalTests
         TestSupport.Shown.Clear()
     End Sub
 
-    Private Shared Function WaitFor(Of T As Form)() As T
-        For i As Integer = 1 To 300
-            Dim f As T = TestSupport.OpenForms().OfType(Of T)().LastOrDefault()
-            If f IsNot Nothing AndAlso f.Visible Then Return f
-            TestSupport.Pump(1)
-        Next
-        Throw New Exception(GetType(T).Name & " did not open; shown: " & String.Join(" | ", TestSupport.Shown))
-    End Function
-
     Private Shared Function OpenMedical(Optional ByVal addNew As Boolean = False) As Medical
         If addNew Then TestSupport.Answer(DialogResult.Yes)
         main.btnMedical.PerformClick()
@@ -57,10 +48,6 @@ Public Class MedicalTests
         f.VettreatmentBindingNavigatorSaveItem.PerformClick()
         TestSupport.Pump()
         Return id
-    End Function
-
-    Private Shared Function Count(ByVal file As String, ByVal sql As String, ByVal ParamArray args As Object()) As Integer
-        Return CInt(TestSupport.Query(file, sql, args))
     End Function
 
     ''' <summary>The treatments the list shows, as their notes.</summary>

@@ -40,15 +40,6 @@ Public Class RecordFormsTests
         main = TestSupport.Login(user, pass)
     End Sub
 
-    Private Function WaitFor(Of T As Form)() As T
-        For i As Integer = 1 To 300
-            Dim f As T = TestSupport.OpenForms().OfType(Of T)().LastOrDefault()
-            If f IsNot Nothing AndAlso f.Visible AndAlso Not f.IsDisposed Then Return f
-            TestSupport.Pump(1)
-        Next
-        Throw New Exception(GetType(T).Name & " did not open; shown: " & String.Join(" | ", TestSupport.Shown))
-    End Function
-
     ''' <summary>Clicks a K9Main menu item or button and returns the screen it opens.</summary>
     Private Function Open(Of T As Form)(ByVal item As Object) As T
         item.PerformClick()

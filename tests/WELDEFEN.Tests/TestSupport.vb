@@ -117,6 +117,21 @@ Public Module TestSupport
         Next
     End Sub
 
+    ''' <summary>Waits for a form of type T to be shown and returns the last one opened.</summary>
+    Public Function WaitFor(Of T As Form)() As T
+        For i As Integer = 1 To 300
+            Dim f As T = OpenForms().OfType(Of T)().LastOrDefault()
+            If f IsNot Nothing AndAlso f.Visible AndAlso Not f.IsDisposed Then Return f
+            Pump(1)
+        Next
+        Throw New Exception(GetType(T).Name & " did not open; shown: " & String.Join(" | ", Shown))
+    End Function
+
+    ''' <summary>Counts with a query on a database file of the data folder.</summary>
+    Public Function Count(ByVal dbFile As String, ByVal sql As String, ByVal ParamArray args As Object()) As Integer
+        Return CInt(Query(dbFile, sql, args))
+    End Function
+
     ''' <summary>Reads one value back from a database file of the data folder.</summary>
     Public Function Query(ByVal dbFile As String, ByVal sql As String, ByVal ParamArray args As Object()) As Object
         Using cn As New SqliteConnection("Data Source=" & dbFile)

@@ -37,15 +37,6 @@ Public Class TrainingTests
         main = TestSupport.Login(user, pass)
     End Sub
 
-    Private Shared Function WaitFor(Of T As Form)() As T
-        For i As Integer = 1 To 300
-            Dim f As T = TestSupport.OpenForms().OfType(Of T)().LastOrDefault()
-            If f IsNot Nothing AndAlso f.Visible AndAlso Not f.IsDisposed Then Return f
-            TestSupport.Pump(1)
-        Next
-        Throw New Exception(GetType(T).Name & " did not open; shown: " & String.Join(" | ", TestSupport.Shown))
-    End Function
-
     Private Shared Function OpenList() As Training
         main.btnTraining.PerformClick()
         TestSupport.Pump()
@@ -119,10 +110,6 @@ Public Class TrainingTests
     Private Shared Sub Seed(ByVal id As String, ByVal handler As String, ByVal k9 As String, ByVal type As String, ByVal day As Date)
         TestSupport.Query(Db, "INSERT INTO training (TNG_ID, TNG_Handler, TNG_K9, TNG_Type, TNG_Date, TNG_TotalTime, TNG_District, TNG_Weather1, TNG_Weather2) VALUES (?, ?, ?, ?, ?, 2, 'North', 'Clear', 'Clear')", id, handler, k9, type, day.ToString("yyyy-MM-dd HH:mm:ss"))
     End Sub
-
-    Private Shared Function Count(ByVal file As String, ByVal sql As String, ByVal ParamArray args As Object()) As Integer
-        Return CInt(TestSupport.Query(file, sql, args))
-    End Function
 
     Private Shared Sub SelectRow(ByVal t As Training, ByVal id As String)
         For Each r As DataGridViewRow In t.TrainingDataGridView.Rows

@@ -31,15 +31,6 @@ Public Class UsageTests
         main = TestSupport.Login(user, pass)
     End Sub
 
-    Private Shared Function WaitFor(Of T As Form)() As T
-        For i As Integer = 1 To 300
-            Dim f As T = TestSupport.OpenForms().OfType(Of T)().LastOrDefault()
-            If f IsNot Nothing AndAlso f.Visible Then Return f
-            TestSupport.Pump(1)
-        Next
-        Throw New Exception(GetType(T).Name & " did not open; shown: " & String.Join(" | ", TestSupport.Shown) & "; status: " & main.lblStatus.Text)
-    End Function
-
     ''' <summary>Lets the program run until it has shown a message starting with the given text.</summary>
     Private Shared Sub WaitMessage(ByVal start As String)
         For i As Integer = 1 To 300

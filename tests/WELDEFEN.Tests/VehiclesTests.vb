@@ -31,15 +31,6 @@ Public Class VehiclesTests
         TestSupport.Shown.Clear()
     End Sub
 
-    Private Shared Function WaitFor(Of T As Form)() As T
-        For i As Integer = 1 To 300
-            Dim f As T = TestSupport.OpenForms().OfType(Of T)().LastOrDefault()
-            If f IsNot Nothing AndAlso f.Visible Then Return f
-            TestSupport.Pump(1)
-        Next
-        Throw New Exception(GetType(T).Name & " did not open; shown: " & String.Join(" | ", TestSupport.Shown))
-    End Function
-
     ''' <summary>Opens the usage report from the Usage list and its vehicles with the Vehicle button.</summary>
     Private Shared Function OpenUsageVehicles(Optional ByVal addNew As Boolean = False) As Vehicles
         main.btnUsage.PerformClick()
