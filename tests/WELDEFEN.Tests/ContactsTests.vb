@@ -49,10 +49,6 @@ Public Class ContactsTests
         Return String.Join("|", c.K9ExpenseDataSet.tblNameList.Cast(Of K9ExpenseDataSet.tblNameListRow)().Where(Function(r) r.RowState <> DataRowState.Deleted).Select(Function(r) CStr(r.NAME_PersonsName)).OrderBy(Function(s) s).ToArray())
     End Function
 
-    Private Shared Sub NoErrors()
-        Assert.Empty(TestSupport.Shown.Where(Function(s) s.Contains("error")))
-    End Sub
-
     <Fact>
     Public Sub ContactIsAddedSavedAndShownAgain()
         TestSupport.Run(Sub()

@@ -63,10 +63,6 @@ Public Class DailyLogTests
         Return String.Join("|", f.DsDailyLog.Log.Cast(Of DsDailyLog.LogRow)().Select(Function(r) CStr(r.Log_Entry)).OrderBy(Function(s) s).ToArray())
     End Function
 
-    Private Shared Sub NoErrors()
-        Assert.Empty(TestSupport.Shown.Where(Function(s) s.Contains("error")))
-    End Sub
-
     <Fact>
     Public Sub EntryIsAddedEditedAndSaved()
         TestSupport.Run(Sub()

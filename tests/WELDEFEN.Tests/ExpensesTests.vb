@@ -66,10 +66,6 @@ Public Class ExpensesTests
         Return String.Join("|", f.K9ExpenseDataSet.tblMaintLog.Cast(Of K9ExpenseDataSet.tblMaintLogRow)().Where(Function(r) r.RowState <> DataRowState.Deleted).Select(Function(r) CStr(r.LOG_Payee)).OrderBy(Function(s) s).ToArray())
     End Function
 
-    Private Shared Sub NoErrors()
-        Assert.Empty(TestSupport.Shown.Where(Function(s) s.Contains("error")))
-    End Sub
-
     <Fact>
     Public Sub EntryIsAddedWithCategoryAndPayeeFromContacts()
         TestSupport.Run(Sub()

@@ -55,10 +55,6 @@ Public Class MedicalTests
         Return String.Join("|", f.WELDEFENDataSet.vettreatment.Cast(Of WELDEFENDataSet.vettreatmentRow)().Where(Function(r) r.RowState <> DataRowState.Deleted).Select(Function(r) CStr(r.VetRecord_Notes)).OrderBy(Function(s) s).ToArray())
     End Function
 
-    Private Shared Sub NoErrors()
-        Assert.Empty(TestSupport.Shown.Where(Function(s) s.Contains("error")))
-    End Sub
-
     <Fact>
     Public Sub TreatmentIsAddedSavedAndShownAgain()
         TestSupport.Run(Sub()

@@ -127,6 +127,11 @@ Public Module TestSupport
         Throw New Exception(GetType(T).Name & " did not open; shown: " & String.Join(" | ", Shown))
     End Function
 
+    ''' <summary>Fails if any message box shown since FreshData reported an error.</summary>
+    Public Sub NoErrors()
+        Assert.Empty(Shown.Where(Function(s) s.Contains("error")))
+    End Sub
+
     ''' <summary>Counts with a query on a database file of the data folder.</summary>
     Public Function Count(ByVal dbFile As String, ByVal sql As String, ByVal ParamArray args As Object()) As Integer
         Return CInt(Query(dbFile, sql, args))

@@ -117,10 +117,6 @@ Public Class TrainingTests
         Next
     End Sub
 
-    Private Shared Sub NoErrors()
-        Assert.Empty(TestSupport.Shown.Where(Function(s) s.Contains("error")))
-    End Sub
-
     <Fact>
     Public Sub NewRecordIsListedAndOpened()
         TestSupport.Run(Sub()

@@ -60,10 +60,6 @@ Public Class VehiclesTests
         Return CInt(TestSupport.Query(Db, sql, args))
     End Function
 
-    Private Shared Sub NoErrors()
-        Assert.Empty(TestSupport.Shown.Where(Function(s) s.Contains("error")))
-    End Sub
-
     <Fact>
     Public Sub VehicleIsAddedWithOwnerAndOperatorFromNames()
         TestSupport.Run(Sub()
