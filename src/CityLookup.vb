@@ -32,8 +32,9 @@ Public Class CityLookup
 
             K9Main.lblStatus.Text = "Zip code/City information lookup form."
             ' Gpass is the filter value used for the first fill.
-            Me.ZIPCODESTableAdapter.Fill(Me.ZipbaseDataSet.ZIPCODES, Gpass)
+            ' Before the fill: under Mono a grid that still allows user-added rows adds one itself.
             InitializeDataGridView(ZIPCODESDataGridView)
+            Me.ZIPCODESTableAdapter.Fill(Me.ZipbaseDataSet.ZIPCODES, Gpass)
         Catch ex As System.Exception
             System.Windows.Forms.MessageBox.Show("CYDERIA 2006 has encountered an error!- " & " " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try

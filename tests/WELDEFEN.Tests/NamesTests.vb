@@ -64,7 +64,12 @@ Public Class NamesTests
                             Assert.Equal("IA", f.Address_StateComboBox.Text)
                             TestSupport.Query(Path.Combine(dir, "zipbase.mdb"), "INSERT INTO ZIPCODES (ZIP, CITY, STATE, COUNTY) VALUES ('50010', 'AMES', 'IA', 'STORY')")
                             Dim allListed As Integer = 0
+                            Dim openedWith As String = ""
+                            f.Address_CityComboBox.Text = "Omaha"
                             TestSupport.WhenShown(Of CityLookup)(Sub(c)
+                                                                     For Each r As DataGridViewRow In c.ZIPCODESDataGridView.Rows
+                                                                         openedWith &= r.Cells("DataGridViewTextBoxColumn1").Value & " "
+                                                                     Next
                                                                      c.btnViewAll.PerformClick()
                                                                      allListed = c.ZIPCODESBindingSource.Count
                                                                      c.txtCitySelect.Text = "oma"
@@ -72,6 +77,7 @@ Public Class NamesTests
                                                                      c.btnInsertZipInfo.PerformClick()
                                                                  End Sub)
                             f.CityLookup.PerformClick()
+                            Assert.Equal("68102 68104 ", openedWith)
                             Assert.Equal(3, allListed)
                             f.TblMainBindingNavigatorSaveItem.PerformClick()
                             Dim id As String = CStr(TestSupport.Query(nb, "SELECT Main_ID FROM tblMain WHERE Main_LastName = 'Doe'"))
@@ -216,7 +222,7 @@ Public Class NamesTests
     ''' <summary>A suspension file as the import reads it: three header lines, the rows, a trailer.</summary>
     Private Function SuspensionFile(ByVal ParamArray rows As String()) As String
         Dim file As String = Path.Combine(dir, "1.txt")
-        Dim lines As New List(Of String) From {"IOWA DOT SUSPENSIONS", "RUN 2024-01-05", """LAST"",""FIRST"",""MIDDLE"",""SUR"",""DOB"",""SEX"",""RACE"",""HGT"",""WGT"",""ADDRESS"",""CITY"",""ZIP"",""COUNTY"",""DLNO"",""REASON"",""SUSP"",""AFILE"""}
+        Dim lines As New List(Of String) From {"IOWA DOT SUSPENSIONS", "RUN 2024-01-05", """LAST"",""FIRST"",""MIDDLE"",""SUR"",""DOB"",""RACE"",""SEX"",""HGT"",""WGT"",""ADDRESS"",""CITY"",""ZIP"",""COUNTY"",""DLNO"",""REASON"",""SUSP"",""AFILE"""}
         lines.AddRange(rows)
         lines.Add("TOTAL RECORDS " & rows.Length)
         System.IO.File.WriteAllLines(file, lines.ToArray())
@@ -241,7 +247,7 @@ Public Class NamesTests
     Public Sub ImportsASuspensionFile()
         TestSupport.Run(Sub()
                             Dim main As K9Main = Start()
-                            Dim file As String = SuspensionFile("""DOE"",""JANE"",""A"","""",""19851203"",""F"",""W"",""505"",""130"",""12 MAIN ST"",""DES MOINES"",""50309"",""POLK"",""123ZZ4567"",""OWI"",""20231201"",""A1""")
+                            Dim file As String = SuspensionFile("""DOE"",""JANE"",""A"","""",""19851203"",""W"",""F"",""505"",""130"",""12 MAIN ST"",""DES MOINES"",""50309"",""POLK"",""123ZZ4567"",""OWI"",""20231201"",""A1""")
                             Assert.Equal(1, Import(main, file))
                             Dim id As String = CStr(TestSupport.Query(nb, "SELECT Main_ID FROM tblMain WHERE Main_LastName = 'DOE'"))
                             Assert.Equal("JANE|A|F|W|505|130|123ZZ4567", TestSupport.Query(nb, "SELECT Main_FirstName || '|' || Main_MiddleName || '|' || Main_Gender || '|' || Main_Race || '|' || Main_Hgt || '|' || Main_Wgt || '|' || Main_SSN FROM tblMain WHERE Main_ID = ?", id))
@@ -262,14 +268,14 @@ Public Class NamesTests
     Public Sub ImportMapsBlanksAndSkipsNamesAlreadyThere()
         TestSupport.Run(Sub()
                             Dim main As K9Main = Start()
-                            ' Blank middle, suffix, sex, race, address, city and ZIP; a DOB of zeros.
+                            ' Blank middle, suffix, race, sex, address, city and ZIP; a DOB of zeros.
                             Dim blank As String = """ROE"",""RAY"","""","""",""00000000"","""","""",""600"",""200"","""","""","""",""POLK"",""999"",""X"",""Y"",""Z"""
                             ' Smith Ann B is there already (another DOB does not matter); Jones Bob with another middle name is not.
-                            Dim known As String = """Smith"",""Ann"",""B"","""",""19900101"",""F"",""W"",""500"",""120"",""9 Pine"",""Ames"",""50010"",""STORY"",""555"",""X"",""Y"",""Z"""
-                            Dim other As String = """Jones"",""Bob"",""D"","""",""19900101"",""M"",""W"",""500"",""120"",""9 Pine"",""Ames"",""50010"",""STORY"",""556"",""X"",""Y"",""Z"""
+                            Dim known As String = """Smith"",""Ann"",""B"","""",""19900101"",""W"",""F"",""500"",""120"",""9 Pine"",""Ames"",""50010"",""STORY"",""555"",""X"",""Y"",""Z"""
+                            Dim other As String = """Jones"",""Bob"",""D"","""",""19900101"",""W"",""M"",""500"",""120"",""9 Pine"",""Ames"",""50010"",""STORY"",""556"",""X"",""Y"",""Z"""
                             Assert.Equal(3, Import(main, SuspensionFile(blank, known, other)))
                             Assert.Equal(4L, TestSupport.Query(nb, "SELECT COUNT(*) FROM tblMain"))
-                            Assert.Equal(" | |U|N/A|999", TestSupport.Query(nb, "SELECT Main_MiddleName || '|' || Main_Surname || '|' || Main_Gender || '|' || Main_Race || '|' || Main_SSN FROM tblMain WHERE Main_LastName = 'ROE'"))
+                            Assert.Equal(" | |N/A|U|999", TestSupport.Query(nb, "SELECT Main_MiddleName || '|' || Main_Surname || '|' || Main_Gender || '|' || Main_Race || '|' || Main_SSN FROM tblMain WHERE Main_LastName = 'ROE'"))
                             Assert.Equal(#1/1/1900#, CDate(TestSupport.Query(nb, "SELECT '' || Main_DOB FROM tblMain WHERE Main_LastName = 'ROE'")))
                             Assert.Equal("N/A|| ", TestSupport.Query(nb, "SELECT Address_Address1 || '|' || ifnull(Address_City, '') || '|' || Address_Zip FROM Address WHERE Main_ID = (SELECT Main_ID FROM tblMain WHERE Main_LastName = 'ROE')"))
                             Assert.Equal(1L, TestSupport.Query(nb, "SELECT COUNT(*) FROM tblMain WHERE Main_LastName = 'Smith'"))

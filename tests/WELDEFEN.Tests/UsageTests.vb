@@ -394,13 +394,17 @@ Public Class UsageTests
                                 settings.OrPass = "k9"
                                 settings.ShowOracleFunc = True
                                 Dim id As String = EnterRecord("Track", Date.Today)
+                                TestSupport.Query(Db, "INSERT INTO usageacts (UseAct_ID, USE_ID, UseAct_Type) VALUES ('a0000000-0000-0000-0000-000000000001', ?, 'Narcotics')", id)
                                 Dim l As Usage = WaitFor(Of Usage)()
                                 l.btnSynchHome.PerformClick()
                                 Assert.True(l.ExportAndOverwriteAllToOracleToolStripMenuItem.Available)
-                                TestSupport.Answer(DialogResult.OK)
+                                ' Run twice: the second run replaces the record and its activity.
+                                TestSupport.Answer(DialogResult.OK, DialogResult.OK, DialogResult.OK)
                                 l.ExportAndOverwriteAllToOracleToolStripMenuItem.PerformClick()
-                                Assert.Contains(TestSupport.Shown, Function(m) m.StartsWith("(1) Records exported"))
+                                l.ExportAndOverwriteAllToOracleToolStripMenuItem.PerformClick()
+                                Assert.Equal(2, TestSupport.Shown.Where(Function(m) m.StartsWith("(1) Records exported")).Count())
                                 Assert.Equal("Track", CStr(TestSupport.Query(oracle, "SELECT USE_Type FROM USEMain WHERE USE_ID = ?", id)))
+                                Assert.Equal(1, TestSupport.Count(oracle, "SELECT COUNT(*) FROM usageacts WHERE USE_ID = ?", id))
                             End Sub)
         Finally
             settings.OrDsource = CStr(before(0))
@@ -449,6 +453,14 @@ Public Class UsageTests
                             Module1.myGuid = "id of a record another screen used"
                             f.btnAddAct.PerformClick()
                             Assert.Equal("Narcotics", CStr(TestSupport.Query(Db, "SELECT UseAct_Type FROM usageacts WHERE USE_ID = ?", f.USE_IDTextBox.Text)))
+                            ' The activity as the editor saved it passes Usage Act Maintenance.
+                            TestSupport.WhenShown(Of UseActList)(Sub(m) m.BeginInvoke(New MethodInvoker(Sub()
+                                                                                                                m.btnMaint.PerformClick()
+                                                                                                                m.Close()
+                                                                                                            End Sub)))
+                            f.btnExit.PerformClick()
+                            WaitFor(Of Usage)().UsageActMaintenanceToolStripMenuItem.PerformClick()
+                            TestSupport.NoErrors()
                         End Sub)
     End Sub
 
