@@ -291,4 +291,18 @@ Public Class UOFTests
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub CloseAfterSubjectTabWithEmptyBoxes()
+        Run(Sub()
+                Dim uf As UseForm = Nothing
+                Dim u = OpenFromNewUsage(uf)
+                AddReport(u, "12 Main St")
+                u.TabControl1.SelectedTab = u.TabPage2
+                Pump()
+                u.btnExit.PerformClick()
+                Pump()
+                Assert.False(OpenForms().Contains(u))
+            End Sub)
+    End Sub
+
 End Class
