@@ -104,14 +104,16 @@ Partial Public Class UOF
             ' Mono's BindingSource neither picks up nor follows the current report through the
             ' relation UOFUOFofficers, so the officers are bound to their table and filtered by the
             ' current report. The grid is let go meanwhile, or Mono's grid loses its bound columns.
+            ' It is set up before the fill: a grid that still lets users add rows starts a blank
+            ' officer row under Mono when the filled list moves, and the next added officer fails.
             UOFofficersDataGridView.DataSource = Nothing
             UOFofficersBindingSource.DataSource = Nothing
             UOFofficersBindingSource.DataMember = ""
             UOFofficersBindingSource.DataSource = Me.WELDEFENDataSet.UOFofficers
             UOFofficersDataGridView.DataSource = UOFofficersBindingSource
+            InitializeDataGridView(UOFofficersDataGridView)
             FillMe()
             Me.AgencyInfoTableAdapter.Fill(Me.WELDEFENDataSet.AgencyInfo)
-            InitializeDataGridView(UOFofficersDataGridView)
             'Setup tooltips
             ToolTip1.IsBalloon = True
             ToolTip1.BackColor = My.Settings.InfoBarPanelColor

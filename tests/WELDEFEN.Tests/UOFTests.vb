@@ -98,10 +98,19 @@ Public Class UOFTests
                 Assert.Equal("12 Main St", again.UOF_LocTextBox.Text)
                 Assert.Equal("Ofc. Smith", CStr(again.UOFofficersDataGridView.Rows(0).Cells(0).Value))
                 again.UOF_CaseIDTextBox.Text = "C-17"
+                Dim id = again.UOF_IDTextBox.Text
+
+                ' Officers are added to the loaded report and to a new one.
+                AddOfficer(again, "Ofc. Jones")
+                AddReport(again, "2 Oak Ave")
+                AddOfficer(again, "Ofc. Brown")
+                NoErrors()
+                Assert.Equal("Ofc. Jones|Ofc. Smith", Officers(id))
+                Assert.Equal("Ofc. Brown", Officers(again.UOF_IDTextBox.Text))
                 again.btnExit.PerformClick()
                 Pump()
                 Assert.False(OpenForms().Contains(again))
-                Assert.Equal("C-17", CStr(Query(dbFile, "SELECT UOF_CaseID FROM UOF")))
+                Assert.Equal("C-17", CStr(Query(dbFile, "SELECT UOF_CaseID FROM UOF WHERE UOF_ID = ?", id)))
             End Sub)
     End Sub
 
