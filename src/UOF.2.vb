@@ -147,6 +147,12 @@ Partial Public Class UOF
             Dim uofID As String = ""
             If UOFBindingSource.Current IsNot Nothing Then uofID = CType(UOFBindingSource.Current, DataRowView)("UOF_ID").ToString
             UOFofficersBindingSource.Filter = "UOF_ID = '" & uofID & "'"
+            ' Mono leaves a drop-down list on the last report's item where this report has none, and
+            ' a save would write that item into this report.
+            If UOFBindingSource.Current Is Nothing Then Exit Sub
+            For Each b As Binding In UOFBindingSource.CurrencyManager.Bindings
+                If TypeOf b.Control Is ComboBox AndAlso IsDBNull(CType(UOFBindingSource.Current, DataRowView)(b.BindingMemberInfo.BindingField)) Then CType(b.Control, ComboBox).SelectedIndex = -1
+            Next
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try

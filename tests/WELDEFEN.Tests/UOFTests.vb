@@ -314,4 +314,23 @@ Public Class UOFTests
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub NewReportStartsWithoutThePreviousType()
+        Run(Sub()
+                Dim uf As UseForm = Nothing
+                Dim u = OpenFromNewUsage(uf)
+                AddReport(u, "12 Main St")
+                u.UOF_TypeComboBox.SelectedItem = "Accidental bite"
+                u.UOFBindingNavigatorSaveItem.PerformClick()
+                AddReport(u, "2 Oak Ave")
+                Assert.Equal("", u.UOF_TypeComboBox.Text)
+
+                ' Nor does it take the type on a return from the first report.
+                u.BindingNavigatorMoveFirstItem.PerformClick()
+                u.BindingNavigatorMoveLastItem.PerformClick()
+                u.UOFBindingNavigatorSaveItem.PerformClick()
+                Assert.Equal("Accidental bite|-", CStr(Query(dbFile, "SELECT group_concat(ifnull(UOF_Type, '-'), '|') FROM (SELECT UOF_Type FROM UOF ORDER BY UOF_Loc)")))
+            End Sub)
+    End Sub
+
 End Class
