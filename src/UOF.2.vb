@@ -104,14 +104,16 @@ Partial Public Class UOF
             ' Mono's BindingSource neither picks up nor follows the current report through the
             ' relation UOFUOFofficers, so the officers are bound to their table and filtered by the
             ' current report. The grid is let go meanwhile, or Mono's grid loses its bound columns.
+            ' It is set up before the fill: a grid that still lets users add rows starts a blank
+            ' officer row under Mono when the filled list moves, and the next added officer fails.
             UOFofficersDataGridView.DataSource = Nothing
             UOFofficersBindingSource.DataSource = Nothing
             UOFofficersBindingSource.DataMember = ""
             UOFofficersBindingSource.DataSource = Me.WELDEFENDataSet.UOFofficers
             UOFofficersDataGridView.DataSource = UOFofficersBindingSource
+            InitializeDataGridView(UOFofficersDataGridView)
             FillMe()
             Me.AgencyInfoTableAdapter.Fill(Me.WELDEFENDataSet.AgencyInfo)
-            InitializeDataGridView(UOFofficersDataGridView)
             'Setup tooltips
             ToolTip1.IsBalloon = True
             ToolTip1.BackColor = My.Settings.InfoBarPanelColor
@@ -145,6 +147,12 @@ Partial Public Class UOF
             Dim uofID As String = ""
             If UOFBindingSource.Current IsNot Nothing Then uofID = CType(UOFBindingSource.Current, DataRowView)("UOF_ID").ToString
             UOFofficersBindingSource.Filter = "UOF_ID = '" & uofID & "'"
+            ' Mono leaves a drop-down list on the last report's item where this report has none, and
+            ' a save would write that item into this report.
+            If UOFBindingSource.Current Is Nothing Then Exit Sub
+            For Each b As Binding In UOFBindingSource.CurrencyManager.Bindings
+                If TypeOf b.Control Is ComboBox AndAlso IsDBNull(CType(UOFBindingSource.Current, DataRowView)(b.BindingMemberInfo.BindingField)) Then CType(b.Control, ComboBox).SelectedIndex = -1
+            Next
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try

@@ -98,10 +98,19 @@ Public Class UOFTests
                 Assert.Equal("12 Main St", again.UOF_LocTextBox.Text)
                 Assert.Equal("Ofc. Smith", CStr(again.UOFofficersDataGridView.Rows(0).Cells(0).Value))
                 again.UOF_CaseIDTextBox.Text = "C-17"
+                Dim id = again.UOF_IDTextBox.Text
+
+                ' Officers are added to the loaded report and to a new one.
+                AddOfficer(again, "Ofc. Jones")
+                AddReport(again, "2 Oak Ave")
+                AddOfficer(again, "Ofc. Brown")
+                NoErrors()
+                Assert.Equal("Ofc. Jones|Ofc. Smith", Officers(id))
+                Assert.Equal("Ofc. Brown", Officers(again.UOF_IDTextBox.Text))
                 again.btnExit.PerformClick()
                 Pump()
                 Assert.False(OpenForms().Contains(again))
-                Assert.Equal("C-17", CStr(Query(dbFile, "SELECT UOF_CaseID FROM UOF")))
+                Assert.Equal("C-17", CStr(Query(dbFile, "SELECT UOF_CaseID FROM UOF WHERE UOF_ID = ?", id)))
             End Sub)
     End Sub
 
@@ -288,6 +297,39 @@ Public Class UOFTests
                 u.btnDeleteUOF.PerformClick()
                 Assert.Contains("Deletion aborted! User not authorized.", Shown)
                 Assert.Equal(1L, CLng(Query(dbFile, "SELECT count(*) FROM UOF")))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CloseAfterSubjectTabWithEmptyBoxes()
+        Run(Sub()
+                Dim uf As UseForm = Nothing
+                Dim u = OpenFromNewUsage(uf)
+                AddReport(u, "12 Main St")
+                u.TabControl1.SelectedTab = u.TabPage2
+                Pump()
+                u.btnExit.PerformClick()
+                Pump()
+                Assert.False(OpenForms().Contains(u))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub NewReportStartsWithoutThePreviousType()
+        Run(Sub()
+                Dim uf As UseForm = Nothing
+                Dim u = OpenFromNewUsage(uf)
+                AddReport(u, "12 Main St")
+                u.UOF_TypeComboBox.SelectedItem = "Accidental bite"
+                u.UOFBindingNavigatorSaveItem.PerformClick()
+                AddReport(u, "2 Oak Ave")
+                Assert.Equal("", u.UOF_TypeComboBox.Text)
+
+                ' Nor does it take the type on a return from the first report.
+                u.BindingNavigatorMoveFirstItem.PerformClick()
+                u.BindingNavigatorMoveLastItem.PerformClick()
+                u.UOFBindingNavigatorSaveItem.PerformClick()
+                Assert.Equal("Accidental bite|-", CStr(Query(dbFile, "SELECT group_concat(ifnull(UOF_Type, '-'), '|') FROM (SELECT UOF_Type FROM UOF ORDER BY UOF_Loc)")))
             End Sub)
     End Sub
 
