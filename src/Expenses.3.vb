@@ -84,14 +84,17 @@ Partial Public Class Expenses
     End Sub
     Private Sub TblMaintLogBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TblMaintLogBindingNavigatorSaveItem.Click
         Try
-            UpdateDB()
+            ' With no rows left (the last one deleted) there is no record to check.
+            errLevel = 0
+            If TblMaintLogBindingSource.Count >= 1 Then validateExpRec()
+            If errLevel = 0 Then UpdateDB()
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " + ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     Private Sub validateExpRec()
         Try
-            ' errLevel is left at 1 when any check fails, for the caller to read.
+            ' errLevel is left at 1 when any check fails, and Save then writes nothing.
             errLevel = 0
             ' Each failing field takes focus in turn, so focus ends on the last blank field of
             ' these four.

@@ -267,8 +267,9 @@ Partial Public Class Expenses
 
    Private Sub LOG_CostTextBox_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles LOG_CostTextBox.Leave
       Try
-         ' An empty box is skipped, because CDbl on empty text would throw.
-         If Me.LOG_CostTextBox.Text = "" Then
+         ' An empty or non-numeric box is skipped, because CDbl would throw; Save's validateExpRec
+         ' reports it.
+         If Not IsNumeric(Me.LOG_CostTextBox.Text) Then
          Else
             ' A Debit amount is forced negative, so typing 25 with Debit gives -25. Credit amounts
             ' keep the sign as typed.

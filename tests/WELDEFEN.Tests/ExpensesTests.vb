@@ -47,13 +47,26 @@ Public Class ExpensesTests
                                           End Sub)
     End Sub
 
-    ''' <summary>Adds an entry with the Add button and saves it; the payee is typed in. Returns its ID.</summary>
-    Private Shared Function Enter(ByVal f As Expenses, ByVal category As Integer, ByVal subcategory As String, ByVal payee As String, ByVal cost As String, Optional ByVal day As Date = Nothing) As String
+    ''' <summary>Adds an entry with the Add button and fills it in; the payee is typed in.</summary>
+    Private Shared Sub Fill(ByVal f As Expenses, ByVal category As Integer, ByVal subcategory As String, ByVal payee As String)
         f.btnAddExpense.PerformClick()
-        If day <> Nothing Then f.LOG_DateTextBox.Text = day.ToShortDateString()
         f.TYPE_IDComboBox.SelectedValue = category
         f.LOG_SubTypeTextBox.Text = subcategory
         f.LOG_PayeeTextBox.Text = payee
+    End Sub
+
+    ''' <summary>Types an amount into the Amount box and leaves it, as a user does.</summary>
+    Private Shared Sub TypeAmount(ByVal f As Expenses, ByVal amount As String)
+        f.LOG_CostTextBox.Focus()
+        f.LOG_CostTextBox.Text = amount
+        f.LOG_PoTicketNumTextBox.Focus()
+        TestSupport.Pump()
+    End Sub
+
+    ''' <summary>Adds an entry with the Add button and saves it; the payee is typed in. Returns its ID.</summary>
+    Private Shared Function Enter(ByVal f As Expenses, ByVal category As Integer, ByVal subcategory As String, ByVal payee As String, ByVal cost As String, Optional ByVal day As Date = Nothing) As String
+        Fill(f, category, subcategory, payee)
+        If day <> Nothing Then f.LOG_DateTextBox.Text = day.ToShortDateString()
         f.LOG_CostTextBox.Text = cost
         Dim id As String = f.LOG_IDTextBox.Text
         f.TblMaintLogBindingNavigatorSaveItem.PerformClick()
@@ -208,6 +221,20 @@ Public Class ExpensesTests
                             f.ExportAndOverwriteAllToOracleToolStripMenuItem.PerformClick()
                             Assert.Equal(2, Count(oracle, "SELECT COUNT(*) FROM tblMaintLog"))
                             Assert.Equal(1, Count(oracle, "SELECT COUNT(*) FROM tblMaintLog WHERE LOG_ID = ? AND LOG_Payee = 'Pet Store' AND LOG_Cost = -40 AND Log_Date IS NOT NULL", id))
+                            NoErrors()
+                        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub NonNumericAmountIsReportedAndNotSaved()
+        TestSupport.Run(Sub()
+                            Start()
+                            Dim f As Expenses = OpenLedger()
+                            Fill(f, 1, "Dry food", "Pet Store")
+                            TypeAmount(f, "CHK-1001")
+                            f.TblMaintLogBindingNavigatorSaveItem.PerformClick()
+                            Assert.Equal("Cost field entry must be numeric!", f.ErrorProvider1.GetError(f.LOG_CostTextBox))
+                            Assert.Equal(0, Count(Db, "SELECT COUNT(*) FROM tblMaintLog"))
                             NoErrors()
                         End Sub)
     End Sub
