@@ -56,6 +56,7 @@ Partial Public Class Expenses
             TblMaintLogTableAdapter.Connection.ConnectionString = My.Settings.K9ExpenseConnString
             TblTypesTableAdapter.Connection.ConnectionString = My.Settings.K9ExpenseConnString
             bindCheckStates(Me.TblMaintLogBindingSource)
+            AddHandler LOG_CostTextBox.DataBindings("Text").Parse, AddressOf LOG_CostTextBox_Parse
 
             Call InitializeDataGridView(TblMaintLogDataGridView)
 
@@ -70,6 +71,12 @@ Partial Public Class Expenses
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
+    End Sub
+
+    Private Sub LOG_CostTextBox_Parse(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        ' The Amount box shows currency text (LOG_CostTextBox_Leave), which Mono's binding does not
+        ' read back into the number column; CDbl does.
+        If IsNumeric(e.Value) Then e.Value = CDbl(e.Value)
     End Sub
 
 End Class

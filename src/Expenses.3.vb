@@ -190,9 +190,11 @@ Partial Public Class Expenses
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
         Try
             'Save the record if changes have been made
-            UpdateDB()
+            TblMaintLogBindingNavigatorSaveItem.PerformClick()
             'Check for BLANK fields on record
             checkForBlank()
+            ' A record that fails validateExpRec, and is not deleted here, keeps the form open.
+            If errLevel <> 0 Then Exit Sub
             K9Main.MnuStripMain.Visible = True
             K9Main.Panel1.Width = 200
             K9Main.lblStatus.Text = "Select a task from the menu... "

@@ -226,6 +226,29 @@ Public Class ExpensesTests
     End Sub
 
     <Fact>
+    Public Sub AmountsShownAsCurrencyAreSaved()
+        TestSupport.Run(Sub()
+                            Start()
+                            Dim f As Expenses = OpenLedger()
+                            Fill(f, 1, "Dry food", "Pet Store")
+                            TypeAmount(f, "125.00")
+                            ' Leaving the box makes a debit negative and shows it as currency.
+                            Assert.Equal(Format(-125.0, "c"), f.LOG_CostTextBox.Text)
+                            f.TblMaintLogBindingNavigatorSaveItem.PerformClick()
+                            Fill(f, 2, "Shots", "County")
+                            f.LOG_TransTypeComboBox.Text = "Credit"
+                            TypeAmount(f, "500.00")
+                            f.btnClose.PerformClick()
+                            TestSupport.Pump()
+                            Assert.Equal(1, Count(Db, "SELECT COUNT(*) FROM tblMaintLog WHERE LOG_Payee = 'Pet Store' AND LOG_Cost = -125"))
+                            Assert.Equal(1, Count(Db, "SELECT COUNT(*) FROM tblMaintLog WHERE LOG_Payee = 'County' AND LOG_Cost = 500"))
+                            ' The main window opens the ledger again.
+                            Assert.Equal("County|Pet Store", Listed(OpenLedger()))
+                            NoErrors()
+                        End Sub)
+    End Sub
+
+    <Fact>
     Public Sub NonNumericAmountIsReportedAndNotSaved()
         TestSupport.Run(Sub()
                             Start()
@@ -236,6 +259,20 @@ Public Class ExpensesTests
                             Assert.Equal("Cost field entry must be numeric!", f.ErrorProvider1.GetError(f.LOG_CostTextBox))
                             Assert.Equal(0, Count(Db, "SELECT COUNT(*) FROM tblMaintLog"))
                             NoErrors()
+                        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CloseSavesNoBlankRecord()
+        TestSupport.Run(Sub()
+                            Start()
+                            Dim f As Expenses = OpenLedger(True)
+                            ' Asked whether to delete the blank record, the user does not say Yes.
+                            f.btnClose.PerformClick()
+                            TestSupport.Pump()
+                            Assert.Contains("The system indicates that some key fields are blank. Do you want to delete this record?", TestSupport.Shown)
+                            Assert.Equal(0, Count(Db, "SELECT COUNT(*) FROM tblMaintLog"))
+                            Assert.True(f.Visible)
                         End Sub)
     End Sub
 
