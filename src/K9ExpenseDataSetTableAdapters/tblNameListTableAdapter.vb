@@ -100,6 +100,7 @@ Namespace K9ExpenseDataSetTableAdapters
             tableMapping.ColumnMappings.Add("NAME_Customer", "NAME_Customer")
             tableMapping.ColumnMappings.Add("NAME_PhoneNum", "NAME_PhoneNum")
             tableMapping.ColumnMappings.Add("NAME_Fax", "NAME_Fax")
+            tableMapping.ColumnMappings.Add("NAME_E-mail", "NAME_E-mail")
             tableMapping.ColumnMappings.Add("NAME_URL", "NAME_URL")
             tableMapping.ColumnMappings.Add("NAME_ContactName", "NAME_ContactName")
             tableMapping.ColumnMappings.Add("NAME_Note", "NAME_Note")
@@ -112,8 +113,8 @@ Namespace K9ExpenseDataSetTableAdapters
             Me._adapter.InsertCommand = New Global.System.Data.OleDb.OleDbCommand
             Me._adapter.InsertCommand.Connection = Me.Connection
             Me._adapter.InsertCommand.CommandText = "INSERT INTO `tblNameList` (`NAME_PersonsName`, `NAME_IDNumber`, `NAME_Type`, `NAME_Address1`, `NAME_" & _
-                "DateCreated`, `NAME_Customer`, `NAME_PhoneNum`, `NAME_Fax`, `NAME_URL`, `NAME_ContactName`, `NAME_No" & _
-                "te`) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)"
+                "DateCreated`, `NAME_Customer`, `NAME_PhoneNum`, `NAME_Fax`, `NAME_E-mail`, `NAME_URL`, `NAME_ContactName`, `NAME_No" & _
+                "te`) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("NAME_PersonsName", Global.System.Data.OleDb.OleDbType.VarWChar, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "NAME_PersonsName", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("NAME_IDNumber", Global.System.Data.OleDb.OleDbType.VarWChar, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "NAME_IDNumber", Global.System.Data.DataRowVersion.Current, false, Nothing))
@@ -123,13 +124,14 @@ Namespace K9ExpenseDataSetTableAdapters
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("NAME_Customer", Global.System.Data.OleDb.OleDbType.[Boolean], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "NAME_Customer", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("NAME_PhoneNum", Global.System.Data.OleDb.OleDbType.VarWChar, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "NAME_PhoneNum", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("NAME_Fax", Global.System.Data.OleDb.OleDbType.VarWChar, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "NAME_Fax", Global.System.Data.DataRowVersion.Current, false, Nothing))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("NAME_E-mail", Global.System.Data.OleDb.OleDbType.VarWChar, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "NAME_E-mail", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("NAME_URL", Global.System.Data.OleDb.OleDbType.VarWChar, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "NAME_URL", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("NAME_ContactName", Global.System.Data.OleDb.OleDbType.VarWChar, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "NAME_ContactName", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("NAME_Note", Global.System.Data.OleDb.OleDbType.VarWChar, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "NAME_Note", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.UpdateCommand = New Global.System.Data.OleDb.OleDbCommand
             Me._adapter.UpdateCommand.Connection = Me.Connection
             Me._adapter.UpdateCommand.CommandText = "UPDATE `tblNameList` SET `NAME_PersonsName` = ?, `NAME_IDNumber` = ?, `NAME_Type` = ?, `NAME_Address" & _
-                "1` = ?, `NAME_DateCreated` = ?, `NAME_Customer` = ?, `NAME_PhoneNum` = ?, `NAME_Fax` = ?, `NAME_URL`" & _
+                "1` = ?, `NAME_DateCreated` = ?, `NAME_Customer` = ?, `NAME_PhoneNum` = ?, `NAME_Fax` = ?, `NAME_E-mail` = ?, `NAME_URL`" & _
                 " = ?, `NAME_ContactName` = ?, `NAME_Note` = ? WHERE (`NAME_ID` = ?)"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("NAME_PersonsName", Global.System.Data.OleDb.OleDbType.VarWChar, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "NAME_PersonsName", Global.System.Data.DataRowVersion.Current, false, Nothing))
@@ -140,6 +142,7 @@ Namespace K9ExpenseDataSetTableAdapters
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("NAME_Customer", Global.System.Data.OleDb.OleDbType.[Boolean], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "NAME_Customer", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("NAME_PhoneNum", Global.System.Data.OleDb.OleDbType.VarWChar, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "NAME_PhoneNum", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("NAME_Fax", Global.System.Data.OleDb.OleDbType.VarWChar, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "NAME_Fax", Global.System.Data.DataRowVersion.Current, false, Nothing))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("NAME_E-mail", Global.System.Data.OleDb.OleDbType.VarWChar, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "NAME_E-mail", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("NAME_URL", Global.System.Data.OleDb.OleDbType.VarWChar, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "NAME_URL", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("NAME_ContactName", Global.System.Data.OleDb.OleDbType.VarWChar, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "NAME_ContactName", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("NAME_Note", Global.System.Data.OleDb.OleDbType.VarWChar, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "NAME_Note", Global.System.Data.DataRowVersion.Current, false, Nothing))
@@ -158,12 +161,12 @@ Namespace K9ExpenseDataSetTableAdapters
             Me._commandCollection(0) = New Global.System.Data.OleDb.OleDbCommand
             Me._commandCollection(0).Connection = Me.Connection
             Me._commandCollection(0).CommandText = "SELECT NAME_ID, NAME_PersonsName, NAME_IDNumber, NAME_Type, NAME_Address1, NAME_DateCreated, NAME_Cu" & _
-                "stomer, NAME_PhoneNum, NAME_Fax, NAME_URL, NAME_ContactName, NAME_Note FROM tblNameList"
+                "stomer, NAME_PhoneNum, NAME_Fax, [NAME_E-mail], NAME_URL, NAME_ContactName, NAME_Note FROM tblNameList"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1) = New Global.System.Data.OleDb.OleDbCommand
             Me._commandCollection(1).Connection = Me.Connection
             Me._commandCollection(1).CommandText = "SELECT NAME_ID, NAME_PersonsName, NAME_IDNumber, NAME_Type, NAME_Address1, NAME_DateCreated, NAME_Cu" & _
-                "stomer, NAME_PhoneNum, NAME_Fax, NAME_URL, NAME_ContactName, NAME_Note FROM tblNameList WHERE (NAME_" & _
+                "stomer, NAME_PhoneNum, NAME_Fax, [NAME_E-mail], NAME_URL, NAME_ContactName, NAME_Note FROM tblNameList WHERE (NAME_" & _
                 "Type = ?)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("NAME_Type", Global.System.Data.OleDb.OleDbType.WChar, 50, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "NAME_Type", Global.System.Data.DataRowVersion.Current, false, Nothing))

@@ -119,6 +119,25 @@ Public Class ContactsTests
     End Sub
 
     <Fact>
+    Public Sub EmailIsStoredAndShownAgain()
+        TestSupport.Run(Sub()
+                            Start()
+                            WithContacts(Sub(c)
+                                             c.btnAdd.PerformClick()
+                                             c.NAME_PersonsNameTextBox.Text = "Vet Clinic"
+                                             c.NAME_E_mailTextBox.Text = "vet@example.org"
+                                         End Sub)
+                            Assert.Equal(1, Count("SELECT COUNT(*) FROM tblNameList WHERE [NAME_E-mail] = 'vet@example.org'"))
+                            WithContacts(Sub(c)
+                                             Assert.Equal("vet@example.org", c.NAME_E_mailTextBox.Text)
+                                             c.NAME_E_mailTextBox.Text = "clinic@example.org"
+                                         End Sub)
+                            Assert.Equal(1, Count("SELECT COUNT(*) FROM tblNameList WHERE [NAME_E-mail] = 'clinic@example.org'"))
+                            NoErrors()
+                        End Sub)
+    End Sub
+
+    <Fact>
     Public Sub DemoCopyStopsAtAThousandContacts()
         TestSupport.Run(Sub()
                             Start()
