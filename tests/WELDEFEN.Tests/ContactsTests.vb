@@ -138,6 +138,19 @@ Public Class ContactsTests
     End Sub
 
     <Fact>
+    Public Sub ReportFillsTheWindow()
+        TestSupport.Run(Sub()
+                            Start()
+                            WithContacts(Sub(c)
+                                             Add(c, "Vet Clinic", "Vet")
+                                             c.ViewReportToolStripMenuItem.PerformClick()
+                                             TestSupport.Pump()
+                                             Assert.Equal(c.ClientSize.Width, c.ReportViewer1.Width)
+                                         End Sub)
+                        End Sub)
+    End Sub
+
+    <Fact>
     Public Sub DemoCopyStopsAtAThousandContacts()
         TestSupport.Run(Sub()
                             Start()
