@@ -136,7 +136,9 @@ Partial Public Class TngForm
                     Exit Sub
                 End If
             End If
-            TrainingBindingSource.AddNew()
+            ' Mono's AddNew does not take what the boxes show into the record it leaves.
+            writeBoundValues(TrainingBindingSource)
+            addCurrentRow(TrainingBindingSource)
             TabControl1.SelectedTab = TabPage1
             myGuid = System.Guid.NewGuid.ToString()
             TNG_IDTextBox.Text = myGuid

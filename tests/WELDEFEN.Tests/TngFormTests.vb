@@ -182,6 +182,26 @@ Public Class TngFormTests
     End Sub
 
     <Fact>
+    Public Sub NewRecordInTheEditorKeepsTheOpenOne()
+        TestSupport.Run(Sub()
+                            Dim f = NewRecord()
+                            Fill(f)
+                            f.TrainingBindingNavigatorSaveItem.PerformClick()
+                            Dim first As String = f.TNG_IDTextBox.Text
+                            ' Clicked twice: the record added first keeps the ID it was given.
+                            f.btnAddTng.PerformClick()
+                            f.btnAddTng.PerformClick()
+                            Fill(f)
+                            f.RbOffComp.Checked = True
+                            f.TrainingBindingNavigatorSaveItem.PerformClick()
+
+                            TestSupport.NoErrors()
+                            Assert.Equal(3, TestSupport.Count(db, "SELECT COUNT(*) FROM training"))
+                            Assert.Equal(1, TestSupport.Count(db, "SELECT TNG_DutyStat FROM training WHERE TNG_ID = ?", first))
+                        End Sub)
+    End Sub
+
+    <Fact>
     Public Sub UnregisteredCopyAddsNoMoreThanTwentyRecords()
         TestSupport.Run(Sub()
                             db = IO.Path.Combine(TestSupport.FreshData(), "WELDEFEN.mdb")
