@@ -28,6 +28,19 @@ Module FormBinding
     End Function
 
     ''' <summary>
+    ''' Binds a grid's binding source to its table in place of a data relation, which Mono's
+    ''' BindingSource does not follow; the form filters it by the current parent. The grid is let
+    ''' go meanwhile, or Mono's grid loses its bound columns.
+    ''' </summary>
+    Friend Sub bindToTable(ByVal grid As DataGridView, ByVal bs As BindingSource, ByVal table As DataTable)
+        grid.DataSource = Nothing
+        bs.DataSource = Nothing
+        bs.DataMember = ""
+        bs.DataSource = table
+        grid.DataSource = bs
+    End Sub
+
+    ''' <summary>
     ''' Lets the check boxes bound by CheckState to a Yes/No column of the binding source show and
     ''' write it. Mono's Binding converts neither way, and an empty value (a new row) throws; it
     ''' shows unchecked.

@@ -318,6 +318,20 @@ Partial Public Class TngForm
     End Sub
 
     ''' <summary>
+    ''' Shows the activities of the current record (see TngForm_Load), also once a new record's
+    ''' TNG_ID is written into it.
+    ''' </summary>
+    Private Sub TrainingBindingSource_CurrentItemChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TrainingBindingSource.CurrentItemChanged
+        Try
+            Dim tngID As String = ""
+            If TrainingBindingSource.Current IsNot Nothing Then tngID = CType(TrainingBindingSource.Current, DataRowView)("TNG_ID").ToString
+            If TrainingactsBindingSource.Filter <> "TNG_ID = '" & tngID & "'" Then TrainingactsBindingSource.Filter = "TNG_ID = '" & tngID & "'"
+        Catch ex As Exception
+            MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' Val reads a blank box as 0. Example: starting 10234 and ending 10290 give 56.
     ''' </summary>
     Private Sub TNG_StartMilesTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TNG_StartMilesTextBox.TextChanged, TNG_EndMilesTextBox.TextChanged

@@ -47,6 +47,9 @@ Partial Public Class TngForm
             Me.TrainingTableAdapter.Connection.ConnectionString = My.Settings.K9ConnString
             Me.TrainingactsTableAdapter.Connection.ConnectionString = My.Settings.K9ConnString
             Me.DataTable1TableAdapter.Connection.ConnectionString = My.Settings.K9ConnString
+            ' Mono does not follow the relation trainingtrainingacts: the activities are bound to their
+            ' table and filtered by the current record (TrainingBindingSource_CurrentItemChanged).
+            bindToTable(TrainingactsDataGridView, TrainingactsBindingSource, Me.WELDEFENDataSet.trainingacts)
             InitializeDataGridView(TrainingactsDataGridView)
             setBindingConversions(Me)
             bindCheckStates(Me.TrainingBindingSource)

@@ -103,12 +103,8 @@ Partial Public Class UOF
             useID = myGuid
             ' Mono's BindingSource neither picks up nor follows the current report through the
             ' relation UOFUOFofficers, so the officers are bound to their table and filtered by the
-            ' current report. The grid is let go meanwhile, or Mono's grid loses its bound columns.
-            UOFofficersDataGridView.DataSource = Nothing
-            UOFofficersBindingSource.DataSource = Nothing
-            UOFofficersBindingSource.DataMember = ""
-            UOFofficersBindingSource.DataSource = Me.WELDEFENDataSet.UOFofficers
-            UOFofficersDataGridView.DataSource = UOFofficersBindingSource
+            ' current report (bindToTable).
+            bindToTable(UOFofficersDataGridView, UOFofficersBindingSource, Me.WELDEFENDataSet.UOFofficers)
             FillMe()
             Me.AgencyInfoTableAdapter.Fill(Me.WELDEFENDataSet.AgencyInfo)
             InitializeDataGridView(UOFofficersDataGridView)

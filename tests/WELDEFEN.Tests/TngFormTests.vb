@@ -201,6 +201,33 @@ Public Class TngFormTests
                         End Sub)
     End Sub
 
+    ''' <summary>The grid shows the record's activities; Delete asks, its right-click delete removes the selected one.</summary>
+    <Fact>
+    Public Sub ActivityGridShowsAndDeletesTheRecordsActivities()
+        TestSupport.Run(Sub()
+                            Dim f = NewRecord()
+                            Fill(f)
+                            f.TrainingBindingNavigatorSaveItem.PerformClick()
+                            Assert.Equal("0", Saved("TNG_ActPresent"))
+                            AddActivity(f)
+                            Dim grid = f.TrainingactsDataGridView
+                            Assert.Equal("Find", grid.Rows(0).Cells("DataGridViewTextBoxColumn3").Value)
+
+                            ' The Delete key asks first; No keeps the activity and the record.
+                            grid.CurrentCell = grid.Rows(0).Cells("DataGridViewTextBoxColumn3")
+                            TestSupport.Answer(DialogResult.No)
+                            GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New KeyEventArgs(Keys.Delete)})
+                            Assert.Equal("Are you sure you want to delete the selected record?", TestSupport.Shown.Last())
+                            Assert.Equal(1, f.TrainingactsBindingSource.Count)
+                            grid.CurrentCell = grid.Rows(0).Cells("DataGridViewTextBoxColumn3")
+                            TestSupport.Answer(DialogResult.Yes)
+                            f.mnuDeleteAct.PerformClick()
+                            Assert.Equal(0, TestSupport.Count(db, "SELECT COUNT(*) FROM trainingacts"))
+                            Assert.Equal("0", Saved("TNG_ActPresent"))
+                            Assert.Equal(1, TestSupport.Count(db, "SELECT COUNT(*) FROM training"))
+                        End Sub)
+    End Sub
+
     <Fact>
     Public Sub UnregisteredCopyAddsNoMoreThanTwentyRecords()
         TestSupport.Run(Sub()
