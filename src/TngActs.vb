@@ -159,8 +159,9 @@ Public Class TngActs
 
     Private Sub btnNewAct_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNewAct.Click
         Try
-            ' AddNew makes the new row current. The Text values set below are therefore written
-            ' into that row through the bindings.
+            ' Mono's AddNew does not take what the boxes show into the row it leaves (its ID among
+            ' them), so they are written first. The Text values set below land in the new row.
+            writeBoundValues(TrainingactsBindingSource)
             addCurrentRow(TrainingactsBindingSource)
             Dim actGuid As String = System.Guid.NewGuid.ToString
             TngAct_IDTextBox.Text = actGuid

@@ -229,6 +229,31 @@ Public Class TngFormTests
     End Sub
 
     <Fact>
+    Public Sub TwoActivitiesAreAddedOneAfterTheOther()
+        TestSupport.Run(Sub()
+                            Dim f = NewRecord()
+                            Fill(f)
+                            f.TabControl1.SelectedTab = f.TabPage2
+                            TestSupport.Pump()
+                            TestSupport.Answer(DialogResult.Yes)
+                            TestSupport.WhenShown(Of TngActs)(Sub(a)
+                                                                  TestSupport.Pump()
+                                                                  For Each type As String In {"Find", "Track"}
+                                                                      If type = "Track" Then a.btnNewAct.PerformClick()
+                                                                      a.TngAct_TypeTextBox.Text = type
+                                                                      a.TngAct_UnitTextBox.Text = "Box"
+                                                                      a.TngAct_HideLocTextBox.Text = "Car"
+                                                                  Next
+                                                                  a.btnExit.PerformClick()
+                                                              End Sub)
+                            f.btnNewAct.PerformClick()
+
+                            TestSupport.NoErrors()
+                            Assert.Equal("Find|Track", CStr(TestSupport.Query(db, "SELECT group_concat(TngAct_Type, '|') FROM (SELECT TngAct_Type FROM trainingacts WHERE TNG_ID = ? ORDER BY TngAct_Type)", f.TNG_IDTextBox.Text)))
+                        End Sub)
+    End Sub
+
+    <Fact>
     Public Sub UnregisteredCopyAddsNoMoreThanTwentyRecords()
         TestSupport.Run(Sub()
                             db = IO.Path.Combine(TestSupport.FreshData(), "WELDEFEN.mdb")
