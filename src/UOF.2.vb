@@ -103,14 +103,10 @@ Partial Public Class UOF
             useID = myGuid
             ' Mono's BindingSource neither picks up nor follows the current report through the
             ' relation UOFUOFofficers, so the officers are bound to their table and filtered by the
-            ' current report. The grid is let go meanwhile, or Mono's grid loses its bound columns.
-            ' It is set up before the fill: a grid that still lets users add rows starts a blank
-            ' officer row under Mono when the filled list moves, and the next added officer fails.
-            UOFofficersDataGridView.DataSource = Nothing
-            UOFofficersBindingSource.DataSource = Nothing
-            UOFofficersBindingSource.DataMember = ""
-            UOFofficersBindingSource.DataSource = Me.WELDEFENDataSet.UOFofficers
-            UOFofficersDataGridView.DataSource = UOFofficersBindingSource
+            ' current report (bindToTable). The grid is set up before the fill: a grid that still lets
+            ' users add rows starts a blank officer row under Mono when the filled list moves, and the
+            ' next added officer fails.
+            bindToTable(UOFofficersDataGridView, UOFofficersBindingSource, Me.WELDEFENDataSet.UOFofficers)
             InitializeDataGridView(UOFofficersDataGridView)
             FillMe()
             Me.AgencyInfoTableAdapter.Fill(Me.WELDEFENDataSet.AgencyInfo)

@@ -182,6 +182,78 @@ Public Class TngFormTests
     End Sub
 
     <Fact>
+    Public Sub NewRecordInTheEditorKeepsTheOpenOne()
+        TestSupport.Run(Sub()
+                            Dim f = NewRecord()
+                            Fill(f)
+                            f.TrainingBindingNavigatorSaveItem.PerformClick()
+                            Dim first As String = f.TNG_IDTextBox.Text
+                            ' Clicked twice: the record added first keeps the ID it was given.
+                            f.btnAddTng.PerformClick()
+                            f.btnAddTng.PerformClick()
+                            Fill(f)
+                            f.RbOffComp.Checked = True
+                            f.TrainingBindingNavigatorSaveItem.PerformClick()
+
+                            TestSupport.NoErrors()
+                            Assert.Equal(3, TestSupport.Count(db, "SELECT COUNT(*) FROM training"))
+                            Assert.Equal(1, TestSupport.Count(db, "SELECT TNG_DutyStat FROM training WHERE TNG_ID = ?", first))
+                        End Sub)
+    End Sub
+
+    ''' <summary>The grid shows the record's activities; Delete asks, its right-click delete removes the selected one.</summary>
+    <Fact>
+    Public Sub ActivityGridShowsAndDeletesTheRecordsActivities()
+        TestSupport.Run(Sub()
+                            Dim f = NewRecord()
+                            Fill(f)
+                            f.TrainingBindingNavigatorSaveItem.PerformClick()
+                            Assert.Equal("0", Saved("TNG_ActPresent"))
+                            AddActivity(f)
+                            Dim grid = f.TrainingactsDataGridView
+                            Assert.Equal("Find", grid.Rows(0).Cells("DataGridViewTextBoxColumn3").Value)
+
+                            ' The Delete key asks first; No keeps the activity and the record.
+                            grid.CurrentCell = grid.Rows(0).Cells("DataGridViewTextBoxColumn3")
+                            TestSupport.Answer(DialogResult.No)
+                            GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New KeyEventArgs(Keys.Delete)})
+                            Assert.Equal("Are you sure you want to delete the selected record?", TestSupport.Shown.Last())
+                            Assert.Equal(1, f.TrainingactsBindingSource.Count)
+                            grid.CurrentCell = grid.Rows(0).Cells("DataGridViewTextBoxColumn3")
+                            TestSupport.Answer(DialogResult.Yes)
+                            f.mnuDeleteAct.PerformClick()
+                            Assert.Equal(0, TestSupport.Count(db, "SELECT COUNT(*) FROM trainingacts"))
+                            Assert.Equal("0", Saved("TNG_ActPresent"))
+                            Assert.Equal(1, TestSupport.Count(db, "SELECT COUNT(*) FROM training"))
+                        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TwoActivitiesAreAddedOneAfterTheOther()
+        TestSupport.Run(Sub()
+                            Dim f = NewRecord()
+                            Fill(f)
+                            f.TabControl1.SelectedTab = f.TabPage2
+                            TestSupport.Pump()
+                            TestSupport.Answer(DialogResult.Yes)
+                            TestSupport.WhenShown(Of TngActs)(Sub(a)
+                                                                  TestSupport.Pump()
+                                                                  For Each type As String In {"Find", "Track"}
+                                                                      If type = "Track" Then a.btnNewAct.PerformClick()
+                                                                      a.TngAct_TypeTextBox.Text = type
+                                                                      a.TngAct_UnitTextBox.Text = "Box"
+                                                                      a.TngAct_HideLocTextBox.Text = "Car"
+                                                                  Next
+                                                                  a.btnExit.PerformClick()
+                                                              End Sub)
+                            f.btnNewAct.PerformClick()
+
+                            TestSupport.NoErrors()
+                            Assert.Equal("Find|Track", CStr(TestSupport.Query(db, "SELECT group_concat(TngAct_Type, '|') FROM (SELECT TngAct_Type FROM trainingacts WHERE TNG_ID = ? ORDER BY TngAct_Type)", f.TNG_IDTextBox.Text)))
+                        End Sub)
+    End Sub
+
+    <Fact>
     Public Sub UnregisteredCopyAddsNoMoreThanTwentyRecords()
         TestSupport.Run(Sub()
                             db = IO.Path.Combine(TestSupport.FreshData(), "WELDEFEN.mdb")
