@@ -41,6 +41,30 @@ Module FormBinding
         Next
     End Sub
 
+    ''' <summary>
+    ''' Lets the user type new rows into the empty last row of a grid bound to a table through a
+    ''' binding source. Mono's grid, as it starts that row, takes it away while it is current,
+    ''' which cancels the start and starts a second row, and it lists a started row a second time
+    ''' once the table takes it. Here the grid's empty last row comes back under each row started,
+    ''' and the started row goes into the table at once, unseen by the grid. Its key stays empty
+    ''' until it is typed, so the data set leaves its keys to the database.
+    ''' </summary>
+    Friend Sub keepGridNewRow(ByVal grid As DataGridView)
+        Dim bs As BindingSource = CType(grid.DataSource, BindingSource)
+        CType(bs.List, DataView).Table.DataSet.EnforceConstraints = False
+        AddHandler bs.ListChanged, Sub(sender As Object, e As System.ComponentModel.ListChangedEventArgs)
+                                       If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso grid.AllowUserToAddRows AndAlso CType(bs(e.NewIndex), DataRowView).IsNew Then
+                                           grid.AllowUserToAddRows = False
+                                           grid.AllowUserToAddRows = True
+                                       End If
+                                   End Sub
+        AddHandler grid.UserAddedRow, Sub(sender As Object, e As DataGridViewRowEventArgs)
+                                          bs.RaiseListChangedEvents = False
+                                          bs.EndEdit()
+                                          bs.RaiseListChangedEvents = True
+                                      End Sub
+    End Sub
+
     Private Sub checkStateFormat(ByVal sender As Object, ByVal e As ConvertEventArgs)
         e.Value = If(TypeOf e.Value Is Boolean AndAlso CBool(e.Value), CheckState.Checked, CheckState.Unchecked)
     End Sub

@@ -12,9 +12,10 @@ Partial Public Class listMaint
             AddHandler Me.WELDEFENDataSet.groundcond.TableNewRow, AddressOf newListRow
             AddHandler Me.WELDEFENDataSet.weather.TableNewRow, AddressOf newListRow
             ' Until InitializeListDataGridView: under Mono a grid that allows user-added rows adds one
-            ' itself while its list fills, and a blank row of a list keyed by its value stops the save.
-            For Each grid As DataGridView In New DataGridView() {WeatherDataGridView, UsagetypesDataGridView, UsagefindtypesDataGridView, UnittableDataGridView, TreatmenttypesDataGridView, TrainingtypesDataGridView, TeamtypesDataGridView, SessiontypeDataGridView, HidelocDataGridView, GroundcondDataGridView, DistrictsDataGridView, AidtypesDataGridView, AggressactsDataGridView, ActivitycodesDataGridView, TblTypesDataGridView}
+            ' itself while its list fills.
+            For Each grid As DataGridView In listGrids()
                 grid.AllowUserToAddRows = False
+                keepGridNewRow(grid)
             Next
 
             ' Each adapter's connection string is read from the settings at run time, so it must
@@ -151,6 +152,10 @@ Partial Public Class listMaint
         End Try
     End Sub
 
+    Private Function listGrids() As DataGridView()
+        Return New DataGridView() {WeatherDataGridView, UsagetypesDataGridView, UsagefindtypesDataGridView, UnittableDataGridView, TreatmenttypesDataGridView, TrainingtypesDataGridView, TeamtypesDataGridView, SessiontypeDataGridView, HidelocDataGridView, GroundcondDataGridView, DistrictsDataGridView, AidtypesDataGridView, AggressactsDataGridView, ActivitycodesDataGridView, TblTypesDataGridView}
+    End Function
+
     Private Sub newListRow(ByVal sender As Object, ByVal e As System.Data.DataTableNewRowEventArgs)
         e.Row(e.Row.Table.PrimaryKey(0)) = System.Guid.NewGuid().ToString()
     End Sub
@@ -162,9 +167,17 @@ Partial Public Class listMaint
     ''' </summary>
     Private Sub SaveLists()
         Try
-            ' Validate commits the value in the grid cell that still has focus. Without it the
-            ' last typed entry never reaches the bound row.
+            ' Validate commits the value in the grid cell that still has focus, but under Mono it
+            ' does not end a grid's cell edit: each grid's edit is ended here. A row started in a
+            ' grid and left empty is dropped, not saved; the grid starts no new row meanwhile.
             Me.Validate()
+            For Each grid As DataGridView In listGrids()
+                grid.EndEdit()
+                grid.AllowUserToAddRows = False
+                For Each row As DataRow In CType(CType(grid.DataSource, BindingSource).List, DataView).Table.Select("ISNULL(" & grid.Columns(0).DataPropertyName & ", '') = ''", "", DataViewRowState.Added)
+                    row.Delete()
+                Next
+            Next
 
             ' EndEdit pushes the pending row edit into the DataTable before Update, and Update
             ' sends only rows whose state is added, modified or deleted.

@@ -166,6 +166,54 @@ Public Class ListsTests
                         End Sub)
     End Sub
 
+    ''' <summary>Selection List Maintenance opened from K9Main's Tools menu on a fresh database (every list empty).</summary>
+    Private Function OpenEmptyLists() As listMaint
+        db = Path.Combine(TestSupport.FreshData(), "WELDEFEN.mdb")
+        TestSupport.Login("admin", "9999").mnuSelList.PerformClick()
+        Return TestSupport.WaitFor(Of listMaint)()
+    End Function
+
+    ''' <summary>Types an item into a grid's empty last row as a user does: a click on that row, then keys.</summary>
+    Private Sub TypeInLastRow(ByVal g As DataGridView, ByVal text As String)
+        g.CurrentCell = g.Rows(g.NewRowIndex).Cells(0)
+        g.BeginEdit(True)
+        g.EditingControl.Text = text
+    End Sub
+
+    ''' <summary>The items the pick list for key offers.</summary>
+    Private Function Offered(ByVal key As String) As String
+        Dim items As String = Nothing
+        Module1.Gpass = key
+        TestSupport.WhenShown(Of LookUp)(Sub(l)
+                                             items = String.Join(",", l.ListBox1.Items.Cast(Of Object)())
+                                             l.btnCancel.PerformClick()
+                                         End Sub)
+        Dim lookUpForm As New LookUp
+        lookUpForm.ShowDialog()
+        Return items
+    End Function
+
+    <Fact>
+    Public Sub NewUserTypesItemsIntoEmptyLists()
+        TestSupport.Run(Sub()
+                            Dim f As listMaint = OpenEmptyLists()
+                            ' A list keyed by its own text and one keyed by a GUID; the second item is
+                            ' still being edited when Save and Close is pressed.
+                            For Each entry In {Tuple.Create(f.DistrictsDataGridView, "North", "South"), Tuple.Create(f.WeatherDataGridView, "Rain", "Snow")}
+                                f.TabControl1.SelectedTab = CType(entry.Item1.Parent, TabPage)
+                                TestSupport.Pump()
+                                TypeInLastRow(entry.Item1, entry.Item2)
+                                TypeInLastRow(entry.Item1, entry.Item3)
+                            Next
+                            f.btnExit.PerformClick()
+                            TestSupport.NoErrors()
+                            Assert.Equal("North,South", TestSupport.Query(db, "SELECT group_concat(ifnull(districtID, '(empty)'), ',') FROM districts"))
+                            Assert.Equal("Rain,Snow", TestSupport.Query(db, "SELECT group_concat(ifnull(weathercond, '(empty)'), ',') FROM weather"))
+                            Module1.frmUsage = New UseForm
+                            Assert.Equal("North,South|Rain,Snow", Offered("UseDistrict") & "|" & Offered("UseWeather1"))
+                        End Sub)
+    End Sub
+
     ''' <summary>The lock shown by Selection List Maintenance opened from a pick list's Edit List Items button.</summary>
     Private Function ListLock() As String
         Dim result As String = ""
