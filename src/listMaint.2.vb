@@ -148,7 +148,7 @@ Partial Public Class listMaint
                 fSubcats.Text = (CStr(TblTypesDataGridView.CurrentRow.Cells("DataGridViewTextBoxColumn41").Value) & " Subcategories")
                 ' Only "1" is treated as income. Any other value, including an empty cell, is
                 ' labelled as expense.
-                If CStr(TblTypesDataGridView.CurrentRow.Cells("IncorExp").Value) = "1" Then
+                If TblTypesDataGridView.CurrentRow.Cells("IncorExp").Value.ToString() = "1" Then
                     fSubcats.Text = fSubcats.Text + " (Income)"
                 Else
                     fSubcats.Text = fSubcats.Text + " (Expense)"
@@ -162,10 +162,10 @@ Partial Public Class listMaint
     End Sub
     Private Sub btnNewExp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNewExp.Click
         Try
-            ' AddNew moves the binding position to the new item, so CurrentRow is the new row when
-            ' the cells below are filled. The type "2" marks an expense and must match the
-            ' "1"/other test used when opening subcategories.
-            addCurrentRow(TblTypesBindingSource)
+            ' The grid's new row is made current (Mono's grid fails when AddNew adds to a list it
+            ' shows empty), so CurrentRow is the new row when the cells below are filled. The type
+            ' "2" marks an expense and must match the "1"/other test used when opening subcategories.
+            TblTypesDataGridView.CurrentCell = TblTypesDataGridView.Rows(TblTypesDataGridView.NewRowIndex).Cells(0)
             TblTypesDataGridView.CurrentRow.Cells("IncorExp").Value = "2"
             TblTypesDataGridView.CurrentRow.Cells("DataGridViewTextBoxColumn41").Value = "Enter Category"
             TblTypesDataGridView.CurrentRow.Cells("DataGridViewTextBoxColumn42").Value = "Enter Explanation"
@@ -178,7 +178,7 @@ Partial Public Class listMaint
     Private Sub btnNewIncome_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNewIncome.Click
         Try
             ' Same as the expense button, but "1" marks the category as income.
-            addCurrentRow(TblTypesBindingSource)
+            TblTypesDataGridView.CurrentCell = TblTypesDataGridView.Rows(TblTypesDataGridView.NewRowIndex).Cells(0)
             TblTypesDataGridView.CurrentRow.Cells("IncorExp").Value = "1"
             TblTypesDataGridView.CurrentRow.Cells("DataGridViewTextBoxColumn41").Value = "Enter Category"
             TblTypesDataGridView.CurrentRow.Cells("DataGridViewTextBoxColumn42").Value = "Enter Explanation"

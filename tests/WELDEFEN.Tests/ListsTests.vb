@@ -214,6 +214,32 @@ Public Class ListsTests
                         End Sub)
     End Sub
 
+    <Fact>
+    Public Sub CategoriesAreAddedToAnEmptyList()
+        TestSupport.Run(Sub()
+                            Dim f As listMaint = OpenEmptyLists()
+                            Dim expDb As String = Path.Combine(Path.GetDirectoryName(db), "K9Expense.mdb")
+                            f.TabControl1.SelectedTab = f.TabPage4
+                            TestSupport.Pump()
+                            f.btnNewExp.PerformClick()
+                            f.btnNewIncome.PerformClick()
+                            ' A category typed into the grid's last row, and its subcategories link.
+                            Dim g As DataGridView = f.TblTypesDataGridView
+                            TypeInLastRow(g, "Vet")
+                            g.CurrentCell = g.CurrentRow.Cells(4)
+                            Dim title As String = Nothing
+                            TestSupport.WhenShown(Of Subtypes)(Sub(s)
+                                                                   title = s.Text
+                                                                   s.Close()
+                                                               End Sub)
+                            GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {EventArgs.Empty})
+                            f.btnExit.PerformClick()
+                            Assert.Equal("Vet Subcategories (Expense)", title)
+                            Assert.Equal(New String() {"DEMOInfo"}, TestSupport.Shown.ToArray())
+                            Assert.Equal("Enter Category|2;Enter Category|1;Vet|", TestSupport.Query(expDb, "SELECT group_concat(ifnull(TYPE_Type, '(empty)') || '|' || ifnull(TYPE_IncOrExp, ''), ';') FROM tblTypes"))
+                        End Sub)
+    End Sub
+
     ''' <summary>The lock shown by Selection List Maintenance opened from a pick list's Edit List Items button.</summary>
     Private Function ListLock() As String
         Dim result As String = ""
