@@ -297,13 +297,13 @@ Incomplete:
             End If
             If ApplicationDeployment.IsNetworkDeployed Then 'Is CYDERIA 2006 deployed through ClickOnce?
                 If Not IO.File.Exists(DataFolder & FolderName.ToString & "\WELDEFEN.mdb") Then
-                    Dim MainDB As String = ApplicationDeployment.CurrentDeployment.DataDirectory & "\WELDEFEN.mdb"
+                    Dim MainDB As String = ApplicationDeployment.CurrentDeployment.DataDirectory & "\BlankWELDEFEN.mdb"
                     IO.File.Copy(MainDB, DataFolder & FolderName.ToString & "\" & FolderName.ToString & ".mdb")
                     MessageBox.Show("Data folder and database created successfully at " & DataFolder & FolderName.ToString & "\" & FolderName.ToString & ".mdb.", "**Operation successful**", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 End If
             Else ' If CYDERIA 2006 is run from either design mode or local PC then copy the database from the startup path.
                 If Not IO.File.Exists(DataFolder & FolderName.ToString & "\WELDEFEN.mdb") Then
-                    Dim MainDB As String = Application.StartupPath & "\WELDEFEN.mdb"
+                    Dim MainDB As String = Application.StartupPath & "\BlankWELDEFEN.mdb"
                     IO.File.Copy(MainDB, DataFolder & FolderName.ToString & "\" & FolderName.ToString & ".mdb")
                     MessageBox.Show("Data folder and database created successfully at " & DataFolder & FolderName.ToString & "\" & FolderName.ToString & ".mdb.", "**Operation successful**", MessageBoxButtons.OK, MessageBoxIcon.Information)
 

@@ -607,5 +607,6 @@ CREATE TABLE BoloVeh (
 INSERT INTO AgencyInfo (AGY_ID, AGY_AgencyName, AGY_REG1, AGY_REG2, AGY_REG3, AGY_REG4, AGY_REG5, AGY_Registered, AGY_Uses, AGY_FinalREG)
     VALUES (1, 'UNREGISTERED', '', '', '', '', '', 'NO', 0, '');
 
--- The first user account (README: user admin, password 9999, level 3).
+-- The first user account (README: user admin, password 9999, level 3). BlankWELDEFEN.mdb, which new trainee
+-- databases copy (AgencyInfo.4.vb), is built without it (WELDEFEN.vbproj).
 INSERT INTO handlerinfo (Handler_Info, Acct_Username, Acct_Pass, Acct_Level) VALUES ('Administrator', 'admin', '9999', '3');

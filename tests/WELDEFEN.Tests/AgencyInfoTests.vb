@@ -320,12 +320,10 @@ Public Class AgencyInfoTests
         RunAndReset(Sub()
                         Dim dir = FreshData()
                         Query(dir & "/WELDEFEN.mdb", "INSERT INTO weather (weatherID, weathercond) VALUES ('W1', 'Sleet')")
-                        'the shipped database already holds the admin account, so a trainer's own account is copied
-                        Query(dir & "/WELDEFEN.mdb", "INSERT INTO handlerinfo (Handler_Info, Acct_Username, Acct_Pass, Acct_Level) VALUES ('Trainer', 'trainer', '1234', '3')")
                         Dim name As String = "Arco" & Guid.NewGuid().ToString("N").Substring(0, 6)
                         Dim folder As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "Program files/K-9 Trainers Files", Format(Date.Now, "yyyy"), name)
                         Try
-                            Dim main = Login("trainer", "1234")
+                            Dim main = Login("admin", "9999")
                             Dim form = OpenAgencyInfo(main, "TabPage10")
                             WhenShown(Of Form)(Sub(f)
                                                    f.Controls.OfType(Of TextBox)().First().Text = name
@@ -338,7 +336,8 @@ Public Class AgencyInfoTests
                             Assert.True(File.Exists(db), String.Join(" | ", Shown))
                             Assert.Equal(db, Settings.DBPath.Replace("\", "/"))
                             Assert.Equal(name, Query(db, "SELECT K9_Name FROM k9info"))
-                            Assert.Equal(name, Query(db, "SELECT Handler_DefaultK9 FROM handlerinfo WHERE Acct_Username = 'trainer'"))
+                            'the logged-in user's account is the only one
+                            Assert.Equal("admin|2|" & name, Query(db, "SELECT group_concat(Acct_Username || '|' || Acct_Level || '|' || Handler_DefaultK9) FROM handlerinfo"))
                             Assert.Equal("Sleet", Query(db, "SELECT weathercond FROM weather"))
                             Assert.Single(OpenForms().OfType(Of K9info)())
                             Assert.Empty(OpenForms().OfType(Of AgencyInfo)())
