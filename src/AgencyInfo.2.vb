@@ -134,6 +134,7 @@ Partial Public Class AgencyInfo
             txtDBPath.Text = k9Conn
             My.Settings.K9ConnString = k9Conn
             DbPath.Text = dflRoot & "\WELDEFEN.mdb"
+            My.Settings.DBPath = dflRoot & "\WELDEFEN.mdb"
 
             If My.Settings.SetAllDBPaths = True Then
 

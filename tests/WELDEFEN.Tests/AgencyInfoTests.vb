@@ -348,6 +348,21 @@ Public Class AgencyInfoTests
     End Sub
 
     <Fact>
+    Public Sub ResetPathRestoresTheDatabaseTheScreenAlreadyShows()
+        RunAndReset(Sub()
+                        Dim dir = FreshData()
+                        Dim main = Login("admin", "9999")
+                        Dim form = OpenAgencyInfo(main, "TabPage3")
+                        'the trainee job switches the database in code while this screen still shows the default
+                        Settings.DBPath = dir & "/ARGO01/ARGO01.mdb"
+                        form.btnResetPath.PerformClick()
+                        Assert.Equal(dir & "\WELDEFEN.mdb", Settings.DBPath)
+                        form.btnCompactK9.PerformClick()
+                        Assert.Contains("WELDEFEN.mdb has been compacted successfully!", Shown)
+                    End Sub)
+    End Sub
+
+    <Fact>
     Public Sub RefusedCodeLeavesTheCopyUnregistered()
         RunAndReset(Sub()
                         Dim dir = FreshData()
