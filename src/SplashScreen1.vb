@@ -63,14 +63,18 @@ Public Class SplashScreen1
             AgyInfo(4) = reader("Acct_Level").ToString
             AgyInfo(5) = reader("Handler_DefaultK9").ToString
             reader.Close()
-            'the agency's: name, licence level, times used, and subscription end
-            cmd = New OleDbCommand("SELECT AGY_AgencyName, AGY_Registered, AGY_Uses, AGY_TempRegDate FROM AgencyInfo", OleDbConnection1)
+            'the agency's: name, licence level, times used, subscription end, and which screens level-1 users may open
+            cmd = New OleDbCommand("SELECT AGY_AgencyName, AGY_Registered, AGY_Uses, AGY_TempRegDate, AGY_Pref1, AGY_Pref2, AGY_Pref3 FROM AgencyInfo", OleDbConnection1)
             reader = cmd.ExecuteReader()
             If reader.Read() Then
                 AgyInfo(1) = reader("AGY_AgencyName").ToString
                 AgyInfo(7) = reader("AGY_Registered").ToString
                 AgyInfo(15) = CStr(Val(reader("AGY_Uses").ToString) + 1)
                 AgyInfo(17) = reader("AGY_TempRegDate").ToString
+                'Agency Information's "Restrict access" boxes, beside the agency, aids and K-9 labels in that order
+                My.Settings.BlockAgencyLevel1 = (reader("AGY_Pref1").ToString = "Yes")
+                My.Settings.blockAidManAccess = (reader("AGY_Pref2").ToString = "Yes")
+                My.Settings.blockK9InfoAccess = (reader("AGY_Pref3").ToString = "Yes")
             End If
             reader.Close()
             'count this use and stamp the user's last login

@@ -363,6 +363,31 @@ Public Class AgencyInfoTests
     End Sub
 
     <Fact>
+    Public Sub RestrictAccessChoicesHoldForLevel1Users()
+        RunAndReset(Sub()
+                        Dim dir = FreshData()
+                        Query(dir & "/WELDEFEN.mdb", "INSERT INTO handlerinfo (Handler_Info, Acct_Username, Acct_Pass, Acct_Level) VALUES ('Pat Low', 'plow', '1111', '1')")
+                        Dim main = Login("admin", "9999")
+                        Dim form = OpenAgencyInfo(main, "TabPage8")
+                        'beside the labels Agency Settings: No, Training Aids Manager: Yes, K-9 Information: No
+                        form.AGY_Pref1ComboBox.SelectedItem = "No"
+                        form.AGY_Pref2ComboBox.SelectedItem = "Yes"
+                        form.AGY_Pref3ComboBox.SelectedItem = "No"
+                        form.btnExitAgyInfo.PerformClick()
+                        main.LogOffToolStripMenuItem.PerformClick()
+                        main = Login("plow", "1111")
+                        main.mnuAidMan.PerformClick()
+                        main.K9SetupToolStripMenuItem.PerformClick()
+                        main.AgencyInformationToolStripMenuItem.PerformClick()
+                        Pump()
+                        Assert.Equal(1, Shown.Where(Function(s) s.StartsWith("Access to")).Count())
+                        Assert.Contains("Access to the Training Manager has been blocked for all non-supervisory users!", Shown)
+                        Assert.Single(OpenForms().OfType(Of K9info)())
+                        Assert.Single(OpenForms().OfType(Of AgencyInfo)())
+                    End Sub)
+    End Sub
+
+    <Fact>
     Public Sub RefusedCodeLeavesTheCopyUnregistered()
         RunAndReset(Sub()
                         Dim dir = FreshData()
