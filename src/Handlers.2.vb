@@ -225,6 +225,8 @@ Partial Public Class Handlers
     Private Sub HandlerinfoBindingSource_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles HandlerinfoBindingSource.CurrentChanged
         Try
             ErrorProvider1.Clear()
+            ' Mono moves the bound boxes to the new row only after this event.
+            Handler_InfoTextBox1.DataBindings("Text").ReadValue()
             countItems()
             ' The banner shows when the profile on screen is a supervisor's (level 3).
             Label8.Visible = (Me.HandlerinfoBindingSource.Current IsNot Nothing AndAlso _

@@ -51,6 +51,18 @@ Public Class HandlersTests
     End Sub
 
     <Fact>
+    Public Sub FilesCountFollowsTheSelectedUser()
+        TestSupport.Run(Sub()
+                            Dim f As Handlers = OpenUserSetup()
+                            TestSupport.Query(db, "INSERT INTO PicInfo (Pic_ID, Pic_Process, Pic_Misc) VALUES ('P1', 'Handler', 'Pat Low')")
+                            f.HandlerinfoDataGridView.CurrentCell = f.HandlerinfoDataGridView.Rows(1).Cells(0)
+                            Assert.Equal("Files (1)", f.btnPhotos.Text)
+                            f.HandlerinfoDataGridView.CurrentCell = f.HandlerinfoDataGridView.Rows(0).Cells(0)
+                            Assert.Equal("Files (0)", f.btnPhotos.Text)
+                        End Sub)
+    End Sub
+
+    <Fact>
     Public Sub AddsAUserWithTheDefaults()
         TestSupport.Run(Sub()
                             Dim f As Handlers = OpenUserSetup()
