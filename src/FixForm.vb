@@ -27,7 +27,7 @@ Public Class FixForm
             cmd2.ExecuteNonQuery()
 
             cmd3.Connection = OleDbConnection1
-            cmd3.CommandText = "ALTER TABLE usageacts ADD COLUMN BoloVeh_Reason TEXT(50), BoloVeh_Notes TEXT(255); "
+            cmd3.CommandText = "ALTER TABLE BoloVeh ADD COLUMN BoloVeh_Reason TEXT(50), BoloVeh_Notes TEXT(255); "
             cmd3.ExecuteNonQuery()
 
             OleDbConnection1.Close()

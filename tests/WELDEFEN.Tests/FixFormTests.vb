@@ -14,6 +14,8 @@ Public Class FixFormTests
                             ' A database from before these columns.
                             TestSupport.Query(db, "ALTER TABLE Bolo DROP COLUMN Bolo_Reason")
                             TestSupport.Query(db, "ALTER TABLE Bolo DROP COLUMN Bolo_Notes")
+                            TestSupport.Query(db, "ALTER TABLE BoloVeh DROP COLUMN BoloVeh_Reason")
+                            TestSupport.Query(db, "ALTER TABLE BoloVeh DROP COLUMN BoloVeh_Notes")
                             Dim main As K9Main = TestSupport.Login("admin", "9999")
                             TestSupport.WhenShown(Of FixForm)(Sub(f)
                                                                   f.TextBox1.Text = "12345"
@@ -28,6 +30,7 @@ Public Class FixFormTests
                             main.FixFormToolStripMenuItem.PerformClick()
                             Assert.Equal("Updates complete!", TestSupport.Shown.Last())
                             Assert.Equal(2L, TestSupport.Query(db, "SELECT COUNT(*) FROM pragma_table_info('Bolo') WHERE name IN ('Bolo_Reason', 'Bolo_Notes')"))
+                            Assert.Equal(2L, TestSupport.Query(db, "SELECT COUNT(*) FROM pragma_table_info('BoloVeh') WHERE name IN ('BoloVeh_Reason', 'BoloVeh_Notes')"))
                         End Sub)
     End Sub
 
