@@ -320,12 +320,10 @@ Public Class AgencyInfoTests
         RunAndReset(Sub()
                         Dim dir = FreshData()
                         Query(dir & "/WELDEFEN.mdb", "INSERT INTO weather (weatherID, weathercond) VALUES ('W1', 'Sleet')")
-                        'the shipped database already holds the admin account, so a trainer's own account is copied
-                        Query(dir & "/WELDEFEN.mdb", "INSERT INTO handlerinfo (Handler_Info, Acct_Username, Acct_Pass, Acct_Level) VALUES ('Trainer', 'trainer', '1234', '3')")
                         Dim name As String = "Arco" & Guid.NewGuid().ToString("N").Substring(0, 6)
                         Dim folder As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "Program files/K-9 Trainers Files", Format(Date.Now, "yyyy"), name)
                         Try
-                            Dim main = Login("trainer", "1234")
+                            Dim main = Login("admin", "9999")
                             Dim form = OpenAgencyInfo(main, "TabPage10")
                             WhenShown(Of Form)(Sub(f)
                                                    f.Controls.OfType(Of TextBox)().First().Text = name
@@ -338,13 +336,54 @@ Public Class AgencyInfoTests
                             Assert.True(File.Exists(db), String.Join(" | ", Shown))
                             Assert.Equal(db, Settings.DBPath.Replace("\", "/"))
                             Assert.Equal(name, Query(db, "SELECT K9_Name FROM k9info"))
-                            Assert.Equal(name, Query(db, "SELECT Handler_DefaultK9 FROM handlerinfo WHERE Acct_Username = 'trainer'"))
+                            'the logged-in user's account is the only one
+                            Assert.Equal("admin|2|" & name, Query(db, "SELECT group_concat(Acct_Username || '|' || Acct_Level || '|' || Handler_DefaultK9) FROM handlerinfo"))
                             Assert.Equal("Sleet", Query(db, "SELECT weathercond FROM weather"))
                             Assert.Single(OpenForms().OfType(Of K9info)())
                             Assert.Empty(OpenForms().OfType(Of AgencyInfo)())
                         Finally
                             If Directory.Exists(folder) Then Directory.Delete(folder, True)
                         End Try
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ResetPathRestoresTheDatabaseTheScreenAlreadyShows()
+        RunAndReset(Sub()
+                        Dim dir = FreshData()
+                        Dim main = Login("admin", "9999")
+                        Dim form = OpenAgencyInfo(main, "TabPage3")
+                        'the trainee job switches the database in code while this screen still shows the default
+                        Settings.DBPath = dir & "/ARGO01/ARGO01.mdb"
+                        form.btnResetPath.PerformClick()
+                        Assert.Equal(dir & "\WELDEFEN.mdb", Settings.DBPath)
+                        form.btnCompactK9.PerformClick()
+                        Assert.Contains("WELDEFEN.mdb has been compacted successfully!", Shown)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RestrictAccessChoicesHoldForLevel1Users()
+        RunAndReset(Sub()
+                        Dim dir = FreshData()
+                        Query(dir & "/WELDEFEN.mdb", "INSERT INTO handlerinfo (Handler_Info, Acct_Username, Acct_Pass, Acct_Level) VALUES ('Pat Low', 'plow', '1111', '1')")
+                        Dim main = Login("admin", "9999")
+                        Dim form = OpenAgencyInfo(main, "TabPage8")
+                        'beside the labels Agency Settings: No, Training Aids Manager: Yes, K-9 Information: No
+                        form.AGY_Pref1ComboBox.SelectedItem = "No"
+                        form.AGY_Pref2ComboBox.SelectedItem = "Yes"
+                        form.AGY_Pref3ComboBox.SelectedItem = "No"
+                        form.btnExitAgyInfo.PerformClick()
+                        main.LogOffToolStripMenuItem.PerformClick()
+                        main = Login("plow", "1111")
+                        main.mnuAidMan.PerformClick()
+                        main.K9SetupToolStripMenuItem.PerformClick()
+                        main.AgencyInformationToolStripMenuItem.PerformClick()
+                        Pump()
+                        Assert.Equal(1, Shown.Where(Function(s) s.StartsWith("Access to")).Count())
+                        Assert.Contains("Access to the Training Manager has been blocked for all non-supervisory users!", Shown)
+                        Assert.Single(OpenForms().OfType(Of K9info)())
+                        Assert.Single(OpenForms().OfType(Of AgencyInfo)())
                     End Sub)
     End Sub
 
