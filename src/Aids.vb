@@ -197,6 +197,7 @@ Public Class Aids
     End Sub
 
     Private Sub TngAids_TypeTextBox_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles TngAids_TypeTextBox.DoubleClick, TngAids_TypeTextBox.Enter
+        If Not opensList(sender, e) Then Exit Sub
         Try
             ' LookUp writes the pick back through frmTngAids.
             Gpass = "TngAids_TypeTextBox"
@@ -208,6 +209,7 @@ Public Class Aids
     End Sub
 
     Private Sub TngAids_AssnToTextBox_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles TngAids_AssnToTextBox.DoubleClick, TngAids_AssnToTextBox.Enter
+        If Not opensList(sender, e) Then Exit Sub
         Try
             Gpass = "TngAids_AssnToTextBox"
             Dim frmTmp As New LookUp()

@@ -280,6 +280,7 @@ Public Class CertForm
     End Sub
 
     Private Sub Cert_K9nameTextBox_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Cert_K9nameTextBox.DoubleClick, Cert_K9nameTextBox.Enter
+        If Not opensList(sender, e) Then Exit Sub
         Try
             ' Gpass tells LookUp which field it is filling; it writes back through frmCerts.
             Gpass = "Cert_K9nameTextBox"
@@ -291,6 +292,7 @@ Public Class CertForm
     End Sub
 
     Private Sub Cert_HandlerTextBox_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Cert_HandlerTextBox.DoubleClick, Cert_HandlerTextBox.Enter
+        If Not opensList(sender, e) Then Exit Sub
         Try
             Gpass = "Cert_HandlerTextBox"
             Dim frmTmp As New LookUp

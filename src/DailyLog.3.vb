@@ -342,6 +342,7 @@ Partial Public Class DailyLog
     End Sub
 
     Private Sub Log_UserTextBox_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Log_UserTextBox.Enter
+        If Not opensList(sender, e) Then Exit Sub
         Try
             Gpass = "Log_UserTextBox"
             Dim NewLookup As LookUp

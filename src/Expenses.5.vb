@@ -285,6 +285,7 @@ Partial Public Class Expenses
    End Sub
 
    Private Sub LOG_SubTypeTextBox_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles LOG_SubTypeTextBox.DoubleClick, LOG_SubTypeTextBox.Enter
+      If Not opensList(sender, e) Then Exit Sub
       ' Opens lookup.vb
       Try
          ' The subtype lookup needs a main category first.
@@ -303,6 +304,7 @@ Partial Public Class Expenses
    End Sub
 
    Private Sub LOG_PayeeTextBox_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles LOG_PayeeTextBox.DoubleClick, LOG_PayeeTextBox.Enter
+      If Not opensList(sender, e) Then Exit Sub
       Try
          Gpass = "expenses"
          Dim ContactsForm As New Contacts()
@@ -314,6 +316,7 @@ Partial Public Class Expenses
       End Try
    End Sub
    Private Sub LOG_AssigneeTextBox_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles LOG_AssigneeTextBox.DoubleClick, LOG_AssigneeTextBox.Enter
+      If Not opensList(sender, e) Then Exit Sub
       Try
          Gpass = "LOG_AssigneeTextBox"
          Dim LU As New LookUp
@@ -325,6 +328,7 @@ Partial Public Class Expenses
    End Sub
 
    Private Sub LOG_UserIDTextBox_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles LOG_UserIDTextBox.DoubleClick, LOG_UserIDTextBox.Enter
+      If Not opensList(sender, e) Then Exit Sub
       Try
          Gpass = "LOG_UserIDTextBox"
          Dim LU As New LookUp

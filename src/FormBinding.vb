@@ -1,5 +1,5 @@
 ''' <summary>
-''' Used by the record forms as they add a row, show it and save it.
+''' Used by the record forms as they add a row, show it and save it, and by their pick lists.
 ''' </summary>
 Module FormBinding
 
@@ -48,4 +48,34 @@ Module FormBinding
     Private Sub checkStateParse(ByVal sender As Object, ByVal e As ConvertEventArgs)
         e.Value = (CType(e.Value, CheckState) = CheckState.Checked)
     End Sub
+
+    Private listedBox As Control
+
+    ''' <summary>
+    ''' Tells the Enter (and DoubleClick) handler of a box that opens a pick list whether to open
+    ''' it: once each time the user enters the box, and on each double-click. Mono raises Leave and
+    ''' Enter again on the box the focus stays in when the form is activated again as the list
+    ''' closes, and when the box is clicked then.
+    ''' </summary>
+    Friend Function opensList(ByVal sender As Object, ByVal e As EventArgs) As Boolean
+        Dim box As Control = CType(sender, Control)
+        If box Is listedBox AndAlso Not TypeOf e Is MouseEventArgs Then Return False
+        listedBox = box
+        RemoveHandler box.Leave, AddressOf listedBoxLeave
+        AddHandler box.Leave, AddressOf listedBoxLeave
+        Return True
+    End Function
+
+    Private Sub listedBoxLeave(ByVal sender As Object, ByVal e As EventArgs)
+        If sender Is listedBox AndAlso leftForAnother(listedBox) Then listedBox = Nothing
+    End Sub
+
+    ''' <summary>True when the focus is moving from the box to another control of its form.</summary>
+    Private Function leftForAnother(ByVal box As Control) As Boolean
+        Dim c As Control = box.FindForm()
+        While TypeOf c Is ContainerControl AndAlso CType(c, ContainerControl).ActiveControl IsNot Nothing
+            c = CType(c, ContainerControl).ActiveControl
+        End While
+        Return c IsNot box
+    End Function
 End Module

@@ -279,6 +279,7 @@ Partial Public Class Handlers
     End Sub
 
     Private Sub Handler_DefaultK9TextBox_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Handler_DefaultK9TextBox.Enter, Handler_DefaultK9TextBox.DoubleClick
+        If Not opensList(sender, e) Then Exit Sub
         Try
             ' LookUp writes the pick into frmHandler.Handler_DefaultK9TextBox.
             Gpass = "Handler_DefaultK9"
@@ -290,6 +291,7 @@ Partial Public Class Handlers
     End Sub
 
     Private Sub Handler_DistrictTextBox_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Handler_DistrictTextBox.Enter, Handler_DistrictTextBox.DoubleClick
+        If Not opensList(sender, e) Then Exit Sub
         Try
             ' LookUp writes the pick into frmHandler.Handler_DistrictTextBox.
             Gpass = "Handler_District"

@@ -170,6 +170,7 @@ Public Class K9info
     End Sub
 
     Private Sub K9Info_TypeTrainingTextBox_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles K9Info_TypeTrainingTextBox.DoubleClick, K9Info_TypeTrainingTextBox.Enter
+        If Not opensList(sender, e) Then Exit Sub
         Try
             ' LookUp writes the pick back through frmK9.
             Gpass = "K9Info_TypeTrainingTextBox"

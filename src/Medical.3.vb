@@ -343,6 +343,7 @@ Partial Public Class Medical
     ''' Runs on both double-click and Enter; noSelList set to True suppresses the dialog.
     ''' </summary>
     Private Sub VetRecord_HandlerTextBox_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles VetRecord_HandlerTextBox.DoubleClick, VetRecord_HandlerTextBox.Enter
+        If Not opensList(sender, e) Then Exit Sub
         Try
 
             If noSelList = False Then

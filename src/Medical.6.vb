@@ -336,6 +336,7 @@ Partial Public Class Medical
     ''' Handles both Enter and DoubleClick, so the lookup opens either way unless noSelList is set.
     ''' </summary>
     Private Sub VetRecord_K9TextBox_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles VetRecord_K9TextBox.DoubleClick, VetRecord_K9TextBox.Enter
+        If Not opensList(sender, e) Then Exit Sub
         Try
             If noSelList = False Then
                 Gpass = "VetRecord_K9"

@@ -145,6 +145,7 @@ Public Class ResumeForm
     End Sub
 
     Private Sub Resume_HandlerTextBox_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Resume_HandlerTextBox.DoubleClick, Resume_HandlerTextBox.Enter
+        If Not opensList(sender, e) Then Exit Sub
         Try
             ' Gpass tells LookUp which field it is filling.
             Gpass = "Resume_Handler"
@@ -156,6 +157,7 @@ Public Class ResumeForm
     End Sub
 
     Private Sub Resume_K9TextBox_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Resume_K9TextBox.DoubleClick, Resume_K9TextBox.Enter
+        If Not opensList(sender, e) Then Exit Sub
         Try
             Gpass = "Resume_K9"
             Dim selList As New LookUp

@@ -304,6 +304,7 @@ Public Class TngActs
     End Sub
 
     Private Sub TngAct_TypeTextBox_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles TngAct_TypeTextBox.Enter
+        If Not opensList(sender, e) Then Exit Sub
         Try
             ' Focusing this box raises Enter, which opens the LookUp dialog. That is why a new
             ' record focuses BtnBeginEdit first, and why validateAct focusing this box also opens
@@ -327,6 +328,7 @@ Public Class TngActs
     End Sub
 
     Private Sub TngAct_UnitTextBox_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles TngAct_UnitTextBox.Enter
+        If Not opensList(sender, e) Then Exit Sub
         Try
             Gpass = "TngAct_Unit"
             Dim frmTmp As New LookUp()
@@ -347,6 +349,7 @@ Public Class TngActs
     End Sub
 
     Private Sub TngAct_EngProperlyTextBox_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles TngAct_EngProperlyTextBox.Enter
+        If Not opensList(sender, e) Then Exit Sub
         Try
             Gpass = "TngAct_EngProperly"
             Dim frmTmp As New LookUp()
@@ -367,6 +370,7 @@ Public Class TngActs
     End Sub
 
     Private Sub TngAct_HideLocTextBox_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles TngAct_HideLocTextBox.Enter
+        If Not opensList(sender, e) Then Exit Sub
         Try
             Gpass = "TngAct_HideLoc"
             Dim frmTmp As New LookUp()
@@ -482,6 +486,7 @@ Public Class TngActs
     End Sub
 
     Private Sub TngAct_DifficultyEvalTextBox_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles TngAct_DifficultyEvalTextBox.DoubleClick, TngAct_DifficultyEvalTextBox.Enter
+        If Not opensList(sender, e) Then Exit Sub
         Try
             ' Enter and DoubleClick share one handler here. The Gpass value carries the "TextBox"
             ' suffix, unlike the other lookups.
@@ -494,6 +499,7 @@ Public Class TngActs
     End Sub
 
     Private Sub TngAct_SearchEvalTextBox_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles TngAct_SearchEvalTextBox.DoubleClick, TngAct_SearchEvalTextBox.Enter
+        If Not opensList(sender, e) Then Exit Sub
         Try
             Gpass = "TngAct_SearchEvalTextBox"
             Dim frmTmp As New LookUp()
@@ -504,6 +510,7 @@ Public Class TngActs
     End Sub
 
     Private Sub TngAct_IndicateEvalTextBox_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles TngAct_IndicateEvalTextBox.DoubleClick, TngAct_IndicateEvalTextBox.Enter
+        If Not opensList(sender, e) Then Exit Sub
         Try
             Gpass = "TngAct_IndicateEvalTextBox"
             Dim frmTmp As New LookUp()

@@ -13,6 +13,7 @@ Partial Public Class TngForm
     End Sub
 
     Private Sub TNG_TypeTextBox_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles TNG_TypeTextBox.Enter, TNG_TypeTextBox.DoubleClick
+        If Not opensList(sender, e) Then Exit Sub
         Try
             showLookUp("TNG_Type")
         Catch ex As Exception
@@ -21,6 +22,7 @@ Partial Public Class TngForm
     End Sub
 
     Private Sub TNG_HandlerTextBox_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles TNG_HandlerTextBox.Enter, TNG_HandlerTextBox.DoubleClick
+        If Not opensList(sender, e) Then Exit Sub
         Try
             showLookUp("TNG_Handler")
         Catch ex As Exception
@@ -29,6 +31,7 @@ Partial Public Class TngForm
     End Sub
 
     Private Sub TNG_K9TextBox_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles TNG_K9TextBox.Enter, TNG_K9TextBox.DoubleClick
+        If Not opensList(sender, e) Then Exit Sub
         Try
             showLookUp("TNG_K9")
         Catch ex As Exception
@@ -37,6 +40,7 @@ Partial Public Class TngForm
     End Sub
 
     Private Sub TNG_DistrictTextBox_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles TNG_DistrictTextBox.Enter, TNG_DistrictTextBox.DoubleClick
+        If Not opensList(sender, e) Then Exit Sub
         Try
             showLookUp("TNG_District")
         Catch ex As Exception
@@ -45,6 +49,7 @@ Partial Public Class TngForm
     End Sub
 
     Private Sub TNG_GroundCondTextBox_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles TNG_GroundCondTextBox.Enter, TNG_GroundCondTextBox.DoubleClick
+        If Not opensList(sender, e) Then Exit Sub
         Try
             showLookUp("TNG_GroundCond")
         Catch ex As Exception
@@ -53,6 +58,7 @@ Partial Public Class TngForm
     End Sub
 
     Private Sub TNG_Weather1TextBox_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles TNG_Weather1TextBox.Enter, TNG_Weather1TextBox.DoubleClick
+        If Not opensList(sender, e) Then Exit Sub
         Try
             showLookUp("TNG_Weather1")
         Catch ex As Exception
@@ -61,6 +67,7 @@ Partial Public Class TngForm
     End Sub
 
     Private Sub TNG_Weather2TextBox_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles TNG_Weather2TextBox.Enter, TNG_Weather2TextBox.DoubleClick
+        If Not opensList(sender, e) Then Exit Sub
         Try
             showLookUp("TNG_Weather2")
         Catch ex As Exception

@@ -272,6 +272,7 @@ Partial Public Class UOF
     End Sub
 
     Private Sub UOF_HandlerTextBox_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UOF_HandlerTextBox.DoubleClick, UOF_HandlerTextBox.Enter
+        If Not opensList(sender, e) Then Exit Sub
         Try
             Gpass = "UOF_Handler"
             Dim lForm As New LookUp
@@ -282,6 +283,7 @@ Partial Public Class UOF
     End Sub
 
     Private Sub UOF_K9TextBox_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UOF_K9TextBox.DoubleClick, UOF_K9TextBox.Enter
+        If Not opensList(sender, e) Then Exit Sub
         Try
             Gpass = "UOF_K9"
             Dim lForm As New LookUp

@@ -210,6 +210,7 @@ Public Class UseAct
     End Sub
 
     Private Sub UseAct_TypeTextBox_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles UseAct_TypeTextBox.DoubleClick, UseAct_TypeTextBox.Enter
+        If Not opensList(sender, e) Then Exit Sub
         Try
             ' Gpass tells LookUp which box of frmUseActs receives the pick.
             Gpass = "UseAct_Type"
@@ -221,6 +222,7 @@ Public Class UseAct
     End Sub
 
     Private Sub UseAct_FindTypeTextBox_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles UseAct_FindTypeTextBox.DoubleClick, UseAct_FindTypeTextBox.Enter
+        If Not opensList(sender, e) Then Exit Sub
         Try
             Gpass = "UseAct_FindType"
             Dim frmTmp As New LookUp()
@@ -231,6 +233,7 @@ Public Class UseAct
     End Sub
 
     Private Sub UseAct_LocTypeTextBox_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles UseAct_LocTypeTextBox.DoubleClick, UseAct_LocTypeTextBox.Enter
+        If Not opensList(sender, e) Then Exit Sub
         Try
             Gpass = "UseAct_LocType"
             Dim frmTmp As New LookUp()
@@ -241,6 +244,7 @@ Public Class UseAct
     End Sub
 
     Private Sub UseAct_DifficultyEvalTextBox_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles UseAct_DifficultyEvalTextBox.DoubleClick, UseAct_DifficultyEvalTextBox.Enter
+        If Not opensList(sender, e) Then Exit Sub
         Try
             Gpass = "UseAct_DifficultyEvalTextBox"
             Dim frmTmp As New LookUp()
@@ -251,6 +255,7 @@ Public Class UseAct
     End Sub
 
     Private Sub UseAct_SearchEvalTextBox_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles UseAct_SearchEvalTextBox.DoubleClick, UseAct_SearchEvalTextBox.Enter
+        If Not opensList(sender, e) Then Exit Sub
         Try
             Gpass = "UseAct_SearchEvalTextBox"
             Dim frmTmp As New LookUp()
@@ -261,6 +266,7 @@ Public Class UseAct
     End Sub
 
     Private Sub UseAct_IndicateEvalTextBox_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles UseAct_IndicateEvalTextBox.DoubleClick, UseAct_IndicateEvalTextBox.Enter
+        If Not opensList(sender, e) Then Exit Sub
         Try
             Gpass = "UseAct_IndicateEvalTextBox"
             Dim frmTmp As New LookUp()

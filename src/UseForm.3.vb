@@ -527,6 +527,7 @@ Partial Public Class UseForm
     ''' Gpass tells LookUp which list to show.
     ''' </summary>
     Private Sub USE_TypeTextBox_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles USE_TypeTextBox.Enter
+        If Not opensList(sender, e) Then Exit Sub
         Try
             If noSelList = False Then
                 Gpass = "UseType"
@@ -552,6 +553,7 @@ Partial Public Class UseForm
     ''' Unlike the type box, this box opens its lookup on every entry.
     ''' </summary>
     Private Sub USE_HandlerTextBox_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles USE_HandlerTextBox.Enter
+        If Not opensList(sender, e) Then Exit Sub
         Try
             Gpass = "UseHandler"
             Dim lForm As New LookUp
@@ -575,6 +577,7 @@ Partial Public Class UseForm
     ''' Unlike the type box, this box opens its lookup on every entry.
     ''' </summary>
     Private Sub USE_ReqMethodTextBox_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles USE_ReqMethodTextBox.Enter
+        If Not opensList(sender, e) Then Exit Sub
         Try
             Gpass = "UseReqMethod"
             Dim lForm As New LookUp

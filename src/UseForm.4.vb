@@ -24,6 +24,7 @@ Partial Public Class UseForm
     ''' well as double-clicking it.
     ''' </summary>
     Private Sub USE_DistrictTextBox_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles USE_DistrictTextBox.Enter
+        If Not opensList(sender, e) Then Exit Sub
         Try
             gpass = "UseDistrict"
             Dim lookoutform As New LookUp
@@ -44,6 +45,7 @@ Partial Public Class UseForm
     End Sub
 
     Private Sub USE_GroundCondTextBox_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles USE_GroundCondTextBox.Enter
+        If Not opensList(sender, e) Then Exit Sub
         Try
             gpass = "UseGroundCond"
             Dim lookoutform As New LookUp
@@ -64,6 +66,7 @@ Partial Public Class UseForm
     End Sub
 
     Private Sub USE_Weather1TextBox_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles USE_Weather1TextBox.Enter
+        If Not opensList(sender, e) Then Exit Sub
         Try
             gpass = "UseWeather1"
             Dim lookoutform As New LookUp
@@ -84,6 +87,7 @@ Partial Public Class UseForm
     End Sub
 
     Private Sub USE_Weather2TextBox_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles USE_Weather2TextBox.Enter
+        If Not opensList(sender, e) Then Exit Sub
         Try
             gpass = "UseWeather2"
             Dim lookoutform As New LookUp
@@ -516,6 +520,7 @@ Partial Public Class UseForm
     End Sub
 
     Private Sub USE_K9TextBox_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles USE_K9TextBox.Enter
+        If Not opensList(sender, e) Then Exit Sub
         Try
             gpass = "UseK9"
             Dim lookoutform As New LookUp

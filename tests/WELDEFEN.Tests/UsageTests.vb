@@ -564,4 +564,30 @@ Public Class UsageTests
                         End Sub)
     End Sub
 
+    <Fact>
+    Public Sub APickListOpensOnceEachTimeItsBoxIsEntered()
+        TestSupport.Run(Sub()
+                            Start()
+                            OpenList().btnAddNewUsage.PerformClick()
+                            Dim f As UseForm = WaitFor(Of UseForm)()
+                            Pick("Radio")
+                            f.USE_ReqMethodTextBox.Focus()
+                            ' Mono activates the form again as the list closes, and the user clicks into the box.
+                            f.Activate()
+                            f.USE_ReqMethodTextBox.Focus()
+                            TestSupport.Pump()
+                            Assert.DoesNotContain("LookUp", TestSupport.Shown)
+                            ' Left and entered again, the box opens its list again.
+                            Pick("Track")
+                            f.USE_TypeTextBox.Focus()
+                            Pick("Phone")
+                            f.USE_ReqMethodTextBox.Focus()
+                            Calendar(f, f.btnAtimeCal, Date.Today, "10:15")
+                            Calendar(f, f.btnCtimeCal, Date.Today, "12:45")
+                            f.UsageBindingNavigatorSaveItem.PerformClick()
+                            Assert.Equal("Track|Phone", Value("SELECT USE_Type || '|' || USE_ReqMethod FROM USEMain WHERE USE_ID = ?", f.USE_IDTextBox.Text))
+                            Assert.DoesNotContain("LookUp", TestSupport.Shown)
+                        End Sub)
+    End Sub
+
 End Class
