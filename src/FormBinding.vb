@@ -1,5 +1,5 @@
 ''' <summary>
-''' Used by the record forms as they add a row, show it and save it, and by their pick lists.
+''' Used by the record forms as they add a row, show it and save it, and by their pick lists and checks on Leave.
 ''' </summary>
 Module FormBinding
 
@@ -50,6 +50,7 @@ Module FormBinding
     End Sub
 
     Private listedBox As Control
+    Private warnedBox As Control
 
     ''' <summary>
     ''' Tells the Enter (and DoubleClick) handler of a box that opens a pick list whether to open
@@ -68,6 +69,21 @@ Module FormBinding
 
     Private Sub listedBoxLeave(ByVal sender As Object, ByVal e As EventArgs)
         If sender Is listedBox AndAlso leftForAnother(listedBox) Then listedBox = Nothing
+    End Sub
+
+    ''' <summary>
+    ''' Shows the message of a box's check on Leave once and gives the box the focus back. Under
+    ''' Mono the focus given back inside Leave goes on to the box being entered, which raises its
+    ''' own Leave on the way, and Leave comes again on the box as the message closes.
+    ''' </summary>
+    Friend Sub warnOnLeave(ByVal box As Control, ByVal text As String, ByVal caption As String)
+        If warnedBox IsNot Nothing OrElse Not leftForAnother(box) Then Return
+        warnedBox = box
+        MessageBox.Show(text, caption)
+        box.BeginInvoke(New MethodInvoker(Sub()
+                                              box.Focus()
+                                              warnedBox = Nothing
+                                          End Sub))
     End Sub
 
     ''' <summary>True when the focus is moving from the box to another control of its form.</summary>

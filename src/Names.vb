@@ -617,8 +617,7 @@ Public Class Names
             ' message and returns focus. Height is entered as feet then two inch digits, e.g. 506
             ' for 5 ft 6 in.
             If Not IsNumeric(Main_HgtTextBox.Text) Then
-                MessageBox.Show("Height field must be numeric values only Ex: '506' for 5 foot 6 inches", "Data validation error")
-                Main_HgtTextBox.Focus()
+                warnOnLeave(Main_HgtTextBox, "Height field must be numeric values only Ex: '506' for 5 foot 6 inches", "Data validation error")
             End If
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message & "(Main_DOBTextBox)", "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -628,8 +627,7 @@ Public Class Names
         Try
             ' Weight is a plain number of pounds, and leaving it blank also fails this check.
             If Not IsNumeric(Main_WgtTextBox.Text) Then
-                MessageBox.Show("Weight field must be numeric values only Ex: '140' for 140 pounds", "Data validation error")
-                Main_WgtTextBox.Focus()
+                warnOnLeave(Main_WgtTextBox, "Weight field must be numeric values only Ex: '140' for 140 pounds", "Data validation error")
             End If
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message & "(Main_DOBTextBox)", "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -281,4 +281,23 @@ Public Class NamesTests
                         End Sub)
     End Sub
 
+    <Fact>
+    Public Sub AHeightThatIsNoNumberIsToldOnceAndKeepsTheFocus()
+        TestSupport.Run(Sub()
+                            Dim f As Names = OpenNameBase()
+                            f.btnViewAll.PerformClick()
+                            f.btnAddName.PerformClick()
+                            f.Main_HgtTextBox.Focus()
+                            f.Main_HgtTextBox.Text = "5ft"
+                            f.Main_WgtTextBox.Focus()
+                            TestSupport.Pump()
+                            Assert.True(f.Main_HgtTextBox.Focused)
+                            ' Mono activates the form again as the message closes.
+                            f.Activate()
+                            TestSupport.Pump()
+                            Assert.Equal(1, TestSupport.Shown.Where(Function(m) m.StartsWith("Height field must be numeric")).Count())
+                            Assert.DoesNotContain(TestSupport.Shown, Function(m) m.StartsWith("Weight field") OrElse m.Contains("error"))
+                        End Sub)
+    End Sub
+
 End Class
