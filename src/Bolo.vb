@@ -143,7 +143,9 @@ Public Class Bolo
 
     Private Sub btnSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSearch.Click
         Try
-            ' Any part of the name matches; an empty box lists everyone again.
+            ' Any part of the name matches; an empty box lists everyone again. Mono keeps the
+            ' position through the change, past the end of a shorter list: the first entry is shown.
+            Me.BoloBindingSource.Position = 0
             If txtSearch.Text = "" Then
                 Me.BoloBindingSource.RemoveFilter()
             Else

@@ -157,6 +157,23 @@ Public Class RecordFormsTests
                         End Sub)
     End Sub
 
+    ''' <summary>The search, run while the second of two entries is shown, shows the entry it finds.</summary>
+    <Fact>
+    Public Sub BoloSearchShowsTheEntryFound()
+        TestSupport.Run(Sub()
+                            Start()
+                            TestSupport.Query(Db, "INSERT INTO Bolo (Bolo_ID, Bolo_Name, Bolo_Reason) VALUES ('b1', 'Doe,John', 'Warrant'), ('b2', 'Roe,Anna', 'Theft')")
+                            Dim b As Bolo = Open(Of Bolo)(main.BoloPeople)
+                            b.BoloDataGridView.CurrentCell = b.BoloDataGridView.Rows(1).Cells(1)
+                            b.txtSearch.Text = "Doe"
+                            b.btnSearch.PerformClick()
+                            Assert.Equal("Displaying 1 Bolo entries", main.lblStatus.Text)
+                            Assert.Equal("Doe,John|Warrant|1", b.Bolo_NameTextBox.Text & "|" & b.Bolo_ReasonTextBox.Text & "|" & b.BoloBindingNavigator.PositionItem.Text)
+                            b.BoloDataGridView.CurrentCell = b.BoloDataGridView.Rows(0).Cells(1)
+                            NoErrors()
+                        End Sub)
+    End Sub
+
     <Fact>
     Public Sub SubjectIsEnteredFromTheUsageRecordAndListedFromTheMenu()
         TestSupport.Run(Sub()
