@@ -301,6 +301,7 @@ Partial Public Class DailyLog
                     K9Main.lblStatus.Text = "Displaying all Daily log records for " & AgyInfo(3) & " that were entered today."
 
             End Select
+            Me.AgencyInfoTableAdapter.Fill(Me.WELDEFENDataSet.AgencyInfo)
 
             fillLocationCombo()
         Catch ex As Exception

@@ -158,6 +158,8 @@ Public Class DailyLogTests
                                 Assert.True(pair.Item2.Visible)
                                 Assert.Equal("Close Report", f.btnPreview.Text)
                                 Assert.Equal(2, ReportRows(pair.Item2, "DsDailyLog_Log"))
+                                ' The report header's agency row.
+                                Assert.Equal(1, ReportRows(pair.Item2, "WELDEFENDataSet_AgencyInfo"))
                                 f.btnPreview.PerformClick()
                                 Assert.False(pair.Item2.Visible)
                                 Assert.Equal("View Report", f.btnPreview.Text)
