@@ -80,8 +80,11 @@ Public Class CertForm
 
     Private Sub fillMe()
         Try
-            Me.CertsTableAdapter.Fill(Me.WELDEFENDataSet.certs)
+            ' The types are loaded first, while the type grid is let go (see showCertTypes); the
+            ' certification shown then binds it again.
+            CerttypesDataGridView.DataSource = Nothing
             Me.CerttypesTableAdapter.Fill(Me.WELDEFENDataSet.certtypes)
+            Me.CertsTableAdapter.Fill(Me.WELDEFENDataSet.certs)
             InitializeDataGridView(CertsDataGridView)
             ' Records are removed only through Delete, which checks the user first.
             CertsDataGridView.AllowUserToDeleteRows = False
@@ -127,6 +130,8 @@ Public Class CertForm
                     CertsBindingSource.RemoveCurrent()
                     CerttypesBindingSource.RaiseListChangedEvents = True
                     CerttypesBindingSource.ResetBindings(False)
+                    ' Mono raises no PositionChanged for the record that takes the deleted one's place.
+                    CertsBindingSource_PositionChanged(sender, e)
                     errLevel = 0
                 Else
                     MessageBox.Show("Deletion aborted!", "CYDERIA 2006")
@@ -160,11 +165,13 @@ Public Class CertForm
     End Sub
 
     Private Sub UpdateDB()
-        ' Validate and EndEdit push the edit still in the boxes and grid into the tables.
+        ' Validate and EndEdit push the edit still in the boxes into the tables, endGridEdit the
+        ' one in the type grid.
         Me.Validate()
         ' Takes over what code and LookUp wrote into the bound boxes.
         writeBoundValues(Me.CertsBindingSource)
         Me.CertsBindingSource.EndEdit()
+        endGridEdit(Me.CerttypesDataGridView, Me.CerttypesBindingSource)
         Me.CerttypesBindingSource.EndEdit()
         Try
             ' A new type row left empty in the grid is dropped, not saved.
@@ -242,10 +249,18 @@ Public Class CertForm
     End Sub
 
     ''' <summary>
-    ''' The type grid shows only the types of the certification shown (certtypes.Cert_ID).
+    ''' The type grid shows only the types of the certification shown (certtypes.Cert_ID). Mono's
+    ''' grid, told of its new list while bound, lands on its new row and adds a type there, with the
+    ''' previous certification's ID, which the filter drops, and so on without end: the grid is let
+    ''' go while the filter changes. Mono raises PositionChanged for any edit of the current
+    ''' record as well; the same filter is left alone.
     ''' </summary>
     Private Sub showCertTypes(ByVal certId As String)
-        CerttypesBindingSource.Filter = "Cert_ID = '" & Replace(certId, "'", "''") & "'"
+        Dim filter As String = "Cert_ID = '" & Replace(certId, "'", "''") & "'"
+        If CerttypesBindingSource.Filter = filter Then Exit Sub
+        CerttypesDataGridView.DataSource = Nothing
+        CerttypesBindingSource.Filter = filter
+        CerttypesDataGridView.DataSource = CerttypesBindingSource
     End Sub
 
     Private Sub CertsBindingSource_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.BindingManagerDataErrorEventArgs) Handles CertsBindingSource.DataError

@@ -28,6 +28,21 @@ Module FormBinding
     End Function
 
     ''' <summary>
+    ''' Ends the grid's cell edit before a save (Mono's Validate does not). Mono's grid binds only the
+    ''' first new row typed into to a row of the list: what is typed into a later one, still in its
+    ''' cell at the save, is added to the binding source here.
+    ''' </summary>
+    Friend Sub endGridEdit(ByVal g As DataGridView, ByVal bs As BindingSource)
+        If g.IsCurrentCellInEditMode AndAlso g.CurrentRow.DataBoundItem Is Nothing Then
+            Dim typed As String = g.EditingControl.Text
+            bs.EndEdit()
+            g.CancelEdit()
+            addCurrentRow(bs)(g.CurrentCell.OwningColumn.DataPropertyName) = typed
+        End If
+        g.EndEdit()
+    End Sub
+
+    ''' <summary>
     ''' Lets the check boxes bound by CheckState to a Yes/No column of the binding source show and
     ''' write it. Mono's Binding converts neither way, and an empty value (a new row) throws; it
     ''' shows unchecked.

@@ -82,6 +82,21 @@ Public Class RecordFormsTests
         Return String.Join(",", bs.List.Cast(Of DataRowView)().Where(Function(r) Not IsDBNull(r(column))).Select(Function(r) CStr(r(column))))
     End Function
 
+    ''' <summary>The types a certification's type grid shows (its empty new row left out).</summary>
+    Private Function TypesShown(ByVal c As CertForm) As String
+        Return String.Join(",", c.CerttypesDataGridView.Rows.Cast(Of DataGridViewRow)().Where(Function(r) r.DataBoundItem IsNot Nothing).Select(Function(r) CStr(r.Cells(0).Value)))
+    End Function
+
+    ''' <summary>Two certifications on file, the first with two types, the second with the type given.</summary>
+    Private Function OpenCerts(ByVal secondType As String) As CertForm
+        TestSupport.Query(Db, "INSERT INTO certs (Cert_ID, Cert_Handler, Cert_K9name, Cert_For, Cert_Date) VALUES ('c1', 'Administrator', 'Rex', 'Patrol', '2024-01-01 00:00:00'), ('c2', 'Administrator', 'Rex', 'Tracking', '2024-02-01 00:00:00')")
+        TestSupport.Query(Db, "INSERT INTO certtypes (CertType_ID, Cert_ID, CertType_Type) VALUES ('t1', 'c1', 'Area search'), ('t2', 'c1', 'Vehicle')")
+        If secondType IsNot Nothing Then TestSupport.Query(Db, "INSERT INTO certtypes (CertType_ID, Cert_ID, CertType_Type) VALUES ('t3', 'c2', ?)", secondType)
+        Dim c As CertForm = Open(Of CertForm)(main.btnCerts)
+        Assert.Equal("Area search,Vehicle", TypesShown(c))
+        Return c
+    End Function
+
     Private Sub NoErrors()
         Assert.DoesNotContain(TestSupport.Shown, Function(s) s.Contains("has encountered an error"))
     End Sub
@@ -267,14 +282,49 @@ Public Class RecordFormsTests
                             c.Cert_OrgTextBox.Text = "NPCA"
                             c.Cert_ExpTextBox.Text = "12/31/2030"
                             EnterNewRow(c.CerttypesDataGridView, "Area search")
+                            ' The second type is still in its cell when the form is closed.
+                            c.CerttypesDataGridView.CurrentCell = c.CerttypesDataGridView.Rows(c.CerttypesDataGridView.NewRowIndex).Cells(0)
+                            c.CerttypesDataGridView.BeginEdit(True)
+                            c.CerttypesDataGridView.EditingControl.Text = "Tracking"
                             c.btnExit.PerformClick()
                             Assert.Equal("Narcotics|NPCA|Rex|2030-12-31", Saved("SELECT Cert_For || '|' || Cert_Org || '|' || Cert_K9name || '|' || date(Cert_Exp) FROM certs WHERE Cert_ID = ?", id))
                             Assert.Equal("Patrol", Saved("SELECT Cert_For FROM certs WHERE Cert_ID = 'c1'"))
-                            Assert.Equal("Area search", Saved("SELECT group_concat(CertType_Type) FROM certtypes WHERE Cert_ID = ?", id))
+                            Assert.Equal("Area search,Tracking", Saved("SELECT group_concat(CertType_Type) FROM (SELECT CertType_Type FROM certtypes WHERE Cert_ID = ? ORDER BY CertType_Type)", id))
                             c = Open(Of CertForm)(main.btnCerts)
                             c.CertsBindingSource.Position = c.CertsBindingSource.Find("Cert_ID", id)
                             Assert.Equal("Narcotics", c.Cert_ForTextBox.Text)
-                            Assert.Equal("Area search", ListedIn(c.CerttypesBindingSource, "CertType_Type"))
+                            Assert.Equal("Area search,Tracking", TypesShown(c))
+                            NoErrors()
+                        End Sub)
+    End Sub
+
+    ''' <summary>Switching to a certification without types and back shows each one's types.</summary>
+    <Fact>
+    Public Sub CertificationTypesFollowTheCertificationShown()
+        TestSupport.Run(Sub()
+                            Start()
+                            Dim c As CertForm = OpenCerts(Nothing)
+                            c.CertsDataGridView.CurrentCell = c.CertsDataGridView.Rows(1).Cells(1)
+                            Assert.Equal("", TypesShown(c))
+                            c.CertsDataGridView.CurrentCell = c.CertsDataGridView.Rows(0).Cells(1)
+                            Assert.Equal("Area search,Vehicle", TypesShown(c))
+                            c.btnExit.PerformClick()
+                            Assert.Equal("2", Saved("SELECT COUNT(*) FROM certtypes"))
+                            NoErrors()
+                        End Sub)
+    End Sub
+
+    ''' <summary>Deleting the certification shown deletes its types and shows the next one's.</summary>
+    <Fact>
+    Public Sub DeletedCertificationTakesItsTypes()
+        TestSupport.Run(Sub()
+                            Start()
+                            Dim c As CertForm = OpenCerts("Building")
+                            TestSupport.Answer(DialogResult.Yes)
+                            c.btnDelete.PerformClick()
+                            Assert.Equal("Tracking|Building", c.Cert_ForTextBox.Text & "|" & TypesShown(c))
+                            c.btnExit.PerformClick()
+                            Assert.Equal("c2|Building", Saved("SELECT group_concat(Cert_ID) || '|' || (SELECT group_concat(CertType_Type) FROM certtypes) FROM certs"))
                             NoErrors()
                         End Sub)
     End Sub
