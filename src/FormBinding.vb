@@ -20,8 +20,10 @@ Module FormBinding
     ''' <summary>
     ''' Adds a row to the binding source and makes it current, so that what is written into the
     ''' bound boxes lands in it (Mono's AddNew leaves the position where it was). Returns the row.
+    ''' What the boxes show is written into the row left first, which Mono's AddNew does not do.
     ''' </summary>
     Friend Function addCurrentRow(ByVal bs As BindingSource) As DataRowView
+        If bs.Count > 0 Then writeBoundValues(bs)
         Dim row As DataRowView = CType(bs.AddNew(), DataRowView)
         bs.Position = bs.IndexOf(row)
         Return row

@@ -159,9 +159,8 @@ Public Class TngActs
 
     Private Sub btnNewAct_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNewAct.Click
         Try
-            ' Mono's AddNew does not take what the boxes show into the row it leaves (its ID among
-            ' them), so they are written first. The Text values set below land in the new row.
-            writeBoundValues(TrainingactsBindingSource)
+            ' addCurrentRow makes the new row current, having written what the boxes show (the
+            ' ID among them) into the row it leaves. The Text values set below land in the new row.
             addCurrentRow(TrainingactsBindingSource)
             Dim actGuid As String = System.Guid.NewGuid.ToString
             TngAct_IDTextBox.Text = actGuid

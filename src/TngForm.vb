@@ -139,8 +139,6 @@ Partial Public Class TngForm
                     Exit Sub
                 End If
             End If
-            ' Mono's AddNew does not take what the boxes show into the record it leaves.
-            writeBoundValues(TrainingBindingSource)
             addCurrentRow(TrainingBindingSource)
             TabControl1.SelectedTab = TabPage1
             myGuid = System.Guid.NewGuid.ToString()
