@@ -450,7 +450,7 @@ Partial Public Class UseForm
                 End If
             End If
             'add a new record
-            USEMainBindingSource.AddNew()
+            addCurrentRow(USEMainBindingSource)
             'move to main tab
             TabControl1.SelectedTab = TabPage1
             'get guid

@@ -540,6 +540,36 @@ Public Class UsageTests
                         End Sub)
     End Sub
 
+    ''' <summary>A record seeded with times, one activity, subject and vehicle, opened from the list in the editor.</summary>
+    Private Shared Function OpenSeeded(ByVal id As String) As UseForm
+        Seed(id, "Administrator", Date.Today)
+        TestSupport.Query(Db, "UPDATE USEMain SET USE_DepartTime = USE_Date, USE_ArriveTime = USE_Date, USE_ClearTime = USE_Date WHERE USE_ID = ?", id)
+        TestSupport.Query(Db, "INSERT INTO usageacts (UseAct_ID, USE_ID, UseAct_Type) VALUES (?, ?, 'Narcotics')", "a-" & id, id)
+        TestSupport.Query(Db, "INSERT INTO suspects (SUS_ID, USE_ID, SUS_Last) VALUES (?, ?, 'Doe')", "s-" & id, id)
+        TestSupport.Query(Db, "INSERT INTO vehicles (VEH_ID, USE_ID, VEH_LICnum) VALUES (?, ?, 'ABC123')", "v-" & id, id)
+        Dim list As Usage = OpenList()
+        For Each r As DataGridViewRow In list.USEMainDataGridView.Rows
+            If CStr(r.Cells("DataGridViewTextBoxColumn1").Value) = id Then list.USEMainDataGridView.CurrentCell = r.Cells(1)
+        Next
+        Raise(list.USEMainDataGridView, "OnDoubleClick")
+        Return WaitFor(Of UseForm)()
+    End Function
+
+    <Fact>
+    Public Sub NewRecordInTheEditorLeavesTheOpenRecord()
+        TestSupport.Run(Sub()
+                            Start()
+                            Dim f As UseForm = OpenSeeded("u-1")
+                            f.btnAddUsage.PerformClick()
+                            Calendar(f, f.btnAtimeCal, Date.Today, "10:15")
+                            Calendar(f, f.btnCtimeCal, Date.Today, "12:45")
+                            f.USE_TypeTextBox.Text = "Building"
+                            f.UsageBindingNavigatorSaveItem.PerformClick()
+                            Assert.Equal("Building|Track", Value("SELECT group_concat(USE_Type, '|') FROM (SELECT USE_Type FROM USEMain ORDER BY USE_Type)"))
+                            Assert.Equal(1, Count("SELECT COUNT(*) FROM USEMain WHERE USE_ID = 'u-1'"))
+                        End Sub)
+    End Sub
+
     <Fact>
     Public Sub AnUnregisteredCopyKeepsTwentyRecords()
         TestSupport.Run(Sub()
