@@ -28,6 +28,19 @@ Module FormBinding
     End Function
 
     ''' <summary>
+    ''' Binds the binding source of a grid, bound through a data relation, to the relation's child
+    ''' table instead: Mono's BindingSource does not follow a relation. The form filters it by the
+    ''' current parent. The grid is let go meanwhile, or Mono's grid loses its bound columns.
+    ''' </summary>
+    Friend Sub bindToTable(ByVal grid As DataGridView, ByVal table As DataTable)
+        Dim bs As BindingSource = CType(grid.DataSource, BindingSource)
+        grid.DataSource = Nothing
+        bs.DataMember = ""
+        bs.DataSource = table
+        grid.DataSource = bs
+    End Sub
+
+    ''' <summary>
     ''' Lets the check boxes bound by CheckState to a Yes/No column of the binding source show and
     ''' write it. Mono's Binding converts neither way, and an empty value (a new row) throws; it
     ''' shows unchecked.

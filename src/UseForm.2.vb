@@ -24,6 +24,11 @@ Partial Public Class UseForm
       Me.USEMainTableAdapter.Connection.ConnectionString = My.Settings.K9ConnString
       Me.VehiclesTableAdapter.Connection.ConnectionString = My.Settings.K9ConnString
       Me.UsageReportDataTableAdapter.Connection.ConnectionString = My.Settings.K9ConnString
+      ' Mono's BindingSource does not follow the relations of USEMain, so the activities, subjects and
+      ' vehicles are bound to their tables and filtered by the current record (USEMainBindingSource_CurrentChanged).
+      bindToTable(UsageactsDataGridView, WELDEFENDataSet.usageacts)
+      bindToTable(SuspectsDataGridView, WELDEFENDataSet.suspects)
+      bindToTable(VehiclesDataGridView, WELDEFENDataSet.vehicles)
       InitializeDataGridView(SuspectsDataGridView)
       InitializeDataGridView(VehiclesDataGridView)
       ' Before FillMe adds a record: under Mono a grid that still allows user-added rows cancels it.
@@ -38,6 +43,21 @@ Partial Public Class UseForm
       MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
     End Try
 
+  End Sub
+
+  ''' <summary>
+  ''' Shows the activities, subjects and vehicles of the current record (see UseForm_Load).
+  ''' </summary>
+  Private Sub USEMainBindingSource_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles USEMainBindingSource.CurrentChanged
+    Try
+      Dim useID As String = ""
+      If USEMainBindingSource.Current IsNot Nothing Then useID = CType(USEMainBindingSource.Current, DataRowView)("USE_ID").ToString
+      For Each bs As BindingSource In New BindingSource() {UsageactsBindingSource, SuspectsBindingSource, VehiclesBindingSource}
+        bs.Filter = "USE_ID = '" & useID & "'"
+      Next
+    Catch ex As Exception
+      MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
+    End Try
   End Sub
 
   Private Sub btnDeleteUsage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDeleteUsage.Click

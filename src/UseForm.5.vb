@@ -25,6 +25,8 @@ Partial Public Class UseForm
                     Else
                         USE_ActPresentCheckBox.Checked = False
                     End If
+                    ' The box is hidden, so its binding writes nothing: the flag is kept on the row itself.
+                    CType(USEMainBindingSource.Current, DataRowView)("USE_ActPresent") = USE_ActPresentCheckBox.Checked
                     ValidateUse()
                     ' ValidateUse sets errLevel. Any nonzero value skips the write silently here;
                     ' ValidateUse is left to report it.

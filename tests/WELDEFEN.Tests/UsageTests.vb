@@ -571,6 +571,24 @@ Public Class UsageTests
     End Sub
 
     <Fact>
+    Public Sub TheEditorShowsTheRecordsActivitiesSubjectsAndVehicles()
+        TestSupport.Run(Sub()
+                            Start()
+                            Seed("u-2", "Administrator", Date.Today)
+                            TestSupport.Query(Db, "INSERT INTO suspects (SUS_ID, USE_ID, SUS_Last) VALUES ('s-u-2', 'u-2', 'Roe')")
+                            Dim f As UseForm = OpenSeeded("u-1")
+                            Dim rows As Func(Of String) = Function() String.Join("|", {f.UsageactsDataGridView, f.SuspectsDataGridView, f.VehiclesDataGridView}.SelectMany(Function(g) g.Rows.Cast(Of DataGridViewRow)().Select(Function(r) "" & r.Cells.Cast(Of DataGridViewCell)().First(Function(c) c.OwningColumn.DataPropertyName Like "*?_ID" AndAlso c.OwningColumn.DataPropertyName <> "USE_ID").Value)))
+                            Assert.Equal("a-u-1|s-u-1|v-u-1", rows())
+                            ' Saved with an activity, the record says it has one.
+                            f.UsageBindingNavigatorSaveItem.PerformClick()
+                            Assert.Equal(1, Count("SELECT COUNT(*) FROM USEMain WHERE USE_ID = 'u-1' AND USE_ActPresent = 1"))
+                            ' A new record shows none of them.
+                            f.btnAddUsage.PerformClick()
+                            Assert.Equal("", rows())
+                        End Sub)
+    End Sub
+
+    <Fact>
     Public Sub AnUnregisteredCopyKeepsTwentyRecords()
         TestSupport.Run(Sub()
                             Start()
