@@ -1057,7 +1057,6 @@ Partial Class Usage
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 14.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.AutoSize = True
         Me.BackColor = System.Drawing.Color.WhiteSmoke
         Me.ClientSize = New System.Drawing.Size(649, 437)
         Me.ContextMenuStrip = Me.ContextMenuStrip1

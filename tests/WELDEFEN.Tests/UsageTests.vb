@@ -589,6 +589,28 @@ Public Class UsageTests
     End Sub
 
     <Fact>
+    Public Sub TheEditorAndTheListFillTheirWindow()
+        TestSupport.Run(Sub()
+                            Start()
+                            ' The editor keeps its layout when the Subjects form opened from it closes.
+                            Dim f As UseForm = OpenSeeded("u-1")
+                            f.TabControl1.SelectedTab = f.TabPage7
+                            f.btnSuspects.PerformClick()
+                            WaitFor(Of Suspects)().btnExit.PerformClick()
+                            TestSupport.Pump()
+                            Assert.Equal(f.ClientSize.Width, f.UsageBindingNavigator.Width)
+                            ' Back in the list, its grid and its reports widen with the window.
+                            f.btnExit.PerformClick()
+                            Dim l As Usage = WaitFor(Of Usage)()
+                            main.Size = New Drawing.Size(1200, 900)
+                            TestSupport.Pump()
+                            Assert.True(l.USEMainDataGridView.Width > 1000, l.USEMainDataGridView.Size.ToString())
+                            l.UsageCompensationBreakdownToolStripMenuItem.PerformClick()
+                            Assert.True(l.ReportViewer10.Width > 1000 AndAlso l.ReportViewer10.Height > 500, l.ReportViewer10.Size.ToString())
+                        End Sub)
+    End Sub
+
+    <Fact>
     Public Sub AnUnregisteredCopyKeepsTwentyRecords()
         TestSupport.Run(Sub()
                             Start()
