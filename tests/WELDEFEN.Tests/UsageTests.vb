@@ -552,6 +552,76 @@ Public Class UsageTests
                         End Sub)
     End Sub
 
+    ''' <summary>A record seeded with times, one activity, subject and vehicle, opened from the list in the editor.</summary>
+    Private Shared Function OpenSeeded(ByVal id As String) As UseForm
+        Seed(id, "Administrator", Date.Today)
+        TestSupport.Query(Db, "UPDATE USEMain SET USE_DepartTime = USE_Date, USE_ArriveTime = USE_Date, USE_ClearTime = USE_Date WHERE USE_ID = ?", id)
+        TestSupport.Query(Db, "INSERT INTO usageacts (UseAct_ID, USE_ID, UseAct_Type) VALUES (?, ?, 'Narcotics')", "a-" & id, id)
+        TestSupport.Query(Db, "INSERT INTO suspects (SUS_ID, USE_ID, SUS_Last) VALUES (?, ?, 'Doe')", "s-" & id, id)
+        TestSupport.Query(Db, "INSERT INTO vehicles (VEH_ID, USE_ID, VEH_LICnum) VALUES (?, ?, 'ABC123')", "v-" & id, id)
+        Dim list As Usage = OpenList()
+        For Each r As DataGridViewRow In list.USEMainDataGridView.Rows
+            If CStr(r.Cells("DataGridViewTextBoxColumn1").Value) = id Then list.USEMainDataGridView.CurrentCell = r.Cells(1)
+        Next
+        Raise(list.USEMainDataGridView, "OnDoubleClick")
+        Return WaitFor(Of UseForm)()
+    End Function
+
+    <Fact>
+    Public Sub NewRecordInTheEditorLeavesTheOpenRecord()
+        TestSupport.Run(Sub()
+                            Start()
+                            Dim f As UseForm = OpenSeeded("u-1")
+                            f.btnAddUsage.PerformClick()
+                            Calendar(f, f.btnAtimeCal, Date.Today, "10:15")
+                            Calendar(f, f.btnCtimeCal, Date.Today, "12:45")
+                            f.USE_TypeTextBox.Text = "Building"
+                            f.UsageBindingNavigatorSaveItem.PerformClick()
+                            Assert.Equal("Building|Track", Value("SELECT group_concat(USE_Type, '|') FROM (SELECT USE_Type FROM USEMain ORDER BY USE_Type)"))
+                            Assert.Equal(1, Count("SELECT COUNT(*) FROM USEMain WHERE USE_ID = 'u-1'"))
+                        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheEditorShowsTheRecordsActivitiesSubjectsAndVehicles()
+        TestSupport.Run(Sub()
+                            Start()
+                            Seed("u-2", "Administrator", Date.Today)
+                            TestSupport.Query(Db, "INSERT INTO suspects (SUS_ID, USE_ID, SUS_Last) VALUES ('s-u-2', 'u-2', 'Roe')")
+                            Dim f As UseForm = OpenSeeded("u-1")
+                            Dim rows As Func(Of String) = Function() String.Join("|", {f.UsageactsDataGridView, f.SuspectsDataGridView, f.VehiclesDataGridView}.SelectMany(Function(g) g.Rows.Cast(Of DataGridViewRow)().Select(Function(r) "" & r.Cells.Cast(Of DataGridViewCell)().First(Function(c) c.OwningColumn.DataPropertyName Like "*?_ID" AndAlso c.OwningColumn.DataPropertyName <> "USE_ID").Value)))
+                            Assert.Equal("a-u-1|s-u-1|v-u-1", rows())
+                            ' Saved with an activity, the record says it has one.
+                            f.UsageBindingNavigatorSaveItem.PerformClick()
+                            Assert.Equal(1, Count("SELECT COUNT(*) FROM USEMain WHERE USE_ID = 'u-1' AND USE_ActPresent = 1"))
+                            ' A new record shows none of them.
+                            f.btnAddUsage.PerformClick()
+                            Assert.Equal("", rows())
+                        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheEditorAndTheListFillTheirWindow()
+        TestSupport.Run(Sub()
+                            Start()
+                            ' The editor keeps its layout when the Subjects form opened from it closes.
+                            Dim f As UseForm = OpenSeeded("u-1")
+                            f.TabControl1.SelectedTab = f.TabPage7
+                            f.btnSuspects.PerformClick()
+                            WaitFor(Of Suspects)().btnExit.PerformClick()
+                            TestSupport.Pump()
+                            Assert.Equal(f.ClientSize.Width, f.UsageBindingNavigator.Width)
+                            ' Back in the list, its grid and its reports widen with the window.
+                            f.btnExit.PerformClick()
+                            Dim l As Usage = WaitFor(Of Usage)()
+                            main.Size = New Drawing.Size(1200, 900)
+                            TestSupport.Pump()
+                            Assert.True(l.USEMainDataGridView.Width > 1000, l.USEMainDataGridView.Size.ToString())
+                            l.UsageCompensationBreakdownToolStripMenuItem.PerformClick()
+                            Assert.True(l.ReportViewer10.Width > 1000 AndAlso l.ReportViewer10.Height > 500, l.ReportViewer10.Size.ToString())
+                        End Sub)
+    End Sub
+
     <Fact>
     Public Sub AnUnregisteredCopyKeepsTwentyRecords()
         TestSupport.Run(Sub()
