@@ -234,7 +234,7 @@ Public Class ExpensesTests
                             TypeAmount(f, "125.00")
                             ' Leaving the box makes a debit negative and shows it as currency.
                             Assert.Equal(Format(-125.0, "c"), f.LOG_CostTextBox.Text)
-                            f.TblMaintLogBindingNavigatorSaveItem.PerformClick()
+                            ' The next entry is added before the first is saved.
                             Fill(f, 2, "Shots", "County")
                             f.LOG_TransTypeComboBox.Text = "Credit"
                             TypeAmount(f, "500.00")

@@ -230,6 +230,7 @@ Public Class TngFormTests
 
     <Fact>
     Public Sub TwoActivitiesAreAddedOneAfterTheOther()
+        Dim closed As Boolean
         TestSupport.Run(Sub()
                             Dim f = NewRecord()
                             Fill(f)
@@ -244,9 +245,16 @@ Public Class TngFormTests
                                                                       a.TngAct_UnitTextBox.Text = "Box"
                                                                       a.TngAct_HideLocTextBox.Text = "Car"
                                                                   Next
+                                                                  ' An empty number box visited does not keep Close from closing.
+                                                                  a.TngAct_DepthTextBox.Focus()
+                                                                  a.TngAct_HgtTextBox.Focus()
+                                                                  TestSupport.Pump()
                                                                   a.btnExit.PerformClick()
+                                                                  closed = Not a.Visible
+                                                                  a.DialogResult = DialogResult.Cancel
                                                               End Sub)
                             f.btnNewAct.PerformClick()
+                            Assert.True(closed)
 
                             TestSupport.NoErrors()
                             Assert.Equal("Find|Track", CStr(TestSupport.Query(db, "SELECT group_concat(TngAct_Type, '|') FROM (SELECT TngAct_Type FROM trainingacts WHERE TNG_ID = ? ORDER BY TngAct_Type)", f.TNG_IDTextBox.Text)))
