@@ -7,15 +7,29 @@ Module FormBinding
     ''' Writes what each bound control of the binding source shows into its current row. Values
     ''' that code (or LookUp and Names) writes into a bound box are otherwise only taken over when
     ''' the box is validated, and Mono's EndEdit does not take them over at all. Empty boxes are
-    ''' left alone: an empty text is not a value for a date or number column.
+    ''' left alone: an empty text is not a value for a date or number column. So is a box that shows
+    ''' what its row holds, as Windows writes only what was changed: an unchanged row written to
+    ''' would be saved again, and a row just added could not be (its AutoNumber is not read back).
     ''' </summary>
     Friend Sub writeBoundValues(ByVal bs As BindingSource)
         For Each b As Binding In bs.CurrencyManager.Bindings
-            If b.Control.Text <> "" Then
+            If b.Control.Text <> "" AndAlso Not showsRowValue(b, bs) Then
                 b.WriteValue()
             End If
         Next
     End Sub
+
+    Private Function showsRowValue(ByVal b As Binding, ByVal bs As BindingSource) As Boolean
+        Dim row As DataRowView = TryCast(bs.Current, DataRowView)
+        If row Is Nothing OrElse b.PropertyName <> "Text" Then Return False
+        Dim value As Object = row(b.BindingMemberInfo.BindingField)
+        If IsDBNull(value) Then Return False
+        Try
+            Return value.Equals(Convert.ChangeType(b.Control.Text, value.GetType()))
+        Catch ex As Exception
+            Return False
+        End Try
+    End Function
 
     ''' <summary>
     ''' Adds a row to the binding source and makes it current, so that what is written into the
