@@ -47,6 +47,7 @@ Public Class CertForm
             Me.CertsTableAdapter.Connection.ConnectionString = My.Settings.K9ConnString
             Me.CerttypesTableAdapter.Connection.ConnectionString = My.Settings.K9ConnString
             AddHandler Me.WELDEFENDataSet.certtypes.TableNewRow, AddressOf certtypes_TableNewRow
+            keepGridNewRow(CerttypesDataGridView)
             For Each box As TextBox In New TextBox() {Cert_DateTextBox, Cert_ExpTextBox}
                 AddHandler box.DataBindings("Text").Parse, AddressOf emptyDateOrNumber_Parse
             Next
@@ -167,19 +168,15 @@ Public Class CertForm
     End Sub
 
     Private Sub UpdateDB()
-        ' Validate and EndEdit push the edit still in the boxes into the tables, endGridEdit the
-        ' one in the type grid.
+        ' Validate and EndEdit push the edit still in the boxes into the tables, endGridRows the
+        ' one in the type grid (a new type row left empty is dropped, not saved).
         Me.Validate()
         ' Takes over what code and LookUp wrote into the bound boxes.
         writeBoundValues(Me.CertsBindingSource)
         Me.CertsBindingSource.EndEdit()
-        endGridEdit(Me.CerttypesDataGridView, Me.CerttypesBindingSource)
+        endGridRows(Me.CerttypesDataGridView)
         Me.CerttypesBindingSource.EndEdit()
         Try
-            ' A new type row left empty in the grid is dropped, not saved.
-            For Each typeRow As DataRow In Me.WELDEFENDataSet.certtypes.Select("CertType_Type IS NULL", "", DataViewRowState.Added)
-                typeRow.Delete()
-            Next
             Me.CertsTableAdapter.Update(Me.WELDEFENDataSet.certs)
             Me.CerttypesTableAdapter.Update(Me.WELDEFENDataSet.certtypes)
             K9Main.lblStatus.Text = "Certification records saved."
@@ -188,6 +185,7 @@ Public Class CertForm
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
+        Me.CerttypesDataGridView.AllowUserToAddRows = True
     End Sub
 
     Private Sub ValidateCert()

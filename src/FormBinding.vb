@@ -41,21 +41,6 @@ Module FormBinding
     End Sub
 
     ''' <summary>
-    ''' Ends the grid's cell edit before a save (Mono's Validate does not). Mono's grid binds only the
-    ''' first new row typed into to a row of the list: what is typed into a later one, still in its
-    ''' cell at the save, is added to the binding source here.
-    ''' </summary>
-    Friend Sub endGridEdit(ByVal g As DataGridView, ByVal bs As BindingSource)
-        If g.IsCurrentCellInEditMode AndAlso g.CurrentRow.DataBoundItem Is Nothing Then
-            Dim typed As String = g.EditingControl.Text
-            bs.EndEdit()
-            g.CancelEdit()
-            addCurrentRow(bs)(g.CurrentCell.OwningColumn.DataPropertyName) = typed
-        End If
-        g.EndEdit()
-    End Sub
-
-    ''' <summary>
     ''' Lets the check boxes bound by CheckState to a Yes/No column of the binding source show and
     ''' write it. Mono's Binding converts neither way, and an empty value (a new row) throws; it
     ''' shows unchecked.
@@ -91,6 +76,19 @@ Module FormBinding
                                           bs.EndEdit()
                                           bs.RaiseListChangedEvents = True
                                       End Sub
+    End Sub
+
+    ''' <summary>
+    ''' Ends the cell edit of a grid kept by keepGridNewRow before a save (Mono's Validate does not)
+    ''' and drops the rows started in it and left empty. The grid starts no new row meanwhile; a
+    ''' form that stays open shows it again.
+    ''' </summary>
+    Friend Sub endGridRows(ByVal grid As DataGridView)
+        grid.EndEdit()
+        grid.AllowUserToAddRows = False
+        For Each row As DataRow In CType(CType(grid.DataSource, BindingSource).List, DataView).Table.Select("ISNULL(" & grid.Columns(0).DataPropertyName & ", '') = ''", "", DataViewRowState.Added)
+            row.Delete()
+        Next
     End Sub
 
     Private Sub checkStateFormat(ByVal sender As Object, ByVal e As ConvertEventArgs)

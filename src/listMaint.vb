@@ -168,15 +168,11 @@ Partial Public Class listMaint
     Private Sub SaveLists()
         Try
             ' Validate commits the value in the grid cell that still has focus, but under Mono it
-            ' does not end a grid's cell edit: each grid's edit is ended here. A row started in a
-            ' grid and left empty is dropped, not saved; the grid starts no new row meanwhile.
+            ' does not end a grid's cell edit: endGridRows ends each grid's edit and drops the rows
+            ' started in it and left empty.
             Me.Validate()
             For Each grid As DataGridView In listGrids()
-                grid.EndEdit()
-                grid.AllowUserToAddRows = False
-                For Each row As DataRow In CType(CType(grid.DataSource, BindingSource).List, DataView).Table.Select("ISNULL(" & grid.Columns(0).DataPropertyName & ", '') = ''", "", DataViewRowState.Added)
-                    row.Delete()
-                Next
+                endGridRows(grid)
             Next
 
             ' EndEdit pushes the pending row edit into the DataTable before Update, and Update

@@ -173,13 +173,6 @@ Public Class ListsTests
         Return TestSupport.WaitFor(Of listMaint)()
     End Function
 
-    ''' <summary>Types an item into a grid's empty last row as a user does: a click on that row, then keys.</summary>
-    Private Sub TypeInLastRow(ByVal g As DataGridView, ByVal text As String)
-        g.CurrentCell = g.Rows(g.NewRowIndex).Cells(0)
-        g.BeginEdit(True)
-        g.EditingControl.Text = text
-    End Sub
-
     ''' <summary>The items the pick list for key offers.</summary>
     Private Function Offered(ByVal key As String) As String
         Dim items As String = Nothing
@@ -202,8 +195,8 @@ Public Class ListsTests
                             For Each entry In {Tuple.Create(f.DistrictsDataGridView, "North", "South"), Tuple.Create(f.WeatherDataGridView, "Rain", "Snow")}
                                 f.TabControl1.SelectedTab = CType(entry.Item1.Parent, TabPage)
                                 TestSupport.Pump()
-                                TypeInLastRow(entry.Item1, entry.Item2)
-                                TypeInLastRow(entry.Item1, entry.Item3)
+                                TestSupport.TypeInLastRow(entry.Item1, entry.Item2)
+                                TestSupport.TypeInLastRow(entry.Item1, entry.Item3)
                             Next
                             f.btnExit.PerformClick()
                             TestSupport.NoErrors()
@@ -225,7 +218,7 @@ Public Class ListsTests
                             f.btnNewIncome.PerformClick()
                             ' A category typed into the grid's last row, and its subcategories link.
                             Dim g As DataGridView = f.TblTypesDataGridView
-                            TypeInLastRow(g, "Vet")
+                            TestSupport.TypeInLastRow(g, "Vet")
                             g.CurrentCell = g.CurrentRow.Cells(4)
                             Dim title As String = Nothing
                             TestSupport.WhenShown(Of Subtypes)(Sub(s)

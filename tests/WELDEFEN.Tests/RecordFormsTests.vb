@@ -268,7 +268,7 @@ Public Class RecordFormsTests
                         End Sub)
     End Sub
 
-    ''' <summary>A second certification beside one on file, with a type entered in its grid.</summary>
+    ''' <summary>Two certifications beside one on file, with types typed one after another into their grid.</summary>
     <Fact>
     Public Sub CertificationIsSavedWithItsTypes()
         TestSupport.Run(Sub()
@@ -281,24 +281,31 @@ Public Class RecordFormsTests
                             c.Cert_ForTextBox.Text = "Narcotics"
                             c.Cert_OrgTextBox.Text = "NPCA"
                             c.Cert_ExpTextBox.Text = "12/31/2030"
-                            EnterNewRow(c.CerttypesDataGridView, "Area search")
-                            ' The second type is still in its cell when the form is closed.
-                            c.CerttypesDataGridView.CurrentCell = c.CerttypesDataGridView.Rows(c.CerttypesDataGridView.NewRowIndex).Cells(0)
-                            c.CerttypesDataGridView.BeginEdit(True)
-                            c.CerttypesDataGridView.EditingControl.Text = "Tracking"
+                            For Each type As String In {"Area search", "Building", "Tracking"}
+                                TestSupport.TypeInLastRow(c.CerttypesDataGridView, type)
+                            Next
+                            ' A second certification with two types, the second still in its cell when the form is closed.
+                            c.btnAddCert.PerformClick()
+                            Dim id2 As String = c.Cert_IDTextBox.Text
+                            c.Cert_ForTextBox.Text = "Tracking"
+                            TestSupport.TypeInLastRow(c.CerttypesDataGridView, "Vehicle")
+                            TestSupport.TypeInLastRow(c.CerttypesDataGridView, "Water")
                             c.btnExit.PerformClick()
                             Assert.Equal("Narcotics|NPCA|Rex|2030-12-31", Saved("SELECT Cert_For || '|' || Cert_Org || '|' || Cert_K9name || '|' || date(Cert_Exp) FROM certs WHERE Cert_ID = ?", id))
                             Assert.Equal("Patrol", Saved("SELECT Cert_For FROM certs WHERE Cert_ID = 'c1'"))
-                            Assert.Equal("Area search,Tracking", Saved("SELECT group_concat(CertType_Type) FROM (SELECT CertType_Type FROM certtypes WHERE Cert_ID = ? ORDER BY CertType_Type)", id))
+                            Assert.Equal("Area search,Building,Tracking|Vehicle,Water", Saved("SELECT group_concat(CertType_Type) FROM (SELECT CertType_Type FROM certtypes WHERE Cert_ID = ? ORDER BY CertType_Type)", id) & "|" & Saved("SELECT group_concat(CertType_Type) FROM (SELECT CertType_Type FROM certtypes WHERE Cert_ID = ? ORDER BY CertType_Type)", id2))
+                            Assert.Equal("5", Saved("SELECT COUNT(*) FROM certtypes"))
                             c = Open(Of CertForm)(main.btnCerts)
                             c.CertsBindingSource.Position = c.CertsBindingSource.Find("Cert_ID", id)
                             Assert.Equal("Narcotics", c.Cert_ForTextBox.Text)
-                            Assert.Equal("Area search,Tracking", TypesShown(c))
+                            Assert.Equal("Area search,Building,Tracking", TypesShown(c))
+                            c.CertsBindingSource.Position = c.CertsBindingSource.Find("Cert_ID", id2)
+                            Assert.Equal("Vehicle,Water", TypesShown(c))
                             NoErrors()
                         End Sub)
     End Sub
 
-    ''' <summary>Switching to a certification without types and back shows each one's types.</summary>
+    ''' <summary>Switching to a certification without types and back shows each one's types; a type is typed under them.</summary>
     <Fact>
     Public Sub CertificationTypesFollowTheCertificationShown()
         TestSupport.Run(Sub()
@@ -308,8 +315,9 @@ Public Class RecordFormsTests
                             Assert.Equal("", TypesShown(c))
                             c.CertsDataGridView.CurrentCell = c.CertsDataGridView.Rows(0).Cells(1)
                             Assert.Equal("Area search,Vehicle", TypesShown(c))
+                            TestSupport.TypeInLastRow(c.CerttypesDataGridView, "Building")
                             c.btnExit.PerformClick()
-                            Assert.Equal("2", Saved("SELECT COUNT(*) FROM certtypes"))
+                            Assert.Equal("c1,c1,c1", Saved("SELECT group_concat(Cert_ID) FROM certtypes"))
                             NoErrors()
                         End Sub)
     End Sub

@@ -117,6 +117,13 @@ Public Module TestSupport
         Next
     End Sub
 
+    ''' <summary>Types an item into a grid's empty last row as a user does: a click on that row, then keys.</summary>
+    Public Sub TypeInLastRow(ByVal g As DataGridView, ByVal text As String)
+        g.CurrentCell = g.Rows(g.NewRowIndex).Cells(0)
+        g.BeginEdit(True)
+        g.EditingControl.Text = text
+    End Sub
+
     ''' <summary>Waits for a form of type T to be shown and returns the last one opened.</summary>
     Public Function WaitFor(Of T As Form)() As T
         For i As Integer = 1 To 300
