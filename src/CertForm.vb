@@ -102,8 +102,6 @@ Public Class CertForm
                 Exit Sub
             End If
             ' The new row must come first and be current so the text boxes below are bound to it.
-            ' What code and LookUp wrote into the boxes of the record shown is taken over first.
-            writeBoundValues(CertsBindingSource)
             addCurrentRow(CertsBindingSource)
             Cert_IDTextBox.Text = System.Guid.NewGuid.ToString
             showCertTypes(Cert_IDTextBox.Text)
