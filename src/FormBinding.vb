@@ -115,6 +115,19 @@ Module FormBinding
         e.Value = (CType(e.Value, CheckState) = CheckState.Checked)
     End Sub
 
+    Private ReadOnly tabSwitched As New EventArgs()
+
+    ''' <summary>
+    ''' Tells the Enter handler of a tab page to wait and runs it again once the tab control has
+    ''' finished switching to the page: a save it runs that fails its check selects the first tab,
+    ''' which Mono's tab control, still switching, leaves drawn under every other page.
+    ''' </summary>
+    Friend Function waitForTabSwitch(ByVal sender As Object, ByVal e As EventArgs, ByVal handler As EventHandler) As Boolean
+        If e Is tabSwitched Then Return False
+        CType(sender, Control).BeginInvoke(handler, sender, tabSwitched)
+        Return True
+    End Function
+
     Private listedBox As Control
     Private warnedBox As Control
 

@@ -91,6 +91,7 @@ Partial Public Class TngForm
     ''' Entering the activities tab saves, so activities attach to a stored record.
     ''' </summary>
     Private Sub TabPage2_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabPage2.Enter
+        If waitForTabSwitch(sender, e, AddressOf TabPage2_Enter) Then Exit Sub
         Try
             Me.TrainingBindingNavigatorSaveItem.PerformClick()
         Catch ex As Exception

@@ -244,6 +244,7 @@ Partial Public Class UseForm
     ''' before its linked suspects are loaded.
     ''' </summary>
     Private Sub TabPage7_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabPage7.Enter
+        If waitForTabSwitch(sender, e, AddressOf TabPage7_Enter) Then Exit Sub
         Try
             UsageBindingNavigatorSaveItem.PerformClick()
             Me.SuspectsTableAdapter.Fill(Me.WELDEFENDataSet.suspects)
@@ -299,6 +300,7 @@ Partial Public Class UseForm
     ''' before its linked vehicles are loaded.
     ''' </summary>
     Private Sub TabPage8_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabPage8.Enter
+        If waitForTabSwitch(sender, e, AddressOf TabPage8_Enter) Then Exit Sub
         Try
             UsageBindingNavigatorSaveItem.PerformClick()
             Me.VehiclesTableAdapter.Fill(Me.WELDEFENDataSet.vehicles)

@@ -146,6 +146,7 @@ Partial Public Class UseForm
     ''' Entering this tab runs the same save as the toolbar button.
     ''' </summary>
     Private Sub TabPage2_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabPage2.Enter
+        If waitForTabSwitch(sender, e, AddressOf TabPage2_Enter) Then Exit Sub
         Try
 
             Me.UsageBindingNavigatorSaveItem.PerformClick()

@@ -19,6 +19,12 @@ Public Class UOFTests
         Pump(30)
         uf = OpenForms().OfType(Of UseForm)().First()
         uf.USE_NarrativeTextBox.Text = "K-9 located the subject under the porch."
+        ' What the usage record's save checks: the Subjects tab saves the record before it shows.
+        uf.USE_TypeTextBox.Text = "Track"
+        uf.USE_K9TextBox.Text = "Rex"
+        For Each box As TextBox In {uf.USE_DepartTimeTextBox, uf.USE_ArriveTimeTextBox, uf.USE_ClearTimeTextBox}
+            box.Text = uf.USE_DateTextBox.Text
+        Next
         Return ClickUOF(uf)
     End Function
 

@@ -568,6 +568,19 @@ Public Class UsageTests
     End Function
 
     <Fact>
+    Public Sub ASaveThatFailsOnTheActivitiesTabShowsTheFirstTab()
+        TestSupport.Run(Sub()
+                            Start()
+                            Dim f As UseForm = OpenSeeded("u-1")
+                            f.USE_ClearTimeTextBox.Text = ""
+                            f.TabControl1.SelectedTab = f.TabPage2
+                            TestSupport.Pump()
+                            Assert.Same(f.TabPage1, f.TabControl1.SelectedTab)
+                            Assert.Equal("True|False", f.TabPage1.Visible & "|" & f.TabPage2.Visible)
+                        End Sub)
+    End Sub
+
+    <Fact>
     Public Sub NewRecordInTheEditorLeavesTheOpenRecord()
         TestSupport.Run(Sub()
                             Start()
