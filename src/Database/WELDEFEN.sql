@@ -603,6 +603,24 @@ CREATE TABLE BoloVeh (
     PRIMARY KEY (BoloVeh_ID)
 );
 
+-- The data set's relations that the code counts on the database to follow, as Access relationships with cascading
+-- update and delete: a usage record, use-of-force report or training record deleted, or given a new ID (the
+-- exports' ID pass), takes its rows below along (the exports delete and insert records with them).
+CREATE TRIGGER USEMain_delete AFTER DELETE ON USEMain BEGIN
+    DELETE FROM usageacts WHERE USE_ID = old.USE_ID;
+    DELETE FROM suspects WHERE USE_ID = old.USE_ID;
+    DELETE FROM vehicles WHERE USE_ID = old.USE_ID;
+END;
+CREATE TRIGGER USEMain_update AFTER UPDATE OF USE_ID ON USEMain BEGIN
+    UPDATE usageacts SET USE_ID = new.USE_ID WHERE USE_ID = old.USE_ID;
+    UPDATE suspects SET USE_ID = new.USE_ID WHERE USE_ID = old.USE_ID;
+    UPDATE vehicles SET USE_ID = new.USE_ID WHERE USE_ID = old.USE_ID;
+END;
+CREATE TRIGGER UOF_delete AFTER DELETE ON UOF BEGIN DELETE FROM UOFofficers WHERE UOF_ID = old.UOF_ID; END;
+CREATE TRIGGER UOF_update AFTER UPDATE OF UOF_ID ON UOF BEGIN UPDATE UOFofficers SET UOF_ID = new.UOF_ID WHERE UOF_ID = old.UOF_ID; END;
+CREATE TRIGGER training_delete AFTER DELETE ON training BEGIN DELETE FROM trainingacts WHERE TNG_ID = old.TNG_ID; END;
+CREATE TRIGGER training_update AFTER UPDATE OF TNG_ID ON training BEGIN UPDATE trainingacts SET TNG_ID = new.TNG_ID WHERE TNG_ID = old.TNG_ID; END;
+
 -- The agency row of an unregistered copy (AgencyInfo.2.vb and AgencyInfo.3.vb blank the key fields
 -- and keep the name UNREGISTERED and the level NO until a key is entered).
 INSERT INTO AgencyInfo (AGY_ID, AGY_AgencyName, AGY_REG1, AGY_REG2, AGY_REG3, AGY_REG4, AGY_REG5, AGY_Registered, AGY_Uses, AGY_FinalREG)

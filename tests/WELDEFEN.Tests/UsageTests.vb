@@ -367,6 +367,7 @@ Public Class UsageTests
                             File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "BlankWELDEFEN.mdb"), home)
                             Module1.AgyInfo(11) = home
                             Dim id As String = EnterRecord("Track", Date.Today)
+                            TestSupport.Query(Db, "INSERT INTO usageacts (UseAct_ID, USE_ID, UseAct_Type) VALUES ('a0000000-0000-0000-0000-000000000001', ?, 'Narcotics')", id)
                             Dim l As Usage = WaitFor(Of Usage)()
                             TestSupport.Answer(DialogResult.OK)
                             l.ExportNewRecordsToolStripMenuItem.PerformClick()
@@ -374,9 +375,11 @@ Public Class UsageTests
                             Assert.Equal(1L, CLng(TestSupport.Query(home, "SELECT COUNT(*) FROM USEMain WHERE USE_ID = ?", id)))
                             ' Export and overwrite replaces the home copy with the changed record.
                             TestSupport.Query(Db, "UPDATE USEMain SET USE_Narrative = 'second pass'")
+                            TestSupport.Query(Db, "UPDATE usageacts SET UseAct_Type = 'second pass'")
                             TestSupport.Answer(DialogResult.OK)
                             l.ExportToolStripMenuItem.PerformClick()
                             Assert.Equal("second pass|1", CStr(TestSupport.Query(home, "SELECT USE_Narrative || '|' || COUNT(*) FROM USEMain")))
+                            Assert.Equal("second pass|1", CStr(TestSupport.Query(home, "SELECT UseAct_Type || '|' || COUNT(*) FROM usageacts WHERE USE_ID = ?", id)))
                         End Sub)
     End Sub
 
@@ -405,6 +408,15 @@ Public Class UsageTests
                                 Assert.Equal(2, TestSupport.Shown.Where(Function(m) m.StartsWith("(1) Records exported")).Count())
                                 Assert.Equal("Track", CStr(TestSupport.Query(oracle, "SELECT USE_Type FROM USEMain WHERE USE_ID = ?", id)))
                                 Assert.Equal(1, TestSupport.Count(oracle, "SELECT COUNT(*) FROM usageacts WHERE USE_ID = ?", id))
+                                ' A record of an old version, with a short ID, gets a new one, and its activity with it.
+                                Seed("u-9", "Administrator", Date.Today)
+                                TestSupport.Query(Db, "INSERT INTO usageacts (UseAct_ID, USE_ID, UseAct_Type) VALUES ('a0000000-0000-0000-0000-000000000009', 'u-9', 'Track')")
+                                l.Close()
+                                l = OpenList()
+                                l.btnSynchHome.PerformClick()
+                                TestSupport.Answer(DialogResult.OK, DialogResult.OK)
+                                l.ExportAndOverwriteAllToOracleToolStripMenuItem.PerformClick()
+                                Assert.Equal(2, TestSupport.Count(oracle, "SELECT COUNT(*) FROM usageacts a JOIN USEMain m ON a.USE_ID = m.USE_ID"))
                             End Sub)
         Finally
             settings.OrDsource = CStr(before(0))
