@@ -57,6 +57,18 @@ Module FormBinding
     End Sub
 
     ''' <summary>
+    ''' Filters the binding sources bound by bindToTable to the rows of the parent's current record,
+    ''' whose key column they share; a filter already set is left alone.
+    ''' </summary>
+    Friend Sub filterByCurrent(ByVal parent As BindingSource, ByVal key As String, ByVal ParamArray children As BindingSource())
+        Dim id As String = ""
+        If parent.Current IsNot Nothing Then id = CType(parent.Current, DataRowView)(key).ToString
+        For Each bs As BindingSource In children
+            If bs.Filter <> key & " = '" & id & "'" Then bs.Filter = key & " = '" & id & "'"
+        Next
+    End Sub
+
+    ''' <summary>
     ''' Lets the check boxes bound by CheckState to a Yes/No column of the binding source show and
     ''' write it. Mono's Binding converts neither way, and an empty value (a new row) throws; it
     ''' shows unchecked.

@@ -323,9 +323,7 @@ Partial Public Class TngForm
     ''' </summary>
     Private Sub TrainingBindingSource_CurrentItemChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TrainingBindingSource.CurrentItemChanged
         Try
-            Dim tngID As String = ""
-            If TrainingBindingSource.Current IsNot Nothing Then tngID = CType(TrainingBindingSource.Current, DataRowView)("TNG_ID").ToString
-            If TrainingactsBindingSource.Filter <> "TNG_ID = '" & tngID & "'" Then TrainingactsBindingSource.Filter = "TNG_ID = '" & tngID & "'"
+            filterByCurrent(TrainingBindingSource, "TNG_ID", TrainingactsBindingSource)
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try

@@ -50,11 +50,7 @@ Partial Public Class UseForm
   ''' </summary>
   Private Sub USEMainBindingSource_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles USEMainBindingSource.CurrentChanged
     Try
-      Dim useID As String = ""
-      If USEMainBindingSource.Current IsNot Nothing Then useID = CType(USEMainBindingSource.Current, DataRowView)("USE_ID").ToString
-      For Each bs As BindingSource In New BindingSource() {UsageactsBindingSource, SuspectsBindingSource, VehiclesBindingSource}
-        bs.Filter = "USE_ID = '" & useID & "'"
-      Next
+      filterByCurrent(USEMainBindingSource, "USE_ID", UsageactsBindingSource, SuspectsBindingSource, VehiclesBindingSource)
     Catch ex As Exception
       MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
     End Try
