@@ -41,6 +41,8 @@ Public Class Bolo
             K9Main.lblStatus.Text = "Displaying all Bolo entries"
             InitializeDataGridView(BoloDataGridView)
             InitializeDataGridView(BoloVehDataGridView)
+            ' The vehicles are typed into their grid (Add Bolo Vehicle starts the row).
+            BoloVehDataGridView.ReadOnly = False
             ToolTip1.IsBalloon = True
             ToolTip1.BackColor = My.Settings.InfoBarPanelColor
             ToolTip1.ForeColor = My.Settings.linksColor
@@ -103,6 +105,8 @@ Public Class Bolo
                 Dim newVeh As DataRowView = addCurrentRow(Me.BoloVehBindingSource)
                 newVeh("BoloVeh_ID") = System.Guid.NewGuid.ToString
                 Me.BoloVehBindingSource.EndEdit()
+                ' Mono's grid shows a committed new row twice until its list is reset.
+                Me.BoloVehBindingSource.ResetBindings(False)
                 Me.BoloVehDataGridView.Focus()
             End If
         Catch ex As Exception

@@ -82,10 +82,11 @@ Public Class CertForm
     Private Sub fillMe()
         Try
             ' The types are loaded first, while the type grid is let go (see showCertTypes); the
-            ' certification shown then binds it again.
+            ' certification shown then binds it again, or, with none, the types of none.
             CerttypesDataGridView.DataSource = Nothing
             Me.CerttypesTableAdapter.Fill(Me.WELDEFENDataSet.certtypes)
             Me.CertsTableAdapter.Fill(Me.WELDEFENDataSet.certs)
+            If CertsBindingSource.Count = 0 Then showCertTypes("")
             InitializeDataGridView(CertsDataGridView)
             ' Records are removed only through Delete, which checks the user first.
             CertsDataGridView.AllowUserToDeleteRows = False

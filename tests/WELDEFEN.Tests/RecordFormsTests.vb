@@ -150,8 +150,9 @@ Public Class RecordFormsTests
                         End Sub)
     End Sub
 
+    ''' <summary>Each vehicle is typed into the row Add Bolo Vehicle starts in the vehicle grid.</summary>
     <Fact>
-    Public Sub BoloEntryIsSavedWithThePersonAndAVehicle()
+    Public Sub BoloEntryIsSavedWithThePersonAndVehicles()
         TestSupport.Run(Sub()
                             Start()
                             TestSupport.Answer(DialogResult.Yes)   ' no entries yet: create one now?
@@ -160,14 +161,24 @@ Public Class RecordFormsTests
                             Assert.Equal("Doe,John Q", b.Bolo_NameTextBox.Text)
                             b.Bolo_ReasonTextBox.Text = "Warrant"
                             b.TabControl1.SelectedTab = b.TabPage2
-                            b.btnAddVeh.PerformClick()
-                            b.BoloVehDataGridView.CurrentRow.Cells("VehColumn1").Value = "ABC123"
+                            Dim g As DataGridView = b.BoloVehDataGridView
+                            For Each vehicle As String In {"ABC123|IA|2004|Ford|Taurus|4D|1FAFP53U94A123456|Red|White|Stolen|Seen downtown", "XYZ789|MN"}
+                                b.btnAddVeh.PerformClick()
+                                For Each value As String In vehicle.Split("|"c)
+                                    g.BeginEdit(True)
+                                    g.EditingControl.Text = value
+                                    g.EndEdit()
+                                    If g.CurrentCell.ColumnIndex < 10 Then g.CurrentCell = g.CurrentRow.Cells(g.CurrentCell.ColumnIndex + 1)
+                                Next
+                            Next
+                            Assert.Equal(2, g.Rows.Count)
                             b.btnExit.PerformClick()
                             Assert.Equal("Doe,John Q|123-45-6789|Warrant|1 Main St Ames IA", Saved("SELECT Bolo_Name || '|' || Bolo_SSN || '|' || Bolo_Reason || '|' || Bolo_Notes FROM Bolo"))
-                            Assert.Equal("ABC123", Saved("SELECT BoloVeh_LICnum FROM BoloVeh"))
+                            Assert.Equal("ABC123|IA|2004|Ford|Taurus|4D|1FAFP53U94A123456|Red|White|Stolen|Seen downtown", Saved("SELECT BoloVeh_LICnum || '|' || BoloVeh_LICstate || '|' || BoloVeh_VEHyear || '|' || BoloVeh_VEHmake || '|' || BoloVeh_VEHmodel || '|' || BoloVeh_VEHstyle || '|' || BoloVeh_VIN || '|' || BoloVeh_color1 || '|' || BoloVeh_color2 || '|' || BoloVeh_Reason || '|' || BoloVeh_Notes FROM BoloVeh WHERE BoloVeh_LICnum = 'ABC123'"))
+                            Assert.Equal("MN", Saved("SELECT BoloVeh_LICstate FROM BoloVeh WHERE BoloVeh_LICnum = 'XYZ789'"))
                             b = Open(Of Bolo)(main.BoloPeople)
                             Assert.Equal("Warrant", b.Bolo_ReasonTextBox.Text)
-                            Assert.Equal(1, b.BoloVehBindingSource.Count)
+                            Assert.Equal(2, b.BoloVehBindingSource.Count)
                             NoErrors()
                         End Sub)
     End Sub
@@ -318,6 +329,20 @@ Public Class RecordFormsTests
                             TestSupport.TypeInLastRow(c.CerttypesDataGridView, "Building")
                             c.btnExit.PerformClick()
                             Assert.Equal("c1,c1,c1", Saved("SELECT group_concat(Cert_ID) FROM certtypes"))
+                            NoErrors()
+                        End Sub)
+    End Sub
+
+    ''' <summary>With no certification on file, Save Data and Close save nothing and close.</summary>
+    <Fact>
+    Public Sub CertificationsWithNoneSaveAndClose()
+        TestSupport.Run(Sub()
+                            Start()
+                            Dim c As CertForm = Open(Of CertForm)(main.btnCerts)
+                            c.CertsBindingNavigatorSaveItem.PerformClick()
+                            Assert.Equal("Certification records saved.", main.lblStatus.Text)
+                            c.btnExit.PerformClick()
+                            Assert.True(c.IsDisposed)
                             NoErrors()
                         End Sub)
     End Sub
