@@ -7,6 +7,10 @@ Public Class Subtypes
     Private Sub Subtypes_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             Me.TblSubTypesTableAdapter.Connection.ConnectionString = My.Settings.K9ExpenseConnString
+            ' As in listMaint: the grid adds no row of its own while its list fills, and keeps
+            ' its new row for typing.
+            Me.TblSubTypesDataGridView.AllowUserToAddRows = False
+            keepGridNewRow(Me.TblSubTypesDataGridView)
             ' Only the subcategories of the category passed in myGuid are shown. The filter comes
             ' before the rows: Mono's grid, set on its new row by a filter that hides the rows
             ' shown, adds a row and fails.
@@ -16,6 +20,7 @@ Public Class Subtypes
 
             ' The same locks as the lists in listMaint.
             With Me.TblSubTypesDataGridView
+                .AllowUserToAddRows = True
                 If AgyInfo(4) = "1" Then
                     .AllowUserToAddRows = False
                     .AllowUserToDeleteRows = False
@@ -60,13 +65,11 @@ Public Class Subtypes
 
     Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
         Try
-            ' Validate commits the cell still being edited before Update reads the table.
+            ' endGridRows ends the cell still being edited (Mono's Validate does not) and drops a
+            ' new row left empty in the grid, not saved.
             Me.Validate()
+            endGridRows(Me.TblSubTypesDataGridView)
             Me.TblSubTypesBindingSource.EndEdit()
-            ' A new row left empty in the grid is dropped, not saved.
-            For Each subRow As DataRow In Me.K9ExpenseDataSet.tblSubTypes.Select("SUBTYPE_Type IS NULL", "", DataViewRowState.Added)
-                subRow.Delete()
-            Next
             Me.TblSubTypesTableAdapter.Update(Me.K9ExpenseDataSet.tblSubTypes)
             Me.Close()
         Catch ex As Exception

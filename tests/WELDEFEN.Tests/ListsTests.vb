@@ -233,6 +233,33 @@ Public Class ListsTests
                         End Sub)
     End Sub
 
+    <Fact>
+    Public Sub SubcategoriesAreShownAndTypedIn()
+        TestSupport.Run(Sub()
+                            Dim main As K9Main = Start()
+                            Dim expDb As String = Path.Combine(Path.GetDirectoryName(db), "K9Expense.mdb")
+                            TestSupport.Query(expDb, "INSERT INTO tblTypes (TYPE_ID, TYPE_Type, TYPE_IncOrExp) VALUES (1, 'Food', 2)")
+                            TestSupport.Query(expDb, "INSERT INTO tblSubTypes (SUBTYPE_Type, SUBTYPE_ParentID) VALUES ('Dry food', 1)")
+                            main.mnuSelList.PerformClick()
+                            Dim f As listMaint = TestSupport.WaitFor(Of listMaint)()
+                            f.TabControl1.SelectedTab = f.TabPage4
+                            TestSupport.Pump()
+                            f.TblTypesDataGridView.CurrentCell = f.TblTypesDataGridView.Rows(0).Cells(4)
+                            Dim listed As Object = Nothing
+                            ' The stored subcategory shows; one is typed into the empty row and Save and Close clicked.
+                            TestSupport.WhenShown(Of Subtypes)(Sub(s)
+                                                                   listed = s.TblSubTypesDataGridView.Rows(0).Cells(0).Value
+                                                                   TestSupport.TypeInLastRow(s.TblSubTypesDataGridView, "Kibble")
+                                                                   s.ActiveControl = s.btnExit
+                                                                   s.btnExit.PerformClick()
+                                                               End Sub)
+                            GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.TblTypesDataGridView, {EventArgs.Empty})
+                            Assert.Equal("Dry food", listed)
+                            Assert.Equal("Dry food,Kibble", TestSupport.Query(expDb, "SELECT group_concat(SUBTYPE_Type, ',') FROM tblSubTypes WHERE SUBTYPE_ParentID = 1"))
+                            TestSupport.NoErrors()
+                        End Sub)
+    End Sub
+
     ''' <summary>The lock shown by Selection List Maintenance opened from a pick list's Edit List Items button.</summary>
     Private Function ListLock() As String
         Dim result As String = ""
