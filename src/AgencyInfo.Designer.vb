@@ -521,7 +521,7 @@ Partial Class AgencyInfo
         Me.AGY_AdministratorTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgencyInfoBindingSource, "AGY_Administrator", True))
         Me.AGY_AdministratorTextBox.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AGY_AdministratorTextBox.ForeColor = System.Drawing.Color.Black
-        Me.AGY_AdministratorTextBox.Location = New System.Drawing.Point(88, 162)
+        Me.AGY_AdministratorTextBox.Location = New System.Drawing.Point(88, 187)
         Me.AGY_AdministratorTextBox.Name = "AGY_AdministratorTextBox"
         Me.AGY_AdministratorTextBox.Size = New System.Drawing.Size(310, 20)
         Me.AGY_AdministratorTextBox.TabIndex = 15
@@ -531,7 +531,7 @@ Partial Class AgencyInfo
         Me.AGY_EmailTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AgencyInfoBindingSource, "AGY_Email", True))
         Me.AGY_EmailTextBox.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AGY_EmailTextBox.ForeColor = System.Drawing.Color.Black
-        Me.AGY_EmailTextBox.Location = New System.Drawing.Point(88, 187)
+        Me.AGY_EmailTextBox.Location = New System.Drawing.Point(88, 162)
         Me.AGY_EmailTextBox.Name = "AGY_EmailTextBox"
         Me.AGY_EmailTextBox.Size = New System.Drawing.Size(310, 20)
         Me.AGY_EmailTextBox.TabIndex = 13

@@ -83,10 +83,13 @@ Public Class AgencyInfoTests
                         Dim form = OpenAgencyInfo(main, "TabPage1")
                         Assert.Equal("UNREGISTERED", form.AGY_AgencyNameTextBox.Text)
                         form.AGY_PhoneTextBox.Text = "402-555-0100"
-                        form.AGY_AdministratorTextBox.Text = "Sgt. Hale"
+                        ' Typed into the boxes beside the labels.
+                        Dim beside = Function(label As String) form.GroupBox1.Controls.OfType(Of TextBox)().OrderBy(Function(t) Math.Abs(t.Top - form.GroupBox1.Controls.OfType(Of Label)().First(Function(l) l.Text = label).Top)).First()
+                        beside("Administrator").Text = "Sgt. Hale"
+                        beside("Agency E-mail").Text = "k9@example.org"
                         form.btnExitAgyInfo.PerformClick()
                         Pump()
-                        Assert.Equal("402-555-0100", Query(dir & "/WELDEFEN.mdb", "SELECT AGY_Phone FROM AgencyInfo"))
+                        Assert.Equal("402-555-0100|Sgt. Hale|k9@example.org", Query(dir & "/WELDEFEN.mdb", "SELECT AGY_Phone || '|' || AGY_Administrator || '|' || AGY_Email FROM AgencyInfo"))
                         form = OpenAgencyInfo(main, "TabPage1")
                         Assert.Equal("Sgt. Hale", form.AGY_AdministratorTextBox.Text)
                     End Sub)
