@@ -184,8 +184,8 @@ MessageBoxButtons.OK, MessageBoxIcon.Error)
                         objectcommand2.Parameters.AddWithValue("?", Replace(valuesArray(8), Chr(34), ""))
                         objectcommand2.Parameters.AddWithValue("?", valuesArray(3))
                         objectcommand2.Parameters.AddWithValue("?", Replace(valuesArray(13), Chr(34), ""))
-                        objectcommand2.Parameters.AddWithValue("?", Replace(valuesArray(6), Chr(34), ""))
                         objectcommand2.Parameters.AddWithValue("?", Replace(valuesArray(5), Chr(34), ""))
+                        objectcommand2.Parameters.AddWithValue("?", Replace(valuesArray(6), Chr(34), ""))
                         ' The tblMain row is written before the two child rows that reference aID.
                         objectcommand2.ExecuteNonQuery()
 

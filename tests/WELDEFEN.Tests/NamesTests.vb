@@ -222,7 +222,7 @@ Public Class NamesTests
     ''' <summary>A suspension file as the import reads it: three header lines, the rows, a trailer.</summary>
     Private Function SuspensionFile(ByVal ParamArray rows As String()) As String
         Dim file As String = Path.Combine(dir, "1.txt")
-        Dim lines As New List(Of String) From {"IOWA DOT SUSPENSIONS", "RUN 2024-01-05", """LAST"",""FIRST"",""MIDDLE"",""SUR"",""DOB"",""RACE"",""SEX"",""HGT"",""WGT"",""ADDRESS"",""CITY"",""ZIP"",""COUNTY"",""DLNO"",""REASON"",""SUSP"",""AFILE"""}
+        Dim lines As New List(Of String) From {"IOWA DOT SUSPENSIONS", "RUN 2024-01-05", """LAST"",""FIRST"",""MIDDLE"",""SUR"",""DOB"",""SEX"",""RACE"",""HGT"",""WGT"",""ADDRESS"",""CITY"",""ZIP"",""COUNTY"",""DLNO"",""REASON"",""SUSP"",""AFILE"""}
         lines.AddRange(rows)
         lines.Add("TOTAL RECORDS " & rows.Length)
         System.IO.File.WriteAllLines(file, lines.ToArray())
@@ -247,7 +247,7 @@ Public Class NamesTests
     Public Sub ImportsASuspensionFile()
         TestSupport.Run(Sub()
                             Dim main As K9Main = Start()
-                            Dim file As String = SuspensionFile("""DOE"",""JANE"",""A"","""",""19851203"",""W"",""F"",""505"",""130"",""12 MAIN ST"",""DES MOINES"",""50309"",""POLK"",""123ZZ4567"",""OWI"",""20231201"",""A1""")
+                            Dim file As String = SuspensionFile("""DOE"",""JANE"",""A"","""",""19851203"",""F"",""W"",""505"",""130"",""12 MAIN ST"",""DES MOINES"",""50309"",""POLK"",""123ZZ4567"",""OWI"",""20231201"",""A1""")
                             Assert.Equal(1, Import(main, file))
                             Dim id As String = CStr(TestSupport.Query(nb, "SELECT Main_ID FROM tblMain WHERE Main_LastName = 'DOE'"))
                             Assert.Equal("JANE|A|F|W|505|130|123ZZ4567", TestSupport.Query(nb, "SELECT Main_FirstName || '|' || Main_MiddleName || '|' || Main_Gender || '|' || Main_Race || '|' || Main_Hgt || '|' || Main_Wgt || '|' || Main_SSN FROM tblMain WHERE Main_ID = ?", id))
@@ -268,14 +268,14 @@ Public Class NamesTests
     Public Sub ImportMapsBlanksAndSkipsNamesAlreadyThere()
         TestSupport.Run(Sub()
                             Dim main As K9Main = Start()
-                            ' Blank middle, suffix, race, sex, address, city and ZIP; a DOB of zeros.
+                            ' Blank middle, suffix, sex, race, address, city and ZIP; a DOB of zeros.
                             Dim blank As String = """ROE"",""RAY"","""","""",""00000000"","""","""",""600"",""200"","""","""","""",""POLK"",""999"",""X"",""Y"",""Z"""
                             ' Smith Ann B is there already (another DOB does not matter); Jones Bob with another middle name is not.
-                            Dim known As String = """Smith"",""Ann"",""B"","""",""19900101"",""W"",""F"",""500"",""120"",""9 Pine"",""Ames"",""50010"",""STORY"",""555"",""X"",""Y"",""Z"""
-                            Dim other As String = """Jones"",""Bob"",""D"","""",""19900101"",""W"",""M"",""500"",""120"",""9 Pine"",""Ames"",""50010"",""STORY"",""556"",""X"",""Y"",""Z"""
+                            Dim known As String = """Smith"",""Ann"",""B"","""",""19900101"",""F"",""W"",""500"",""120"",""9 Pine"",""Ames"",""50010"",""STORY"",""555"",""X"",""Y"",""Z"""
+                            Dim other As String = """Jones"",""Bob"",""D"","""",""19900101"",""M"",""W"",""500"",""120"",""9 Pine"",""Ames"",""50010"",""STORY"",""556"",""X"",""Y"",""Z"""
                             Assert.Equal(3, Import(main, SuspensionFile(blank, known, other)))
                             Assert.Equal(4L, TestSupport.Query(nb, "SELECT COUNT(*) FROM tblMain"))
-                            Assert.Equal(" | |N/A|U|999", TestSupport.Query(nb, "SELECT Main_MiddleName || '|' || Main_Surname || '|' || Main_Gender || '|' || Main_Race || '|' || Main_SSN FROM tblMain WHERE Main_LastName = 'ROE'"))
+                            Assert.Equal(" | |U|N/A|999", TestSupport.Query(nb, "SELECT Main_MiddleName || '|' || Main_Surname || '|' || Main_Gender || '|' || Main_Race || '|' || Main_SSN FROM tblMain WHERE Main_LastName = 'ROE'"))
                             Assert.Equal(#1/1/1900#, CDate(TestSupport.Query(nb, "SELECT '' || Main_DOB FROM tblMain WHERE Main_LastName = 'ROE'")))
                             Assert.Equal("N/A|| ", TestSupport.Query(nb, "SELECT Address_Address1 || '|' || ifnull(Address_City, '') || '|' || Address_Zip FROM Address WHERE Main_ID = (SELECT Main_ID FROM tblMain WHERE Main_LastName = 'ROE')"))
                             Assert.Equal(1L, TestSupport.Query(nb, "SELECT COUNT(*) FROM tblMain WHERE Main_LastName = 'Smith'"))
@@ -284,6 +284,12 @@ Public Class NamesTests
                             Assert.Equal(3, Import(main, SuspensionFile(blank, known, other)))
                             Assert.Equal(4L, TestSupport.Query(nb, "SELECT COUNT(*) FROM tblMain"))
                             Assert.Equal(2L, TestSupport.Query(nb, "SELECT COUNT(*) FROM tblVarNums"))
+                            ' Name Search's Show All Names lists them, the one with a blank sex too.
+                            main.mnuNameBase.PerformClick()
+                            TestSupport.Pump()
+                            Module1.frmNameLookup.btnViewAll.PerformClick()
+                            Assert.Equal(4, Module1.frmNameLookup.TblMainBindingSource.Count)
+                            TestSupport.NoErrors()
                         End Sub)
     End Sub
 
