@@ -185,4 +185,32 @@ Module FormBinding
         End While
         Return c IsNot box
     End Function
+
+    ''' <summary>
+    ''' Lets the drop-downs bound by SelectedValue to a column of the binding source show nothing
+    ''' where the row holds no value, as Windows does: Mono's keeps showing the item shown before
+    ''' (the first of its list). The combo-box columns of the grid show the DisplayMember of the
+    ''' item their value names, where Mono's show the value.
+    ''' </summary>
+    Friend Sub showListValues(ByVal bs As BindingSource, ByVal grid As DataGridView)
+        For Each b As Binding In bs.CurrencyManager.Bindings
+            If b.PropertyName = "SelectedValue" Then AddHandler b.Format, AddressOf selectedValueFormat
+        Next
+        AddHandler grid.CellFormatting, AddressOf comboCellFormatting
+    End Sub
+
+    Private Sub selectedValueFormat(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        If IsDBNull(e.Value) Then CType(sender, Binding).Control.Text = ""
+    End Sub
+
+    Private Sub comboCellFormatting(ByVal sender As Object, ByVal e As DataGridViewCellFormattingEventArgs)
+        Dim column As DataGridViewComboBoxColumn = TryCast(CType(sender, DataGridView).Columns(e.ColumnIndex), DataGridViewComboBoxColumn)
+        If column Is Nothing OrElse IsDBNull(e.Value) OrElse e.Value Is Nothing Then Return
+        Dim items As BindingSource = CType(column.DataSource, BindingSource)
+        Dim i As Integer = items.Find(column.ValueMember, e.Value)
+        If i >= 0 Then
+            e.Value = CType(items(i), DataRowView)(column.DisplayMember)
+            e.FormattingApplied = True
+        End If
+    End Sub
 End Module

@@ -131,6 +131,22 @@ Public Class ExpensesTests
     End Sub
 
     <Fact>
+    Public Sub CategoryShownIsTheOneHeld()
+        TestSupport.Run(Sub()
+                            Start()
+                            ' A new entry holds no category and shows none; the list names an entry's category.
+                            Dim f As Expenses = OpenLedger(True)
+                            Assert.Equal("", f.TYPE_IDComboBox.Text)
+                            f.TYPE_IDComboBox.SelectedValue = 2
+                            f.LOG_SubTypeTextBox.Text = "Shots"
+                            f.LOG_PayeeTextBox.Text = "Vet Clinic"
+                            f.TblMaintLogBindingNavigatorSaveItem.PerformClick()
+                            Assert.Equal("Vet", f.TblMaintLogDataGridView.Rows(0).Cells("Category").FormattedValue)
+                            NoErrors()
+                        End Sub)
+    End Sub
+
+    <Fact>
     Public Sub EntryIsDeleted()
         TestSupport.Run(Sub()
                             Start()

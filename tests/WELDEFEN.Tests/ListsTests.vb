@@ -101,15 +101,21 @@ Public Class ListsTests
                         End Sub)
     End Sub
 
+    ''' <summary>Expense category 1 with one subcategory; returns the expense database.</summary>
+    Private Function ExpenseCategory(ByVal category As String, ByVal subcategory As String) As String
+        Dim expDb As String = Path.Combine(Path.GetDirectoryName(db), "K9Expense.mdb")
+        TestSupport.Query(expDb, "INSERT INTO tblTypes (TYPE_ID, TYPE_Type, TYPE_IncOrExp) VALUES (1, ?, 2)", category)
+        TestSupport.Query(expDb, "INSERT INTO tblSubTypes (SUBTYPE_Type, SUBTYPE_ParentID) VALUES (?, 1)", subcategory)
+        Return expDb
+    End Function
+
     <Fact>
     Public Sub PickListsForBuildingChecksAndExpenseSubtypes()
         TestSupport.Run(Sub()
                             Dim main As K9Main = Start()
                             Dim logDb As String = Path.Combine(Path.GetDirectoryName(db), "DailyLog.mdb")
-                            Dim expDb As String = Path.Combine(Path.GetDirectoryName(db), "K9Expense.mdb")
                             TestSupport.Query(logDb, "INSERT INTO Log (Log_ID, Log_User, Log_EntryType, Log_Location) VALUES ('l1', 'Administrator', 'Building check', 'City Hall')")
-                            TestSupport.Query(expDb, "INSERT INTO tblTypes (TYPE_ID, TYPE_Type, TYPE_IncOrExp) VALUES (1, 'Fuel', 2)")
-                            TestSupport.Query(expDb, "INSERT INTO tblSubTypes (SUBTYPE_Type, SUBTYPE_ParentID) VALUES ('Gas', 1)")
+                            ExpenseCategory("Fuel", "Gas")
                             ' Daily Log: a building picked from the earlier checks makes and saves a new check entry.
                             main.btnDailyLog.PerformClick()
                             TestSupport.Pump()
@@ -237,9 +243,7 @@ Public Class ListsTests
     Public Sub SubcategoriesAreShownAndTypedIn()
         TestSupport.Run(Sub()
                             Dim main As K9Main = Start()
-                            Dim expDb As String = Path.Combine(Path.GetDirectoryName(db), "K9Expense.mdb")
-                            TestSupport.Query(expDb, "INSERT INTO tblTypes (TYPE_ID, TYPE_Type, TYPE_IncOrExp) VALUES (1, 'Food', 2)")
-                            TestSupport.Query(expDb, "INSERT INTO tblSubTypes (SUBTYPE_Type, SUBTYPE_ParentID) VALUES ('Dry food', 1)")
+                            Dim expDb As String = ExpenseCategory("Food", "Dry food")
                             main.mnuSelList.PerformClick()
                             Dim f As listMaint = TestSupport.WaitFor(Of listMaint)()
                             f.TabControl1.SelectedTab = f.TabPage4
