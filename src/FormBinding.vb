@@ -58,13 +58,20 @@ Module FormBinding
 
     ''' <summary>
     ''' Filters the binding sources bound by bindToTable to the rows of the parent's current record,
-    ''' whose key column they share; a filter already set is left alone.
+    ''' whose key column they share; a filter already set is left alone. Where boxes are bound, Mono
+    ''' leaves the position past the last row filtered (the boxes fail to show that row, which stops
+    ''' the position moving), so the bindings wait while the filter is set and then show the row.
     ''' </summary>
     Friend Sub filterByCurrent(ByVal parent As BindingSource, ByVal key As String, ByVal ParamArray children As BindingSource())
         Dim id As String = ""
         If parent.Current IsNot Nothing Then id = CType(parent.Current, DataRowView)(key).ToString
         For Each bs As BindingSource In children
-            If bs.Filter <> key & " = '" & id & "'" Then bs.Filter = key & " = '" & id & "'"
+            If bs.Filter <> key & " = '" & id & "'" Then
+                bs.SuspendBinding()
+                bs.Filter = key & " = '" & id & "'"
+                bs.ResumeBinding()
+                bs.ResetBindings(False)
+            End If
         Next
     End Sub
 

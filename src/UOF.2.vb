@@ -140,9 +140,7 @@ Partial Public Class UOF
     ''' </summary>
     Private Sub UOFBindingSource_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles UOFBindingSource.CurrentChanged
         Try
-            Dim uofID As String = ""
-            If UOFBindingSource.Current IsNot Nothing Then uofID = CType(UOFBindingSource.Current, DataRowView)("UOF_ID").ToString
-            UOFofficersBindingSource.Filter = "UOF_ID = '" & uofID & "'"
+            filterByCurrent(UOFBindingSource, "UOF_ID", UOFofficersBindingSource)
             ' Mono leaves a drop-down list on the last report's item where this report has none, and
             ' a save would write that item into this report.
             If UOFBindingSource.Current Is Nothing Then Exit Sub

@@ -145,21 +145,34 @@ Public Class UOFTests
         Run(Sub()
                 Dim uf As UseForm = Nothing
                 Dim u = OpenFromNewUsage(uf)
+                AddReport(u, "2 Oak Ave")
+                AddOfficer(u, "Ofc. Jones")
+                Dim first = u.UOF_IDTextBox.Text
                 AddReport(u, "12 Main St")
                 AddOfficer(u, "Ofc. Smith")
                 AddOfficer(u, "Ofc. Brown")
                 Dim id = u.UOF_IDTextBox.Text
                 u.UOFofficersDataGridView.CurrentCell = u.UOFofficersDataGridView.Rows(1).Cells(0)
-                Dim picked = CStr(u.UOFofficersDataGridView.Rows(1).Cells(0).Value)
 
+                ' From the second officer of this report to the first report, which shows its one officer.
+                u.BindingNavigatorMoveFirstItem.PerformClick()
+                Assert.Equal(1, u.UOFofficersDataGridView.Rows.Count)
+                Assert.Equal("Ofc. Jones", u.UOFoff_NameTextBox.Text)
                 Answer(DialogResult.No)
                 u.btnDeleteOfficer.PerformClick()
                 Assert.Contains("Deletion aborted!", Shown)
-                Assert.Equal("Ofc. Brown|Ofc. Smith", Officers(id))
+                Assert.Equal("Ofc. Jones", Officers(first))
+                Answer(DialogResult.Yes)
+                u.btnDeleteOfficer.PerformClick()
+                Assert.Equal(0, Count(dbFile, "SELECT count(*) FROM UOFofficers WHERE UOF_ID = ?", first))
 
+                u.BindingNavigatorMoveLastItem.PerformClick()
+                u.UOFofficersDataGridView.CurrentCell = u.UOFofficersDataGridView.Rows(1).Cells(0)
+                Dim picked = CStr(u.UOFofficersDataGridView.Rows(1).Cells(0).Value)
                 Answer(DialogResult.Yes)
                 u.btnDeleteOfficer.PerformClick()
                 Assert.Equal(If(picked = "Ofc. Smith", "Ofc. Brown", "Ofc. Smith"), Officers(id))
+                NoErrors()
             End Sub)
     End Sub
 
