@@ -41,6 +41,10 @@ CREATE TABLE LogType (
     PRIMARY KEY (LogType_ID)
 );
 
+-- The data set's relation of Log to Cite, as an Access relationship with cascading delete: an entry deleted takes
+-- its citations along (the exports delete and insert entries with them).
+CREATE TRIGGER Log_delete AFTER DELETE ON Log BEGIN DELETE FROM Cite WHERE Log_ID = old.Log_ID; END;
+
 -- Named by DailyLog.7.vb (checkTable) but held by no DataSet. Its presence tells checkTable that this
 -- database already has the MEMO Log_Entry and TEXT(50) Log_EntryType above.
 CREATE TABLE tblCheckData (

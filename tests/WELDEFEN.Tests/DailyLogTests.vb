@@ -92,11 +92,14 @@ Public Class DailyLogTests
                             Dim f As DailyLog = OpenLog()
                             Dim id As String = Enter(f, "Break", "LUNCH", "Lunch break")
                             Enter(f, "Call response", "CASE 2", "Alarm call")
+                            TestSupport.Query(Db, "INSERT INTO Cite (Cite_ID, Log_ID, Cite_Type) VALUES ('c1', ?, 'Warning')", id)
                             f.LogBindingSource.Position = f.LogBindingSource.Find("Log_ID", id)
                             TestSupport.Answer(DialogResult.Yes)
                             f.btnDeleteLog.PerformClick()
                             f.LogBindingNavigatorSaveItem.PerformClick()
                             Assert.Equal(0, Count(Db, "SELECT COUNT(*) FROM Log WHERE Log_ID = ?", id))
+                            ' Its citations go with it.
+                            Assert.Equal(0, Count(Db, "SELECT COUNT(*) FROM Cite"))
                             Assert.Equal("Alarm call", Listed(f))
                             NoErrors()
                         End Sub)
@@ -236,11 +239,16 @@ Public Class DailyLogTests
                             Dim f As DailyLog = OpenLog()
                             Dim id As String = Enter(f, "Break", "LUNCH", "Lunch break")
                             Enter(f, "Call response", "CASE 2", "Alarm call")
+                            TestSupport.Query(Db, "INSERT INTO Cite (Cite_ID, Log_ID, Cite_Type) VALUES ('c1', ?, 'Warning')", id)
                             f.btnSynchHome.PerformClick()
                             Assert.True(f.ExportAndOverwriteAllToOracleToolStripMenuItem.Available)
-                            TestSupport.Answer(DialogResult.Cancel, DialogResult.OK)
-                            f.ExportAndOverwriteAllToOracleToolStripMenuItem.PerformClick()
+                            ' Overwritten a second time, an entry's old citations go with it.
+                            For i As Integer = 1 To 2
+                                TestSupport.Answer(DialogResult.Cancel, DialogResult.OK)
+                                f.ExportAndOverwriteAllToOracleToolStripMenuItem.PerformClick()
+                            Next
                             Assert.Equal(2, Count(oracle, "SELECT COUNT(*) FROM Log"))
+                            Assert.Equal(1, Count(oracle, "SELECT COUNT(*) FROM Cite WHERE Log_ID = ?", id))
                             Assert.Equal(1, Count(oracle, "SELECT COUNT(*) FROM Log WHERE Log_ID = ? AND Log_Entry = 'Lunch break' AND Log_Start IS NOT NULL", id))
                             NoErrors()
                         End Sub)
