@@ -163,9 +163,9 @@ Partial Public Class AgencyInfo
     ''' <summary>
     ''' With "Set all database paths to this directory" checked, a new Home CYDERIA 2006 database
     ''' also sets the other Home databases to the same folder. The export screens read the paths
-    ''' from AgyInfo.
+    ''' from AgyInfo, set here as a path box is left or its Browse button fills it.
     ''' </summary>
-    Private Sub txtExtK9DB_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtExtK9DB.Leave
+    Private Sub txtExtK9DB_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtExtK9DB.Leave, txtExtNBDB.Leave, txtExtExpenseDB.Leave, txtExtLogDB.Leave
         Try
             If CheckBox2.Checked And (sender Is txtExtK9DB Or sender Is btnSetExtK9Path) And txtExtK9DB.Text <> "" Then
                 Dim DpFolder As String = My.Computer.FileSystem.GetFileInfo(txtExtK9DB.Text).DirectoryName

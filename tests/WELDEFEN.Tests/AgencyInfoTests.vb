@@ -290,6 +290,16 @@ Public Class AgencyInfoTests
                         Assert.Equal(home & "\NameBase.mdb", Settings.NBExternalDB)
                         form = OpenAgencyInfo(main, "TabPage11")
                         Assert.Equal(home & "/WELDEFEN.mdb", form.txtExtK9DB.Text)
+                        'a path typed into its box is the one Daily Log's Export New uses
+                        form.txtExtLogDB.Focus()
+                        form.txtExtLogDB.Text = home & "/DailyLog.mdb"
+                        form.btnExitAgyInfo.Focus()
+                        form.btnExitAgyInfo.PerformClick()
+                        Answer(DialogResult.No)
+                        main.btnDailyLog.PerformClick()
+                        Answer(DialogResult.Cancel, DialogResult.OK, DialogResult.Cancel)
+                        WaitFor(Of DailyLog)().ExportNewRecordsToolStripMenuItem.PerformClick()
+                        Assert.Contains(Shown, Function(s) s.StartsWith("You have chosen to export (0) records to " & home & "/DailyLog.mdb."))
                     End Sub)
     End Sub
 
