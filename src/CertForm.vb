@@ -48,6 +48,7 @@ Public Class CertForm
             Me.CerttypesTableAdapter.Connection.ConnectionString = My.Settings.K9ConnString
             AddHandler Me.WELDEFENDataSet.certtypes.TableNewRow, AddressOf certtypes_TableNewRow
             keepGridNewRow(CerttypesDataGridView)
+            deleteRowsOnKey(CerttypesDataGridView)
             For Each box As TextBox In New TextBox() {Cert_DateTextBox, Cert_ExpTextBox}
                 AddHandler box.DataBindings("Text").Parse, AddressOf emptyDateOrNumber_Parse
             Next

@@ -119,6 +119,31 @@ Module FormBinding
         Next
     End Sub
 
+    ''' <summary>
+    ''' Lets the Delete key remove a grid's selected rows as on Windows: each removal is put to the
+    ''' grid's UserDeletingRow handlers first, which may cancel it, and told to its UserDeletedRow
+    ''' handlers after. Mono's grid removes the rows without either; here it then finds none selected.
+    ''' </summary>
+    Friend Sub deleteRowsOnKey(ByVal grid As DataGridView)
+        RemoveHandler grid.KeyDown, AddressOf deleteSelectedRows
+        AddHandler grid.KeyDown, AddressOf deleteSelectedRows
+    End Sub
+
+    Private Sub deleteSelectedRows(ByVal sender As Object, ByVal e As KeyEventArgs)
+        Dim grid As DataGridView = CType(sender, DataGridView)
+        If e.KeyCode <> Keys.Delete OrElse Not grid.AllowUserToDeleteRows Then Return
+        Dim raise = Sub(name As String, args As EventArgs) GetType(DataGridView).GetMethod(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(grid, {args})
+        For Each row As DataGridViewRow In New Collections.ArrayList(grid.SelectedRows)
+            If row.IsNewRow Then Continue For
+            Dim deleting As New DataGridViewRowCancelEventArgs(row)
+            raise("OnUserDeletingRow", deleting)
+            If deleting.Cancel Then Continue For
+            CType(grid.DataSource, BindingSource).RemoveAt(row.Index)
+            raise("OnUserDeletedRow", New DataGridViewRowEventArgs(row))
+        Next
+        grid.ClearSelection()
+    End Sub
+
     Private Sub checkStateFormat(ByVal sender As Object, ByVal e As ConvertEventArgs)
         e.Value = If(TypeOf e.Value Is Boolean AndAlso CBool(e.Value), CheckState.Checked, CheckState.Unchecked)
     End Sub

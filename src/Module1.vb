@@ -99,6 +99,7 @@ Module Module1
                 .ColumnHeadersDefaultCellStyle.Font = New System.Drawing.Font("Arial", 9, FontStyle.Regular)
                 .RowHeadersDefaultCellStyle.BackColor = Color.Black
             End With
+            deleteRowsOnKey(sender)
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " + ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try

@@ -29,6 +29,7 @@ Public Class Subtypes
                 End If
                 .AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
             End With
+            deleteRowsOnKey(TblSubTypesDataGridView)
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try

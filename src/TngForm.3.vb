@@ -132,26 +132,6 @@ Partial Public Class TngForm
     End Sub
 
     ''' <summary>
-    ''' Mono's grid removes the selected row on the Delete key without raising UserDeletingRow or
-    ''' UserDeletedRow, so the key runs both itself and leaves Mono no row selected to remove.
-    ''' </summary>
-    Private Sub TrainingactsDataGridView_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TrainingactsDataGridView.KeyDown
-        Try
-            If e.KeyCode = Keys.Delete And TrainingactsDataGridView.SelectedRows.Count = 1 Then
-                Dim args As New DataGridViewRowCancelEventArgs(TrainingactsDataGridView.SelectedRows(0))
-                TrainingactsDataGridView_UserDeletingRow(sender, args)
-                If Not args.Cancel Then
-                    TrainingactsBindingSource.RemoveAt(args.Row.Index)
-                    TrainingactsDataGridView_UserDeletedRow(sender, Nothing)
-                End If
-                TrainingactsDataGridView.ClearSelection()
-            End If
-        Catch ex As Exception
-            MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
-        End Try
-    End Sub
-
-    ''' <summary>
     ''' Writes the removed activity at once, then saves the record (Act Present).
     ''' </summary>
     Private Sub TrainingactsDataGridView_UserDeletedRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles TrainingactsDataGridView.UserDeletedRow

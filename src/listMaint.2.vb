@@ -55,6 +55,7 @@ Partial Public Class listMaint
                 .RowHeadersDefaultCellStyle.BackColor = Color.Black
 
             End With
+            deleteRowsOnKey(sender)
             Exit Sub
         Catch myerror As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & myerror.Message, "CYDERIA 2006", MessageBoxButtons.OK, _

@@ -265,4 +265,25 @@ Public Class ListsTests
                         End Sub)
     End Sub
 
+    ''' <summary>The Delete key in a list asks first: No keeps the item, Yes takes it out, written on Exit.</summary>
+    <Fact>
+    Public Sub TheDeleteKeyInAListAsksFirst()
+        TestSupport.Run(Sub()
+                            Start().mnuSelList.PerformClick()
+                            Dim f = TestSupport.WaitFor(Of listMaint)()
+                            f.TabControl1.SelectedTab = f.TabPage5
+                            Dim grid = f.DistrictsDataGridView
+                            grid.CurrentCell = grid.Rows(0).Cells(0)
+                            TestSupport.Answer(DialogResult.No)
+                            TestSupport.PressKey(grid, Keys.Delete)
+                            Assert.Equal("Are you sure you want to delete the selected record?", TestSupport.Shown.LastOrDefault())
+                            Assert.Equal(1, f.DistrictsBindingSource.Count)
+                            grid.CurrentCell = grid.Rows(0).Cells(0)
+                            TestSupport.Answer(DialogResult.Yes)
+                            TestSupport.PressKey(grid, Keys.Delete)
+                            f.btnExit.PerformClick()
+                            Assert.Equal(0, TestSupport.Count(db, "SELECT COUNT(*) FROM districts"))
+                        End Sub)
+    End Sub
+
 End Class

@@ -117,6 +117,13 @@ Public Module TestSupport
         Next
     End Sub
 
+    ''' <summary>Presses a key in a control as the user does: Mono's key-down message, posted to its window.</summary>
+    Public Sub PressKey(ByVal c As Control, ByVal key As Keys)
+        Dim post = GetType(Control).Assembly.GetType("System.Windows.Forms.XplatUI").GetMethods(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).First(Function(m) m.Name = "PostMessage" AndAlso m.GetParameters().Length = 4)
+        post.Invoke(Nothing, {c.Handle, [Enum].ToObject(post.GetParameters()(1).ParameterType, &H100), New IntPtr(key), IntPtr.Zero})
+        Pump()
+    End Sub
+
     ''' <summary>Types an item into a grid's empty last row as a user does: a click on that row, then keys.</summary>
     Public Sub TypeInLastRow(ByVal g As DataGridView, ByVal text As String)
         g.CurrentCell = g.Rows(g.NewRowIndex).Cells(0)

@@ -226,6 +226,28 @@ Public Class UsageTests
                         End Sub)
     End Sub
 
+    ''' <summary>The Delete key in the list asks first: No keeps the record, Yes deletes it in the database.</summary>
+    <Fact>
+    Public Sub TheDeleteKeyInTheListAsksFirst()
+        TestSupport.Run(Sub()
+                            Start()
+                            Seed("u-1", "Administrator", Date.Today)
+                            Dim grid As DataGridView = OpenList().USEMainDataGridView
+                            grid.Focus()
+                            grid.CurrentCell = grid.Rows(0).Cells(1)
+                            TestSupport.Answer(DialogResult.No)
+                            TestSupport.PressKey(grid, Keys.Delete)
+                            Assert.Equal("Are you sure you want to delete the selected record?", TestSupport.Shown.LastOrDefault())
+                            Assert.Equal(1, grid.Rows.Count)
+                            Assert.Equal(1, Count("SELECT COUNT(*) FROM USEMain"))
+                            grid.CurrentCell = grid.Rows(0).Cells(1)
+                            TestSupport.Answer(DialogResult.Yes)
+                            TestSupport.PressKey(grid, Keys.Delete)
+                            Assert.Equal(0, grid.Rows.Count)
+                            Assert.Equal(0, Count("SELECT COUNT(*) FROM USEMain"))
+                        End Sub)
+    End Sub
+
     <Fact>
     Public Sub OnlyTheHandlerOrALevel3UserSavesOrDeletesARecord()
         TestSupport.Run(Sub()
