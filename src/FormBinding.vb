@@ -69,6 +69,18 @@ Module FormBinding
     End Sub
 
     ''' <summary>
+    ''' Takes the rows that a binding source filtered by filterByCurrent shows out of its table, before
+    ''' the current record's rows are filled again: the table keeps the rows of the form's other
+    ''' records (its adapter does not clear it), and a row deleted meanwhile must not stay.
+    ''' </summary>
+    Friend Sub removeCurrentRows(ByVal bs As BindingSource)
+        Dim table As DataTable = CType(bs.List, DataView).Table
+        For Each row As DataRow In table.Select(bs.Filter)
+            table.Rows.Remove(row)
+        Next
+    End Sub
+
+    ''' <summary>
     ''' Lets the check boxes bound by CheckState to a Yes/No column of the binding source show and
     ''' write it. Mono's Binding converts neither way, and an empty value (a new row) throws; it
     ''' shows unchecked.

@@ -111,6 +111,7 @@ Partial Public Class TngForm
                 Dim actForm As New TngActs
                 actForm.ShowInTaskbar = False
                 actForm.ShowDialog()
+                removeCurrentRows(TrainingactsBindingSource)
                 TrainingactsTableAdapter.FillByTngID(Me.WELDEFENDataSet.trainingacts, myGuid)
                 TrainingBindingNavigatorSaveItem.PerformClick()
             End If
@@ -180,6 +181,7 @@ Partial Public Class TngForm
                     delCMD.Parameters.AddWithValue("@TngAct_ID", If(CStr(Me.TrainingactsDataGridView.CurrentRow.Cells("DataGridViewTextBoxColumn1").Value), ""))
                     delCMD.ExecuteNonQuery()
                     OleDbConnection1.Close()
+                    removeCurrentRows(TrainingactsBindingSource)
                     TrainingactsTableAdapter.FillByTngID(Me.WELDEFENDataSet.trainingacts, TNG_IDTextBox.Text)
                     TrainingBindingNavigatorSaveItem.PerformClick()
                 Else

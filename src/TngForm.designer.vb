@@ -1854,7 +1854,7 @@ Partial Class TngForm
         '
         'TrainingactsTableAdapter
         '
-        Me.TrainingactsTableAdapter.ClearBeforeFill = True
+        Me.TrainingactsTableAdapter.ClearBeforeFill = False
         '
         'TngForm
         '

@@ -181,6 +181,7 @@ Public Class TngFormTests
                         End Sub)
     End Sub
 
+    ''' <summary>The open record keeps its ID, and its two activities once a new record's are shown.</summary>
     <Fact>
     Public Sub NewRecordInTheEditorKeepsTheOpenOne()
         TestSupport.Run(Sub()
@@ -188,6 +189,16 @@ Public Class TngFormTests
                             Fill(f)
                             f.TrainingBindingNavigatorSaveItem.PerformClick()
                             Dim first As String = f.TNG_IDTextBox.Text
+                            For Each id As String In {"a-1", "a-2"}
+                                TestSupport.Query(db, "INSERT INTO trainingacts (TngAct_ID, TNG_ID, TngAct_Type, TngAct_Unit, TngAct_HideLoc) VALUES (?, ?, 'Find', 'Box', 'Car')", id, first)
+                            Next
+                            f.TabControl1.SelectedTab = f.TabPage2
+                            TestSupport.Pump()
+                            TestSupport.WhenShown(Of TngActs)(Sub(a)
+                                                                  TestSupport.Pump()
+                                                                  a.btnExit.PerformClick()
+                                                              End Sub)
+                            f.btnNewAct.PerformClick()
                             ' Clicked twice: the record added first keeps the ID it was given.
                             f.btnAddTng.PerformClick()
                             f.btnAddTng.PerformClick()
@@ -198,6 +209,11 @@ Public Class TngFormTests
                             TestSupport.NoErrors()
                             Assert.Equal(3, TestSupport.Count(db, "SELECT COUNT(*) FROM training"))
                             Assert.Equal(1, TestSupport.Count(db, "SELECT TNG_DutyStat FROM training WHERE TNG_ID = ?", first))
+                            AddActivity(f)
+                            f.BindingNavigatorMoveFirstItem.PerformClick()
+                            Assert.Equal(first & "|2", f.TNG_IDTextBox.Text & "|" & f.TrainingactsDataGridView.Rows.Count)
+                            f.TrainingBindingNavigatorSaveItem.PerformClick()
+                            Assert.Equal(1, TestSupport.Count(db, "SELECT COUNT(*) FROM training WHERE TNG_ID = ? AND TNG_ActPresent = 1", first))
                         End Sub)
     End Sub
 
