@@ -1860,7 +1860,6 @@ Partial Class TngForm
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 14.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.AutoSize = True
         Me.ClientSize = New System.Drawing.Size(681, 447)
         Me.ControlBox = False
         Me.Controls.Add(Me.TrainingBindingNavigator)

@@ -71,6 +71,20 @@ Public Class TngFormTests
         f.btnNewAct.PerformClick()
     End Sub
 
+    ''' <summary>Puts activities of the saved record into the database, then opens and closes TngActs so the grid shows them.</summary>
+    Private Sub ShowActivities(ByVal f As TngForm, ByVal ParamArray ids As String())
+        For Each id As String In ids
+            TestSupport.Query(db, "INSERT INTO trainingacts (TngAct_ID, TNG_ID, TngAct_Type, TngAct_Unit, TngAct_HideLoc) VALUES (?, ?, 'Find', 'Box', 'Car')", id, f.TNG_IDTextBox.Text)
+        Next
+        f.TabControl1.SelectedTab = f.TabPage2
+        TestSupport.Pump()
+        TestSupport.WhenShown(Of TngActs)(Sub(a)
+                                              TestSupport.Pump()
+                                              a.btnExit.PerformClick()
+                                          End Sub)
+        f.btnNewAct.PerformClick()
+    End Sub
+
     <Fact>
     Public Sub NewRecordIsEnteredAndSaved()
         TestSupport.Run(Sub()
@@ -189,16 +203,7 @@ Public Class TngFormTests
                             Fill(f)
                             f.TrainingBindingNavigatorSaveItem.PerformClick()
                             Dim first As String = f.TNG_IDTextBox.Text
-                            For Each id As String In {"a-1", "a-2"}
-                                TestSupport.Query(db, "INSERT INTO trainingacts (TngAct_ID, TNG_ID, TngAct_Type, TngAct_Unit, TngAct_HideLoc) VALUES (?, ?, 'Find', 'Box', 'Car')", id, first)
-                            Next
-                            f.TabControl1.SelectedTab = f.TabPage2
-                            TestSupport.Pump()
-                            TestSupport.WhenShown(Of TngActs)(Sub(a)
-                                                                  TestSupport.Pump()
-                                                                  a.btnExit.PerformClick()
-                                                              End Sub)
-                            f.btnNewAct.PerformClick()
+                            ShowActivities(f, "a-1", "a-2")
                             ' Clicked twice: the record added first keeps the ID it was given.
                             f.btnAddTng.PerformClick()
                             f.btnAddTng.PerformClick()
@@ -241,6 +246,19 @@ Public Class TngFormTests
                             Assert.Equal(0, TestSupport.Count(db, "SELECT COUNT(*) FROM trainingacts"))
                             Assert.Equal("0", Saved("TNG_ActPresent"))
                             Assert.Equal(1, TestSupport.Count(db, "SELECT COUNT(*) FROM training"))
+                        End Sub)
+    End Sub
+
+    ''' <summary>The form fills the main window, so its activity grid shows every activity.</summary>
+    <Fact>
+    Public Sub ActivityGridShowsEveryActivity()
+        TestSupport.Run(Sub()
+                            Dim f = NewRecord()
+                            f.MdiParent.Size = New Drawing.Size(1200, 900)
+                            Fill(f)
+                            f.TrainingBindingNavigatorSaveItem.PerformClick()
+                            ShowActivities(f, "a-1", "a-2", "a-3")
+                            Assert.Equal(3, f.TrainingactsDataGridView.DisplayedRowCount(False))
                         End Sub)
     End Sub
 
