@@ -1344,7 +1344,6 @@ Partial Class DailyLog
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.AutoSize = True
         Me.ClientSize = New System.Drawing.Size(670, 354)
         Me.ControlBox = False
         Me.Controls.Add(Me.LogBindingNavigator)

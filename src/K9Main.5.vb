@@ -157,10 +157,9 @@ Partial Public Class K9Main
         Me.Panel1.Width = 0
         Me.MnuStripMain.Visible = False
         screen.MdiParent = Me
-        ' Maximized once shown: under Mono a child maximized before Show repaints its frame without
-        ' end while its Load lets messages run (Usage_Load).
-        screen.Show()
+        ' Before Show: Mono raises Shown inside Show and takes no window state set until Show returns.
         screen.WindowState = FormWindowState.Maximized
+        screen.Show()
     End Sub
 
     Private Sub btnUsage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUsage.Click, mnuUsage.Click

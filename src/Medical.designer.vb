@@ -1211,7 +1211,6 @@ Partial Class Medical
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 14.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.AutoSize = True
         Me.ClientSize = New System.Drawing.Size(676, 437)
         Me.ControlBox = False
         Me.Controls.Add(Me.VettreatmentBindingNavigator)

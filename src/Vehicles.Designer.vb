@@ -774,7 +774,6 @@ Partial Class Vehicles
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 14.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.AutoSize = True
         Me.ClientSize = New System.Drawing.Size(606, 433)
         Me.ControlBox = False
         Me.Controls.Add(Me.VehiclesBindingNavigator)

@@ -647,6 +647,17 @@ Public Class UsageTests
                         End Sub)
     End Sub
 
+    ''' <summary>Opened from the main window's button on an empty database, the list fills the window.</summary>
+    <Fact>
+    Public Sub TheListOpenedFromTheMainWindowFillsIt()
+        TestSupport.Run(Sub()
+                            Start()
+                            Dim l As Usage = OpenList()
+                            Assert.Equal(l.Parent.ClientSize, l.ClientSize)
+                            TestSupport.NoErrors()
+                        End Sub)
+    End Sub
+
     <Fact>
     Public Sub AnUnregisteredCopyKeepsTwentyRecords()
         TestSupport.Run(Sub()
