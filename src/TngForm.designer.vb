@@ -1854,13 +1854,12 @@ Partial Class TngForm
         '
         'TrainingactsTableAdapter
         '
-        Me.TrainingactsTableAdapter.ClearBeforeFill = True
+        Me.TrainingactsTableAdapter.ClearBeforeFill = False
         '
         'TngForm
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 14.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.AutoSize = True
         Me.ClientSize = New System.Drawing.Size(681, 447)
         Me.ControlBox = False
         Me.Controls.Add(Me.TrainingBindingNavigator)
