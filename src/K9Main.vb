@@ -60,6 +60,8 @@ Partial Public Class K9Main
     Private Sub Main_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         Try
             Me.lblStatus.Text = "Select a task from the menu... "
+            ' Mono leaves a maximized window at its design size where no window manager maximizes it.
+            If Me.WindowState = FormWindowState.Maximized Then Me.Bounds = Screen.PrimaryScreen.WorkingArea
             ' Set again once the form is visible, because the Load-time layout can differ from the
             ' shown size.
             Me.SplitContainer2.SplitterDistance = 242

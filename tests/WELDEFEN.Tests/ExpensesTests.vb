@@ -245,8 +245,6 @@ Public Class ExpensesTests
     Public Sub AmountsShownAsCurrencyAreSaved()
         TestSupport.Run(Sub()
                             Start()
-                            ' A desktop's main window: Mono's grid fails to move to a row it has no room to show.
-                            main.Size = New Drawing.Size(1200, 900)
                             Dim f As Expenses = OpenLedger()
                             Fill(f, 1, "Dry food", "Pet Store")
                             TypeAmount(f, "125.00")

@@ -254,7 +254,6 @@ Public Class TngFormTests
     Public Sub ActivityGridShowsEveryActivity()
         TestSupport.Run(Sub()
                             Dim f = NewRecord()
-                            f.MdiParent.Size = New Drawing.Size(1200, 900)
                             Fill(f)
                             f.TrainingBindingNavigatorSaveItem.PerformClick()
                             ShowActivities(f, "a-1", "a-2", "a-3")
