@@ -45,6 +45,7 @@ Public Class Aids
             Call hideInfoBar()
             ' The connection string must be set before any Fill or Update on this adapter.
             TrainingaidsTableAdapter.Connection.ConnectionString = My.Settings.K9ConnString
+            keepBoxValues(TrainingaidsBindingSource)
             For Each box As TextBox In New TextBox() {TngAids_WgtTextBox, TngAids_ContainerWgtTextBox, TngAids_FinWgtTextBox, TngAids_DateRecTextBox, TngAids_DateRetTextBox}
                 AddHandler box.DataBindings("Text").Parse, AddressOf emptyDateOrNumber_Parse
             Next

@@ -38,6 +38,7 @@ Public Class Bolo
             hideInfoBar()
             Me.BoloTableAdapter.Connection.ConnectionString = My.Settings.K9ConnString
             Me.BoloVehTableAdapter.Connection.ConnectionString = My.Settings.K9ConnString
+            keepBoxValues(Me.BoloBindingSource, Me.BoloVehBindingSource)
             K9Main.lblStatus.Text = "Displaying all Bolo entries"
             InitializeDataGridView(BoloDataGridView)
             InitializeDataGridView(BoloVehDataGridView)

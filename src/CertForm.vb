@@ -46,6 +46,7 @@ Public Class CertForm
             ' The connection strings must be set before any Fill. fillMe runs in Shown.
             Me.CertsTableAdapter.Connection.ConnectionString = My.Settings.K9ConnString
             Me.CerttypesTableAdapter.Connection.ConnectionString = My.Settings.K9ConnString
+            keepBoxValues(CertsBindingSource)
             AddHandler Me.WELDEFENDataSet.certtypes.TableNewRow, AddressOf certtypes_TableNewRow
             keepGridNewRow(CerttypesDataGridView)
             For Each box As TextBox In New TextBox() {Cert_DateTextBox, Cert_ExpTextBox}

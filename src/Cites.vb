@@ -12,6 +12,7 @@ Public Class Cites
             hideInfoBar()
             ' Set on Load because Fill runs later, in Cites_Shown.
             CiteTableAdapter.Connection.ConnectionString = My.Settings.LogConnString
+            keepBoxValues(CiteBindingSource)
             K9Main.lblStatus.Text = "Displaying all Citation/Arrests/Warnings for the current Daily log entry. " & AgyInfo(3) & " that were entered today."
             ToolTip1.IsBalloon = True
             ToolTip1.BackColor = My.Settings.InfoBarPanelColor

@@ -232,6 +232,7 @@ Public Class Contacts
             End If
             ' This must run before the Fill in Contacts_Shown, which fires after Load.
             Me.TblNameListTableAdapter.Connection.ConnectionString = My.Settings.K9ExpenseConnString
+            keepBoxValues(Me.TblNameListBindingSource)
             K9Main.lblStatus.Text = "Displaying all Contacts"
             fillEntryType()
 

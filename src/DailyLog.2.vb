@@ -27,6 +27,7 @@ Partial Public Class DailyLog
         ' This shared reference is set on load and cleared in FormClosed, so other code can tell
         ' whether the log form is open.
         frmDailyLog = Me
+        keepBoxValues(Me.LogBindingSource)
 
         Dim dbPath As String
 

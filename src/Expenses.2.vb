@@ -56,6 +56,7 @@ Partial Public Class Expenses
             TblMaintLogTableAdapter.Connection.ConnectionString = My.Settings.K9ExpenseConnString
             TblTypesTableAdapter.Connection.ConnectionString = My.Settings.K9ExpenseConnString
             bindCheckStates(Me.TblMaintLogBindingSource)
+            keepBoxValues(Me.TblMaintLogBindingSource)
             AddHandler LOG_CostTextBox.DataBindings("Text").Parse, AddressOf LOG_CostTextBox_Parse
 
             Call InitializeDataGridView(TblMaintLogDataGridView)

@@ -3,38 +3,81 @@
 ''' </summary>
 Module FormBinding
 
+    Private ReadOnly shownValues As New System.Runtime.CompilerServices.ConditionalWeakTable(Of Binding, Object())
+
     ''' <summary>
-    ''' Writes what each bound control of the binding source shows into its current row. Values
-    ''' that code (or LookUp and Names) writes into a bound box are otherwise only taken over when
-    ''' the box is validated, and Mono's EndEdit does not take them over at all. Empty boxes are
-    ''' left alone: an empty text is not a value for a date or number column. So is a box that shows
-    ''' what its row holds, as Windows writes only what was changed: an unchanged row written to
-    ''' would be saved again, and a row just added could not be (its AutoNumber is not read back).
+    ''' Writes into its current row each bound box of the binding source that the user (or code,
+    ''' LookUp and Names) changed since its binding last showed the row, as Windows' EndEdit does;
+    ''' Mono's takes none over. Needs keepBoxValues.
     ''' </summary>
     Friend Sub writeBoundValues(ByVal bs As BindingSource)
-        For Each b As Binding In bs.CurrencyManager.Bindings
-            If b.Control.Text <> "" AndAlso Not showsRowValue(b, bs) Then
-                b.WriteValue()
-            End If
+        writeChangedBoxes(bs.CurrencyManager, False)
+    End Sub
+
+    ''' <summary>
+    ''' Writes each box into the current row that holds other than what its binding last showed
+    ''' there or wrote from it, as Windows' Binding does: a box left showing what its row held
+    ''' before code changed the row is not written back, nor one still showing the row left (Mono
+    ''' moves the boxes only after CurrentChanged) or no row yet. The row is put in edit first, so
+    ''' that a write shows the row to no box not yet written. Empty boxes are left alone: an empty
+    ''' text is not a value for a date or number column.
+    ''' </summary>
+    Private Sub writeChangedBoxes(ByVal manager As BindingManagerBase, ByVal passOverFocused As Boolean)
+        If manager.Count = 0 Then Return
+        For Each b As Binding In manager.Bindings
+            Dim shown As Object() = Nothing
+            If b.Control.Text = "" OrElse passOverFocused AndAlso b.Control.ContainsFocus Then Continue For
+            If Not shownValues.TryGetValue(b, shown) OrElse shown(0) IsNot manager.Current OrElse Equals(shown(1), boxValue(b)) Then Continue For
+            CType(manager.Current, System.ComponentModel.IEditableObject).BeginEdit()
+            b.WriteValue()
+            setShown(b, boxValue(b))
         Next
     End Sub
 
-    Private Function showsRowValue(ByVal b As Binding, ByVal bs As BindingSource) As Boolean
-        Dim row As DataRowView = TryCast(bs.Current, DataRowView)
-        If row Is Nothing OrElse b.PropertyName <> "Text" Then Return False
-        Dim value As Object = row(b.BindingMemberInfo.BindingField)
-        If IsDBNull(value) Then Return False
-        Try
-            Return value.Equals(Convert.ChangeType(b.Control.Text, value.GetType()))
-        Catch ex As Exception
-            Return False
-        End Try
+    Private Sub setShown(ByVal b As Binding, ByVal value As Object)
+        shownValues.Remove(b)
+        shownValues.Add(b, {b.BindingManagerBase.Current, value})
+    End Sub
+
+    Private Function boxValue(ByVal b As Binding) As Object
+        Return System.ComponentModel.TypeDescriptor.GetProperties(b.Control)(b.PropertyName).GetValue(b.Control)
+    End Function
+
+    ''' <summary>
+    ''' Notes what the bindings of the binding sources show in their boxes, for writeBoundValues.
+    ''' When code writes into a box other than the one the user is in, the changed boxes but that
+    ''' one go into the row at once, so that they are kept when the position moves (a click on
+    ''' another grid row): Windows takes them over then, Mono does not. Mono writes the box the user
+    ''' is in as it is left. Mono's check box tells of a change only by CheckedChanged, its
+    ''' drop-down list by SelectedIndexChanged, and its combo box set to the item it had selected
+    ''' not at all.
+    ''' </summary>
+    Friend Sub keepBoxValues(ByVal ParamArray sources As BindingSource())
+        For Each bs As BindingSource In sources
+            For Each b As Binding In bs.CurrencyManager.Bindings
+                Dim bound As Binding = b
+                shownValues.Add(b, {bs.Current, boxValue(b)})
+                AddHandler b.Format, Sub(sender As Object, e As ConvertEventArgs) setShown(bound, formatted(e))
+                For Each changed As String In {b.PropertyName & "Changed", "CheckedChanged", "SelectedIndexChanged"}
+                    Dim boxChanged As System.ComponentModel.EventDescriptor = System.ComponentModel.TypeDescriptor.GetEvents(b.Control)(changed)
+                    If boxChanged IsNot Nothing Then boxChanged.AddEventHandler(b.Control, New EventHandler(Sub() If Not bound.Control.ContainsFocus Then writeChangedBoxes(bound.BindingManagerBase, True)))
+                Next
+            Next
+        Next
+    End Sub
+
+    ''' <summary>What a binding raising Format shows in its box: the value, converted as Mono's Binding converts it.</summary>
+    Private Function formatted(ByVal e As ConvertEventArgs) As Object
+        If e.Value Is Nothing OrElse e.DesiredType.IsInstanceOfType(e.Value) Then Return e.Value
+        Dim converter As System.ComponentModel.TypeConverter = System.ComponentModel.TypeDescriptor.GetConverter(e.Value)
+        If converter.CanConvertTo(e.DesiredType) Then Return converter.ConvertTo(e.Value, e.DesiredType)
+        Return e.Value
     End Function
 
     ''' <summary>
     ''' Adds a row to the binding source and makes it current, so that what is written into the
     ''' bound boxes lands in it (Mono's AddNew leaves the position where it was). Returns the row.
-    ''' What the boxes show is written into the row left first, which Mono's AddNew does not do.
+    ''' What the boxes changed is written into the row left first, which Mono's AddNew does not do.
     ''' </summary>
     Friend Function addCurrentRow(ByVal bs As BindingSource) As DataRowView
         If bs.Count > 0 Then writeBoundValues(bs)

@@ -26,6 +26,7 @@ Partial Public Class Handlers
             InitializeDataGridView(HandlerinfoDataGridView)
             Me.AgencyInfoTableAdapter.Connection.ConnectionString = My.Settings.K9ConnString
             Me.HandlerinfoTableAdapter.Connection.ConnectionString = My.Settings.K9ConnString
+            keepBoxValues(Me.HandlerinfoBindingSource)
             Me.AgencyInfoTableAdapter.Fill(Me.WELDEFENDataSet.AgencyInfo)
             Me.HandlerinfoTableAdapter.Fill(Me.WELDEFENDataSet.handlerinfo)
             ' Mono's grid, bound before the fill, shows the filled rows only once told to.

@@ -38,6 +38,7 @@ Public Class K9info
             hideInfoBar()
             ' The connection string must be set before any Fill. fillMe runs in Shown.
             Me.K9infoTableAdapter.Connection.ConnectionString = My.Settings.K9ConnString
+            keepBoxValues(K9infoBindingSource)
             For Each box As TextBox In New TextBox() {K9_DOBTextBox, K9_StartDateTextBox, K9_RetireDateTextBox}
                 AddHandler box.DataBindings("Text").Parse, AddressOf emptyDateOrNumber_Parse
             Next

@@ -24,6 +24,7 @@ Partial Public Class Medical
             Me.AgencyInfoTableAdapter.Connection.ConnectionString = My.Settings.K9ConnString
             Me.VettreatmentTableAdapter.Connection.ConnectionString = My.Settings.K9ConnString
             bindCheckStates(Me.VettreatmentBindingSource)
+            keepBoxValues(Me.VettreatmentBindingSource)
 
             ' Sorts by column position 1, not by name, so reordering the grid columns changes
             ' which field sets the newest-first order.

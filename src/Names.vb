@@ -40,6 +40,7 @@ Public Class Names
             ' bound to their table and filtered by the current person (TblMainBindingSource_CurrentItemChanged).
             AddressBindingSource.DataMember = ""
             AddressBindingSource.DataSource = DsNameBase.Address
+            keepBoxValues(TblMainBindingSource, AddressBindingSource)
             Call InitializeDataGridView(TblMainDataGridView)
             ToolTip1.IsBalloon = True
             ToolTip1.BackColor = My.Settings.InfoBarPanelColor

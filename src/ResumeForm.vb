@@ -49,6 +49,7 @@ Public Class ResumeForm
             frmResume = Me
             hideInfoBar()
             Me.ResumeentriesTableAdapter.Connection.ConnectionString = My.Settings.K9ConnString
+            keepBoxValues(ResumeentriesBindingSource)
             K9Main.lblStatus.Text = "Displaying all Resume records."
             K9Main.lblStatus.ForeColor = Color.Blue
             ToolTip1.IsBalloon = True

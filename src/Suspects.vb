@@ -32,6 +32,7 @@ Public Class Suspects
             frmSuspects = Me
             hideInfoBar()
             Me.SuspectsTableAdapter.Connection.ConnectionString = My.Settings.K9ConnString
+            keepBoxValues(Me.SuspectsBindingSource)
             K9Main.lblStatus.Text = "Subject records"
             InitializeDataGridView(SuspectsDataGridView)
             Me.ToolTip1.IsBalloon = True

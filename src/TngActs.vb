@@ -89,6 +89,7 @@ Public Class TngActs
             ' The connection string must be set before any Fill or Update on this adapter.
             TrainingactsTableAdapter.Connection.ConnectionString = My.Settings.K9ConnString
             bindCheckStates(Me.TrainingactsBindingSource)
+            keepBoxValues(Me.TrainingactsBindingSource)
 
             Me.ToolTip1.IsBalloon = True
             Me.ToolTip1.BackColor = My.Settings.InfoBarPanelColor

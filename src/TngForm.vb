@@ -53,6 +53,7 @@ Partial Public Class TngForm
             InitializeDataGridView(TrainingactsDataGridView)
             setBindingConversions(Me)
             bindCheckStates(Me.TrainingBindingSource)
+            keepBoxValues(Me.TrainingBindingSource)
             'Setup tooltips
             ToolTip1.IsBalloon = True
             ToolTip1.BackColor = My.Settings.InfoBarPanelColor

@@ -97,6 +97,7 @@ Partial Public Class UOF
             frmUOF = Me
             Me.UOFTableAdapter.Connection.ConnectionString = My.Settings.K9ConnString
             Me.UOFofficersTableAdapter.Connection.ConnectionString = My.Settings.K9ConnString
+            keepBoxValues(Me.UOFBindingSource, Me.UOFofficersBindingSource)
             Me.AgencyInfoTableAdapter.Connection.ConnectionString = My.Settings.K9ConnString
             Me.UOFreportTableAdapter.Connection.ConnectionString = My.Settings.K9ConnString
             ' UseForm puts its USE_ID in myGuid before it opens this form.

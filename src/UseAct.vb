@@ -77,6 +77,7 @@ Public Class UseAct
             Call hideInfoBar()
 
             UsageactsTableAdapter.Connection.ConnectionString = My.Settings.K9ConnString
+            keepBoxValues(Me.UsageactsBindingSource)
 
             Me.ToolTip1.IsBalloon = True
             Me.ToolTip1.BackColor = My.Settings.InfoBarPanelColor

@@ -22,6 +22,7 @@ Partial Public Class UseForm
       Me.SuspectsTableAdapter.Connection.ConnectionString = My.Settings.K9ConnString
       Me.UsageactsTableAdapter.Connection.ConnectionString = My.Settings.K9ConnString
       Me.USEMainTableAdapter.Connection.ConnectionString = My.Settings.K9ConnString
+      keepBoxValues(Me.USEMainBindingSource)
       Me.VehiclesTableAdapter.Connection.ConnectionString = My.Settings.K9ConnString
       Me.UsageReportDataTableAdapter.Connection.ConnectionString = My.Settings.K9ConnString
       ' Mono's BindingSource does not follow the relations of USEMain, so the activities, subjects and

@@ -19,6 +19,7 @@ Public Class VariousNumbers
     Private Sub VariousNumbers_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             TblVarNumsTableAdapter.Connection.ConnectionString = My.Settings.NBConnStr
+            keepBoxValues(Me.TblVarNumsBindingSource)
             ' MainFromNames must be set before the form loads, since it is the key the rows are
             ' filled by. ClearBeforeFill drops rows left from any earlier fill.
             ' Before the fill: under Mono a grid that still allows user-added rows adds one itself.

@@ -43,6 +43,7 @@ Public Class Vehicles
             ' The connection string must be set before any Fill. fillMe runs in Shown, which fires
             ' after Load.
             Me.VehiclesTableAdapter.Connection.ConnectionString = My.Settings.K9ConnString
+            keepBoxValues(Me.VehiclesBindingSource)
             K9Main.lblStatus.Text = "Vehicle records"
             InitializeDataGridView(VehiclesDataGridView)
             Me.ToolTip1.IsBalloon = True

@@ -395,16 +395,41 @@ Public Class RecordFormsTests
     Public Sub K9IsSetUp()
         TestSupport.Run(Sub()
                             Start()
+                            TestSupport.Query(Db, "UPDATE k9info SET K9_Active = 'Yes'")
                             Dim k As K9info = Open(Of K9info)(main.K9SetupToolStripMenuItem)
                             k.btnAddK9.PerformClick()
                             k.K9_NameTextBox.Text = "Ace"
                             k.K9_DOBTextBox.Text = "1/2/2020"
                             k.K9_FixedCheckBox.Checked = True
                             Pick(k.K9Info_TypeTrainingTextBox, "Patrol")
+                            ' Rex's row clicked before Close: the Start Date and Active that Add wrote are kept.
+                            ClickFirstRow(k.K9infoDataGridView)
                             k.btnExit.PerformClick()
-                            Assert.Equal("Patrol|2020-01-02|1|Yes", Saved("SELECT K9Info_TypeTraining || '|' || date(K9_DOB) || '|' || K9_Fixed || '|' || K9_Active FROM k9info WHERE K9_Name = 'Ace'"))
+                            Assert.Equal("Patrol|2020-01-02|1|Yes|1", Saved("SELECT K9Info_TypeTraining || '|' || date(K9_DOB) || '|' || K9_Fixed || '|' || K9_Active || '|' || (K9_StartDate IS NOT NULL) FROM k9info WHERE K9_Name = 'Ace'"))
                             k = Open(Of K9info)(main.K9SetupToolStripMenuItem)
                             Assert.Equal(2, k.K9infoBindingSource.Count)
+                            NoErrors()
+                        End Sub)
+    End Sub
+
+    ''' <summary>Clicks a grid's first row as a user does: the box being typed in is left, then the row is current.</summary>
+    Private Sub ClickFirstRow(ByVal g As DataGridView)
+        g.Focus()
+        g.CurrentCell = g.Rows(0).Cells(1)
+    End Sub
+
+    ''' <summary>A resume entry added and typed into, then another row clicked before Save: it keeps the ID Add wrote.</summary>
+    <Fact>
+    Public Sub AddedRecordKeepsWhatAddWroteWhenAnotherRowIsClicked()
+        TestSupport.Run(Sub()
+                            Start()
+                            TestSupport.Query(Db, "INSERT INTO resumeentries (Resume_ID, Resume_Handler, Resume_Title, Resume_Date) VALUES ('r1', 'Administrator', 'Find', '2024-01-01 00:00:00')")
+                            Dim r As ResumeForm = Open(Of ResumeForm)(main.btnResume)
+                            r.btnAddResume.PerformClick()
+                            r.Resume_TitleTextBox.Text = "Warrant find"
+                            ClickFirstRow(r.ResumeentriesDataGridView)
+                            r.btnExit.PerformClick()
+                            Assert.Equal("Administrator|1", Saved("SELECT Resume_Handler || '|' || (Resume_Date IS NOT NULL) FROM resumeentries WHERE Resume_Title = 'Warrant find' AND length(Resume_ID) = 36"))
                             NoErrors()
                         End Sub)
     End Sub

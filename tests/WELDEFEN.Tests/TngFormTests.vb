@@ -201,6 +201,21 @@ Public Class TngFormTests
                         End Sub)
     End Sub
 
+    ''' <summary>A record with an activity, then New Record filled and saved: the first keeps its activities flag.</summary>
+    <Fact>
+    Public Sub NewRecordLeavesTheActivitiesFlagOfTheOpenOne()
+        TestSupport.Run(Sub()
+                            Dim f = NewRecord()
+                            Fill(f)
+                            AddActivity(f)
+                            Dim first As String = f.TNG_IDTextBox.Text
+                            f.btnAddTng.PerformClick()
+                            Fill(f)
+                            f.TrainingBindingNavigatorSaveItem.PerformClick()
+                            Assert.True(CBool(TestSupport.Query(db, "SELECT TNG_ActPresent FROM training WHERE TNG_ID = ?", first)))
+                        End Sub)
+    End Sub
+
     ''' <summary>The grid shows the record's activities; Delete asks, its right-click delete removes the selected one.</summary>
     <Fact>
     Public Sub ActivityGridShowsAndDeletesTheRecordsActivities()
