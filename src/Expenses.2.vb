@@ -57,6 +57,7 @@ Partial Public Class Expenses
             TblTypesTableAdapter.Connection.ConnectionString = My.Settings.K9ExpenseConnString
             bindCheckStates(Me.TblMaintLogBindingSource)
             showListValues(Me.TblMaintLogBindingSource, TblMaintLogDataGridView)
+            keepBoxValues(Me.TblMaintLogBindingSource)
             AddHandler LOG_CostTextBox.DataBindings("Text").Parse, AddressOf LOG_CostTextBox_Parse
 
             Call InitializeDataGridView(TblMaintLogDataGridView)
