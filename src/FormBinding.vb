@@ -108,10 +108,11 @@ Module FormBinding
     Friend Sub filterByCurrent(ByVal parent As BindingSource, ByVal key As String, ByVal ParamArray children As BindingSource())
         Dim id As String = ""
         If parent.Current IsNot Nothing Then id = CType(parent.Current, DataRowView)(key).ToString
+        Dim filter As String = key & " = '" & id & "'"
         For Each bs As BindingSource In children
-            If bs.Filter <> key & " = '" & id & "'" Then
+            If bs.Filter <> filter Then
                 bs.SuspendBinding()
-                bs.Filter = key & " = '" & id & "'"
+                bs.Filter = filter
                 bs.ResumeBinding()
                 bs.ResetBindings(False)
             End If

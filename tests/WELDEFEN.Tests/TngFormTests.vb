@@ -252,7 +252,7 @@ Public Class TngFormTests
                             ' The Delete key asks first; No keeps the activity and the record.
                             grid.CurrentCell = grid.Rows(0).Cells("DataGridViewTextBoxColumn3")
                             TestSupport.Answer(DialogResult.No)
-                            GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New KeyEventArgs(Keys.Delete)})
+                            TestSupport.PressKey(grid, Keys.Delete)
                             Assert.Equal("Are you sure you want to delete the selected record?", TestSupport.Shown.Last())
                             Assert.Equal(1, f.TrainingactsBindingSource.Count)
                             grid.CurrentCell = grid.Rows(0).Cells("DataGridViewTextBoxColumn3")
