@@ -50,10 +50,12 @@ Module FormBinding
     ''' another grid row): Windows takes them over then, Mono does not. Mono writes the box the user
     ''' is in as it is left. Mono's check box tells of a change only by CheckedChanged, its
     ''' drop-down list by SelectedIndexChanged, and its combo box set to the item it had selected
-    ''' not at all.
+    ''' not at all. A binding source left without rows empties its boxes, as Windows' Binding does;
+    ''' Mono's leaves them showing the row gone.
     ''' </summary>
     Friend Sub keepBoxValues(ByVal ParamArray sources As BindingSource())
         For Each bs As BindingSource In sources
+            AddHandler bs.ListChanged, AddressOf emptyBoxesOfNone
             For Each b As Binding In bs.CurrencyManager.Bindings
                 Dim bound As Binding = b
                 shownValues.Add(b, {bs.Current, boxValue(b)})
@@ -63,6 +65,13 @@ Module FormBinding
                     If boxChanged IsNot Nothing Then boxChanged.AddEventHandler(b.Control, New EventHandler(Sub() If Not bound.Control.ContainsFocus Then writeChangedBoxes(bound.BindingManagerBase, True)))
                 Next
             Next
+        Next
+    End Sub
+
+    Private Sub emptyBoxesOfNone(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)
+        If CType(sender, BindingSource).Count > 0 Then Return
+        For Each b As Binding In CType(sender, BindingSource).CurrencyManager.Bindings
+            If b.PropertyName = "Text" Then b.Control.Text = ""
         Next
     End Sub
 

@@ -165,6 +165,7 @@ Public Class UOFTests
                 Answer(DialogResult.Yes)
                 u.btnDeleteOfficer.PerformClick()
                 Assert.Equal(0, Count(dbFile, "SELECT count(*) FROM UOFofficers WHERE UOF_ID = ?", first))
+                Assert.Equal("", u.UOFoff_NameTextBox.Text)
 
                 u.BindingNavigatorMoveLastItem.PerformClick()
                 u.UOFofficersDataGridView.CurrentCell = u.UOFofficersDataGridView.Rows(1).Cells(0)
@@ -172,6 +173,9 @@ Public Class UOFTests
                 Answer(DialogResult.Yes)
                 u.btnDeleteOfficer.PerformClick()
                 Assert.Equal(If(picked = "Ofc. Smith", "Ofc. Brown", "Ofc. Smith"), Officers(id))
+                ' A report without officers shows no officer's name.
+                u.BindingNavigatorMoveFirstItem.PerformClick()
+                Assert.Equal("", u.UOFoff_NameTextBox.Text)
                 NoErrors()
             End Sub)
     End Sub
