@@ -187,6 +187,9 @@ Public Class Cites
             AgyInfo(18) = "Citations"
             frmK9Main.lstInfoBar.SelectedIndex = 18
             frmK9Main.lblInfbarForm.Text = "Arrests/Citations/Warnings"
+            ' As in listMaint: under Mono a grid that allows user-added rows adds one itself while
+            ' its list fills.
+            CiteDataGridView.AllowUserToAddRows = False
             ' Loads only the rows whose Log_ID matches myGuid.
             Me.CiteTableAdapter.Fill(Me.DsDailyLog.Cite, myGuid)
 

@@ -304,6 +304,32 @@ Public Class DailyLogTests
                         End Sub)
     End Sub
 
+    ''' <summary>The Delete key in the citations asks first: No keeps the citation, Yes deletes it in the database.</summary>
+    <Fact>
+    Public Sub TheDeleteKeyInTheCitationsAsksFirst()
+        TestSupport.Run(Sub()
+                            Start()
+                            Dim f As DailyLog = OpenLog()
+                            Dim id As String = Enter(f, "Call response", "CASE 2", "Traffic stop")
+                            TestSupport.Query(Db, "INSERT INTO Cite (Cite_ID, Log_ID, Cite_Type, Cite_Charge, Cite_Name) VALUES ('c1', ?, 'Warning', 'Speeding', 'Doe'), ('c2', ?, 'Arrest', 'Theft', 'Roe')", id, id)
+                            TestSupport.WhenShown(Of Cites)(Sub(c)
+                                                               Dim grid As DataGridView = c.CiteDataGridView
+                                                               grid.CurrentCell = grid.Rows(1).Cells(0)
+                                                               TestSupport.Answer(DialogResult.No)
+                                                               TestSupport.PressKey(grid, Keys.Delete)
+                                                               Assert.Equal("Are you sure you want to delete the selected record?", TestSupport.Shown.LastOrDefault())
+                                                               Assert.Equal(2, grid.Rows.Count)
+                                                               grid.CurrentCell = grid.Rows(1).Cells(0)
+                                                               TestSupport.Answer(DialogResult.Yes)
+                                                               TestSupport.PressKey(grid, Keys.Delete)
+                                                               Assert.Equal(1, Count(Db, "SELECT COUNT(*) FROM Cite WHERE Log_ID = ?", id))
+                                                               c.btnExit.PerformClick()
+                                                           End Sub)
+                            f.btnAddCite.PerformClick()
+                            Assert.Equal("Doe", CStr(TestSupport.Query(Db, "SELECT Cite_Name FROM Cite WHERE Log_ID = ?", id)))
+                        End Sub)
+    End Sub
+
     <Fact>
     Public Sub DemoCopyStopsNewEntriesPastTwenty()
         TestSupport.Run(Sub()
