@@ -553,7 +553,8 @@ Partial Public Class UseForm
     ''' </summary>
     Private Sub UsageactsDataGridView_UserDeletedRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles UsageactsDataGridView.UserDeletedRow
         Try
-
+            ' The record's save writes USEMain alone, and reloads the activities.
+            Me.UsageactsTableAdapter.Update(Me.WELDEFENDataSet.usageacts)
             Me.UsageBindingNavigatorSaveItem.PerformClick()
         Catch ex As Exception
         End Try

@@ -641,6 +641,14 @@ Public Class UsageTests
                             ' Saved with an activity, the record says it has one.
                             f.UsageBindingNavigatorSaveItem.PerformClick()
                             Assert.Equal(1, Count("SELECT COUNT(*) FROM USEMain WHERE USE_ID = 'u-1' AND USE_ActPresent = 1"))
+                            ' The Delete key on an activity, answered Yes, deletes it, and the record says it has none.
+                            f.UsageactsDataGridView.Focus()
+                            f.UsageactsDataGridView.CurrentCell = f.UsageactsDataGridView.Rows(0).Cells(1)
+                            TestSupport.Answer(DialogResult.Yes)
+                            TestSupport.PressKey(f.UsageactsDataGridView, Keys.Delete)
+                            Assert.Equal("s-u-1|v-u-1", rows())
+                            Assert.Equal(1, Count("SELECT COUNT(*) FROM USEMain WHERE USE_ID = 'u-1' AND USE_ActPresent = 0"))
+                            Assert.Equal(0, Count("SELECT COUNT(*) FROM usageacts WHERE USE_ID = 'u-1'"))
                             ' A new record shows none of them.
                             f.btnAddUsage.PerformClick()
                             Assert.Equal("", rows())
