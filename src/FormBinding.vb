@@ -63,7 +63,45 @@ Module FormBinding
                     If boxChanged IsNot Nothing Then boxChanged.AddEventHandler(b.Control, New EventHandler(Sub() If Not bound.Control.ContainsFocus Then writeChangedBoxes(bound.BindingManagerBase, True)))
                 Next
             Next
+            If bs.CurrencyManager.Bindings.Count > 0 Then leaveRowFirst(bs, bs.CurrencyManager.Bindings(0).Control.FindForm())
         Next
+    End Sub
+
+    ''' <summary>
+    ''' Lets a click on a row of the form's grids of the binding source, and each move button of its
+    ''' navigators, first leave the current row as Windows does (leaveCurrentRow). Setting a move
+    ''' button again puts the navigator's own move after this.
+    ''' </summary>
+    Private Sub leaveRowFirst(ByVal bs As BindingSource, ByVal parent As Control)
+        For Each c As Control In parent.Controls
+            If TypeOf c Is DataGridView AndAlso CType(c, DataGridView).DataSource Is bs Then AddHandler c.MouseDown, Sub() leaveCurrentRow(bs)
+            Dim nav As BindingNavigator = TryCast(c, BindingNavigator)
+            If nav IsNot Nothing AndAlso nav.BindingSource Is bs Then
+                For Each item As ToolStripItem In {nav.MoveFirstItem, nav.MovePreviousItem, nav.MoveNextItem, nav.MoveLastItem}
+                    If item IsNot Nothing Then AddHandler item.Click, Sub() leaveCurrentRow(bs)
+                Next
+                nav.MoveFirstItem = nav.MoveFirstItem
+                nav.MovePreviousItem = nav.MovePreviousItem
+                nav.MoveNextItem = nav.MoveNextItem
+                nav.MoveLastItem = nav.MoveLastItem
+            End If
+            leaveRowFirst(bs, c)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Writes the boxes into the current row, as Windows' navigator does by validating the box in
+    ''' focus (Mono's moves at once, and what was typed there was lost), and puts a row that Add
+    ''' started into its table. Mono's grid, told of that row only as the position moves, lists it
+    ''' a second time, and where its list is sorted rebuilds its rows in the middle of the move
+    ''' and fails ("Index was out of range"), which ends the program.
+    ''' </summary>
+    Private Sub leaveCurrentRow(ByVal bs As BindingSource)
+        writeBoundValues(bs)
+        If TypeOf bs.Current Is DataRowView AndAlso CType(bs.Current, DataRowView).IsNew Then
+            bs.EndEdit()
+            bs.ResetBindings(False)
+        End If
     End Sub
 
     ''' <summary>What a binding raising Format shows in its box: the value, converted as Mono's Binding converts it.</summary>

@@ -241,6 +241,22 @@ Public Class ExpensesTests
                         End Sub)
     End Sub
 
+    ''' <summary>An entry added, then the older entry above it in the list clicked before Save: no error, and the entry added is saved.</summary>
+    <Fact>
+    Public Sub EntryAddedIsKeptWhenAnotherIsClicked()
+        TestSupport.Run(Sub()
+                            Start()
+                            TestSupport.Query(Db, "INSERT INTO tblMaintLog (LOG_ID, LOG_Date, TYPE_ID, LOG_SubType, LOG_Payee, LOG_Cost, LOG_TransType) VALUES ('e1', '2020-01-01 00:00:00', 1, 'Dry food', 'Pet Store', -40, 'Debit')")
+                            Dim f As Expenses = OpenLedger()
+                            Fill(f, 2, "Shots", "Vet Clinic")
+                            Dim id As String = f.LOG_IDTextBox.Text
+                            TestSupport.ClickCell(f.TblMaintLogDataGridView, 0, 1)
+                            f.TblMaintLogBindingNavigatorSaveItem.PerformClick()
+                            Assert.Equal(1, Count(Db, "SELECT COUNT(*) FROM tblMaintLog WHERE LOG_ID = ? AND LOG_Payee = 'Vet Clinic' AND LOG_Date IS NOT NULL", id))
+                            NoErrors()
+                        End Sub)
+    End Sub
+
     <Fact>
     Public Sub AmountsShownAsCurrencyAreSaved()
         TestSupport.Run(Sub()

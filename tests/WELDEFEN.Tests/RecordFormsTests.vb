@@ -459,6 +459,24 @@ Public Class RecordFormsTests
                         End Sub)
     End Sub
 
+    ''' <summary>A resume entry added, its title typed, then a navigator button moves to another before Save: the title is kept, and the list shows each entry once.</summary>
+    <Fact>
+    Public Sub TitleTypedIsKeptWhenTheNavigatorMoves()
+        TestSupport.Run(Sub()
+                            Start()
+                            TestSupport.Query(Db, "INSERT INTO resumeentries (Resume_ID, Resume_Handler, Resume_Title, Resume_Date) VALUES ('r1', 'Administrator', 'Find', '2024-01-01 00:00:00')")
+                            Dim r As ResumeForm = Open(Of ResumeForm)(main.btnResume)
+                            r.btnAddResume.PerformClick()
+                            r.Resume_TitleTextBox.Focus()
+                            r.Resume_TitleTextBox.Text = "Warrant find"
+                            r.BindingNavigatorMoveFirstItem.PerformClick()
+                            Assert.Equal(2, r.ResumeentriesDataGridView.Rows.Count)
+                            r.btnExit.PerformClick()
+                            Assert.Equal("1", Saved("SELECT COUNT(*) FROM resumeentries WHERE Resume_Title = 'Warrant find'"))
+                            NoErrors()
+                        End Sub)
+    End Sub
+
     ''' <summary>Selection List Maintenance (Tools menu) on its expense categories.</summary>
     Private Function OpenCategories() As listMaint
         Dim l As listMaint = Open(Of listMaint)(main.mnuSelList)

@@ -119,8 +119,20 @@ Public Module TestSupport
 
     ''' <summary>Presses a key in a control as the user does: Mono's key-down message, posted to its window.</summary>
     Public Sub PressKey(ByVal c As Control, ByVal key As Keys)
+        Post(c, &H100, New IntPtr(key), IntPtr.Zero)
+    End Sub
+
+    ''' <summary>Clicks a cell of a grid as the user does: Mono's mouse-down and mouse-up messages, posted to its window.</summary>
+    Public Sub ClickCell(ByVal g As DataGridView, ByVal row As Integer, ByVal column As Integer)
+        Dim cell As System.Drawing.Rectangle = g.GetCellDisplayRectangle(column, row, False)
+        Dim at As New IntPtr(((cell.Y + 3) << 16) Or (cell.X + 3))
+        Post(g, &H201, New IntPtr(1), at)
+        Post(g, &H202, IntPtr.Zero, at)
+    End Sub
+
+    Private Sub Post(ByVal c As Control, ByVal message As Integer, ByVal wParam As IntPtr, ByVal lParam As IntPtr)
         Dim post = GetType(Control).Assembly.GetType("System.Windows.Forms.XplatUI").GetMethods(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).First(Function(m) m.Name = "PostMessage" AndAlso m.GetParameters().Length = 4)
-        post.Invoke(Nothing, {c.Handle, [Enum].ToObject(post.GetParameters()(1).ParameterType, &H100), New IntPtr(key), IntPtr.Zero})
+        post.Invoke(Nothing, {c.Handle, [Enum].ToObject(post.GetParameters()(1).ParameterType, message), wParam, lParam})
         Pump()
     End Sub
 
