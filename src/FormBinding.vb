@@ -192,6 +192,15 @@ Module FormBinding
         AddHandler grid.KeyDown, AddressOf deleteSelectedRows
     End Sub
 
+    ''' <summary>
+    ''' Lays out at once the columns of a grid just set to fill its width, as Windows does: Mono's
+    ''' grid fills them only on its next resize, layout or added row, which an empty list shown
+    ''' maximized (sized before its Load set the mode) never has.
+    ''' </summary>
+    Friend Sub fillColumnsNow(ByVal grid As DataGridView)
+        grid.PerformLayout()
+    End Sub
+
     Private Sub deleteSelectedRows(ByVal sender As Object, ByVal e As KeyEventArgs)
         Dim grid As DataGridView = CType(sender, DataGridView)
         If e.KeyCode <> Keys.Delete OrElse Not grid.AllowUserToDeleteRows Then Return

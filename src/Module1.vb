@@ -100,6 +100,7 @@ Module Module1
                 .RowHeadersDefaultCellStyle.BackColor = Color.Black
             End With
             deleteRowsOnKey(sender)
+            fillColumnsNow(sender)
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " + ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try

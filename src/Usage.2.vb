@@ -208,9 +208,10 @@ Partial Public Class Usage
         Dim message As DialogResult
         Try
             ' Deletion is allowed only when AgyInfo(3) matches the record's handler column, or
-            ' when AgyInfo(4) is "3". If no row is current, the exception is caught and shown
-            ' below.
-            If AgyInfo(3) = CStr(USEMainDataGridView.CurrentRow.Cells("DataGridViewTextBoxColumn15").Value) Or AgyInfo(4) = "3" Then
+            ' when AgyInfo(4) is "3". With no row showing there is nothing to delete.
+            If USEMainDataGridView.CurrentRow Is Nothing Then
+                MessageBox.Show("There are no records showing!", "**Data Grid Information**", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            ElseIf AgyInfo(3) = CStr(USEMainDataGridView.CurrentRow.Cells("DataGridViewTextBoxColumn15").Value) Or AgyInfo(4) = "3" Then
                 ' The second button, No, is the default, so pressing Enter does not delete.
                 message = MessageBox.Show("Are you sure you want to delete the selected record?", "**DELETION WARNING**", MessageBoxButtons.YesNo, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2)
                 If message = DialogResult.Yes Then

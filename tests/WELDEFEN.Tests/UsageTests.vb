@@ -669,13 +669,17 @@ Public Class UsageTests
                         End Sub)
     End Sub
 
-    ''' <summary>Opened from the main window's button on an empty database, the list fills the window.</summary>
+    ''' <summary>Opened from the main window's button on an empty database, the list and its columns fill the window; Delete finds nothing to delete.</summary>
     <Fact>
     Public Sub TheListOpenedFromTheMainWindowFillsIt()
         TestSupport.Run(Sub()
                             Start()
                             Dim l As Usage = OpenList()
                             Assert.Equal(l.Parent.ClientSize, l.ClientSize)
+                            Dim g As DataGridView = l.USEMainDataGridView
+                            Assert.InRange(g.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).Sum(Function(c) c.Width), g.ClientSize.Width - g.RowHeadersWidth - 4, g.ClientSize.Width)
+                            l.btnDelUsage.PerformClick()
+                            Assert.Equal("There are no records showing!", TestSupport.Shown.Last())
                             TestSupport.NoErrors()
                         End Sub)
     End Sub
