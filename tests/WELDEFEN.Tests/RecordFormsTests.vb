@@ -443,7 +443,10 @@ Public Class RecordFormsTests
         g.CurrentCell = g.Rows(0).Cells(1)
     End Sub
 
-    ''' <summary>A resume entry added and typed into, then another row clicked before Save: it keeps the ID Add wrote.</summary>
+    ''' <summary>
+    ''' A resume entry added and typed into, then another row clicked before Save: it keeps the ID Add wrote. One added
+    ''' after it, its title typed, then a navigator button moved: the title is kept, and the list shows each entry once.
+    ''' </summary>
     <Fact>
     Public Sub AddedRecordKeepsWhatAddWroteWhenAnotherRowIsClicked()
         TestSupport.Run(Sub()
@@ -453,26 +456,14 @@ Public Class RecordFormsTests
                             r.btnAddResume.PerformClick()
                             r.Resume_TitleTextBox.Text = "Warrant find"
                             ClickFirstRow(r.ResumeentriesDataGridView)
-                            r.btnExit.PerformClick()
-                            Assert.Equal("Administrator|1", Saved("SELECT Resume_Handler || '|' || (Resume_Date IS NOT NULL) FROM resumeentries WHERE Resume_Title = 'Warrant find' AND length(Resume_ID) = 36"))
-                            NoErrors()
-                        End Sub)
-    End Sub
-
-    ''' <summary>A resume entry added, its title typed, then a navigator button moves to another before Save: the title is kept, and the list shows each entry once.</summary>
-    <Fact>
-    Public Sub TitleTypedIsKeptWhenTheNavigatorMoves()
-        TestSupport.Run(Sub()
-                            Start()
-                            TestSupport.Query(Db, "INSERT INTO resumeentries (Resume_ID, Resume_Handler, Resume_Title, Resume_Date) VALUES ('r1', 'Administrator', 'Find', '2024-01-01 00:00:00')")
-                            Dim r As ResumeForm = Open(Of ResumeForm)(main.btnResume)
                             r.btnAddResume.PerformClick()
                             r.Resume_TitleTextBox.Focus()
-                            r.Resume_TitleTextBox.Text = "Warrant find"
+                            r.Resume_TitleTextBox.Text = "Tracking find"
                             r.BindingNavigatorMoveFirstItem.PerformClick()
-                            Assert.Equal(2, r.ResumeentriesDataGridView.Rows.Count)
+                            Assert.Equal(3, r.ResumeentriesDataGridView.Rows.Count)
                             r.btnExit.PerformClick()
-                            Assert.Equal("1", Saved("SELECT COUNT(*) FROM resumeentries WHERE Resume_Title = 'Warrant find'"))
+                            Assert.Equal("Administrator|1", Saved("SELECT Resume_Handler || '|' || (Resume_Date IS NOT NULL) FROM resumeentries WHERE Resume_Title = 'Warrant find' AND length(Resume_ID) = 36"))
+                            Assert.Equal("1", Saved("SELECT COUNT(*) FROM resumeentries WHERE Resume_Title = 'Tracking find'"))
                             NoErrors()
                         End Sub)
     End Sub
