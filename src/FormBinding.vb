@@ -51,7 +51,10 @@ Module FormBinding
     ''' is in as it is left. Mono's check box tells of a change only by CheckedChanged, its
     ''' drop-down list by SelectedIndexChanged, and its combo box set to the item it had selected
     ''' not at all. A binding source left without rows empties its boxes, as Windows' Binding does;
-    ''' Mono's leaves them showing the row gone.
+    ''' Mono's leaves them showing the row gone. An empty box gives no value (DBNull) to a column other
+    ''' than text, as Windows' formatting Binding does: Mono's fails to parse it, and as Mono's
+    ''' Close validates every bound box of the form (Windows' the one in focus), one such box kept the
+    ''' form open. Mono's Binding keeps no formatting setting; the forms' bindings all format.
     ''' </summary>
     Friend Sub keepBoxValues(ByVal ParamArray sources As BindingSource())
         For Each bs As BindingSource In sources
@@ -60,6 +63,7 @@ Module FormBinding
                 Dim bound As Binding = b
                 shownValues.Add(b, {bs.Current, boxValue(b)})
                 AddHandler b.Format, Sub(sender As Object, e As ConvertEventArgs) setShown(bound, formatted(e))
+                AddHandler b.Parse, AddressOf emptyAsNull
                 For Each changed As String In {b.PropertyName & "Changed", "CheckedChanged", "SelectedIndexChanged"}
                     Dim boxChanged As System.ComponentModel.EventDescriptor = System.ComponentModel.TypeDescriptor.GetEvents(b.Control)(changed)
                     If boxChanged IsNot Nothing Then boxChanged.AddEventHandler(b.Control, New EventHandler(Sub() If Not bound.Control.ContainsFocus Then writeChangedBoxes(bound.BindingManagerBase, True)))
@@ -67,6 +71,10 @@ Module FormBinding
             Next
             If bs.CurrencyManager.Bindings.Count > 0 Then leaveRowFirst(bs, bs.CurrencyManager.Bindings(0).Control.FindForm())
         Next
+    End Sub
+
+    Private Sub emptyAsNull(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        If "".Equals(e.Value) AndAlso e.DesiredType IsNot GetType(String) Then e.Value = DBNull.Value
     End Sub
 
     Private Sub emptyBoxesOfNone(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)
@@ -83,11 +91,12 @@ Module FormBinding
     ''' </summary>
     Private Sub leaveRowFirst(ByVal bs As BindingSource, ByVal parent As Control)
         For Each c As Control In parent.Controls
-            If TypeOf c Is DataGridView AndAlso CType(c, DataGridView).DataSource Is bs Then AddHandler c.MouseDown, Sub() leaveCurrentRow(bs)
+            Dim clicked As Control = c
+            If TypeOf c Is DataGridView AndAlso CType(c, DataGridView).DataSource Is bs Then AddHandler c.MouseDown, Sub() leaveCurrentRow(bs, clicked)
             Dim nav As BindingNavigator = TryCast(c, BindingNavigator)
             If nav IsNot Nothing AndAlso nav.BindingSource Is bs Then
                 For Each item As ToolStripItem In {nav.MoveFirstItem, nav.MovePreviousItem, nav.MoveNextItem, nav.MoveLastItem}
-                    If item IsNot Nothing Then AddHandler item.Click, Sub() leaveCurrentRow(bs)
+                    If item IsNot Nothing Then AddHandler item.Click, Sub() leaveCurrentRow(bs, nav)
                 Next
                 nav.MoveFirstItem = nav.MoveFirstItem
                 nav.MovePreviousItem = nav.MovePreviousItem
@@ -99,13 +108,20 @@ Module FormBinding
     End Sub
 
     ''' <summary>
-    ''' Writes the boxes into the current row, as Windows' navigator does by validating the box in
+    ''' Writes the boxes into the current row, and the box in focus into its own row (ended, or the
+    ''' filter that follows the move drops what was written) whichever of the form's binding sources
+    ''' it is bound to, as Windows' navigator does by validating the box in
     ''' focus (Mono's moves at once, and what was typed there was lost), and puts a row that Add
     ''' started into its table. Mono's grid, told of that row only as the position moves, lists it
     ''' a second time, and where its list is sorted rebuilds its rows in the middle of the move
     ''' and fails ("Index was out of range"), which ends the program.
     ''' </summary>
-    Private Sub leaveCurrentRow(ByVal bs As BindingSource)
+    Private Sub leaveCurrentRow(ByVal bs As BindingSource, ByVal clicked As Control)
+        For Each b As Binding In focusedControl(clicked).DataBindings
+            If b.BindingManagerBase Is bs.CurrencyManager Then Continue For
+            writeChangedBoxes(b.BindingManagerBase, False)
+            b.BindingManagerBase.EndCurrentEdit()
+        Next
         writeBoundValues(bs)
         If TypeOf bs.Current Is DataRowView AndAlso CType(bs.Current, DataRowView).IsNew Then
             bs.EndEdit()
@@ -323,11 +339,16 @@ Module FormBinding
 
     ''' <summary>True when the focus is moving from the box to another control of its form.</summary>
     Private Function leftForAnother(ByVal box As Control) As Boolean
-        Dim c As Control = box.FindForm()
+        Return focusedControl(box) IsNot box
+    End Function
+
+    ''' <summary>The control in focus on the form of the given control.</summary>
+    Private Function focusedControl(ByVal onForm As Control) As Control
+        Dim c As Control = onForm.FindForm()
         While TypeOf c Is ContainerControl AndAlso CType(c, ContainerControl).ActiveControl IsNot Nothing
             c = CType(c, ContainerControl).ActiveControl
         End While
-        Return c IsNot box
+        Return c
     End Function
 
     ''' <summary>

@@ -37,12 +37,6 @@ Public Class ResumeForm
         End Try
     End Sub
 
-    Private Sub ResumeForm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        ' Close saves (or stops) before it closes the form. An empty date or number box fails
-        ' validation under Mono, which is no reason to keep the form open.
-        e.Cancel = False
-    End Sub
-
     Private Sub ResumeForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' LookUp writes the chosen handler or K-9 through frmResume.

@@ -20,12 +20,6 @@ Public Class Suspects
         End Try
     End Sub
 
-    Private Sub Suspects_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        ' Close saves (or stops) before it closes the form. An empty date or number box fails
-        ' validation under Mono, which is no reason to keep the form open.
-        e.Cancel = False
-    End Sub
-
     Private Sub Suspects_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' Names writes the chosen person through frmSuspects.

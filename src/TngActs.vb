@@ -74,12 +74,6 @@ Public Class TngActs
         End Try
     End Sub
 
-    Private Sub TngActs_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        ' Close saves (or stops) before it closes the form. An empty date or number box fails
-        ' validation under Mono, which is no reason to keep the form open.
-        e.Cancel = False
-    End Sub
-
     Private Sub TngActs_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' Other forms reach this instance through frmTngActs while it is open.

@@ -92,12 +92,6 @@ Partial Public Class UOF
         End Try
     End Sub 'UOF_FormClosed
 
-    Private Sub UOF_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        ' Close saves (or stops) before it closes the form. An empty date or number box fails
-        ' validation under Mono, which is no reason to keep the form open.
-        e.Cancel = False
-    End Sub
-
 #End Region
 
 End Class

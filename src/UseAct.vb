@@ -64,12 +64,6 @@ Public Class UseAct
         End Try
     End Sub
 
-    Private Sub UseAct_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        ' Close saves (or stops) before it closes the form. An empty date or number box fails
-        ' validation under Mono, which is no reason to keep the form open.
-        e.Cancel = False
-    End Sub
-
     Private Sub UseAct_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' LookUp writes its picks through frmUseActs while this form is open.

@@ -118,6 +118,14 @@ Public Class NamesTests
                             Assert.Equal(2, f.TblMainBindingSource.Count)
                             f.TblMainBindingSource.Position = f.TblMainBindingSource.Find("Main_ID", "m1")
                             Assert.Equal("Ames", f.Address_CityComboBox.Text)
+                            ' The address box in focus keeps what was typed when a navigator button moves the person.
+                            f.btnAddAddress.PerformClick()
+                            f.Address_ZipTextBox.Focus()
+                            f.Address_ZipTextBox.Text = "50010"
+                            f.BindingNavigatorMoveNextItem.PerformClick()
+                            f.TblMainBindingNavigatorSaveItem.PerformClick()
+                            Assert.Equal("50010", TestSupport.Query(nb, "SELECT Address_Zip FROM Address WHERE Address_ID = 'a1'"))
+                            f.TblMainBindingSource.Position = f.TblMainBindingSource.Find("Main_ID", "m1")
                             ' Delete (confirmed) is written at the next save or close.
                             TestSupport.Answer(DialogResult.Yes)
                             f.btnDeleteName.PerformClick()

@@ -614,6 +614,20 @@ Public Class UsageTests
                         End Sub)
     End Sub
 
+    ''' <summary>Close closes the editor on a record whose number and date boxes are empty (New Record, then back to it).</summary>
+    <Fact>
+    Public Sub TheEditorClosesOnARecordWithEmptyNumberBoxes()
+        TestSupport.Run(Sub()
+                            Start()
+                            Dim f As UseForm = OpenSeeded("u-1")
+                            f.btnAddUsage.PerformClick()
+                            f.BindingNavigatorMovePreviousItem.PerformClick()
+                            f.btnExit.PerformClick()
+                            TestSupport.Pump()
+                            Assert.True(f.IsDisposed)
+                        End Sub)
+    End Sub
+
     <Fact>
     Public Sub NewRecordInTheEditorLeavesTheOpenRecord()
         TestSupport.Run(Sub()
