@@ -125,7 +125,13 @@ Public Class NamesTests
                             f.BindingNavigatorMoveNextItem.PerformClick()
                             f.TblMainBindingNavigatorSaveItem.PerformClick()
                             Assert.Equal("50010", TestSupport.Query(nb, "SELECT Address_Zip FROM Address WHERE Address_ID = 'a1'"))
+                            ' So does the box emptied in focus, by Save.
                             f.TblMainBindingSource.Position = f.TblMainBindingSource.Find("Main_ID", "m1")
+                            f.btnAddAddress.PerformClick()
+                            f.Address_ZipTextBox.Focus()
+                            f.Address_ZipTextBox.Text = ""
+                            f.TblMainBindingNavigatorSaveItem.PerformClick()
+                            Assert.Equal("", TestSupport.Query(nb, "SELECT ifnull(Address_Zip, '') FROM Address WHERE Address_ID = 'a1'"))
                             ' Delete (confirmed) is written at the next save or close.
                             TestSupport.Answer(DialogResult.Yes)
                             f.btnDeleteName.PerformClick()
