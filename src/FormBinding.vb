@@ -19,27 +19,22 @@ Module FormBinding
     ''' there or wrote from it, as Windows' Binding does: a box left showing what its row held
     ''' before code changed the row is not written back, nor one still showing the row left (Mono
     ''' moves the boxes only after CurrentChanged) or no row yet. The row is put in edit first, so
-    ''' that a write shows the row to no box not yet written. Empty boxes are left alone but the one
-    ''' in focus that the user emptied (emptyAsNull gives a date or number column no value from it):
-    ''' Windows' Save and move buttons validate that box, Mono's write nothing of it.
+    ''' that a write shows the row to no box not yet written. A text box emptied is written (no
+    ''' value, DBNull, to a date or number column: emptyAsNull), as Windows' Validate writes the box
+    ''' in focus before a save or a move; Mono's writes nothing of it. Other empty boxes (a check box
+    ''' without a caption, a drop-down not showing its value) are left alone.
     ''' </summary>
     Private Sub writeChangedBoxes(ByVal manager As BindingManagerBase, ByVal passOverFocused As Boolean)
         If manager.Count = 0 Then Return
         For Each b As Binding In manager.Bindings
             Dim shown As Object() = Nothing
-            If b.Control.Text = "" AndAlso Not emptiedInFocus(b) OrElse passOverFocused AndAlso b.Control.ContainsFocus Then Continue For
+            If b.Control.Text = "" AndAlso Not TypeOf b.Control Is TextBoxBase OrElse passOverFocused AndAlso b.Control.ContainsFocus Then Continue For
             If Not shownValues.TryGetValue(b, shown) OrElse shown(0) IsNot manager.Current OrElse Equals(shown(1), boxValue(b)) Then Continue For
             CType(manager.Current, System.ComponentModel.IEditableObject).BeginEdit()
             b.WriteValue()
             setShown(b, boxValue(b))
         Next
     End Sub
-
-    ''' <summary>True for a box bound by its text, in focus, that the user can empty (no drop-down list).</summary>
-    Private Function emptiedInFocus(ByVal b As Binding) As Boolean
-        Dim list As ComboBox = TryCast(b.Control, ComboBox)
-        Return b.PropertyName = "Text" AndAlso focusedControl(b.Control) Is b.Control AndAlso (list Is Nothing OrElse list.DropDownStyle <> ComboBoxStyle.DropDownList)
-    End Function
 
     Private Sub setShown(ByVal b As Binding, ByVal value As Object)
         shownValues.Remove(b)
