@@ -110,11 +110,11 @@ Module FormBinding
     End Sub
 
     ''' <summary>
-    ''' Writes the boxes into the current row, and the box in focus into its own row (ended, or the
-    ''' filter that follows the move drops what was written) whichever of the form's binding sources
-    ''' it is bound to, as Windows' navigator does by validating the box in
-    ''' focus (Mono's moves at once, and what was typed there was lost), and puts a row that Add
-    ''' started into its table. Mono's grid, told of that row only as the position moves, lists it
+    ''' Writes the boxes into the current row, and the box in focus into its own row whichever of
+    ''' the form's binding sources it is bound to (that row's edit ended, or the filter that follows
+    ''' the move drops what was written), as Windows' navigator does by validating the box in focus
+    ''' (Mono's moves at once, and what was typed there was lost), and puts a row that Add started
+    ''' into its table. Mono's grid, told of that row only as the position moves, lists it
     ''' a second time, and where its list is sorted rebuilds its rows in the middle of the move
     ''' and fails ("Index was out of range"), which ends the program.
     ''' </summary>

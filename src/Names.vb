@@ -497,22 +497,14 @@ Public Class Names
         End Try
     End Sub
     ''' <summary>
-    ''' The addresses follow the person shown (see Names_Load); a fill's list changes leave the filter
-    ''' alone. Mono tells of an emptied person list only by ListChanged.
+    ''' The addresses follow the person shown (see Names_Load). The boxes of a list left empty are
+    ''' emptied by keepBoxValues.
     ''' </summary>
-    Private Sub TblMainBindingSource_CurrentItemChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TblMainBindingSource.CurrentItemChanged, TblMainBindingSource.ListChanged
+    Private Sub TblMainBindingSource_CurrentItemChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TblMainBindingSource.CurrentItemChanged
         Try
             Dim mainId As String = ""
             If TblMainBindingSource.Current IsNot Nothing Then mainId = TblMainBindingSource.Current("Main_ID").ToString
-            If AddressBindingSource.Filter <> "Main_ID = '" & mainId & "'" And Not TypeOf e Is System.ComponentModel.ListChangedEventArgs Then AddressBindingSource.Filter = "Main_ID = '" & mainId & "'"
-            ' Mono leaves the boxes of an emptied list showing the last row.
-            For Each bs As BindingSource In New BindingSource() {TblMainBindingSource, AddressBindingSource}
-                If bs.Count = 0 Then
-                    For Each b As Binding In bs.CurrencyManager.Bindings
-                        b.Control.Text = ""
-                    Next
-                End If
-            Next
+            If AddressBindingSource.Filter <> "Main_ID = '" & mainId & "'" Then AddressBindingSource.Filter = "Main_ID = '" & mainId & "'"
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message & "(TblMainBindingSource_CurrentItemChanged)", "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
