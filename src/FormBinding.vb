@@ -185,6 +185,21 @@ Module FormBinding
     End Sub
 
     ''' <summary>
+    ''' Raises the binding source's CurrentChanged and CurrentItemChanged as its list empties and as
+    ''' Add starts a row in an empty list, as Windows' does: Mono's raises neither, and the lists
+    ''' filtered by its current record kept showing the rows of the record shown before.
+    ''' </summary>
+    Friend Sub raiseCurrentChanged(ByVal bs As BindingSource)
+        AddHandler bs.ListChanged, Sub(sender As Object, e As System.ComponentModel.ListChangedEventArgs)
+                                       If bs.Count = 0 AndAlso e.ListChangedType = System.ComponentModel.ListChangedType.Reset OrElse bs.Count = 1 AndAlso e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(bs(0), DataRowView).IsNew Then
+                                           For Each raise As String In {"OnCurrentChanged", "OnCurrentItemChanged"}
+                                               GetType(BindingSource).GetMethod(raise, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(bs, {EventArgs.Empty})
+                                           Next
+                                       End If
+                                   End Sub
+    End Sub
+
+    ''' <summary>
     ''' Takes the rows that a binding source filtered by filterByCurrent shows out of its table, before
     ''' the current record's rows are filled again: the table keeps the rows of the form's other
     ''' records (its adapter does not clear it), and a row deleted meanwhile must not stay.

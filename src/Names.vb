@@ -41,6 +41,7 @@ Public Class Names
             AddressBindingSource.DataMember = ""
             AddressBindingSource.DataSource = DsNameBase.Address
             keepBoxValues(TblMainBindingSource, AddressBindingSource)
+            raiseCurrentChanged(TblMainBindingSource)
             Call InitializeDataGridView(TblMainDataGridView)
             ToolTip1.IsBalloon = True
             ToolTip1.BackColor = My.Settings.InfoBarPanelColor

@@ -23,6 +23,7 @@ Partial Public Class UseForm
       Me.UsageactsTableAdapter.Connection.ConnectionString = My.Settings.K9ConnString
       Me.USEMainTableAdapter.Connection.ConnectionString = My.Settings.K9ConnString
       keepBoxValues(Me.USEMainBindingSource)
+      raiseCurrentChanged(Me.USEMainBindingSource)
       Me.VehiclesTableAdapter.Connection.ConnectionString = My.Settings.K9ConnString
       Me.UsageReportDataTableAdapter.Connection.ConnectionString = My.Settings.K9ConnString
       ' Mono's BindingSource does not follow the relations of USEMain, so the activities, subjects and

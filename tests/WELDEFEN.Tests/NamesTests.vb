@@ -144,6 +144,23 @@ Public Class NamesTests
     End Sub
 
     <Fact>
+    Public Sub APersonAddedWhenNoneIsShownGetsTheAddressTypedForIt()
+        TestSupport.Run(Sub()
+                            Dim f As Names = OpenNameBase()
+                            Search(f, "smi")
+                            Search(f, "Zzz")
+                            Assert.Equal("", f.Address_Address1TextBox.Text)
+                            f.btnAddName.PerformClick()
+                            f.btnAddAddress.PerformClick()
+                            f.Address_Address1TextBox.Text = "1 Zedd Street"
+                            f.Address_ZipTextBox.Text = "10001"
+                            f.TblMainBindingNavigatorSaveItem.PerformClick()
+                            Assert.Equal("1 Zedd Street|10001", TestSupport.Query(nb, "SELECT Address_Address1 || '|' || Address_Zip FROM Address JOIN tblMain USING (Main_ID) WHERE Main_LastName = 'Zzz'"))
+                            Assert.Equal("1 Elm St|", TestSupport.Query(nb, "SELECT Address_Address1 || '|' || ifnull(Address_Zip, '') FROM Address WHERE Main_ID = 'm1'"))
+                        End Sub)
+    End Sub
+
+    <Fact>
     Public Sub KeepsIdNumbers()
         TestSupport.Run(Sub()
                             Dim f As Names = OpenNameBase()

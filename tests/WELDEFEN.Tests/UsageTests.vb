@@ -670,6 +670,19 @@ Public Class UsageTests
     End Sub
 
     <Fact>
+    Public Sub ANewRecordFromTheListShowsNoOtherRecordsSubjectsOrVehicles()
+        TestSupport.Run(Sub()
+                            Start()
+                            Seed("u-2", "Administrator", Date.Today)
+                            TestSupport.Query(Db, "INSERT INTO suspects (SUS_ID, USE_ID, SUS_Last) VALUES ('s-u-2', 'u-2', 'Roe')")
+                            TestSupport.Query(Db, "INSERT INTO vehicles (VEH_ID, USE_ID, VEH_LICnum) VALUES ('v-u-2', 'u-2', 'ABC123')")
+                            OpenList().btnAddNewUsage.PerformClick()
+                            Dim f As UseForm = WaitFor(Of UseForm)()
+                            Assert.Equal(0, f.SuspectsBindingSource.Count + f.VehiclesBindingSource.Count)
+                        End Sub)
+    End Sub
+
+    <Fact>
     Public Sub TheEditorAndTheListFillTheirWindow()
         TestSupport.Run(Sub()
                             Start()
