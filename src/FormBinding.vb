@@ -50,7 +50,8 @@ Module FormBinding
     ''' When code writes into a box other than the one the user is in, the changed boxes but that
     ''' one go into the row at once, so that they are kept when the position moves (a click on
     ''' another grid row): Windows takes them over then, Mono does not. Mono writes the box the user
-    ''' is in as it is left. Mono's check box tells of a change only by CheckedChanged, its
+    ''' is in as it is left, without formatting it again: its Parse notes what the box then shows.
+    ''' Mono's check box tells of a change only by CheckedChanged, its
     ''' drop-down list by SelectedIndexChanged, and its combo box set to the item it had selected
     ''' not at all. A binding source left without rows empties its boxes, as Windows' Binding does;
     ''' Mono's leaves them showing the row gone. An empty box gives no value (DBNull) to a column other
@@ -65,6 +66,7 @@ Module FormBinding
                 Dim bound As Binding = b
                 shownValues.Add(b, {bs.Current, boxValue(b)})
                 AddHandler b.Format, Sub(sender As Object, e As ConvertEventArgs) setShown(bound, formatted(e))
+                AddHandler b.Parse, Sub(sender As Object, e As ConvertEventArgs) setShown(bound, boxValue(bound))
                 AddHandler b.Parse, AddressOf emptyAsNull
                 For Each changed As String In {b.PropertyName & "Changed", "CheckedChanged", "SelectedIndexChanged"}
                     Dim boxChanged As System.ComponentModel.EventDescriptor = System.ComponentModel.TypeDescriptor.GetEvents(b.Control)(changed)

@@ -416,6 +416,23 @@ Public Class RecordFormsTests
                         End Sub)
     End Sub
 
+    ''' <summary>An aid's type typed over and left, then picked back from its list: the pick is saved, not what was typed.</summary>
+    <Fact>
+    Public Sub AidTypeTypedOverThenPickedBackSavesThePick()
+        TestSupport.Run(Sub()
+                            Start()
+                            TestSupport.Query(Db, "INSERT INTO trainingaids (TngAids_ID, TngAids_Type) VALUES ('M-1', 'Marijuana')")
+                            Dim a As Aids = Open(Of Aids)(main.mnuAidMan)
+                            a.TngAids_TypeTextBox.Focus()
+                            a.TngAids_TypeTextBox.Text = "Marijuan10a"
+                            a.TngAids_IDTextBox.Focus()
+                            Pick(a.TngAids_TypeTextBox, "Marijuana")
+                            a.TrainingaidsBindingNavigatorSaveItem.PerformClick()
+                            Assert.Equal("Marijuana", Saved("SELECT TngAids_Type FROM trainingaids WHERE TngAids_ID = 'M-1'"))
+                            NoErrors()
+                        End Sub)
+    End Sub
+
     <Fact>
     Public Sub K9IsSetUp()
         TestSupport.Run(Sub()
