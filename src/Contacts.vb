@@ -68,8 +68,9 @@ Public Class Contacts
 
     ''' <summary>
     ''' Validate and EndEdit push the last typed edit into the current row; without them GetChanges
-    ''' would miss it. Each GetChanges returns Nothing when no row is in that state, and the three
-    ''' copies are sent in the order deletes, adds, then modifications.
+    ''' would miss it. Each GetChanges returns Nothing when no row is in that state, and the changes
+    ''' are sent in the order deletes, adds, then modifications: copies of the deleted and modified
+    ''' rows, and the added rows themselves, which take the NAME_ID the database gives them.
     ''' </summary>
     Private Sub UpdateDB()
         Dim inDelete As K9ExpenseDataSet.tblNameListDataTable
@@ -89,16 +90,16 @@ Public Class Contacts
                 Me.TblNameListTableAdapter.Update(inDelete)
             End If
             If Not (inAdd Is Nothing) Then
-                Me.TblNameListTableAdapter.Update(inAdd)
+                Me.TblNameListTableAdapter.Update(Me.K9ExpenseDataSet.tblNameList.Select("", "", DataViewRowState.Added))
             End If
             If Not (inMod Is Nothing) Then
                 Me.TblNameListTableAdapter.Update(inMod)
             End If
 
-            ' The adapter updated copies, so the rows in K9ExpenseDataSet still carry their old
-            ' state. AcceptChanges marks them unchanged so the next save does not send them again.
-            ' It is reached only when all three updates succeed; after any error every change
-            ' stays pending.
+            ' The adapter updated copies of the deleted and modified rows, so those in
+            ' K9ExpenseDataSet still carry their old state. AcceptChanges marks them unchanged so the
+            ' next save does not send them again. It is reached only when all three updates succeed;
+            ' after any error the deletes, the modifications and the adds not yet sent stay pending.
             Me.K9ExpenseDataSet.AcceptChanges()
 
         Catch DBConcurrEx As DBConcurrencyException

@@ -283,6 +283,8 @@ Partial Public Class K9ExpenseDataSet
             MyBase.Columns.Add(Me.columnNAME_Note)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnNAME_ID}, true))
             Me.columnNAME_ID.AutoIncrement = true
+            Me.columnNAME_ID.AutoIncrementSeed = -1
+            Me.columnNAME_ID.AutoIncrementStep = -1
             Me.columnNAME_ID.AllowDBNull = false
             Me.columnNAME_ID.Unique = true
             Me.columnNAME_PersonsName.MaxLength = 35

@@ -384,6 +384,8 @@ Partial Public Class K9ExpenseDataSet
             MyBase.Columns.Add(Me.columnTYPE_IncOrExp)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnTYPE_ID}, true))
             Me.columnTYPE_ID.AutoIncrement = true
+            Me.columnTYPE_ID.AutoIncrementSeed = -1
+            Me.columnTYPE_ID.AutoIncrementStep = -1
             Me.columnTYPE_ID.AllowDBNull = false
             Me.columnTYPE_ID.Unique = true
             Me.columnTYPE_Type.MaxLength = 30

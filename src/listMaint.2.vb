@@ -139,9 +139,7 @@ Partial Public Class listMaint
     End Sub
     Private Sub TblTypesDataGridView_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TblTypesDataGridView.Click
         Try
-            ' The row id is stored on every click, before the column test. If there is no current
-            ' row, this throws, and the catch shows the "no records" message.
-            myGuid = TblTypesDataGridView.CurrentRow.Cells("DataGridViewTextBoxColumn3").Value
+            ' If there is no current row, this throws, and the catch shows the "no records" message.
             ' ColumnIndex is the column's position in the Columns collection. Letting users
             ' reorder columns changes only the display order, so this still means the same column.
             If Me.TblTypesDataGridView.CurrentCell.ColumnIndex = 4 Then
@@ -154,6 +152,11 @@ Partial Public Class listMaint
                 Else
                     fSubcats.Text = fSubcats.Text + " (Expense)"
                 End If
+                ' The category is saved first, so that one added in this opening holds the TYPE_ID
+                ' the database gave it when its subcategories take the row id.
+                Me.TblTypesBindingSource.EndEdit()
+                Me.TblTypesTableAdapter.Update(CType(Me.TblTypesBindingSource.Current, DataRowView).Row)
+                myGuid = TblTypesDataGridView.CurrentRow.Cells("DataGridViewTextBoxColumn3").Value
                 fSubcats.ShowDialog()
             End If
         Catch myerror As Exception

@@ -14,6 +14,7 @@ Namespace Global.System.Data.OleDb
         Private Shared ReadOnly AddColumns As New Regex("^\s*ALTER\s+TABLE\s+(\S+)\s+ADD\s+COLUMN\s+(.*?)[\s;]*$", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
         Private Shared ReadOnly AppendQuery As New Regex("^\s*INSERT\s+INTO(?=\s+[^\s(]+\s*(\([^)]*\)\s*)?SELECT\b)", RegexOptions.IgnoreCase)
         Private Shared ReadOnly AlterColumn As New Regex("^\s*ALTER\s+TABLE\s+(\S+)\s+ALTER\s+COLUMN\s+(\S+)\s.*$", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
+        Private Shared ReadOnly Identity As New Regex("@@IDENTITY\b", RegexOptions.IgnoreCase)
         Private Shared ReadOnly QuotedNumber As New Regex("(\b(Month|Year)\s*\([^()]*\)\s*(=|<>|<=|>=|<|>)\s*)'(\d+)'", RegexOptions.IgnoreCase)
         Private Shared ReadOnly StoredDate() As String = {"yyyy-MM-dd HH:mm:ss", "yyyy-MM-dd HH:mm:ss.FFFFFFF", "yyyy-MM-dd"}
         Private Shared _registered As Boolean
@@ -51,6 +52,8 @@ Namespace Global.System.Data.OleDb
             If m.Success Then text = "SELECT " & m.Groups(2).Value & " FROM " & m.Groups(1).Value & " LIMIT 0"
             ' Month(d) = '5': Jet compares the number with the quoted digits as numbers.
             text = QuotedNumber.Replace(text, "$1$4")
+            ' SELECT @@IDENTITY: the AutoNumber the connection's last insert gave.
+            text = Identity.Replace(text, "last_insert_rowid()")
             Return text
         End Function
 

@@ -93,6 +93,22 @@ Public Class ContactsTests
     End Sub
 
     <Fact>
+    Public Sub ContactAddedIsChangedInItsOwnRow()
+        TestSupport.Run(Sub()
+                            Start()
+                            WithContacts(Sub(c)
+                                             Add(c, "Valley Vet Clinic", "Vet")
+                                             Add(c, "Paws Pet Supply", "Store")
+                                             Add(c, "County Animal Control", "Agency")
+                                             c.NAME_PhoneNumTextBox.Text = "555-0334"
+                                             c.TblNameListBindingNavigatorSaveItem.PerformClick()
+                                         End Sub)
+                            Assert.Equal("Valley Vet Clinic 555-0100, Paws Pet Supply 555-0100, County Animal Control 555-0334", TestSupport.Query(Db, "SELECT group_concat(NAME_PersonsName || ' ' || NAME_PhoneNum, ', ') FROM tblNameList"))
+                            NoErrors()
+                        End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ReportAndTypeFilterShowTheChosenContacts()
         TestSupport.Run(Sub()
                             Start()
