@@ -88,8 +88,9 @@ Module FormBinding
 
     ''' <summary>
     ''' Lets a click on a row of the form's grids of the binding source, and each move button of its
-    ''' navigators, first leave the current row as Windows does (leaveCurrentRow). Setting a move
-    ''' button again puts the navigator's own move after this.
+    ''' navigators, first leave the current row as Windows does (leaveCurrentRow); lets the user use
+    ''' their position box (usePositionBox). Setting a move button again puts the navigator's own
+    ''' move after this.
     ''' </summary>
     Private Sub leaveRowFirst(ByVal bs As BindingSource, ByVal parent As Control)
         For Each c As Control In parent.Controls
@@ -104,9 +105,34 @@ Module FormBinding
                 nav.MovePreviousItem = nav.MovePreviousItem
                 nav.MoveNextItem = nav.MoveNextItem
                 nav.MoveLastItem = nav.MoveLastItem
+                usePositionBox(nav)
             End If
             leaveRowFirst(bs, c)
         Next
+    End Sub
+
+    ''' <summary>
+    ''' Lets the user go to a record by its number in the navigator's position box, as on Windows.
+    ''' Mono lays out the box, of the fixed size its designer set, 18 wide on top of Move previous
+    ''' (a click on it moved to the previous record): sized by itself, at its designer's width at
+    ''' least, it sits beside it. Mono's navigator does nothing on Enter in the box; here Enter
+    ''' leaves the current row (leaveCurrentRow) and moves to the number typed, and the box shows
+    ''' the position again.
+    ''' </summary>
+    Friend Sub usePositionBox(ByVal nav As BindingNavigator)
+        Dim box As ToolStripTextBox = CType(nav.PositionItem, ToolStripTextBox)
+        box.Control.MinimumSize = New Drawing.Size(box.Width, 0)
+        box.AutoSize = True
+        AddHandler box.KeyDown, Sub(sender As Object, e As KeyEventArgs) If e.KeyCode = Keys.Enter Then moveToPosition(nav)
+    End Sub
+
+    Private Sub moveToPosition(ByVal nav As BindingNavigator)
+        Dim position As Integer
+        If Integer.TryParse(nav.PositionItem.Text, position) AndAlso position - 1 <> nav.BindingSource.Position Then
+            leaveCurrentRow(nav.BindingSource, nav)
+            nav.BindingSource.Position = position - 1
+        End If
+        nav.PositionItem.Text = CStr(nav.BindingSource.Position + 1)
     End Sub
 
     ''' <summary>

@@ -10,6 +10,7 @@ Public Class TngActList
             ' The connection string must be set before fillList, since Fill uses the adapter's
             ' connection.
             Me.TrainingactsTableAdapter.Connection.ConnectionString = My.Settings.K9ConnString
+            usePositionBox(Me.TrainingactsBindingNavigator)
             Call fillList()
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)

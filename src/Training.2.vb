@@ -37,6 +37,7 @@ Partial Public Class Training
             Call setRecCount()
 
             Call InitializeDataGridView(Me.TrainingDataGridView)
+            usePositionBox(Me.TrainingBindingNavigator)
 
             ' The sort is set before any rows are loaded. On a bound grid the data source keeps
             ' it, so it also applies to rows filled later.

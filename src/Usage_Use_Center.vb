@@ -40,6 +40,7 @@ Partial Public Class Usage
             Me.UsageActsTableAdapter.Connection.ConnectionString = My.Settings.K9ConnString
 
             InitializeDataGridView(USEMainDataGridView)
+            usePositionBox(USEMainBindingNavigator)
             ' Newest-first order on column 1, applied before the record count is taken.
             Me.USEMainDataGridView.Sort(Me.USEMainDataGridView.Columns(1), System.ComponentModel.ListSortDirection.Descending)
             setRecCount()

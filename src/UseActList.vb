@@ -23,6 +23,7 @@ Public Class UseActList
             Me.UsageactsDataGridView.AllowUserToAddRows = False
             Me.UsageactsDataGridView.AllowUserToDeleteRows = False
             Me.UsageactsDataGridView.ReadOnly = True
+            usePositionBox(Me.UsageactsBindingNavigator)
             Call fillList()
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -643,6 +643,22 @@ Public Class UsageTests
                         End Sub)
     End Sub
 
+    ''' <summary>The navigator's position box sits beside Move previous, not on it, and a record's number typed there with Enter shows that record.</summary>
+    <Fact>
+    Public Sub ThePositionBoxShowsTheRecordTyped()
+        TestSupport.Run(Sub()
+                            Start()
+                            Dim f As UseForm = OpenSeeded("u-1")
+                            f.btnAddUsage.PerformClick()
+                            Dim box As ToolStripTextBox = f.BindingNavigatorPositionItem
+                            Assert.False(box.Bounds.IntersectsWith(f.BindingNavigatorMovePreviousItem.Bounds), box.Bounds.ToString())
+                            box.Control.Focus()
+                            box.Text = "1"
+                            TestSupport.PressKey(box.Control, Keys.Enter)
+                            Assert.Equal("u-1|1", f.USE_IDTextBox.Text & "|" & box.Text)
+                        End Sub)
+    End Sub
+
     <Fact>
     Public Sub TheEditorShowsTheRecordsActivitiesSubjectsAndVehicles()
         TestSupport.Run(Sub()
