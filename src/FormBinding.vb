@@ -61,6 +61,7 @@ Module FormBinding
     Friend Sub keepBoxValues(ByVal ParamArray sources As BindingSource())
         For Each bs As BindingSource In sources
             AddHandler bs.ListChanged, AddressOf emptyBoxesOfNone
+            listAddedRowOnce(bs)
             For Each b As Binding In bs.CurrencyManager.Bindings
                 Dim bound As Binding = b
                 shownValues.Add(b, {bs.Current, boxValue(b)})
@@ -73,6 +74,20 @@ Module FormBinding
             Next
             If bs.CurrencyManager.Bindings.Count > 0 Then leaveRowFirst(bs, bs.CurrencyManager.Bindings(0).Control.FindForm())
         Next
+    End Sub
+
+    ''' <summary>
+    ''' Lets the grids of the binding source list a row that Add started once when its edit ends (a
+    ''' save, a move): Mono's list tells of that row as added a second time, and its grid showed it
+    ''' twice, the second one blank, until its list was reset. The reset waits until the grid is
+    ''' done with what it was doing: reset in the middle of a move of its own, it fails.
+    ''' </summary>
+    Private Sub listAddedRowOnce(ByVal bs As BindingSource)
+        Dim listed As Integer = bs.Count
+        AddHandler bs.ListChanged, Sub(sender As Object, e As System.ComponentModel.ListChangedEventArgs)
+                                       If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso bs.Count = listed Then System.Threading.SynchronizationContext.Current.Post(Sub(state As Object) bs.ResetBindings(False), Nothing)
+                                       listed = bs.Count
+                                   End Sub
     End Sub
 
     Private Sub emptyAsNull(ByVal sender As Object, ByVal e As ConvertEventArgs)

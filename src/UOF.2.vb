@@ -226,8 +226,6 @@ Partial Public Class UOF
             writeBoundValues(Me.UOFofficersBindingSource)
             Me.UOFofficersBindingSource.EndEdit()
             Me.UOFofficersTableAdapter.Update(Me.WELDEFENDataSet.UOFofficers)
-            ' Mono's grid shows a committed new row twice until its list is reset.
-            Me.UOFofficersBindingSource.ResetBindings(False)
             UOFoff_NameTextBox.Enabled = False
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)

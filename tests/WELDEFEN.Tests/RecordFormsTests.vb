@@ -333,6 +333,21 @@ Public Class RecordFormsTests
                         End Sub)
     End Sub
 
+    ''' <summary>A certification added and saved without leaving it is listed once, with no blank row under it.</summary>
+    <Fact>
+    Public Sub SavedNewCertificationIsListedOnce()
+        TestSupport.Run(Sub()
+                            Start()
+                            Dim c As CertForm = OpenCerts(Nothing)
+                            c.btnAddCert.PerformClick()
+                            c.Cert_ForTextBox.Text = "Narcotics"
+                            c.CertsBindingNavigatorSaveItem.PerformClick()
+                            TestSupport.Pump()
+                            Assert.Equal("Patrol,Tracking,Narcotics", String.Join(",", c.CertsDataGridView.Rows.Cast(Of DataGridViewRow)().Select(Function(r) If(r.DataBoundItem Is Nothing, "", CType(r.DataBoundItem, DataRowView)("Cert_For")))))
+                            NoErrors()
+                        End Sub)
+    End Sub
+
     ''' <summary>With no certification on file, Save Data and Close save nothing and close.</summary>
     <Fact>
     Public Sub CertificationsWithNoneSaveAndClose()
