@@ -222,14 +222,16 @@ Public Class ListsTests
                             TestSupport.Pump()
                             f.btnNewExp.PerformClick()
                             f.btnNewIncome.PerformClick()
-                            ' A category typed into the grid's last row, and its subcategories link.
+                            ' A category typed into the grid's last row, and a subcategory typed under its link.
                             Dim g As DataGridView = f.TblTypesDataGridView
                             TestSupport.TypeInLastRow(g, "Vet")
                             g.CurrentCell = g.CurrentRow.Cells(4)
                             Dim title As String = Nothing
                             TestSupport.WhenShown(Of Subtypes)(Sub(s)
                                                                    title = s.Text
-                                                                   s.Close()
+                                                                   TestSupport.TypeInLastRow(s.TblSubTypesDataGridView, "Checkup")
+                                                                   s.ActiveControl = s.btnExit
+                                                                   s.btnExit.PerformClick()
                                                                End Sub)
                             GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {EventArgs.Empty})
                             f.btnExit.PerformClick()
@@ -237,6 +239,7 @@ Public Class ListsTests
                             Assert.Equal(New String() {"DEMOInfo"}, TestSupport.Shown.ToArray())
                             ' Vet first: the click on its subcategories link saved it.
                             Assert.Equal("Vet|;Enter Category|2;Enter Category|1", TestSupport.Query(expDb, "SELECT group_concat(ifnull(TYPE_Type, '(empty)') || '|' || ifnull(TYPE_IncOrExp, ''), ';') FROM tblTypes"))
+                            Assert.Equal("Checkup under Vet", TestSupport.Query(expDb, "SELECT SUBTYPE_Type || ' under ' || ifnull((SELECT TYPE_Type FROM tblTypes WHERE TYPE_ID = SUBTYPE_ParentID), SUBTYPE_ParentID) FROM tblSubTypes"))
                         End Sub)
     End Sub
 
@@ -261,27 +264,6 @@ Public Class ListsTests
                             GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.TblTypesDataGridView, {EventArgs.Empty})
                             Assert.Equal("Dry food", listed)
                             Assert.Equal("Dry food,Kibble", TestSupport.Query(expDb, "SELECT group_concat(SUBTYPE_Type, ',') FROM tblSubTypes WHERE SUBTYPE_ParentID = 1"))
-                            TestSupport.NoErrors()
-                        End Sub)
-    End Sub
-
-    <Fact>
-    Public Sub SubcategoryOfANewCategoryIsStoredUnderIt()
-        TestSupport.Run(Sub()
-                            Dim f As listMaint = OpenEmptyLists()
-                            Dim expDb As String = Path.Combine(Path.GetDirectoryName(db), "K9Expense.mdb")
-                            f.TabControl1.SelectedTab = f.TabPage4
-                            TestSupport.Pump()
-                            f.btnNewExp.PerformClick()
-                            f.TblTypesDataGridView.CurrentCell = f.TblTypesDataGridView.CurrentRow.Cells(4)
-                            TestSupport.WhenShown(Of Subtypes)(Sub(s)
-                                                                   TestSupport.TypeInLastRow(s.TblSubTypesDataGridView, "Kibble")
-                                                                   s.ActiveControl = s.btnExit
-                                                                   s.btnExit.PerformClick()
-                                                               End Sub)
-                            GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.TblTypesDataGridView, {EventArgs.Empty})
-                            f.btnExit.PerformClick()
-                            Assert.Equal("Kibble under Enter Category", TestSupport.Query(expDb, "SELECT SUBTYPE_Type || ' under ' || ifnull((SELECT TYPE_Type FROM tblTypes WHERE TYPE_ID = SUBTYPE_ParentID), SUBTYPE_ParentID) FROM tblSubTypes"))
                             TestSupport.NoErrors()
                         End Sub)
     End Sub
