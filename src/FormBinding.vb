@@ -62,7 +62,6 @@ Module FormBinding
     Friend Sub keepBoxValues(ByVal ParamArray sources As BindingSource())
         For Each bs As BindingSource In sources
             AddHandler bs.ListChanged, AddressOf emptyBoxesOfNone
-            listAddedRowOnce(bs)
             For Each b As Binding In bs.CurrencyManager.Bindings
                 Dim bound As Binding = b
                 shownValues.Add(b, {bs.Current, boxValue(b)})
@@ -78,20 +77,6 @@ Module FormBinding
         Next
     End Sub
 
-    ''' <summary>
-    ''' Lets the grids of the binding source list a row that Add started once when its edit ends (a
-    ''' save, a move): Mono's list tells of that row as added a second time, and its grid showed it
-    ''' twice, the second one blank, until its list was reset. The reset waits until the grid is
-    ''' done with what it was doing: reset in the middle of a move of its own, it fails.
-    ''' </summary>
-    Private Sub listAddedRowOnce(ByVal bs As BindingSource)
-        Dim listed As Integer = bs.Count
-        AddHandler bs.ListChanged, Sub(sender As Object, e As System.ComponentModel.ListChangedEventArgs)
-                                       If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso bs.Count = listed Then System.Threading.SynchronizationContext.Current.Post(Sub(state As Object) bs.ResetBindings(False), Nothing)
-                                       listed = bs.Count
-                                   End Sub
-    End Sub
-
     Private Sub emptyAsNull(ByVal sender As Object, ByVal e As ConvertEventArgs)
         If "".Equals(e.Value) AndAlso e.DesiredType IsNot GetType(String) Then e.Value = DBNull.Value
     End Sub
@@ -105,14 +90,17 @@ Module FormBinding
 
     ''' <summary>
     ''' Lets a click on a row of the form's grids of the binding source, and each move button of its
-    ''' navigators, first leave the current row as Windows does (leaveCurrentRow); lets the user use
-    ''' their position box (usePositionBox). Setting a move button again puts the navigator's own
-    ''' move after this.
+    ''' navigators, first leave the current row as Windows does (leaveCurrentRow); lets the grids list
+    ''' a row Add started once (listAddedRowOnce) and the user use the navigators' position box
+    ''' (usePositionBox). Setting a move button again puts the navigator's own move after this.
     ''' </summary>
     Private Sub leaveRowFirst(ByVal bs As BindingSource, ByVal parent As Control)
         For Each c As Control In parent.Controls
             Dim clicked As Control = c
-            If TypeOf c Is DataGridView AndAlso CType(c, DataGridView).DataSource Is bs Then AddHandler c.MouseDown, Sub() leaveCurrentRow(bs, clicked)
+            If TypeOf c Is DataGridView AndAlso CType(c, DataGridView).DataSource Is bs Then
+                AddHandler c.MouseDown, Sub() leaveCurrentRow(bs, clicked)
+                listAddedRowOnce(bs, CType(c, DataGridView))
+            End If
             Dim nav As BindingNavigator = TryCast(c, BindingNavigator)
             If nav IsNot Nothing AndAlso nav.BindingSource Is bs Then
                 For Each item As ToolStripItem In {nav.MoveFirstItem, nav.MovePreviousItem, nav.MoveNextItem, nav.MoveLastItem}
@@ -126,6 +114,22 @@ Module FormBinding
             End If
             leaveRowFirst(bs, c)
         Next
+    End Sub
+
+    ''' <summary>
+    ''' Lets the grid list a row that Add started once when its edit ends (a save, a move): Mono's
+    ''' list tells of that row as added a second time, and its grid showed it twice, the second one
+    ''' blank, until its list was reset. Only the grid's rows are laid out again (a reset of the list
+    ''' moves its position under Mono, and a form's PositionChanged locked its boxes), once the grid is
+    ''' done with what it was doing: in the middle of a move of its own, it fails.
+    ''' </summary>
+    Private Sub listAddedRowOnce(ByVal bs As BindingSource, ByVal grid As DataGridView)
+        Dim listed As Integer = bs.Count
+        Dim relist As New Threading.SendOrPostCallback(Sub(state As Object) GetType(DataGridView).GetMethod("OnListChanged", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(grid, {bs, New System.ComponentModel.ListChangedEventArgs(System.ComponentModel.ListChangedType.Reset, -1)}))
+        AddHandler bs.ListChanged, Sub(sender As Object, e As System.ComponentModel.ListChangedEventArgs)
+                                       If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso bs.Count = listed Then Threading.SynchronizationContext.Current.Post(relist, Nothing)
+                                       listed = bs.Count
+                                   End Sub
     End Sub
 
     ''' <summary>

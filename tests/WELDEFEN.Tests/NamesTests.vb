@@ -152,6 +152,8 @@ Public Class NamesTests
                             Assert.Equal("", f.Address_Address1TextBox.Text)
                             f.btnAddName.PerformClick()
                             f.btnAddAddress.PerformClick()
+                            TestSupport.Pump()
+                            Assert.True(f.Address_Address1TextBox.Enabled)
                             f.Address_Address1TextBox.Text = "1 Zedd Street"
                             f.Address_ZipTextBox.Text = "10001"
                             f.TblMainBindingNavigatorSaveItem.PerformClick()
