@@ -32,7 +32,6 @@ Module FormBinding
             If Not shownValues.TryGetValue(b, shown) OrElse shown(0) IsNot manager.Current OrElse Equals(shown(1), boxValue(b)) Then Continue For
             CType(manager.Current, System.ComponentModel.IEditableObject).BeginEdit()
             b.WriteValue()
-            setShown(b, boxValue(b))
         Next
     End Sub
 
@@ -125,7 +124,7 @@ Module FormBinding
     ''' </summary>
     Private Sub listAddedRowOnce(ByVal bs As BindingSource, ByVal grid As DataGridView)
         Dim listed As Integer = bs.Count
-        Dim relist As New Threading.SendOrPostCallback(Sub(state As Object) GetType(DataGridView).GetMethod("OnListChanged", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(grid, {bs, New System.ComponentModel.ListChangedEventArgs(System.ComponentModel.ListChangedType.Reset, -1)}))
+        Dim relist As New Threading.SendOrPostCallback(Sub(state As Object) callHidden(GetType(DataGridView), grid, "OnListChanged", bs, New System.ComponentModel.ListChangedEventArgs(System.ComponentModel.ListChangedType.Reset, -1)))
         AddHandler bs.ListChanged, Sub(sender As Object, e As System.ComponentModel.ListChangedEventArgs)
                                        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso bs.Count = listed Then Threading.SynchronizationContext.Current.Post(relist, Nothing)
                                        listed = bs.Count
@@ -240,7 +239,7 @@ Module FormBinding
         AddHandler bs.ListChanged, Sub(sender As Object, e As System.ComponentModel.ListChangedEventArgs)
                                        If bs.Count = 0 AndAlso e.ListChangedType = System.ComponentModel.ListChangedType.Reset OrElse bs.Count = 1 AndAlso e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(bs(0), DataRowView).IsNew Then
                                            For Each raise As String In {"OnCurrentChanged", "OnCurrentItemChanged"}
-                                               GetType(BindingSource).GetMethod(raise, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(bs, {EventArgs.Empty})
+                                               callHidden(GetType(BindingSource), bs, raise, EventArgs.Empty)
                                            Next
                                        End If
                                    End Sub
@@ -331,16 +330,20 @@ Module FormBinding
     Private Sub deleteSelectedRows(ByVal sender As Object, ByVal e As KeyEventArgs)
         Dim grid As DataGridView = CType(sender, DataGridView)
         If e.KeyCode <> Keys.Delete OrElse Not grid.AllowUserToDeleteRows Then Return
-        Dim raise = Sub(name As String, args As EventArgs) GetType(DataGridView).GetMethod(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(grid, {args})
         For Each row As DataGridViewRow In New Collections.ArrayList(grid.SelectedRows)
             If row.IsNewRow Then Continue For
             Dim deleting As New DataGridViewRowCancelEventArgs(row)
-            raise("OnUserDeletingRow", deleting)
+            callHidden(GetType(DataGridView), grid, "OnUserDeletingRow", deleting)
             If deleting.Cancel Then Continue For
             CType(grid.DataSource, BindingSource).RemoveAt(row.Index)
-            raise("OnUserDeletedRow", New DataGridViewRowEventArgs(row))
+            callHidden(GetType(DataGridView), grid, "OnUserDeletedRow", New DataGridViewRowEventArgs(row))
         Next
         grid.ClearSelection()
+    End Sub
+
+    ''' <summary>Calls a method of the control or binding source that its type keeps to itself (an event it raises).</summary>
+    Private Sub callHidden(ByVal owner As Type, ByVal target As Object, ByVal name As String, ByVal ParamArray args As Object())
+        owner.GetMethod(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(target, args)
     End Sub
 
     Private Sub checkStateFormat(ByVal sender As Object, ByVal e As ConvertEventArgs)
