@@ -1,8 +1,8 @@
 ' Stands in for Oracle.DataAccess.Client (ODP.NET: OracleConnection, OracleCommand, OracleParameter and its
-' collection, OracleDataReader). No Oracle server is here: the connection opens the SQLite file named by the
-' connection string's Data Source (the OrDsource setting) through Mono.Data.Sqlite. User Id and Password are read
-' and ignored. As ODP.NET does by default, parameters bind by position to the :name placeholders, an empty string
-' is stored as NULL, and to_date(text, format) turns the date text into a date.
+' collection, OracleDataReader, OracleTransaction). No Oracle server is here: the connection opens the SQLite file
+' named by the connection string's Data Source (the OrDsource setting) through Mono.Data.Sqlite. User Id and
+' Password are read and ignored. As ODP.NET does by default, parameters bind by position to the :name placeholders,
+' an empty string is stored as NULL, and to_date(text, format) turns the date text into a date.
 Imports System.Data.Common
 Imports System.Text.RegularExpressions
 Imports Mono.Data.Sqlite
@@ -40,8 +40,43 @@ Namespace Global.Oracle.DataAccess.Client
             Database.Close()
         End Sub
 
+        ' The statements run on this connection until Commit or Rollback belong to the transaction.
+        Public Function BeginTransaction() As OracleTransaction
+            Transaction = New OracleTransaction(Me, Database.BeginTransaction())
+            Return Transaction
+        End Function
+
+        Friend Transaction As OracleTransaction
+
+        Friend Sub Run(ByVal sql As String)
+            Using cmd As SqliteCommand = Database.CreateCommand()
+                cmd.CommandText = sql
+                cmd.ExecuteNonQuery()
+            End Using
+        End Sub
+
         Public Sub Dispose() Implements IDisposable.Dispose
             Database.Dispose()
+        End Sub
+    End Class
+
+    Public Class OracleTransaction
+        Private ReadOnly Connection As OracleConnection
+        Private ReadOnly Work As SqliteTransaction
+
+        Friend Sub New(ByVal connection As OracleConnection, ByVal work As SqliteTransaction)
+            Me.Connection = connection
+            Me.Work = work
+        End Sub
+
+        Public Sub Commit()
+            Connection.Transaction = Nothing
+            Work.Commit()
+        End Sub
+
+        Public Sub Rollback()
+            Connection.Transaction = Nothing
+            Work.Rollback()
         End Sub
     End Class
 
@@ -83,7 +118,23 @@ Namespace Global.Oracle.DataAccess.Client
         Public ReadOnly Property Parameters As New OracleParameterCollection
 
         Public Function ExecuteNonQuery() As Integer
-            ' A statement whose date text does not fit is undone, as Oracle would not apply it.
+            ' A statement whose date text does not fit is undone, as Oracle would not apply it. In a transaction
+            ' only the statement is undone, back to a savepoint: a transaction begun inside it would end it.
+            If Connection.Transaction IsNot Nothing Then
+                Connection.Run("SAVEPOINT statement")
+                Try
+                    Using cmd As SqliteCommand = Prepare()
+                        Dim count As Integer = cmd.ExecuteNonQuery()
+                        OracleToDate.ThrowPending()
+                        Connection.Run("RELEASE statement")
+                        Return count
+                    End Using
+                Catch
+                    Connection.Run("ROLLBACK TO statement")
+                    Connection.Run("RELEASE statement")
+                    Throw
+                End Try
+            End If
             Using cmd As SqliteCommand = Prepare(), work As SqliteTransaction = Connection.Database.BeginTransaction()
                 cmd.Transaction = work
                 Dim count As Integer = cmd.ExecuteNonQuery()
