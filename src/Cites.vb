@@ -88,6 +88,8 @@ Public Class Cites
 
     Private Sub fillChargeList()
 
+        'Used only to read the rows sequentially
+        Dim dr As OleDb.OleDbDataReader = Nothing 'Declare the DataReader
         Try
             ' Cleared first so repeated calls do not duplicate entries.
             Cite_ChargeComboBox.Items.Clear()
@@ -98,10 +100,6 @@ Public Class Cites
             ' Lists every distinct non-null charge already stored, in sorted order, as
             ' suggestions. The combo box still accepts any text.
             cmd.CommandText = "Select DISTINCT Cite_Charge FROM Cite WHERE (((Cite_Charge) Is Not Null))ORDER BY Cite_Charge; "
-
-            'Used only to read the rows sequentially
-            Dim dr As OleDb.OleDbDataReader 'Declare the DataReader
-
 
             dr = cmd.ExecuteReader 'Execute the SQL
 
@@ -126,12 +124,16 @@ Public Class Cites
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!- " & " " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
-            If Not OleDbConnection1 Is Nothing Then
-                If OleDbConnection1.State = ConnectionState.Open Then
-                    OleDbConnection1.Close()
+            If Not dr Is Nothing Then
+                If Not dr.IsClosed Then
+                    dr.Close()
+                End If
+            End If
+            If Not OleDbConnection3 Is Nothing Then
+                If OleDbConnection3.State = ConnectionState.Open Then
+                    OleDbConnection3.Close()
 
                 End If
-                OleDbConnection1.Dispose()
             End If
         End Try
     End Sub
@@ -370,6 +372,7 @@ Public Class Cites
         Try
             ' Each record starts with a clear validation state.
             errLevel = 0
+            clearErrors()
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!- " & " " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
