@@ -275,6 +275,7 @@ Public Class Contacts
     ''' </summary>
     Private Sub fillEntryType()
         'This will fill the Entry Type combobox making sure to avoid duplicates
+        Dim DbAnsRdr As OleDbDataReader = Nothing
         Try
             NAME_TypeComboBox.Items.Clear()
             Call ConnectToExpense()
@@ -283,7 +284,6 @@ Public Class Contacts
                 .Connection = OleDbConnection5
                 .CommandText = "Select DISTINCT NAME_Type FROM tblNameList WHERE (((NAME_Type) Is Not Null))ORDER BY NAME_Type; "
             End With
-            Dim DbAnsRdr As OleDbDataReader
             DbAnsRdr = DbAnsCmd.ExecuteReader()
             Do While DbAnsRdr.Read()
                 NAME_TypeComboBox.Items.Add(DbAnsRdr("NAME_Type"))
@@ -301,11 +301,13 @@ Public Class Contacts
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " + ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
-            If Not OleDbConnection1 Is Nothing Then
-                If OleDbConnection1.State = ConnectionState.Open Then
-                    OleDbConnection1.Close()
+            If Not DbAnsRdr Is Nothing AndAlso Not DbAnsRdr.IsClosed Then
+                DbAnsRdr.Close()
+            End If
+            If Not OleDbConnection5 Is Nothing Then
+                If OleDbConnection5.State = ConnectionState.Open Then
+                    OleDbConnection5.Close()
                 End If
-                OleDbConnection1.Dispose()
             End If
         End Try
     End Sub
@@ -381,6 +383,7 @@ Public Class Contacts
     ''' </summary>
     Private Sub fillEntryTypes()
         'This will fill the Entry Type filter list making sure to avoid duplicates
+        Dim DbAnsRdr As OleDbDataReader = Nothing
         Try
             Me.CboSelList.Items.Clear()
             Call ConnectToExpense()
@@ -389,7 +392,6 @@ Public Class Contacts
                 .Connection = OleDbConnection5
                 .CommandText = "Select DISTINCT NAME_Type FROM tblNameList WHERE (((NAME_Type) Is Not Null))ORDER BY NAME_Type; "
             End With
-            Dim DbAnsRdr As OleDbDataReader
             DbAnsRdr = DbAnsCmd.ExecuteReader()
             Do While DbAnsRdr.Read()
                 Me.CboSelList.Items.Add(DbAnsRdr("NAME_Type"))
@@ -407,11 +409,13 @@ Public Class Contacts
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " + ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
-            If Not OleDbConnection1 Is Nothing Then
-                If OleDbConnection1.State = ConnectionState.Open Then
-                    OleDbConnection1.Close()
+            If Not DbAnsRdr Is Nothing AndAlso Not DbAnsRdr.IsClosed Then
+                DbAnsRdr.Close()
+            End If
+            If Not OleDbConnection5 Is Nothing Then
+                If OleDbConnection5.State = ConnectionState.Open Then
+                    OleDbConnection5.Close()
                 End If
-                OleDbConnection1.Dispose()
             End If
         End Try
     End Sub
