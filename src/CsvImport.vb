@@ -29,7 +29,7 @@ MessageBoxButtons.OK, MessageBoxIcon.Error)
     Private Sub btnImport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnImport.Click
         K9Main.lblStatus.Text = "Preparing to import IA DOT Suspension information."
         Dim valuesArray() As String
-        Dim datareader As OleDb.OleDbDataReader
+        Dim datareader As OleDb.OleDbDataReader = Nothing
         Dim valuesArray1() As String
 
         Dim objectcommand As New OleDb.OleDbCommand
@@ -96,17 +96,17 @@ MessageBoxButtons.OK, MessageBoxIcon.Error)
                 ' 99, so indices 3 to 98 are processed.
                 For i = 3 To (valuesArray1.GetUpperBound(0)) - 1
                     CSVString = valuesArray1(i)
-                    ' Split ignores quotes, so a comma inside a quoted field shifts every later
-                    ' field.
-                    valuesArray = CSVString.Split(","c)
+                    ' Commas inside a quoted field are kept in that field, so later fields stay
+                    ' in place.
+                    valuesArray = SplitCsvLine(CSVString)
                     ' The grid gets the raw, still-quoted values for every line read, including
                     ' people skipped as already present.
                     namesDatatable.Rows.Add(valuesArray(0), valuesArray(1), valuesArray(2), valuesArray(3), valuesArray(4), valuesArray(5), valuesArray(6), valuesArray(7), valuesArray(8), valuesArray(9), valuesArray(10), valuesArray(11), valuesArray(12), valuesArray(13), valuesArray(14), valuesArray(15), valuesArray(16))
                     ' The date is expected as a quoted YYYYMMDD. For example, "19851203" gives
-                    ' 12/03/1985 and is parsed with the current culture. The three placeholder
+                    ' 12/03/1985 and is parsed the same under any culture. The three placeholder
                     ' values become 1/1/1900 instead.
                     If Replace(valuesArray(4), Chr(34), "") <> "00000000" And Replace(valuesArray(4), Chr(34), "") <> "19000000" And Replace(valuesArray(4), Chr(34), "") <> "0" Then
-                        Keyword = CDate(Mid(valuesArray(4), 6, 2) & "/" & Mid(valuesArray(4), 8, 2) & "/" & Mid(valuesArray(4), 2, 4))
+                        Keyword = DateTime.ParseExact(Mid(valuesArray(4), 2, 8), "yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture)
                     Else
                         Keyword = CDate(#1/1/1900#)
                     End If
@@ -220,8 +220,29 @@ MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Application.DoEvents()
             End If
         Catch ex As Exception
+            If datareader IsNot Nothing AndAlso Not datareader.IsClosed Then datareader.Close()
+            If OleDbConnection2 IsNot Nothing Then OleDbConnection2.Close()
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", _
             MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
+
+    Private Function SplitCsvLine(ByVal line As String) As String()
+        Dim fields As New System.Collections.Generic.List(Of String)
+        Dim current As New System.Text.StringBuilder
+        Dim inQuotes As Boolean = False
+        For Each ch As Char In line
+            If ch = Chr(34) Then
+                inQuotes = Not inQuotes
+                current.Append(ch)
+            ElseIf ch = ","c AndAlso Not inQuotes Then
+                fields.Add(current.ToString)
+                current.Length = 0
+            Else
+                current.Append(ch)
+            End If
+        Next
+        fields.Add(current.ToString)
+        Return fields.ToArray
+    End Function
 End Class

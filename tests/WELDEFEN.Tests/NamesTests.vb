@@ -298,6 +298,31 @@ Public Class NamesTests
     End Sub
 
     <Fact>
+    Public Sub ImportKeepsACommaInsideAQuotedAddress()
+        TestSupport.Run(Sub()
+                            Dim main As K9Main = Start()
+                            Assert.Equal(1, Import(main, SuspensionFile("""DOE"",""JANE"",""A"","""",""19851203"",""F"",""W"",""505"",""130"",""12 MAIN ST, APT 4"",""DES MOINES"",""50309"",""POLK"",""123ZZ4567"",""OWI"",""20231201"",""A1""")))
+                            Assert.Equal("12 MAIN ST, APT 4|DES MOINES|50309", TestSupport.Query(nb, "SELECT Address_Address1 || '|' || Address_City || '|' || Address_Zip FROM Address JOIN tblMain USING (Main_ID) WHERE Main_LastName = 'DOE'"))
+                            Assert.Equal("123ZZ4567", TestSupport.Query(nb, "SELECT VarNums_Number FROM tblVarNums JOIN tblMain USING (Main_ID) WHERE Main_LastName = 'DOE'"))
+                        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ImportReadsTheBirthDateAsYearMonthDayOnADayFirstMachine()
+        TestSupport.Run(Sub()
+                            Dim main As K9Main = Start()
+                            Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+                            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+                            Try
+                                Assert.Equal(1, Import(main, SuspensionFile("""DOE"",""JANE"",""A"","""",""19851225"",""F"",""W"",""505"",""130"",""12 MAIN ST"",""DES MOINES"",""50309"",""POLK"",""123ZZ4567"",""OWI"",""20231201"",""A1""")))
+                                Assert.Equal(New Date(1985, 12, 25), CDate(TestSupport.Query(nb, "SELECT '' || Main_DOB FROM tblMain WHERE Main_LastName = 'DOE'")))
+                            Finally
+                                Threading.Thread.CurrentThread.CurrentCulture = culture
+                            End Try
+                        End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ImportMapsBlanksAndSkipsNamesAlreadyThere()
         TestSupport.Run(Sub()
                             Dim main As K9Main = Start()
