@@ -177,10 +177,12 @@ Partial Public Class DailyLog
 
             End If
             ' The entry is saved before the citations dialog opens, so citations attach to a row
-            ' that already exists in the database.
+            ' that already exists in the database. An entry the save refused or failed to write
+            ' is still new or added, and gets no citations.
+            Dim entry As DataRowView = LogBindingSource.Current
             LogBindingNavigatorSaveItem.PerformClick()
 
-            If Not IsDBNull(Log_IDTextBox.Text) Then
+            If entry IsNot Nothing AndAlso Not entry.IsNew AndAlso entry.Row.RowState <> DataRowState.Added Then
 
                 Dim frmCites As New Cites
                 frmCites.ShowDialog()

@@ -300,6 +300,10 @@ Public Class DailyLogTests
                                                            End Sub)
                             f.btnAddCite.PerformClick()
                             Assert.Equal(1, Count(Db, "SELECT COUNT(*) FROM Cite WHERE Log_ID = ? AND Cite_Type = 'Warning' AND Cite_Charge = 'Speeding' AND Cite_Name = 'Doe,John Q' AND Cite_Number = 'W123'", id))
+                            ' An entry the save refuses (its text left blank) is not stored, and opens no citations.
+                            f.btnLogNew.PerformClick()
+                            f.btnAddCite.PerformClick()
+                            Assert.DoesNotContain("Cites", TestSupport.Shown)
                             NoErrors()
                         End Sub)
     End Sub
