@@ -83,17 +83,20 @@ Partial Public Class DailyLog
             cboLogSelect.Items.Clear()
             cboLogSelect.Items.Add("All Users")
             ConnectToLogDB()
-            Dim getData As OleDb.OleDbDataReader
+            Dim getData As OleDb.OleDbDataReader = Nothing
             Dim oleDbCommand As OleDb.OleDbCommand = New OleDb.OleDbCommand
             oleDbCommand.Connection = OleDbConnection3
             oleDbCommand.CommandText = "Select DISTINCT Log_User FROM Log WHERE (((Log_User) Is Not Null))ORDER BY Log_User; "
 
-            getData = oleDbCommand.ExecuteReader
-            Do While getData.Read
-                cboLogSelect.Items.Add(getData("Log_User"))
-            Loop
-            getData.Close()
-            OleDbConnection3.Close()
+            Try
+                getData = oleDbCommand.ExecuteReader
+                Do While getData.Read
+                    cboLogSelect.Items.Add(getData("Log_User"))
+                Loop
+            Finally
+                If Not getData Is Nothing Then getData.Close()
+                OleDbConnection3.Close()
+            End Try
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -103,18 +106,21 @@ Partial Public Class DailyLog
         Try
             cboLogSelect.Items.Clear()
             ConnectToLogDB()
-            Dim getData As OleDb.OleDbDataReader
+            Dim getData As OleDb.OleDbDataReader = Nothing
             Dim oleDbCommand As OleDb.OleDbCommand = New OleDb.OleDbCommand
             oleDbCommand.Connection = OleDbConnection3
 
             oleDbCommand.CommandText = "Select DISTINCT Log_EntryType FROM Log WHERE (((Log_EntryType) Is Not Null))ORDER BY Log_EntryType; "
 
-            getData = oleDbCommand.ExecuteReader
-            Do While getData.Read
-                cboLogSelect.Items.Add(getData("Log_EntryType"))
-            Loop
-            getData.Close()
-            OleDbConnection3.Close()
+            Try
+                getData = oleDbCommand.ExecuteReader
+                Do While getData.Read
+                    cboLogSelect.Items.Add(getData("Log_EntryType"))
+                Loop
+            Finally
+                If Not getData Is Nothing Then getData.Close()
+                OleDbConnection3.Close()
+            End Try
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -124,18 +130,21 @@ Partial Public Class DailyLog
         Try
             cboLogSelect.Items.Clear()
             ConnectToLogDB()
-            Dim getData As OleDb.OleDbDataReader
+            Dim getData As OleDb.OleDbDataReader = Nothing
             Dim oleDbCommand As OleDb.OleDbCommand = New OleDb.OleDbCommand
             oleDbCommand.Connection = OleDbConnection3
 
             oleDbCommand.CommandText = "Select DISTINCT Log_Reference FROM Log WHERE (((Log_Reference) Is Not Null))ORDER BY Log_Reference; "
 
-            getData = oleDbCommand.ExecuteReader
-            Do While getData.Read
-                cboLogSelect.Items.Add(getData("Log_Reference"))
-            Loop
-            getData.Close()
-            OleDbConnection3.Close()
+            Try
+                getData = oleDbCommand.ExecuteReader
+                Do While getData.Read
+                    cboLogSelect.Items.Add(getData("Log_Reference"))
+                Loop
+            Finally
+                If Not getData Is Nothing Then getData.Close()
+                OleDbConnection3.Close()
+            End Try
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -412,6 +421,7 @@ Partial Public Class DailyLog
                     ' grid's current row, and the MoveNext click at the end of the pass moves on.
                     ' The grid's current row must therefore follow the binding source position for
                     ' every record to be visited once.
+                    Me.LogBindingSource.MoveFirst()
                     For i As Integer = 0 To Me.LogBindingSource.Count - 1
                         currID = LogDataGridView.CurrentRow.Cells("DataGridViewTextBoxColumn1").Value
                         'open the connection to the database and set the OleDBCommand to the Connection

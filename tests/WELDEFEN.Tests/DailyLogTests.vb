@@ -206,6 +206,8 @@ Public Class DailyLogTests
                             Dim id As String = Enter(f, "Break", "LUNCH", "Lunch break")
                             Enter(f, "Call response", "CASE 2", "Alarm call")
                             TestSupport.Query(Db, "INSERT INTO Cite (Cite_ID, Log_ID, Cite_Type, Cite_Charge, Cite_Name) VALUES ('c1', ?, 'Warning', 'Speeding', 'Doe,John ')", id)
+                            ' Started on the last entry, the export still takes every entry listed.
+                            f.LogBindingSource.MoveLast()
                             TestSupport.Answer(DialogResult.Cancel, DialogResult.OK)
                             f.ExportNewRecordsToolStripMenuItem.PerformClick()
                             Assert.Contains("(2) Records exported to " & home, TestSupport.Shown)
