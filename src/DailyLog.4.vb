@@ -171,11 +171,13 @@ Partial Public Class DailyLog
     Sub setRecCount()
         Try
             ConnectToLogDB()
-            Dim cmd As New OleDbCommand("SELECT COUNT(*) from Log", OleDbConnection3)
-            recCount = cmd.ExecuteScalar()
-            OleDbConnection3.Close()
+            Using cmd As New OleDbCommand("SELECT COUNT(*) from Log", OleDbConnection3)
+                recCount = cmd.ExecuteScalar()
+            End Using
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If OleDbConnection3 IsNot Nothing Then OleDbConnection3.Close()
         End Try
     End Sub
 
@@ -249,7 +251,7 @@ Partial Public Class DailyLog
             Panel1.Visible = True
             MaskedTextBox2.Visible = True
             If IsDate(Log_StartTextBox.Text) Then
-                ' Masks are cleared before text is assigned, because the "00/00/00" and "00:00"
+                ' Masks are cleared before text is assigned, because the "00/00/0000" and "00:00"
                 ' masks would reshape or drop characters of the formatted date and time. They are
                 ' reapplied on Enter.
                 MaskedTextBox1.Mask = ""
@@ -330,7 +332,7 @@ Partial Public Class DailyLog
     ''' </summary>
     Private Sub MaskedTextBox1_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles MaskedTextBox1.Enter
         Try
-            MaskedTextBox1.Mask = "00/00/00"
+            MaskedTextBox1.Mask = "00/00/0000"
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -458,11 +460,12 @@ Partial Public Class DailyLog
             ' Clears only the list items. The date is typed or assigned as text.
             cboDate.Items.Clear()
             ' VB turns a midnight Date into text with no time part. Assigning Text raises
-            ' cboDate_TextChanged, which dispatches on whatever FilterType holds before the next
-            ' line sets it.
-            cboDate.Text = CDate(Date.Now.Date)
+            ' cboDate_TextChanged, which dispatches on FilterType, so the mode and user are set
+            ' first. Text that is already today's date raises nothing, so the box is emptied first.
             FilterType = "ByEnteredDateHandler"
             cboLogSelect.Text = AgyInfo(3)
+            cboDate.Text = ""
+            cboDate.Text = CDate(Date.Now.Date)
             fillLogOfficerList()
             ' When AgyInfo(4) is "1", the user box is locked to the name set above.
             If AgyInfo(4) = "1" Then

@@ -132,6 +132,13 @@ Public Class DailyLogTests
                             Assert.Equal("Alarm call|Lunch break", Listed(f))
                             f.cboDate.Text = lastMonth.Month & "-" & lastMonth.Year
                             Assert.Equal("Old call", Listed(f))
+                            ' From the full list, by entered date: every user's entries of the day, then the user's own.
+                            TestSupport.Query(Db, "INSERT INTO Log (Log_ID, Log_Start, Log_User, Log_EntryType, Log_Entry) VALUES ('x1', ?, 'Smith', 'Break', 'Smith break')", Date.Today.ToString("yyyy-MM-dd 08:00:00"))
+                            f.ShowAllRecordsToolStripMenuItem.PerformClick()
+                            f.subAllByEnteredDate.PerformClick()
+                            Assert.Equal("Alarm call|Lunch break|Smith break", Listed(f))
+                            f.subByHandlerByDate.PerformClick()
+                            Assert.Equal("Alarm call|Lunch break", Listed(f))
                             NoErrors()
                         End Sub)
     End Sub
