@@ -15,7 +15,9 @@ Partial Public Class DailyLog
                 cboDate.Enabled = True
                 cboDate.Items.Clear()
                 ' VB's conversion of a Date to text leaves out a midnight time, so only today's
-                ' date shows in the box.
+                ' date shows in the box. The box is emptied first: text already showing today's
+                ' date raises no TextChanged, and the new filter would not load.
+                cboDate.Text = ""
                 cboDate.Text = Date.Now.Date
             Else
                 MessageBox.Show("Level 2 user permissions are required for this function.", "** Administrative Permissions Required **", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -33,6 +35,7 @@ Partial Public Class DailyLog
                 cboDate.Visible = True
                 cboDate.Enabled = True
                 cboDate.Items.Clear()
+                cboDate.Text = ""
                 cboDate.Text = Date.Now.Date
             Else
                 MessageBox.Show("Level 2 user permissions are required for this function.", "** Administrative Permissions Required **", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -50,6 +53,7 @@ Partial Public Class DailyLog
             cboDate.Visible = True
             cboDate.Enabled = True
             cboDate.Items.Clear()
+            cboDate.Text = ""
             cboDate.Text = Date.Now.Date
             fillLogOfficerList()
             ' Handlers whose AgyInfo(4) is "1" keep the combo locked to their own name from
@@ -73,18 +77,21 @@ Partial Public Class DailyLog
             cboDate.Items.Add("All Users")
             ConnectToLogDB()
             Dim OleDbCommand3 As New OleDbCommand
-            Dim DataReader3 As OleDbDataReader
+            Dim DataReader3 As OleDbDataReader = Nothing
             'populate the officer combo
             OleDbCommand3.Connection = OleDbConnection3
             ' DISTINCT collapses repeated users and the Is Not Null test drops entries with no
             ' user.
             OleDbCommand3.CommandText = "Select DISTINCT Log_User FROM Log WHERE (((Log_User) Is Not Null))ORDER BY Log_User; "
-            DataReader3 = OleDbCommand3.ExecuteReader()
-            Do While DataReader3.Read
-                cboDate.Items.Add(DataReader3.Item("Log_User"))
-            Loop
-            DataReader3.Close()
-            OleDbConnection3.Close()
+            Try
+                DataReader3 = OleDbCommand3.ExecuteReader()
+                Do While DataReader3.Read
+                    cboDate.Items.Add(DataReader3.Item("Log_User"))
+                Loop
+            Finally
+                If Not DataReader3 Is Nothing Then DataReader3.Close()
+                OleDbConnection3.Close()
+            End Try
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!- " & " " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -144,6 +151,7 @@ Partial Public Class DailyLog
         Dim OraCommandDel As New Oracle.DataAccess.Client.OracleCommand
         Dim OraCommandIns As New Oracle.DataAccess.Client.OracleCommand
         Dim OraDataReader3 As Oracle.DataAccess.Client.OracleDataReader
+        Dim OraTrans As Oracle.DataAccess.Client.OracleTransaction = Nothing
         Dim myResult2 As DialogResult
         Dim I As Integer
         Dim ExpItem As String
@@ -158,6 +166,7 @@ Partial Public Class DailyLog
                 myResult2 = MessageBox.Show("You have chosen to export" & " " & "(" & LogBindingSource.Count & ")" & " " & "records to" & " " & AgyInfo(14) & ". This process may take a couple of minutes. Do you want to proceed?", exportMessage, MessageBoxButtons.OKCancel, MessageBoxIcon.Information)
                 If myResult2 = Windows.Forms.DialogResult.OK Then
                     Windows.Forms.Cursor.Current = Cursors.WaitCursor
+                    BindingNavigatorMoveFirstItem.PerformClick()
                     For I = 0 To LogBindingSource.Count - 1
                         ' The Log_ID is read from the grid's current row, not from index I. The
                         ' loop depends on the move-next click at the bottom of each pass to
@@ -176,6 +185,7 @@ Partial Public Class DailyLog
 
                         Select Case exptype
                             Case "all"
+                                OraTrans = OracleConnection1.BeginTransaction()
                                 ' HasRows only tests whether the Log_ID already exists in Oracle.
                                 ' The old copy is deleted before the insert so that each Log_ID
                                 ' ends up with a single copy there.
@@ -268,6 +278,8 @@ Partial Public Class DailyLog
                                     Loop
                                 End If
                                 DataReader7.Close()
+                                OraTrans.Commit()
+                                OraTrans = Nothing
 
                         End Select
                         ' Advancing the navigator moves CurrentRow, which feeds ExpItem on the
@@ -299,6 +311,7 @@ Partial Public Class DailyLog
             If Not OraCommandSel3 Is Nothing Then OraCommandSel3.Dispose()
             If Not OraCommandDel Is Nothing Then OraCommandDel.Dispose()
             If Not OraCommandIns Is Nothing Then OraCommandIns.Dispose()
+            If Not OraTrans Is Nothing Then OraTrans.Rollback()
             If Not OracleConnection1 Is Nothing Then
                 If OracleConnection1.State = ConnectionState.Open Then
                     OracleConnection1.Close()
@@ -438,8 +451,11 @@ Partial Public Class DailyLog
                 OleDbCommand3.Parameters.AddWithValue("@Pic_Misc", Log_IDTextBox.Text)
                 ' COUNT(*) always returns a number, so the scalar converts to Integer even when no
                 ' files match.
-                NumOfItems = OleDbCommand3.ExecuteScalar
-                OleDbConnection1.Close()
+                Try
+                    NumOfItems = OleDbCommand3.ExecuteScalar
+                Finally
+                    OleDbConnection1.Close()
+                End Try
                 btnPhotos.Text = "Files (" & NumOfItems & ")"
             End If
         Catch ex As System.Exception

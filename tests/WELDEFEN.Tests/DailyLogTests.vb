@@ -139,6 +139,8 @@ Public Class DailyLogTests
                             Assert.Equal("Alarm call|Lunch break|Smith break", Listed(f))
                             f.subByHandlerByDate.PerformClick()
                             Assert.Equal("Alarm call|Lunch break", Listed(f))
+                            f.subAllByEnteredDate.PerformClick()
+                            Assert.Equal("Alarm call|Lunch break|Smith break", Listed(f))
                             NoErrors()
                         End Sub)
     End Sub
@@ -253,6 +255,8 @@ Public Class DailyLogTests
                             Assert.True(f.ExportAndOverwriteAllToOracleToolStripMenuItem.Available)
                             ' Overwritten a second time, an entry's old citations go with it.
                             For i As Integer = 1 To 2
+                                ' Started on the last entry, the export still takes every entry listed.
+                                f.LogBindingSource.MoveLast()
                                 TestSupport.Answer(DialogResult.Cancel, DialogResult.OK)
                                 f.ExportAndOverwriteAllToOracleToolStripMenuItem.PerformClick()
                             Next
