@@ -29,19 +29,22 @@ Partial Public Class DailyLog
         Try
             cboLogSelect.Items.Clear()
             Call ConnectToLogDB()
-            Dim reader As OleDbDataReader
+            Dim reader As OleDbDataReader = Nothing
             Dim cmd3 As New OleDbCommand
             cmd3.Connection = OleDbConnection3
             ' Only completed shifts with both a start and an end are listed. DISTINCT drops
             ' repeated start times, and the list is cleared first so repeated calls do not append
             ' duplicates.
             cmd3.CommandText = "Select DISTINCT Log_Start FROM Log WHERE (((Log_Start) Is Not Null)) AND (((Log_End) Is Not Null))ORDER BY Log_Start DESC; "
-            reader = cmd3.ExecuteReader()
-            Do While reader.Read
-                cboLogSelect.Items.Add(reader("Log_Start"))
-            Loop
-            reader.Close()
-            OleDbConnection3.Close()
+            Try
+                reader = cmd3.ExecuteReader()
+                Do While reader.Read
+                    cboLogSelect.Items.Add(reader("Log_Start"))
+                Loop
+            Finally
+                If Not reader Is Nothing Then reader.Close()
+                OleDbConnection3.Close()
+            End Try
         Catch ex As Exception
             MessageBox.Show("ODL 2008 has encountered an error!-  " & ex.Message, "ODL 2008", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -89,18 +92,21 @@ Partial Public Class DailyLog
         Try
             Log_LocationTextBox.Items.Clear()
             Call ConnectToLogDB()
-            Dim reader As OleDbDataReader
+            Dim reader As OleDbDataReader = Nothing
             Dim cmd3 As New OleDbCommand
             cmd3.Connection = OleDbConnection3
             ' Rows with no location are skipped, so UCase never receives a database null here.
             cmd3.CommandText = "Select DISTINCT Log_Location FROM Log WHERE (((Log_Location) Is Not Null))ORDER BY Log_Location; "
-            reader = cmd3.ExecuteReader()
-            Do While reader.Read
-                ' Items are shown in upper case only; the stored values are not changed.
-                Log_LocationTextBox.Items.Add(UCase(reader("Log_Location")))
-            Loop
-            reader.Close()
-            OleDbConnection3.Close()
+            Try
+                reader = cmd3.ExecuteReader()
+                Do While reader.Read
+                    ' Items are shown in upper case only; the stored values are not changed.
+                    Log_LocationTextBox.Items.Add(UCase(reader("Log_Location")))
+                Loop
+            Finally
+                If Not reader Is Nothing Then reader.Close()
+                OleDbConnection3.Close()
+            End Try
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -317,7 +323,7 @@ Partial Public Class DailyLog
             If IsDate(cboDate.Text) And cboLogSelect.Text <> "" Then
                 If cboLogSelect.Text = "All Users" Then
                     Me.LogTableAdapter.FillByDateAll(Me.DsDailyLog.Log, CDate(cboDate.Text))
-                    K9Main.lblStatus.Text = "Displaying all Daily Log entries for " & AgyInfo(3) & " for " & cboDate.Text
+                    K9Main.lblStatus.Text = "Displaying all Daily Log entries for all users for " & cboDate.Text
                 Else
                     Me.LogTableAdapter.FillByDateUser(Me.DsDailyLog.Log, cboLogSelect.Text, CDate(cboDate.Text))
                     K9Main.lblStatus.Text = "Displaying all Daily Log entries for " & cboLogSelect.Text & " for " & cboDate.Text

@@ -141,6 +141,10 @@ Public Class DailyLogTests
                             Assert.Equal("Alarm call|Lunch break", Listed(f))
                             f.subAllByEnteredDate.PerformClick()
                             Assert.Equal("Alarm call|Lunch break|Smith break", Listed(f))
+                            f.subByHandlerByDate.PerformClick()
+                            f.cboLogSelect.SelectedItem = "All Users"
+                            Assert.Equal("Alarm call|Lunch break|Smith break", Listed(f))
+                            Assert.Equal("Displaying all Daily Log entries for all users for " & f.cboDate.Text, main.lblStatus.Text)
                             NoErrors()
                         End Sub)
     End Sub
