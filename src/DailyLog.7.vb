@@ -79,9 +79,8 @@ Partial Public Class DailyLog
 
         Finally
             If Not Cmd1 Is Nothing Then Cmd1.Dispose()
-            If OleDbConnection5 IsNot Nothing Then
-                If OleDbConnection5.State = ConnectionState.Open Then OleDbConnection5.Close()
-                OleDbConnection5.Dispose()
+            If OleDbConnection3 IsNot Nothing Then
+                If OleDbConnection3.State = ConnectionState.Open Then OleDbConnection3.Close()
             End If
 
         End Try
