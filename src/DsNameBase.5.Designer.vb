@@ -481,7 +481,7 @@ Partial Public Class DsNameBase
         Public Property Main_EyeColor() As String
             Get
                 If Me.IsMain_EyeColorNull Then
-                    Return "(Nothing)"
+                    Return Nothing
                 Else
                     Return CType(Me(Me.tabletblMain.Main_EyeColorColumn),String)
                 End If
