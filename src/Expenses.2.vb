@@ -71,6 +71,8 @@ Partial Public Class Expenses
             ToolTip1.ForeColor = My.Settings.linksColor
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            Cursor = Cursors.Default
         End Try
 
     End Sub
