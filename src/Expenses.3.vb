@@ -252,9 +252,15 @@ Partial Public Class Expenses
             ' reused by an insert in the same save. Modifications go last.
             If Not (deletingDS Is Nothing) Then
                 Me.TblMaintLogTableAdapter.Update(deletingDS)
+                For Each r As DataRow In Me.K9ExpenseDataSet.tblMaintLog.Select("", "", DataViewRowState.Deleted)
+                    r.AcceptChanges()
+                Next
             End If
             If Not (addingDS Is Nothing) Then
                 Me.TblMaintLogTableAdapter.Update(addingDS)
+                For Each r As DataRow In Me.K9ExpenseDataSet.tblMaintLog.Select("", "", DataViewRowState.Added)
+                    r.AcceptChanges()
+                Next
             End If
             If Not (editingDS Is Nothing) Then
                 Me.TblMaintLogTableAdapter.Update(editingDS)
@@ -262,7 +268,7 @@ Partial Public Class Expenses
             ' Update runs on copies from GetChanges, so the rows in the main table are still
             ' marked as changed at this point. AcceptChanges clears those marks, then Fill reloads
             ' the saved rows from the database. If any Update throws, both steps are skipped and
-            ' the rows keep their pending state.
+            ' the rows not yet sent keep their pending state.
             Me.K9ExpenseDataSet.AcceptChanges()
             Me.TblMaintLogTableAdapter.Fill(Me.K9ExpenseDataSet.tblMaintLog)
             totalCalc()
@@ -461,13 +467,12 @@ Partial Public Class Expenses
                 TblMaintLogTableAdapter.FillByTypeMonthYear(Me.K9ExpenseDataSet.tblMaintLog, cboTypeSel.SelectedValue, Month(myDate), Year(myDate))
                 K9Main.lblStatus.Text = "Displaying all Expense records for " + cboTypeSel.SelectedValue.ToString + " for the month of " + cboSecondList.Text
                 K9Main.lblStatus.ForeColor = Color.Blue
-                ' Totals are refreshed only when the text parses as a date. Errors in this routine
-                ' are not shown.
+                ' Totals are refreshed only when the text parses as a date.
                 totalCalc()
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show("CYDERIA 2006 has encountered an error!-  " + ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     Private Sub cboSelList_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboSelList.DropDown
