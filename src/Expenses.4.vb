@@ -26,7 +26,7 @@ Partial Public Class Expenses
                 Case "ByFor"
                     'query for FOR
                     Me.TblMaintLogTableAdapter.FillByFor(Me.K9ExpenseDataSet.tblMaintLog, cboSelList.Text)
-                    K9Main.lblStatus.Text = "Displaying all Expense records of Category Type " & cboTypeSel.Text
+                    K9Main.lblStatus.Text = "Displaying all Expense records for " & cboSelList.Text
                     K9Main.lblStatus.ForeColor = Color.Blue
                 Case "ByForSelMonth"
                     ' Only the month and year of the parsed date reach the query, so any day typed
@@ -60,7 +60,7 @@ Partial Public Class Expenses
                 Case "BySubType"
                     'query for TYPE
                     Me.TblMaintLogTableAdapter.FillBySubtype(Me.K9ExpenseDataSet.tblMaintLog, cboSelList.Text)
-                    K9Main.lblStatus.Text = "Displaying all Expense records of Category Type " & cboTypeSel.Text
+                    K9Main.lblStatus.Text = "Displaying all Expense records of Subcategory " & cboSelList.Text
                     K9Main.lblStatus.ForeColor = Color.Blue
                 Case "ForThisMonth"
                     ' The current month is read from the clock at the moment of selection, not

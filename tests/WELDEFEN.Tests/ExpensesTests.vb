@@ -188,6 +188,13 @@ Public Class ExpensesTests
                             f.subExpPaidtoAll.PerformClick()
                             f.cboSelList.SelectedItem = "County"
                             Assert.Equal("County", Listed(f))
+                            ' By assignee and by subcategory: the status names the one chosen.
+                            f.subExpAllFor.PerformClick()
+                            f.cboSelList.SelectedItem = "Rex"
+                            Assert.Equal("Displaying all Expense records for Rex", main.lblStatus.Text)
+                            f.subExpSubcatAll.PerformClick()
+                            f.cboSelList.SelectedItem = "Shots"
+                            Assert.Equal("Displaying all Expense records of Subcategory Shots", main.lblStatus.Text)
                             f.subExpAllRecs.PerformClick()
                             Assert.Equal("County|Pet Store|Vet Clinic", Listed(f))
                             NoErrors()
