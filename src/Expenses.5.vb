@@ -296,6 +296,7 @@ Partial Public Class Expenses
             Gpass = "LOG_SubTypeTextBox"
             Dim subtypeLookUpForm As New LookUp
             subtypeLookUpForm.ShowDialog()
+            subtypeLookUpForm.Dispose()
          Else
             MessageBox.Show("Please select a 'Main Category Type' first'")
          End If
@@ -322,6 +323,7 @@ Partial Public Class Expenses
          Gpass = "LOG_AssigneeTextBox"
          Dim LU As New LookUp
          LU.ShowDialog()
+         LU.Dispose()
       Catch ex As Exception
          MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
       End Try
@@ -334,6 +336,7 @@ Partial Public Class Expenses
          Gpass = "LOG_UserIDTextBox"
          Dim LU As New LookUp
          LU.ShowDialog()
+         LU.Dispose()
       Catch ex As Exception
          MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
       End Try
@@ -422,6 +425,7 @@ Partial Public Class Expenses
             trecords = MessageBox.Show("You have chosen to export (" & CStr(TblMaintLogBindingSource.Count) & ") records to " & AgyInfo(13) & ". This process may take a couple of minutes. Do you want to proceed?", exportMessage, MessageBoxButtons.OKCancel, MessageBoxIcon.Information)
             If trecords = DialogResult.OK Then
                Cursor.Current = Cursors.WaitCursor
+               BindingNavigatorMoveFirstItem.PerformClick()
                For j As Integer = 0 To TblMaintLogBindingSource.Count - 1
                   ' The loop never indexes rows directly: each pass reads the first cell of the
                   ' grid's current row, and the MoveNext click at the bottom advances it. The pass
@@ -473,6 +477,7 @@ Partial Public Class Expenses
                         appcmd2.Parameters.Clear()
                         appcmd2.Parameters.AddWithValue("@LOG_ID", If(aThisTable, ""))
                         appcmd2.ExecuteNonQuery()
+                        OleDbConnection5.Close()
                         ' i counts only inserted rows. It can be lower than the count shown in the
                         ' confirmation prompt when "new" skips rows that already exist.
                         i += 1
@@ -487,6 +492,7 @@ Partial Public Class Expenses
                            appcmd2.Parameters.Clear()
                            appcmd2.Parameters.AddWithValue("@LOG_ID", If(aThisTable, ""))
                            appcmd2.ExecuteNonQuery()
+                           OleDbConnection5.Close()
                            i += 1
                         End If
                         thisRecReader.Close()
@@ -526,6 +532,9 @@ Partial Public Class Expenses
                dbconn.Close()
             End If
             dbconn.Dispose()
+         End If
+         If Not OleDbConnection5 Is Nothing AndAlso OleDbConnection5.State = ConnectionState.Open Then
+            OleDbConnection5.Close()
          End If
          strProvider = Nothing
          strConn = Nothing

@@ -231,6 +231,8 @@ Public Class ExpensesTests
                             Dim f As Expenses = OpenLedger()
                             Dim id As String = Enter(f, 1, "Dry food", "Pet Store", "-40")
                             Enter(f, 2, "Shots", "Vet Clinic", "-80")
+                            ' The export takes every listed entry, whichever is selected.
+                            f.TblMaintLogBindingSource.MoveLast()
                             TestSupport.Answer(DialogResult.Cancel, DialogResult.OK)
                             f.ExportNewRecordsToolStripMenuItem.PerformClick()
                             Assert.Equal(2, Count(home, "SELECT COUNT(*) FROM tblMaintLog"))
