@@ -38,10 +38,13 @@ Public Class FixForm
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
         Finally
-            'Dispose of the Cmd oject.
+            'Dispose of the Cmd ojects and close the connection.
             If cmd IsNot Nothing Then
                 cmd.Dispose()
             End If
+            cmd2.Dispose()
+            cmd3.Dispose()
+            OleDbConnection1.Close()
         End Try
     End Sub
 End Class
