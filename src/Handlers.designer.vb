@@ -904,7 +904,7 @@ Partial Class Handlers
         '
         'Handler_WorkCityTextBox
         '
-        Me.Handler_WorkCityTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", My.MySettings.Default, "WorkCity", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.Handler_WorkCityTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.HandlerinfoBindingSource, "Handler_WorkCity", True))
         Me.Handler_WorkCityTextBox.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Handler_WorkCityTextBox.ForeColor = System.Drawing.Color.Black
         Me.Handler_WorkCityTextBox.Location = New System.Drawing.Point(440, 37)

@@ -45,8 +45,12 @@ Public Class HandlersTests
                             Assert.Equal("plow", f.Acct_UsernameTextBox.Text)
                             f.TabControl1.SelectedTab = f.TabPage1
                             f.Handler_BadgeTextBox.Text = "B-17"
+                            f.Handler_WorkCityTextBox.Text = "Ames"
                             f.HandlerinfoBindingNavigatorSaveItem.PerformClick()
-                            Assert.Equal("B-17", TestSupport.Query(db, "SELECT Handler_Badge FROM handlerinfo WHERE Handler_Info = 'Pat Low'"))
+                            Assert.Equal("B-17|Ames", TestSupport.Query(db, "SELECT Handler_Badge || '|' || ifnull(Handler_WorkCity, '') FROM handlerinfo WHERE Handler_Info = 'Pat Low'"))
+                            ' The work city is each profile's own.
+                            f.HandlerinfoDataGridView.CurrentCell = f.HandlerinfoDataGridView.Rows(0).Cells(0)
+                            Assert.Equal("", f.Handler_WorkCityTextBox.Text)
                         End Sub)
     End Sub
 
