@@ -28,12 +28,15 @@ Partial Public Class Handlers
             Else
                 connectToDB()
                 Dim tempResult As Integer
-                Dim cmd As New OleDbCommand("SELECT COUNT(*) from PicInfo WHERE Pic_Process = 'Handler'" & " AND Pic_Misc = ?", OleDbConnection1)
-                ' OLE DB binds "?" by position, not name, so parameters must follow their order in
-                ' the SQL.
-                cmd.Parameters.AddWithValue("?", Handler_InfoTextBox1.Text)
-                tempResult = cmd.ExecuteScalar()
-                OleDbConnection1.Close()
+                Try
+                    Dim cmd As New OleDbCommand("SELECT COUNT(*) from PicInfo WHERE Pic_Process = 'Handler'" & " AND Pic_Misc = ?", OleDbConnection1)
+                    ' OLE DB binds "?" by position, not name, so parameters must follow their order in
+                    ' the SQL.
+                    cmd.Parameters.AddWithValue("?", Handler_InfoTextBox1.Text)
+                    tempResult = cmd.ExecuteScalar()
+                Finally
+                    OleDbConnection1.Close()
+                End Try
                 ' COUNT(*) is 0 when nothing matches, giving "Files (0)"; three matches give
                 ' "Files (3)".
                 btnPhotos.Text = "Files (" & tempResult & ")"
