@@ -316,10 +316,9 @@ Partial Public Class K9Main
 
                 Case "Training Aid Manager"
 
-                    ' This paragraph has no trailing doubleFeed, so the append below continues
-                    ' directly after its last sentence in the same block. A separator has to go
-                    ' here if the two should read as separate paragraphs.
-                    Me.txtInfoBar.Text = "•About the Training Aid Manager- The Training Aid Manager was created to assist the K-9 unit in tracking the various training aids used by the Unit. The user simply creates a new Training Aid Record by clicking the ‘Add Training Aid’ button and then entering the appropriate information. Creating Training Aid records allows the Team to track when and where each training aid came from as well as when and to who the aid was returned to after it’s usefulness has expired. This is particularly important when training with actual narcotics substances and can provide some liability assurance when a Team needs to prove the disposition of a substance that was used by the team previously."
+                    ' This paragraph ends with doubleFeed, so the append below starts a new
+                    ' paragraph after its last sentence.
+                    Me.txtInfoBar.Text = "•About the Training Aid Manager- The Training Aid Manager was created to assist the K-9 unit in tracking the various training aids used by the Unit. The user simply creates a new Training Aid Record by clicking the ‘Add Training Aid’ button and then entering the appropriate information. Creating Training Aid records allows the Team to track when and where each training aid came from as well as when and to who the aid was returned to after it’s usefulness has expired. This is particularly important when training with actual narcotics substances and can provide some liability assurance when a Team needs to prove the disposition of a substance that was used by the team previously." & doubleFeed
                     Me.txtInfoBar.Text &= "After training aid record has been created, the user will find that the Aid type and the weight of the substance is available to the user when entering Training Activity records. By performing these acts, the user can create consistent records and may be able to determine and document that a dog’s inconsistency is related to a certain training aid."
 
                 ' The backup topic starts with = and has two paragraphs. Only the first ends with
