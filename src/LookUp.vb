@@ -1933,6 +1933,11 @@ Public Class LookUp
                 MessageBoxIcon.Error)
 
         Finally
+            If OleDbConnection5 IsNot Nothing Then
+                If OleDbConnection5.State = ConnectionState.Open Then
+                    OleDbConnection5.Close()
+                End If
+            End If
             If OleDbConnection1 IsNot Nothing Then
                 If OleDbConnection1.State = ConnectionState.Open Then
                     OleDbConnection1.Close()
@@ -1979,6 +1984,11 @@ Public Class LookUp
                 MessageBoxIcon.Error)
 
         Finally
+            If OleDbConnection5 IsNot Nothing Then
+                If OleDbConnection5.State = ConnectionState.Open Then
+                    OleDbConnection5.Close()
+                End If
+            End If
             If OleDbConnection1 IsNot Nothing Then
                 If OleDbConnection1.State = ConnectionState.Open Then
                     OleDbConnection1.Close()
@@ -2034,6 +2044,11 @@ Public Class LookUp
                 MessageBoxIcon.Error)
 
         Finally
+            If OleDbConnection5 IsNot Nothing Then
+                If OleDbConnection5.State = ConnectionState.Open Then
+                    OleDbConnection5.Close()
+                End If
+            End If
             If OleDbConnection1 IsNot Nothing Then
                 If OleDbConnection1.State = ConnectionState.Open Then
                     OleDbConnection1.Close()
