@@ -12,13 +12,16 @@ Partial Public Class Medical
             ' Allowed when the current user's AgyInfo(3) matches the record's handler, when the
             ' handler is still blank on a new row, or when AgyInfo(4) is "3".
             If AgyInfo(3) = VetRecord_HandlerTextBox.Text Or VetRecord_HandlerTextBox.Text = "" Or AgyInfo(4) = "3" Then
-                ' With no rows there is nothing to validate or write.
+                ' With no rows there is nothing to validate; pending deletions are still written.
                 If VettreatmentBindingSource.Count >= 1 Then
                     Call ValidateMedical()
                     ' ValidateMedical sets errLevel; any value above 0 stops the write.
                     If errLevel = 0 Then
                         Call UpdateDB()
                     End If
+                Else
+                    errLevel = 0
+                    Call UpdateDB()
                 End If
 
             Else
@@ -34,7 +37,11 @@ Partial Public Class Medical
             Dim errstr As String
             errstr = "Concurrency violation" + vbCrLf
             ' Row(0) is the first column value of the row that failed to update.
-            errstr = errstr + CStr(concEx.Row(0))
+            If concEx.Row.RowState = DataRowState.Deleted Then
+                errstr = errstr + CStr(concEx.Row(0, DataRowVersion.Original))
+            Else
+                errstr = errstr + CStr(concEx.Row(0))
+            End If
 
 
             MessageBox.Show(errstr)
@@ -351,6 +358,7 @@ Partial Public Class Medical
                 Gpass = "VetRecord_Handler"
                 Dim selList As New LookUp
                 selList.ShowDialog()
+                selList.Dispose()
 
 
             End If
@@ -380,9 +388,15 @@ Partial Public Class Medical
             ' separately and is Nothing when there are no rows of that kind.
             If Not deletedRecords Is Nothing Then
                 VettreatmentTableAdapter.Update(deletedRecords)
+                For Each r As DataRow In WELDEFENDataSet.vettreatment.Select("", "", DataViewRowState.Deleted)
+                    r.AcceptChanges()
+                Next
             End If
             If Not newRecords Is Nothing Then
                 VettreatmentTableAdapter.Update(newRecords)
+                For Each r As DataRow In WELDEFENDataSet.vettreatment.Select("", "", DataViewRowState.Added)
+                    r.AcceptChanges()
+                Next
             End If
             If Not modifiedRecords Is Nothing Then
                 VettreatmentTableAdapter.Update(modifiedRecords)
@@ -392,9 +406,11 @@ Partial Public Class Medical
             Call fillMe()
 
         Catch concEx As DBConcurrencyException
+            errLevel = 1
             MessageBox.Show("A concurrency violation has occurred during the save process. The information may not have been correctly saved!", "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         Catch ex As Exception
+            errLevel = 1
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         Finally
@@ -511,6 +527,12 @@ Partial Public Class Medical
 
     Private Sub VettreatmentDataGridView_UserDeletingRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowCancelEventArgs) Handles VettreatmentDataGridView.UserDeletingRow
         Try
+            Dim rowHandler As String = Convert.ToString(CType(e.Row.DataBoundItem, DataRowView)("VetRecord_Handler"))
+            If Not (AgyInfo(3) = rowHandler Or rowHandler = "" Or AgyInfo(4) = "3") Then
+                MessageBox.Show("Deletion denied! Only the handler associated with the record or a supervisor can delete a record.", "CYDERIA 2006")
+                e.Cancel = True
+                Exit Sub
+            End If
             Dim response As String
             response = MessageBox.Show("Are you sure you want to delete the selected record?", "**DELETION WARNING**", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
             ' 7 is the numeric value of DialogResult.No; cancelling keeps the row in the grid.

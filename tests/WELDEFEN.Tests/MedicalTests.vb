@@ -92,7 +92,30 @@ Public Class MedicalTests
                             f.VettreatmentBindingNavigatorSaveItem.PerformClick()
                             Assert.Equal(0, Count(Db, "SELECT COUNT(*) FROM vettreatment WHERE VetRecord_ID = ?", id))
                             Assert.Equal("Yearly shots", Listed(f))
+                            ' The last one listed.
+                            TestSupport.Answer(DialogResult.Yes)
+                            f.btnDelete.PerformClick()
+                            f.VettreatmentBindingNavigatorSaveItem.PerformClick()
+                            Assert.Equal(0, Count(Db, "SELECT COUNT(*) FROM vettreatment"))
                             NoErrors()
+                        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AnotherHandlersTreatmentIsNotDeletedInTheList()
+        TestSupport.Run(Sub()
+                            Start()
+                            TestSupport.Query(Db, "INSERT INTO vettreatment (VetRecord_ID, VetRecord_K9, VetRecord_Handler, VetRecord_Type) VALUES ('v1', 'Rex', 'Administrator', 'Exam')")
+                            TestSupport.Query(Db, "INSERT INTO handlerinfo (Handler_Info, Acct_Username, Acct_Pass, Acct_Level, Handler_DefaultK9) VALUES ('Pat Low', 'plow', '1111', '1', 'Rex')")
+                            main.LogOffToolStripMenuItem.PerformClick()
+                            TestSupport.Pump()
+                            main = TestSupport.Login("plow", "1111")
+                            Dim f As Medical = OpenMedical()
+                            f.VettreatmentDataGridView.Rows(0).Selected = True
+                            TestSupport.PressKey(f.VettreatmentDataGridView, Keys.Delete)
+                            Assert.Contains("Deletion denied! Only the handler associated with the record or a supervisor can delete a record.", TestSupport.Shown)
+                            Assert.Equal(1, f.VettreatmentBindingSource.Count)
+                            Assert.Equal(1, Count(Db, "SELECT COUNT(*) FROM vettreatment"))
                         End Sub)
     End Sub
 
