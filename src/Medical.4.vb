@@ -86,9 +86,8 @@ Partial Public Class Medical
             connectToDB()
 
             command.Connection = OleDbConnection1
-            ' DISTINCT applies to the name and training type together, so a K-9 listed with two
-            ' different training types appears twice in the combo box.
-            command.CommandText = "Select DISTINCT K9_Name, K9Info_TypeTraining FROM k9info " & _
+            ' DISTINCT applies to the name alone, so each K-9 appears once in the combo box.
+            command.CommandText = "Select DISTINCT K9_Name FROM k9info " & _
                "WHERE (((K9_Name) Is Not Null))" & _
                "ORDER BY K9_Name; "
             reader = command.ExecuteReader()
@@ -196,7 +195,7 @@ Partial Public Class Medical
                     End If
                 Case "ByK9"
                     ' Show=>K-9 Med Treatments button was clicked
-                    Me.VettreatmentTableAdapter.Fill(Me.WELDEFENDataSet.vettreatment, AgyInfo(5))
+                    Me.VettreatmentTableAdapter.Fill(Me.WELDEFENDataSet.vettreatment, cboSelList.Text)
                     K9Main.lblStatus.Text = "Displaying all Medical records for " & cboSelList.Text
                     K9Main.lblStatus.ForeColor = Color.Blue
                 Case "ByType"

@@ -145,6 +145,10 @@ Public Class MedicalTests
                             f.cboSelList.SelectedItem = "Ace"
                             f.cboSecondList.Text = Date.Today.Month & "/" & Date.Today.Year
                             Assert.Equal("Ace now", Listed(f))
+                            ' A K-9, every month.
+                            f.subMedK9All.PerformClick()
+                            f.cboSelList.SelectedItem = "Ace"
+                            Assert.Equal("Ace now", Listed(f))
                             ' Every K-9, one month.
                             f.subMedAllSelMonth.PerformClick()
                             f.cboSecondList.Text = Date.Today.Month & "/" & Date.Today.Year
