@@ -55,7 +55,8 @@ Partial Public Class Medical
                 K9Main.lblStatus.ForeColor = Color.Blue
             End If
         Catch ex As Exception
-            ' Errors here are dropped without a message.
+            ' Errors here are reported in a message.
+            MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End Try
     End Sub
@@ -174,6 +175,7 @@ Partial Public Class Medical
                 K9Main.lblStatus.ForeColor = Color.Blue
             End If
         Catch ex As Exception
+            MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End Try
     End Sub
@@ -356,6 +358,7 @@ Partial Public Class Medical
                     ' DoEvents lets the status label repaint during the long loop.
                     Application.DoEvents()
                     Dim i As Integer = 0
+                    VettreatmentBindingSource.MoveFirst()
                     ' The count is of the rows the current filter shows, so only displayed records
                     ' are exported. With no rows the upper bound is -1, the loop does not run, and
                     ' the total reported is 0.
@@ -380,10 +383,15 @@ Partial Public Class Medical
                             myAccessCommand.Parameters.Clear()
                             myAccessCommand.Parameters.AddWithValue("?", NewID)
                             myAccessCommand.Parameters.AddWithValue("?", SourceID)
-                            ' Only the database row changes here. The loaded DataSet still holds
-                            ' the old ID until the grid is filled again.
+                            ' The loaded DataSet row is given the new ID as well, so later
+                            ' passes and saves use it.
                             myAccessCommand.ExecuteNonQuery()
                             OleDbConnection1.Close()
+                            Dim IDRow As DataRow = CType(VettreatmentBindingSource.Current, DataRowView).Row
+                            Dim IDRowState As DataRowState = IDRow.RowState
+                            IDRow("VetRecord_ID") = NewID
+                            If IDRowState <> DataRowState.Added Then IDRow.AcceptChanges()
+                            If IDRowState = DataRowState.Modified Then IDRow.SetModified()
                         End If
                         ' The home connection is opened and closed for every record. Each pass
                         ' must close it before the next Open.
@@ -482,6 +490,11 @@ Partial Public Class Medical
                     myExportConn.Close()
                 End If
                 myExportConn.Dispose()
+            End If
+            If Not OleDbConnection1 Is Nothing Then
+                If OleDbConnection1.State = ConnectionState.Open Then
+                    OleDbConnection1.Close()
+                End If
             End If
             myExportDB = Nothing
             ConnectionString = Nothing

@@ -188,6 +188,8 @@ Public Class MedicalTests
                             Dim f As Medical = OpenMedical()
                             Dim id As String = Enter(f, "Exam", "Checkup")
                             Enter(f, "Vaccination", "Yearly shots")
+                            ' The export takes every listed record, whichever is selected.
+                            f.VettreatmentBindingSource.MoveLast()
                             TestSupport.Answer(DialogResult.Cancel, DialogResult.OK)
                             f.ExportNewRecordsToolStripMenuItem.PerformClick()
                             Assert.Contains("(2) Records exported to " & home, TestSupport.Shown)
@@ -199,6 +201,14 @@ Public Class MedicalTests
                             f.ExportAndOverwriteAllToOracleToolStripMenuItem.PerformClick()
                             Assert.Equal(2, Count(oracle, "SELECT COUNT(*) FROM vettreatment"))
                             Assert.Equal(1, Count(oracle, "SELECT COUNT(*) FROM vettreatment WHERE VetRecord_ID = ? AND VetRecord_K9 = 'Rex' AND VetRecord_Date IS NOT NULL", id))
+                            ' A record of version 5.0 (a short ID) takes a new ID as one export sends it; the other export then sends it too.
+                            TestSupport.Query(Db, "INSERT INTO vettreatment (VetRecord_ID, VetRecord_K9, VetRecord_Handler, VetRecord_Type) VALUES ('v1', 'Rex', 'Administrator', 'Exam')")
+                            f.subMedAllRecs.PerformClick()
+                            TestSupport.Answer(DialogResult.Cancel, DialogResult.OK)
+                            f.ExportNewRecordsToolStripMenuItem.PerformClick()
+                            TestSupport.Answer(DialogResult.Cancel, DialogResult.OK)
+                            f.ExportAndOverwriteAllToOracleToolStripMenuItem.PerformClick()
+                            Assert.Equal(3, Count(oracle, "SELECT COUNT(*) FROM vettreatment"))
                             NoErrors()
                         End Sub)
     End Sub
