@@ -48,6 +48,11 @@ Partial Public Class Medical
             MessageBox.Show("A reminder has been set.", "CYDERIA 2006")
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            dbCom2.Dispose()
+            If Not OleDbConnection3 Is Nothing AndAlso OleDbConnection3.State = ConnectionState.Open Then
+                OleDbConnection3.Close()
+            End If
         End Try
     End Sub
 
@@ -94,6 +99,7 @@ Partial Public Class Medical
                     ' DoEvents lets the status label repaint while the long loop runs on the UI
                     ' thread.
                     Application.DoEvents()
+                    Me.BindingNavigatorMoveFirstItem.PerformClick()
                     For i = 0 To Me.VettreatmentBindingSource.Count - 1
                         ' Each pass reads the grid's current row, not row i. The MoveNext click at
                         ' the end of the pass is what moves on to the next record, so the loop
@@ -122,6 +128,12 @@ Partial Public Class Medical
                             dbCom1.Parameters.AddWithValue("@OldID", xrecordNum & "")
                             dbCom1.ExecuteNonQuery()
                             OleDbConnection1.Close()
+                            ' The loaded row takes the new ID too, so later exports and saves use it.
+                            Dim IDRow As DataRow = CType(VettreatmentBindingSource.Current, DataRowView).Row
+                            Dim IDRowState As DataRowState = IDRow.RowState
+                            IDRow("VetRecord_ID") = guid
+                            If IDRowState <> DataRowState.Added Then IDRow.AcceptChanges()
+                            If IDRowState = DataRowState.Modified Then IDRow.SetModified()
                         End If
                         Call connectToOracle()
                         oraCom1.Connection = OracleConnection1
@@ -342,6 +354,7 @@ Partial Public Class Medical
                 Gpass = "VetRecord_K9"
                 Dim frmNewD As New LookUp
                 frmNewD.ShowDialog()
+                frmNewD.Dispose()
             End If
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
