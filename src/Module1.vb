@@ -145,8 +145,8 @@ Module Module1
         Try
             ' The connection string is reapplied before the fill so the adapter uses the current
             ' database path. myGuid must already hold the usage key used to filter the rows.
-            UseForm.SuspectsTableAdapter.Connection.ConnectionString = My.Settings.K9ConnString
-            UseForm.SuspectsTableAdapter.FillByUsage(UseForm.WELDEFENDataSet.suspects, myGuid)
+            frmUsage.SuspectsTableAdapter.Connection.ConnectionString = My.Settings.K9ConnString
+            frmUsage.SuspectsTableAdapter.FillByUsage(frmUsage.WELDEFENDataSet.suspects, myGuid)
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " + ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -469,9 +469,9 @@ Module Module1
                         strChar = Mid(textStr, y, 1)
                         If strChar Like "[a-zA-Z]" Then
                             Mid(textStr, y, 1) = UCase(strChar)
-                            ' Together with the Next, scanning resumes two characters past the
+                            ' Together with the Next, scanning resumes one character past the
                             ' letter just capitalized.
-                            x = y + 1
+                            x = y
                             Exit For
                         End If
                     Next y
