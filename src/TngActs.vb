@@ -571,11 +571,17 @@ Public Class TngActs
         Try
             If deletedRows IsNot Nothing Then
                 TrainingactsTableAdapter.Update(deletedRows)
+                For Each delRow As DataRow In Me.WELDEFENDataSet.trainingacts.Select("", "", DataViewRowState.Deleted)
+                    delRow.AcceptChanges()
+                Next
             End If
 
 
             If addedRows IsNot Nothing Then
                 TrainingactsTableAdapter.Update(addedRows)
+                For Each addRow As DataRow In Me.WELDEFENDataSet.trainingacts.Select("", "", DataViewRowState.Added)
+                    addRow.AcceptChanges()
+                Next
             End If
 
             If modifiedRows IsNot Nothing Then
@@ -584,13 +590,15 @@ Public Class TngActs
 
             ' The updates above ran on copies, so the original rows still carry their changes
             ' until this call. After it, the table is refilled from the database for the current
-            ' training record. If an exception is thrown, both steps are skipped and the rows keep
-            ' their pending state.
+            ' training record. If an exception is thrown, both steps are skipped and the rows not
+            ' yet saved keep their pending state.
             Me.WELDEFENDataSet.AcceptChanges()
             Me.TrainingactsTableAdapter.FillByTngID(Me.WELDEFENDataSet.trainingacts, myGuid)
         Catch concurrencyException As DBConcurrencyException
+            errLevel = 1
             MessageBox.Show("A concurrency violation has occurred during the save process. The information may not have been correctly saved!", "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Catch ex As Exception
+            errLevel = 1
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             ' Dispose of the temporary Data Tables that contained changes.
