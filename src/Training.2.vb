@@ -167,10 +167,10 @@ Partial Public Class Training
                         ElseIf CboSelList.Text = "All Users" Then
                             ByEnteredDate()
                             AgyInfo(20) = "All Users"
-                            ' Exit Sub here, and in the other "All Users" branches, skips the
-                            ' AgencyInfo fill, the report refresh and the grid focus at the end of
-                            ' this method.
-                            Exit Sub
+                            ' Exit Select here, and in the other "All Users" branches, skips the
+                            ' filtered query but still reaches the AgencyInfo fill, the report
+                            ' refresh and the grid focus at the end of this method.
+                            Exit Select
                         Else
                             AgyInfo(20) = CboSelList.Text
                         End If
@@ -186,9 +186,10 @@ Partial Public Class Training
                     If Me.cboThirdlist.Text = "Select a Handler" Or Me.cboThirdlist.Text = "" Then
                         AgyInfo(20) = AgyInfo(3)
                     Else
-                        If AgyInfo(20) = "All Users" Then
+                        If Me.cboThirdlist.Text = "All Users" Then
+                            AgyInfo(20) = "All Users"
                             byTypeSelYearAll()
-                            Exit Sub
+                            Exit Select
                         End If
                         AgyInfo(20) = Me.cboThirdlist.Text
                     End If
@@ -200,9 +201,10 @@ Partial Public Class Training
                     If Me.cboThirdlist.Text = "Select a Handler" Or Me.cboThirdlist.Text = "" Then
                         AgyInfo(20) = AgyInfo(3)
                     Else
-                        If AgyInfo(20) = "All Users" Then
+                        If Me.cboThirdlist.Text = "All Users" Then
+                            AgyInfo(20) = "All Users"
                             byTypeSelMonthAll()
-                            Exit Sub
+                            Exit Select
                         End If
                         AgyInfo(20) = Me.cboThirdlist.Text
                     End If
@@ -214,7 +216,7 @@ Partial Public Class Training
                         If Me.cboSecondList.Text = "All Users" Then
                             AgyInfo(20) = "All Users"
                             byTypeShowAllThisMonth()
-                            Exit Sub
+                            Exit Select
                         End If
                         AgyInfo(20) = Me.cboSecondList.Text
                     End If
@@ -226,7 +228,7 @@ Partial Public Class Training
                         If Me.cboSecondList.Text = "All Users" Then
                             AgyInfo(20) = "All Users"
                             byTypeAll()
-                            Exit Sub
+                            Exit Select
                         End If
                         AgyInfo(20) = Me.cboSecondList.Text
                     End If
@@ -246,7 +248,7 @@ Partial Public Class Training
                         If CboSelList.Text = "All Users" Then
                             AgyInfo(20) = "All Users"
                             bySelYear()
-                            Exit Sub
+                            Exit Select
                         End If
                         AgyInfo(20) = CboSelList.Text
                     End If
@@ -260,7 +262,7 @@ Partial Public Class Training
                         If CboSelList.Text = "All Users" Then
                             AgyInfo(20) = "All Users"
                             bySelMonth()
-                            Exit Sub
+                            Exit Select
                         End If
                         AgyInfo(20) = CboSelList.Text
                     End If
@@ -272,7 +274,7 @@ Partial Public Class Training
                         If CboSelList.Text = "All Users" Then
                             AgyInfo(20) = "All Users"
                             CurrentMonth()
-                            Exit Sub
+                            Exit Select
                         End If
                         AgyInfo(20) = CboSelList.Text
                     End If
@@ -284,7 +286,7 @@ Partial Public Class Training
                         If CboSelList.Text = "All Users" Then
                             AgyInfo(20) = "All Users"
                             ShowAllRecords()
-                            Exit Sub
+                            Exit Select
                         End If
                         AgyInfo(20) = CboSelList.Text
                     End If
@@ -301,7 +303,7 @@ Partial Public Class Training
                     ' Unknown modes show only the signed-in user's records.
                     Me.TrainingTableAdapter.FillByHandler(Me.WELDEFENDataSet.training, AgyInfo(3))
             End Select
-            ' AgencyInfo is refilled after every successful, non-early-exit filter.
+            ' AgencyInfo is refilled after every successful filter.
             Me.AgencyInfoTableAdapter.Fill(Me.WELDEFENDataSet.AgencyInfo)
 
             ' Refreshes the open report so it matches the rows just loaded into the grid.
@@ -367,9 +369,9 @@ Partial Public Class Training
             Call connectToDB()
             command = New OleDbCommand
             command.Connection = OleDbConnection1
-            ' DISTINCT covers both name and training type, but only the name is added. A dog with
-            ' several training types therefore appears once for each type.
-            command.CommandText = "Select DISTINCT K9_Name, K9Info_TypeTraining FROM k9info WHERE (((K9_Name) Is Not Null))ORDER BY K9_Name; "
+            ' DISTINCT covers only the name, so each dog appears once whatever its training
+            ' types.
+            command.CommandText = "Select DISTINCT K9_Name FROM k9info WHERE (((K9_Name) Is Not Null))ORDER BY K9_Name; "
             reader = command.ExecuteReader
             Do While reader.Read
                 CboSelList.Items.Add(reader.Item("K9_Name"))

@@ -117,6 +117,16 @@ Public Class TrainingTests
         Next
     End Sub
 
+    ''' <summary>Opens the record by a click on its row, and closes it back to the list.</summary>
+    Private Shared Function BackFromRecord(ByVal t As Training, ByVal id As String) As Training
+        SelectRow(t, id)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(t.TrainingDataGridView, {EventArgs.Empty})
+        TestSupport.Pump()
+        WaitFor(Of TngForm)().btnExit.PerformClick()
+        TestSupport.Pump()
+        Return WaitFor(Of Training)()
+    End Function
+
     <Fact>
     Public Sub NewRecordIsListedAndOpened()
         TestSupport.Run(Sub()
@@ -199,6 +209,13 @@ Public Class TrainingTests
                             t.cboSecondList.Text = today.AddMonths(-1).ToShortDateString()
                             Assert.Equal(1, t.TrainingBindingSource.Count)
                             NoErrors()
+                            ' A level 1 user, whose type filters lock the handler list, still picks a dog's year.
+                            Start("clerk", "1111")
+                            t = OpenList()
+                            t.mnuTypeAll.PerformClick()
+                            t.mnuK9SelYear.PerformClick()
+                            Assert.True(t.cboSecondList.Enabled)
+                            NoErrors()
                         End Sub)
     End Sub
 
@@ -232,6 +249,15 @@ Public Class TrainingTests
                             t = WaitFor(Of Training)()
                             Assert.Equal(1, t.TrainingBindingSource.Count)
                             Assert.Equal("s1", CStr(t.TrainingDataGridView.Rows(0).Cells("TNGIDDataGridViewTextBoxColumn").Value))
+                            ' Back in a handler filter, the handlers are offered again.
+                            t.mnuHandlerSelMonth.PerformClick()
+                            t = BackFromRecord(t, id)
+                            Assert.Contains("Smith", t.CboSelList.Items.Cast(Of Object)().Select(Function(i) CStr(i)))
+                            ' Back in All Users, the list has the agency for its reports.
+                            t.mnuHandlerAll.PerformClick()
+                            t.CboSelList.SelectedItem = "All Users"
+                            t = BackFromRecord(t, id)
+                            Assert.Equal(1, t.WELDEFENDataSet.AgencyInfo.Count)
                             NoErrors()
                         End Sub)
     End Sub
@@ -309,6 +335,8 @@ Public Class TrainingTests
                             Dim id As String = EnterRecord("Narcotics", True)
                             EnterRecord("Tracking")
                             Dim t As Training = WaitFor(Of Training)()
+                            ' The export takes every listed record, whichever row is selected.
+                            t.TrainingBindingSource.MoveLast()
                             ' No backup first; then the export goes ahead.
                             TestSupport.Answer(DialogResult.Cancel, DialogResult.OK, DialogResult.OK)
                             t.ExportNewRecordsToolStripMenuItem.PerformClick()
@@ -324,6 +352,14 @@ Public Class TrainingTests
                             Assert.Equal("(2) Records exported to " & home, TestSupport.Shown.Last())
                             Assert.Equal("Vehicle search", CStr(TestSupport.Query(home, "SELECT TNG_Summary FROM training WHERE TNG_ID = ?", id)))
                             Assert.Equal(1, Count(home, "SELECT COUNT(*) FROM trainingacts"))
+                            ' A record with an old short ID is given a new one, in the list too: it is exported once.
+                            Seed("a1", "Administrator", "Rex", "Narcotics", Date.Today)
+                            t.mnuAllShowAll.PerformClick()
+                            For Each exported As Integer In {1, 0}
+                                TestSupport.Answer(DialogResult.Cancel, DialogResult.OK, DialogResult.OK)
+                                t.ExportNewRecordsToolStripMenuItem.PerformClick()
+                                Assert.Equal("(" & exported & ") Records exported to " & home, TestSupport.Shown.Last())
+                            Next
                             NoErrors()
                         End Sub)
     End Sub
@@ -339,15 +375,35 @@ Public Class TrainingTests
                             WELDEFEN.My.MySettings.Default.OrPass = "k9pass"
                             WELDEFEN.My.MySettings.Default.ShowOracleFunc = True
                             WELDEFEN.My.MySettings.Default.BackupOnExport = True
+                            Seed("a1", "Administrator", "Rex", "Tracking", Date.Today)
                             Dim id As String = EnterRecord("Narcotics", True)
                             Dim t As Training = WaitFor(Of Training)()
                             t.btnSynchHome.PerformClick()
                             Assert.True(t.ExportAndOverwriteAllToOracleToolStripMenuItem.Available)
+                            ' The last row selected: the export still takes every row once.
+                            t.TrainingDataGridView.CurrentCell = t.TrainingDataGridView.Rows(t.TrainingDataGridView.RowCount - 1).Cells(0)
                             TestSupport.Answer(DialogResult.Cancel, DialogResult.OK, DialogResult.OK)
                             t.ExportAndOverwriteAllToOracleToolStripMenuItem.PerformClick()
                             Assert.Equal(1, Count(oracle, "SELECT COUNT(*) FROM training WHERE TNG_ID = ? AND TNG_Type = 'Narcotics' AND TNG_Start IS NOT NULL", id))
                             Assert.Equal(1, Count(oracle, "SELECT COUNT(*) FROM trainingacts WHERE TNG_ID = ? AND TngAct_HideLoc = 'Car trunk'", id))
+                            Assert.Equal(1, Count(oracle, "SELECT COUNT(*) FROM training WHERE TNG_Type = 'Tracking'"))
+                            ' Exported again from the same list, the record whose short ID was replaced is overwritten too.
+                            TestSupport.Query(Db, "UPDATE training SET TNG_Summary = 'Field track' WHERE TNG_Type = 'Tracking'")
+                            TestSupport.Answer(DialogResult.Cancel, DialogResult.OK, DialogResult.OK)
+                            t.ExportAndOverwriteAllToOracleToolStripMenuItem.PerformClick()
+                            Assert.Equal("Field track", CStr(TestSupport.Query(oracle, "SELECT TNG_Summary FROM training WHERE TNG_Type = 'Tracking'")))
                             NoErrors()
+                            ' A date text Oracle can't read (year first) fails the overwrite: the copy already there stays.
+                            Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+                            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("sv-SE")
+                            Try
+                                TestSupport.Answer(DialogResult.Cancel, DialogResult.OK, DialogResult.OK)
+                                t.ExportAndOverwriteAllToOracleToolStripMenuItem.PerformClick()
+                            Finally
+                                Threading.Thread.CurrentThread.CurrentCulture = culture
+                            End Try
+                            Assert.Equal(2, Count(oracle, "SELECT COUNT(*) FROM training"))
+                            Assert.Equal(1, Count(oracle, "SELECT COUNT(*) FROM trainingacts WHERE TNG_ID = ?", id))
                         End Sub)
     End Sub
 
@@ -357,6 +413,7 @@ Public Class TrainingTests
         TestSupport.Run(Sub()
                             Start()
                             Dim id As String = EnterRecord("Narcotics", True)
+                            TestSupport.Query(Db, "UPDATE trainingacts SET TngAct_SearchEval = 3, TngAct_IndicateEval = 4, TngAct_DifficultyEval = 5 WHERE TNG_ID = ?", id)
                             Dim t As Training = WaitFor(Of Training)()
                             SelectRow(t, id)
                             Dim results As String = ""
@@ -373,7 +430,7 @@ Public Class TrainingTests
                             For Each handler As String In {"Smith", "Clerk"}
                                 Dim copy As String = CStr(TestSupport.Query(Db, "SELECT TNG_ID FROM training WHERE TNG_Handler = ? AND TNG_Type = 'Narcotics' AND TNG_TotalTime = 2.25", handler))
                                 Assert.NotEqual(id, copy)
-                                Assert.Equal(1, Count(Db, "SELECT COUNT(*) FROM trainingacts WHERE TNG_ID = ? AND TngAct_Type = 'Narcotic find' AND TngAct_HideLoc = 'Car trunk'", copy))
+                                Assert.Equal(1, Count(Db, "SELECT COUNT(*) FROM trainingacts WHERE TNG_ID = ? AND TngAct_Type = 'Narcotic find' AND TngAct_HideLoc = 'Car trunk' AND TngAct_SearchEval = 3 AND TngAct_IndicateEval = 4 AND TngAct_DifficultyEval = 5", copy))
                             Next
                             Assert.Equal(3, Count(Db, "SELECT COUNT(*) FROM training"))
                             Assert.Equal(1, Count(Db, "SELECT COUNT(*) FROM trainingacts WHERE TNG_ID = ?", id))
