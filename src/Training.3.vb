@@ -601,6 +601,8 @@ Partial Public Class Training
             AgyInfo(21) = Month(DateTime.Now) & "-" & Year(DateTime.Now)
             Call bySelMonth()
         Catch ex As Exception
+            MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return
         End Try
 
     End Sub
