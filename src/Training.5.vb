@@ -151,8 +151,8 @@ Partial Public Class Training
                             AgyInfo(20) = CboSelList.Text
                         End If
 
+                        HandlerSelectedMonth()
                     End If
-                    HandlerSelectedMonth()
                 Case "ByTypeSelMonth"
                     AgyInfo(22) = cboSecondList.Text
                     If AgyInfo(20) = "All Users" Then
@@ -238,11 +238,12 @@ Partial Public Class Training
             ' is empty, and recCount becomes 0.
             Dim test As Integer = CInt(mycommand.ExecuteScalar())
             recCount = test
-            ' If the query throws, execution jumps to the Catch, this Close is skipped, and
+            ' If the query throws, execution jumps to the Catch, which closes the connection, and
             ' recCount keeps its previous value.
             OleDbConnection1.Close()
 
         Catch ex As Exception
+            OleDbConnection1.Close()
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
@@ -289,8 +290,9 @@ Partial Public Class Training
 
     Private Sub TrainingActMaintenanceToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrainingActMaintenanceToolStripMenuItem.Click
         Try
-            Dim tngAct As New TngActList
-            tngAct.ShowDialog()
+            Using tngAct As New TngActList
+                tngAct.ShowDialog()
+            End Using
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
