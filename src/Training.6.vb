@@ -222,8 +222,8 @@ Partial Public Class Training
                     ' no leading digits adds 0.
                     counter = counter + Val(OleDbDataReader1("TNG_TotalTime"))
                 Loop
-                Me.lblTngMonth.Text = "This Month- " & counter.ToString
             End If
+            Me.lblTngMonth.Text = "This Month- " & counter.ToString
             'Close Reader
             OleDbDataReader1.Close()
             '***************************************************************************
@@ -244,8 +244,8 @@ Partial Public Class Training
                     ' to a number as it stands.
                     counter = counter + OleDbDataReader2("TNG_TotalTime")
                 Loop
-                Me.lblTngYear.Text = "This Year- " & counter.ToString
             End If
+            Me.lblTngYear.Text = "This Year- " & counter.ToString
             'Close Reader
             OleDbDataReader2.Close()
             '***************************************************************************
@@ -270,8 +270,8 @@ Partial Public Class Training
                 Do While OleDbDataReader1.Read
                     counter = counter + Val(OleDbDataReader1("TNG_TotalTime"))
                 Loop
-                Me.lblLastMonth.Text = "Last Month- " & counter.ToString
             End If
+            Me.lblLastMonth.Text = "Last Month- " & counter.ToString
             'Close Reader
             OleDbDataReader1.Close()
             'Dispose of Objects
