@@ -25,6 +25,7 @@ Partial Public Class Training
         Dim TNG_ID_oracle As String
         Dim oledbReaderMain As OleDbDataReader
         Dim oraReader As OracleDataReader
+        Dim oraTrans As OracleTransaction = Nothing
         Dim intTngActLocated As Integer
         Dim intTngActReleased As Integer
         Dim intTngActTrackScentItemNotUsed As Integer
@@ -66,6 +67,7 @@ Partial Public Class Training
                     OleDbConnection1.Close()
 
                     'Cylce through and update Training id's in the main Local DB
+                    BindingNavigatorMoveFirstItem.PerformClick()
                     For i_PR As Integer = 0 To TrainingBindingSource.Count - 1
                         ' The row exported comes from the grid's current row, not from i_PR. The
                         ' loop moves forward only because Move Next is clicked at the end of each
@@ -81,11 +83,16 @@ Partial Public Class Training
                             strPostGUID = System.Guid.NewGuid.ToString()
                             TNG_ID = strPostGUID
                             ' From here on, TNG_ID holds the new GUID. The Oracle lookup and the
-                            ' local reads below use it. The grid cell keeps the old value until
-                            ' the table is refilled.
+                            ' local reads below use it.
                             cmdGetRecords.CommandText = "UPDATE training SET TNG_ID = '" & strPostGUID & "' WHERE TNG_ID = '" & SqlText(TNG_ID_oracle) & "'; "
                             cmdGetRecords.ExecuteNonQuery()
                             OleDbConnection1.Close()
+                            ' The listed row takes the new ID as well, so a later export or save
+                            ' finds the record.
+                            Dim IDRow As DataRow = CType(TrainingBindingSource.Current, DataRowView).Row
+                            Dim IDRowUnchanged As Boolean = (IDRow.RowState = DataRowState.Unchanged)
+                            IDRow("TNG_ID") = strPostGUID
+                            If IDRowUnchanged Then IDRow.AcceptChanges()
 
                         End If
 
@@ -104,6 +111,7 @@ Partial Public Class Training
                         ' short local IDs and advances the row.
                         Select Case exptype
                             Case "all"
+                                oraTrans = OracleConnection1.BeginTransaction()
                                 If oraReader.HasRows Then
                                     K9Main.lblStatus.Text = "Deleting the old Record in the Home DB for Item # " & TrainingBindingNavigator.BindingSource.Position.ToString() & "."
                                     Application.DoEvents()
@@ -182,6 +190,9 @@ Partial Public Class Training
                                 End If
                                 oledbReaderMain.Close()
 
+                                oraTrans.Commit()
+                                oraTrans = Nothing
+
                                 ' Both connections close on every pass. The next pass reopens them
                                 ' through connectToDB and connectToOracle.
                                 OleDbConnection1.Close()
@@ -235,6 +246,7 @@ Partial Public Class Training
             'Close and destroy the connection to the Oracle Environment
             If OracleConnection1 IsNot Nothing Then
                 If OracleConnection1.State = ConnectionState.Open Then
+                    If oraTrans IsNot Nothing Then oraTrans.Rollback()
                     OracleConnection1.Close()
                 End If
                 OracleConnection1.Dispose()
