@@ -95,6 +95,7 @@ Partial Public Class Training
             cboSecondList.Visible = True
             cboSecondList.Enabled = True
             cboThirdlist.Visible = False
+            fillHandlerList()
             If AgyInfo(4) = "1" Then
                 'read-only
                 CboSelList.Enabled = False
@@ -212,6 +213,7 @@ Partial Public Class Training
             CboSelList.Visible = True
             CboSelList.Enabled = True
             cboSecondList.Visible = True
+            cboSecondList.Enabled = True
             cboThirdlist.Visible = False
             'for cboSecondList
             fillYearList()
