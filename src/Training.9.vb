@@ -193,6 +193,12 @@ Partial Public Class Training
             End Select
 
         Catch ex As Exception
+            If btnPreview.Text = "View Report" Then
+                reportOpen = False
+                ReportViewer9.Visible = False
+                TrainingDataGridView.Visible = True
+            End If
+            Me.Cursor = Cursors.Default
             MessageBox.Show("CYDERIA 2006 has encountered an error!- " & " " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
@@ -206,8 +212,9 @@ Partial Public Class Training
             ' The id is handed over through myGuid before the dialog opens. With no current row,
             ' CurrentRow is Nothing and the error message below is shown instead.
             myGuid = TrainingDataGridView.CurrentRow.Cells("TNGIDDataGridViewTextBoxColumn").Value
-            Dim dupTng As New TrainingDuplicate
-            dupTng.ShowDialog()
+            Using dupTng As New TrainingDuplicate
+                dupTng.ShowDialog()
+            End Using
 
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!- " & " " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
