@@ -10,6 +10,8 @@ Public Class TrainingDuplicate
         ' Slots 0..31 (32 in all). Slot numbers mean different fields in the session phase and in
         ' the activity phase.
         Dim inputs(31) As String
+        Dim TrngReader3 As OleDbDataReader = Nothing
+        Dim reader As OleDbDataReader = Nothing
 
         Try
             'check closure flag
@@ -18,6 +20,8 @@ Public Class TrainingDuplicate
                 Exit Sub
             End If
 
+            btnDuplicate.Enabled = False
+            HandlerinfoDataGridView.Enabled = False
             connectToDB()
             txtDupResults.Text += "Connected to the database" & vbNewLine
             ' Lets the log box repaint while this work runs on the UI thread. It also lets other
@@ -48,7 +52,7 @@ Public Class TrainingDuplicate
                     ' match, each read overwrites the slots, so the last row read wins.
                     checkQuery.CommandText = "Select * From training WHERE TNG_ID = ?; "
                     checkQuery.Parameters.AddWithValue("?", myGuid)
-                    Dim TrngReader3 As OleDbDataReader = checkQuery.ExecuteReader()
+                    TrngReader3 = checkQuery.ExecuteReader()
 
                     While TrngReader3.Read
                         If IsDate(TrngReader3.Item("TNG_Date")) = True Then inputs(2) = CStr(TrngReader3.Item("TNG_Date"))
@@ -275,7 +279,7 @@ Public Class TrainingDuplicate
                     insertTrngQuery.Parameters.Clear()
                     insertTrngQuery.CommandText = "Select * From trainingacts WHERE TNG_ID = ?; "
                     insertTrngQuery.Parameters.AddWithValue("?", myGuid)
-                    Dim reader As OleDbDataReader = insertTrngQuery.ExecuteReader()
+                    reader = insertTrngQuery.ExecuteReader()
                     While reader.Read
                         ' Used only to number the activities in the log.
                         trngActCount += 1
@@ -445,16 +449,18 @@ Public Class TrainingDuplicate
                         "TngAct_Wgt, TngAct_WgtUnit, TngAct_WgtLbs, TngAct_BakeTime, " & _
                         "TngAct_EngProperly, TngAct_HideLoc, TngAct_NarcLoc, " & _
                         "TngAct_Performance, TngAct_Hgt, TngAct_Depth, TngAct_Note, " & _
+                        "TngAct_SearchEval, TngAct_IndicateEval, TngAct_DifficultyEval, " & _
                         "TngAct_TrackDistFt, TngAct_TrackScentItemUsed, TngAct_TrackScentItem, TngAct_DistractionExpl) " & _
                         "VALUES (?, ?, ?, ?, ?, ?, " & _
                         "?, ?, ?, ?, ?, " & _
                         "?, ?, ?, ?, ?, " & _
+                        "?, ?, ?, " & _
                         "?, ?, ?, ?, ?); "
 
-                        ' This is the positional order for the 21 columns above. The new activity
+                        ' This is the positional order for the 24 columns above. The new activity
                         ' key comes first, then the new session key in slot 0 (which ties the
-                        ' activity to this handler's copy), then slots 1-8, 11-17 and 21-24.
-                        For Each p As Integer In New Integer() {25, 0, 1, 2, 3, 4, 5, 6, 7, 8, 11, 12, 13, 14, 15, 16, 17, 21, 22, 23, 24}
+                        ' activity to this handler's copy), then slots 1-8 and 11-24.
+                        For Each p As Integer In New Integer() {25, 0, 1, 2, 3, 4, 5, 6, 7, 8, 11, 12, 13, 14, 15, 16, 17, 18, 19, 20, 21, 22, 23, 24}
                             AddTextParameter(OQuery, inputs(p))
                         Next
 
@@ -487,6 +493,14 @@ Public Class TrainingDuplicate
             ' Any failure stops the whole run, and the button keeps its duplicate caption. Rows
             ' inserted before the failure remain, because nothing here removes them.
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " + ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If TrngReader3 IsNot Nothing AndAlso Not TrngReader3.IsClosed Then TrngReader3.Close()
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
+            If OleDbConnection1 IsNot Nothing AndAlso OleDbConnection1.State <> System.Data.ConnectionState.Closed Then OleDbConnection1.Close()
+            If Not Me.IsDisposed Then
+                btnDuplicate.Enabled = True
+                HandlerinfoDataGridView.Enabled = True
+            End If
         End Try
 
     End Sub
