@@ -75,7 +75,11 @@ Partial Public Class UOF
             msg = "Concurrency violation" & vbCrLf
             ' Row(0) is the first column of the row that failed, shown so the user can tell which
             ' record clashed.
-            msg = msg & CStr(dbx.Row(0))
+            If dbx.Row.RowState = DataRowState.Deleted Then
+                msg = msg & CStr(dbx.Row(0, DataRowVersion.Original))
+            Else
+                msg = msg & CStr(dbx.Row(0))
+            End If
             MessageBox.Show(msg)
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
