@@ -427,8 +427,8 @@ Partial Public Class Usage
         Dim myDateMonth As New Date
 
         Try
-            ' Text that IsDate rejects leaves the grid as it was. Exceptions here are swallowed
-            ' with no message.
+            ' Text that IsDate rejects leaves the grid as it was. Exceptions here are shown in an
+            ' error message.
             If IsDate(AgyInfo(21)) Then
                 myDateMonth = AgyInfo(21)
                 Me.USEMainTableAdapter.FillByK9Monthly(Me.WELDEFENDataSet.USEMain, AgyInfo(20), Microsoft.VisualBasic.DateAndTime.Month(myDateMonth), Microsoft.VisualBasic.DateAndTime.Year(myDateMonth))
@@ -438,7 +438,7 @@ Partial Public Class Usage
                 End If
             End If
         Catch ex As Exception
-
+            MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -454,7 +454,7 @@ Partial Public Class Usage
                 End If
             End If
         Catch ex As Exception
-
+            MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
