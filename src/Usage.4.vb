@@ -141,8 +141,8 @@ Partial Public Class Usage
                     Dim intCounter As Integer = 0
                     ' The loop bound only fixes how many passes are made. The record exported on
                     ' each pass is the grid's current row, which the navigator click at the end of
-                    ' the pass advances. The export therefore starts from whatever row is current
-                    ' when it begins.
+                    ' the pass advances, so the export starts from the first row.
+                    BindingNavigatorMoveFirstItem.PerformClick()
                     For intCounter = 0 To USEMainBindingSource.Count - 1
                         SendData = USEMainDataGridView.CurrentRow.Cells("DataGridViewTextBoxColumn1").Value
                         RecId = SendData
@@ -366,9 +366,16 @@ Partial Public Class Usage
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
+            If UseReader IsNot Nothing AndAlso Not UseReader.IsClosed Then UseReader.Close()
+            If FFReader IsNot Nothing AndAlso Not FFReader.IsClosed Then FFReader.Close()
+            If OleDbConnection1 IsNot Nothing AndAlso OleDbConnection1.State = ConnectionState.Open Then
+                OleDbConnection1.Close()
+            End If
             If UseCmd IsNot Nothing Then UseCmd.Dispose()
             If FFCmd IsNot Nothing Then FFCmd.Dispose()
             If UofCmd IsNot Nothing Then UofCmd.Dispose()
+            If VehCmd IsNot Nothing Then VehCmd.Dispose()
+            If SusCmd IsNot Nothing Then SusCmd.Dispose()
             If DestinationConnection IsNot Nothing Then
                 If DestinationConnection.State = ConnectionState.Open Then
                     DestinationConnection.Close()
@@ -553,8 +560,8 @@ Partial Public Class Usage
                         Else
                             AgyInfo(20) = CboSelList.Text
                         End If
+                        byEnteredDateByHandler()
                     End If
-                    byEnteredDateByHandler()
             End Select
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -402,6 +402,15 @@ Public Class UsageTests
                             l.ExportToolStripMenuItem.PerformClick()
                             Assert.Equal("second pass|1", CStr(TestSupport.Query(home, "SELECT USE_Narrative || '|' || COUNT(*) FROM USEMain")))
                             Assert.Equal("second pass|1", CStr(TestSupport.Query(home, "SELECT UseAct_Type || '|' || COUNT(*) FROM usageacts WHERE USE_ID = ?", id)))
+                            ' Into an empty home database with the last of two rows selected, each record goes once.
+                            Dim id2 As String = EnterRecord("Building", Date.Today)
+                            File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "BlankWELDEFEN.mdb"), home, True)
+                            l = WaitFor(Of Usage)()
+                            l.USEMainDataGridView.CurrentCell = l.USEMainDataGridView.Rows(1).Cells(1)
+                            TestSupport.Answer(DialogResult.OK)
+                            l.ExportNewRecordsToolStripMenuItem.PerformClick()
+                            Assert.Contains(TestSupport.Shown, Function(m) m.StartsWith("(2) Records exported"))
+                            Assert.Equal(2L, CLng(TestSupport.Query(home, "SELECT COUNT(*) FROM USEMain WHERE USE_ID IN (?, ?)", id, id2)))
                         End Sub)
     End Sub
 
