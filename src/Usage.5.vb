@@ -47,15 +47,19 @@ Partial Public Class Usage
     ''' where it is 0. recCount takes the boxed result through an implicit conversion.
     ''' </summary>
     Public Sub setRecCount()
+        Dim comm As OleDbCommand = Nothing
         Try
             Module1.connectToDB()
-            Dim comm As OleDbCommand = New OleDbCommand("SELECT COUNT(*) from " & _
+            comm = New OleDbCommand("SELECT COUNT(*) from " & _
                                     "USEMain", OleDbConnection1)
             recCount = comm.ExecuteScalar
             ' The connection is closed right after the single read, so each call counts afresh.
             OleDbConnection1.Close()
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If comm IsNot Nothing Then comm.Dispose()
+            If OleDbConnection1 IsNot Nothing Then OleDbConnection1.Close()
         End Try
     End Sub
 
@@ -128,6 +132,15 @@ Partial Public Class Usage
                 Case "Close Report"
                     reportOpen = False
                     Me.ReportViewer1.Visible = False
+                    Me.ReportViewer2.Visible = False
+                    Me.ReportViewer3.Visible = False
+                    Me.ReportViewer4.Visible = False
+                    Me.ReportViewer5.Visible = False
+                    Me.ReportViewer6.Visible = False
+                    Me.ReportViewer7.Visible = False
+                    Me.ReportViewer8.Visible = False
+                    Me.ReportViewer9.Visible = False
+                    Me.ReportViewer10.Visible = False
                     Me.USEMainDataGridView.Visible = True
                     Me.btnPreview.Text = "View Report"
                     Me.Label3.Text = "Listing of Usage Records."
@@ -139,6 +152,8 @@ Partial Public Class Usage
                     Me.btnAddNewUsage.Enabled = True
             End Select
         Catch ex As Exception
+            Cursor = Cursors.Default
+            If btnPreview.Text = "View Report" Then reportOpen = False
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
