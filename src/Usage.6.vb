@@ -300,6 +300,7 @@ Partial Public Class Usage
 
             End Select
         Catch myEx As Exception
+            Me.Cursor = System.Windows.Forms.Cursors.Default
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & myEx.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
@@ -410,6 +411,12 @@ Partial Public Class Usage
             OleDbConnection1.Close()
         Catch myEx As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & myEx.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            OleDbConnection1.Close()
+            oleMyCommand.Dispose()
+            oleMyCommand2.Dispose()
+            If oleMyCommand3 IsNot Nothing Then oleMyCommand3.Dispose()
+            If oleMyCommand4 IsNot Nothing Then oleMyCommand4.Dispose()
         End Try
     End Sub
 End Class
