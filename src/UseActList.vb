@@ -53,6 +53,8 @@ Public Class UseActList
             ' Close stays disabled during the run because DoEvents lets clicks through while rows
             ' are being changed.
             btnExit.Enabled = False
+            btnMaint.Enabled = False
+            UsageactsDataGridView.Enabled = False
             ' The loop reads the grid's current row, which follows the binding source position, so
             ' it must start at the first record. counter only numbers rows for the messages.
             Me.UsageactsBindingSource.MoveFirst()
@@ -92,7 +94,7 @@ Public Class UseActList
                             ' Any other unit text, including a missing unit, sets the pounds field
                             ' to 0. The count rises only when the field was not already 0.
                             Case Else
-                                If Not .Cells("DataGridViewTextBoxColumn9").Value = 0 Then
+                                If IsDBNull(.Cells("DataGridViewTextBoxColumn9").Value) OrElse Not .Cells("DataGridViewTextBoxColumn9").Value = 0 Then
                                     .Cells("DataGridViewTextBoxColumn9").Value = "0"
                                     txtResults.Text = "Row (" & counter & ") Added 0 to Wgt in LBS field" & vbNewLine
                                     Application.DoEvents()
@@ -181,8 +183,13 @@ Public Class UseActList
             txtResults.Text = "Cleanup process complete. " & adjustmade & " changes made."
             Application.DoEvents()
             btnExit.Enabled = True
+            btnMaint.Enabled = True
+            UsageactsDataGridView.Enabled = True
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            btnExit.Enabled = True
+            btnMaint.Enabled = True
+            UsageactsDataGridView.Enabled = True
         End Try
     End Sub
 
