@@ -122,6 +122,7 @@ Partial Public Class UseForm
   End Sub
 
   Private Sub SpellOrGrammarCheck(ByVal blnSpellOnly As Boolean)
+    Dim objWord As Object = Nothing
     Try
 
 
@@ -129,7 +130,6 @@ Partial Public Class UseForm
       If USE_NarrativeTextBox.Text = "" Then Exit Sub
 
       Dim objDoc As Object
-      Dim objWord As Object
       Dim objSelection As Object
 
       objWord = New Microsoft.Office.Interop.Word.Application
@@ -170,6 +170,7 @@ Partial Public Class UseForm
         objSelection.Close()
         objSelection = Nothing
         objWord.Quit()
+        objWord = Nothing
       End With
 
       MessageBox.Show("The spelling check is complete.", "Spell Checker", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -179,6 +180,8 @@ Partial Public Class UseForm
       MessageBox.Show("Microsoft Word must be installed for Spell/Grammar Check to run.", "Spell Checker")
     Catch ex As Exception
       MessageBox.Show("An error has occured.", "Spell Checker")
+    Finally
+      If objWord IsNot Nothing Then objWord.Quit(False)
     End Try
 
   End Sub
@@ -336,7 +339,12 @@ Partial Public Class UseForm
 
         ' Afterwards TabPage1 is always selected, whichever tab was open before.
         TabControl1.SelectedTab = TabPage5
-        USE_CompTimeTextBox.Text = USE_TotTimeTextBox.Text
+        If Val(USE_DutyStatTextBox.Text) = 3 Then
+          USE_UnCompTextBox.Text = USE_TotTimeTextBox.Text
+          USE_CompTimeTextBox.Text = "0"
+        Else
+          USE_CompTimeTextBox.Text = USE_TotTimeTextBox.Text
+        End If
         TabControl1.SelectedTab = TabPage1
 
         ' CalSender names the field that was just picked, so focus moves to the next field to
@@ -367,8 +375,12 @@ Partial Public Class UseForm
       Select Case CalSender
         Case "depart"
           DateRem = MonthCalendar1.SelectionRange.Start
-          ' Picking a departure also sets the usage date to the same typed date.
-          USE_DateTextBox.Text = MaskedTextBox1.Text
+          ' Picking a departure also sets the usage date, from the typed date or else the calendar.
+          If IsDate(MaskedTextBox1.Text) Then
+            USE_DateTextBox.Text = MaskedTextBox1.Text
+          Else
+            USE_DateTextBox.Text = CStr(DateRem)
+          End If
           If IsDate(MaskedTextBox1.Text) And IsDate(MaskedTextBox2.Text) Then
             USE_DepartTimeTextBox.Text = MaskedTextBox1.Text & " " & Format(MaskedTextBox2.Text, "Short time")
           Else

@@ -10,7 +10,7 @@ Namespace Global.Microsoft.Office.Interop.Word
         Public Property WindowState As Integer
         Public Property Top As Integer
 
-        Public Sub Quit()
+        Public Sub Quit(Optional ByVal SaveChanges As Object = Nothing)
         End Sub
     End Class
 

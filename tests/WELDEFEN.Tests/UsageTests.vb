@@ -182,6 +182,38 @@ Public Class UsageTests
                         End Sub)
     End Sub
 
+    ''' <summary>Off duty uncompensated, arrival and clear times picked again put the new total in uncompensated time.</summary>
+    <Fact>
+    Public Sub OffDutyUncompensatedTimeFollowsTheTimes()
+        TestSupport.Run(Sub()
+                            Start()
+                            Dim f As UseForm = OpenSeeded("u-1")
+                            f.TabControl1.SelectedTab = f.TabPage5
+                            f.RbOffNonComp.Checked = True
+                            f.TabControl1.SelectedTab = f.TabPage1
+                            Calendar(f, f.btnAtimeCal, Date.Today, "09:00")
+                            Calendar(f, f.btnCtimeCal, Date.Today, "11:00")
+                            f.UsageBindingNavigatorSaveItem.PerformClick()
+                            Assert.Equal("2|0|2|3", Value("SELECT USE_TotTime || '|' || USE_CompTime || '|' || USE_UnCompTime || '|' || USE_DutyStat FROM USEMain"))
+                        End Sub)
+    End Sub
+
+    ''' <summary>A dispatch time picked with the date box emptied takes the calendar's day as the usage date.</summary>
+    <Fact>
+    Public Sub ADispatchPickedWithAnEmptyDateBoxTakesTheCalendarsDay()
+        TestSupport.Run(Sub()
+                            Start()
+                            Dim f As UseForm = OpenSeeded("u-1")
+                            f.btnUdateCal.PerformClick()
+                            f.MonthCalendar1.SetDate(Date.Today.AddDays(-1))
+                            f.MaskedTextBox1.Text = ""
+                            f.BbtnOk.PerformClick()
+                            f.UsageBindingNavigatorSaveItem.PerformClick()
+                            Assert.Equal(Date.Today.AddDays(-1), CDate(TestSupport.Query(Db, "SELECT USE_Date FROM USEMain")).Date)
+                            TestSupport.NoErrors()
+                        End Sub)
+    End Sub
+
     <Fact>
     Public Sub RecordOpensFromTheListAndSavesItsChanges()
         TestSupport.Run(Sub()
