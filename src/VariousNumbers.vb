@@ -57,7 +57,7 @@ Public Class VariousNumbers
             Me.Main_IDTextBox.Text = Me.MainFromNames.Text
 
         Catch ex As Exception
-
+            MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
