@@ -9,8 +9,8 @@ Public Class Vehicles
     Dim errLevel As Integer = 0
     Private Sub VehiclesBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VehiclesBindingNavigatorSaveItem.Click
         Try
-            ' UpdateDB runs only while the binding source holds at least one row.
-            If Me.VehiclesBindingSource.Count >= 1 Then
+            ' UpdateDB runs while the binding source holds at least one row or the DataSet has changes.
+            If Me.VehiclesBindingSource.Count >= 1 OrElse Me.WELDEFENDataSet.HasChanges() Then
                 ValidateTng()
                 If Me.errLevel = 0 Then
                     UpdateDB()
@@ -20,7 +20,11 @@ Public Class Vehicles
             Dim message As String
             message = "Concurrency violation" & vbCrLf
             ' Shows the first column of the row whose update failed.
-            message = message & CStr(ex.Row.Item(0))
+            If ex.Row.RowState = DataRowState.Deleted Then
+                message = message & CStr(ex.Row.Item(0, DataRowVersion.Original))
+            Else
+                message = message & CStr(ex.Row.Item(0))
+            End If
 
             MessageBox.Show(message)
         Catch ex As Exception
@@ -472,15 +476,18 @@ Public Class Vehicles
     End Sub
 
     Private Sub btnPhotos_Click(sender As System.Object, e As System.EventArgs) Handles btnPhotos.Click
+        Dim useGuid As String = myGuid
         Try
             currForm = "Vehicle"
-            ' Replaces the shared myGuid with this vehicle's VEH_ID. fillMe and btnNewVeh read
-            ' myGuid later.
+            ' Sets the shared myGuid to this vehicle's VEH_ID while the dialog is open. It is
+            ' restored afterwards because fillMe and btnNewVeh read myGuid later.
             myGuid = VEH_IDTextBox.Text
             Dim msgFrm2 As New ImageViewer
             msgFrm2.ShowDialog()
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            myGuid = useGuid
         End Try
     End Sub
     Private Sub countItems()

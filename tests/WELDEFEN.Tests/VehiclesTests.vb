@@ -119,6 +119,23 @@ Public Class VehiclesTests
     End Sub
 
     <Fact>
+    Public Sub TheOnlyVehicleIsDeleted()
+        TestSupport.Run(Sub()
+                            Start()
+                            Dim f As Vehicles = OpenUsageVehicles(True)
+                            f.VEH_LICnumTextBox.Text = "ABC123"
+                            f.VehiclesBindingNavigatorSaveItem.PerformClick()
+                            Assert.Equal(1, Count("SELECT COUNT(*) FROM vehicles"))
+                            TestSupport.Answer(DialogResult.Yes)
+                            f.btnDelete.PerformClick()
+                            f.btnExit.PerformClick()
+                            TestSupport.Pump()
+                            Assert.Equal(0, Count("SELECT COUNT(*) FROM vehicles"))
+                            NoErrors()
+                        End Sub)
+    End Sub
+
+    <Fact>
     Public Sub FileIsAttachedToAVehicle()
         TestSupport.Run(Sub()
                             Start()
@@ -136,6 +153,11 @@ Public Class VehiclesTests
                                                                  End Sub)
                             f.btnPhotos.PerformClick()
                             Assert.Equal(1, Count("SELECT COUNT(*) FROM PicInfo WHERE Pic_Process = 'Vehicle' AND Pic_Misc = ?", id))
+                            ' A vehicle added afterwards belongs to the same usage report.
+                            f.btnNewVeh.PerformClick()
+                            f.VEH_LICnumTextBox.Text = "XYZ789"
+                            f.VehiclesBindingNavigatorSaveItem.PerformClick()
+                            Assert.Equal(2, Count("SELECT COUNT(*) FROM vehicles WHERE USE_ID = 'u1'"))
                             NoErrors()
                         End Sub)
     End Sub
