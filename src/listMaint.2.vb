@@ -32,9 +32,6 @@ Partial Public Class listMaint
                     Label2.Text = "SUPERVISORY RIGHTS ENABLED"
                     .ReadOnly = False
                 End If
-                If AgyInfo(4) = "1" Then
-                    Label2.Text += "- SUPERVISORY RIGHTS REQUIRED"
-                End If
                 '<<====Set grid format====>>
                 .SelectionMode = DataGridViewSelectionMode.FullRowSelect
                 .MultiSelect = False
@@ -158,6 +155,7 @@ Partial Public Class listMaint
                 Me.TblTypesTableAdapter.Update(CType(Me.TblTypesBindingSource.Current, DataRowView).Row)
                 myGuid = TblTypesDataGridView.CurrentRow.Cells("DataGridViewTextBoxColumn3").Value
                 fSubcats.ShowDialog()
+                fSubcats.Dispose()
             End If
         Catch myerror As Exception
             MessageBox.Show("There are no records showing!", _

@@ -293,7 +293,7 @@ Public Class ListsTests
                             Assert.Equal("SUPERVISORY RIGHTS ENABLED|False|True|True", ListLock())
                             ' A level 1 user: the lists are read only.
                             Start("plow", "1111")
-                            Assert.Equal("LIST CHANGES DISABLED-SUPERVISORY RIGHTS REQUIRED- SUPERVISORY RIGHTS REQUIRED|True|False|False", ListLock())
+                            Assert.Equal("LIST CHANGES DISABLED-SUPERVISORY RIGHTS REQUIRED|True|False|False", ListLock())
                             ' An unregistered copy started 50 times or more: read only for supervisors too.
                             Start(uses:=49)
                             Assert.Equal("LIST CHANGES DISABLED-PLEASE REGISTER TO ENABLE CHANGES|True|False|False", ListLock())
