@@ -234,13 +234,13 @@ Partial Public Class listMaint
     End Sub
 
     ''' <summary>
-    ''' SaveLists catches and reports its own errors and returns normally, so Close runs even when a
-    ''' list failed to save. This Catch only sees errors raised by Close itself.
+    ''' SaveLists catches and reports its own errors and returns normally, so Close runs only when no
+    ''' list is left with unsaved changes. This Catch only sees errors raised by Close itself.
     ''' </summary>
     Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
         Try
             SaveLists()
-            Me.Close()
+            If Not (Me.WELDEFENDataSet.HasChanges() OrElse Me.K9ExpenseDataSet.HasChanges()) Then Me.Close()
 
 
         Catch ex As Exception

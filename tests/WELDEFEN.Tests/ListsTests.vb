@@ -214,6 +214,33 @@ Public Class ListsTests
     End Sub
 
     <Fact>
+    Public Sub AListThatFailsToSaveKeepsTheScreenOpen()
+        TestSupport.Run(Sub()
+                            Dim f As listMaint = OpenEmptyLists()
+                            ' Another user stores the district North after this screen opened; the items typed here
+                            ' are the district North and, in a list saved after the districts, the aggression act Good.
+                            TestSupport.Query(db, "INSERT INTO districts (districtID) VALUES ('North')")
+                            For Each entry In {Tuple.Create(f.DistrictsDataGridView, "North"), Tuple.Create(f.AggressactsDataGridView, "Good")}
+                                f.TabControl1.SelectedTab = CType(entry.Item1.Parent, TabPage)
+                                TestSupport.Pump()
+                                TestSupport.TypeInLastRow(entry.Item1, entry.Item2)
+                            Next
+                            f.btnExit.PerformClick()
+                            Assert.False(f.IsDisposed)
+                            Assert.Contains(TestSupport.Shown, Function(s) s.Contains("error"))
+                            ' The district typed again as South, the screen saves both and closes.
+                            f.TabControl1.SelectedTab = f.TabPage5
+                            TestSupport.Pump()
+                            f.DistrictsDataGridView.CurrentCell = f.DistrictsDataGridView.Rows(0).Cells(0)
+                            f.DistrictsDataGridView.BeginEdit(True)
+                            f.DistrictsDataGridView.EditingControl.Text = "South"
+                            f.btnExit.PerformClick()
+                            Assert.True(f.IsDisposed)
+                            Assert.Equal("North,South|Good", TestSupport.Query(db, "SELECT (SELECT group_concat(districtID, ',') FROM districts) || '|' || (SELECT group_concat(aggressionaction, ',') FROM aggressacts)"))
+                        End Sub)
+    End Sub
+
+    <Fact>
     Public Sub CategoriesAreAddedToAnEmptyList()
         TestSupport.Run(Sub()
                             Dim f As listMaint = OpenEmptyLists()
