@@ -92,8 +92,10 @@ Partial Public Class Handlers
             Me.HandlerinfoTableAdapter.Update(Me.WELDEFENDataSet.handlerinfo)
         Catch concEx As System.Data.DBConcurrencyException
             MessageBox.Show("A concurrency violation has occurred during the save process. The information may not have been correctly saved!", "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            errLevel = 1
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            errLevel = 1
         End Try
     End Sub
 
