@@ -152,8 +152,10 @@ Public Class K9info
             Me.K9infoTableAdapter.Update(Me.WELDEFENDataSet.k9info)
         Catch concEx As DBConcurrencyException
             MessageBox.Show("A concurrency violation has occurred during the save process. The information may not have been correctly saved!", "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            errLevel = 1
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            errLevel = 1
         End Try
     End Sub
 
