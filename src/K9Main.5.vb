@@ -82,6 +82,8 @@ Partial Public Class K9Main
             Me.lnkEditReminders.Visible = Me.lnkReminders.Visible
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If OleDbConnection3 IsNot Nothing Then OleDbConnection3.Close()
         End Try
     End Sub
 
