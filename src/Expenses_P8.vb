@@ -40,6 +40,7 @@ Partial Public Class Expenses
 
                 If result = DialogResult.OK Then
                     Cursor.Current = Cursors.WaitCursor
+                    BindingNavigatorMoveFirstItem.PerformClick()
 
                     ' The record exported on each pass is whichever grid row is current. The loop
                     ' counter only sets how many passes run, and the move-next click at the end of
@@ -112,6 +113,7 @@ Partial Public Class Expenses
                                     End While
                                 End If
                                 Exreader.Close()
+                                OleDbConnection5.Close()
                                 intSuccesfull += 1
                         End Select
                         'Move to the next record

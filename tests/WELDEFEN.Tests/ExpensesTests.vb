@@ -242,6 +242,7 @@ Public Class ExpensesTests
                             Assert.Equal(2, Count(home, "SELECT COUNT(*) FROM tblMaintLog"))
                             f.btnSynchHome.PerformClick()
                             Assert.True(f.ExportAndOverwriteAllToOracleToolStripMenuItem.Available)
+                            f.TblMaintLogBindingSource.MoveLast()
                             TestSupport.Answer(DialogResult.Cancel, DialogResult.OK)
                             f.ExportAndOverwriteAllToOracleToolStripMenuItem.PerformClick()
                             Assert.Equal(2, Count(oracle, "SELECT COUNT(*) FROM tblMaintLog"))
