@@ -645,11 +645,12 @@ Public Class Names
             Dim cmd As New OleDbCommand("SELECT COUNT(*) from PicInfo WHERE Pic_Process = 'People' AND Pic_Misc = ?", OleDbConnection1)
             cmd.Parameters.AddWithValue("@Pic_Misc", Main_IDTextBox.Text)
             Dim count As Integer = cmd.ExecuteScalar()
-            OleDbConnection1.Close()
             ' The file count is shown on the Files button, e.g. "Files (3)".
             btnPhotos.Text = "Files " & "(" & count & ")"
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            OleDbConnection1.Close()
         End Try
     End Sub
     Private Sub NameTableBindingSource_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TblMainBindingSource.CurrentChanged
