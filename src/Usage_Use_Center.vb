@@ -253,8 +253,8 @@ Partial Public Class Usage
             ' With constraints off, fills that bring back partial or repeated rows do not raise
             ' constraint exceptions.
             DsTngReport.EnforceConstraints = False
-            ' Every branch that ends in Exit Sub skips the AgencyInfo fill, the report refresh and
-            ' the focus change below.
+            ' A branch that ends in Exit Select skips the filtered query but still reaches the
+            ' AgencyInfo fill, the report refresh and the focus change below.
             Select Case AgyInfo(19)
                 Case "AllToday"
                     allRecordsToday()
@@ -275,7 +275,7 @@ Partial Public Class Usage
                             If CboSelList.Text = "All Users" Then
                                 byEnteredDateAll()
                                 AgyInfo(20) = "All Users"
-                                Exit Sub
+                                Exit Select
                             Else
                                 AgyInfo(20) = CboSelList.Text
                             End If
@@ -289,7 +289,7 @@ Partial Public Class Usage
                     Else
                         If AgyInfo(20) = "All Users" Then
                             byTypeSelYearAll()
-                            Exit Sub
+                            Exit Select
                         Else
                             AgyInfo(20) = cboThirdList.Text
                         End If
@@ -302,7 +302,7 @@ Partial Public Class Usage
                     Else
                         If AgyInfo(20) = "All Users" Then
                             byTypeSelMonthAll()
-                            Exit Sub
+                            Exit Select
                         Else
                             AgyInfo(20) = cboThirdList.Text
                         End If
@@ -316,7 +316,7 @@ Partial Public Class Usage
                         If cboSecondList.Text = "All Users" Then
                             AgyInfo(20) = "All Users"
                             byTypeShowAllThisMonth()
-                            Exit Sub
+                            Exit Select
                         Else
                             AgyInfo(20) = cboSecondList.Text
                         End If
@@ -330,7 +330,7 @@ Partial Public Class Usage
                         If cboSecondList.Text = "All Users" Then
                             AgyInfo(20) = "All Users"
                             byTypeShowAll()
-                            Exit Sub
+                            Exit Select
                         Else
                             AgyInfo(20) = cboSecondList.Text
                         End If
@@ -352,7 +352,7 @@ Partial Public Class Usage
                         If CboSelList.Text = "All Users" Then
                             AgyInfo(21) = "All Users"
                             bySelYear()
-                            Exit Sub
+                            Exit Select
                         Else
                             AgyInfo(21) = CboSelList.Text
                         End If
@@ -364,7 +364,7 @@ Partial Public Class Usage
                     Else
                         If CboSelList.Text = "All Users" Then
                             bySelMonth()
-                            Exit Sub
+                            Exit Select
                         Else
                             AgyInfo(21) = CboSelList.Text
                         End If
@@ -377,7 +377,7 @@ Partial Public Class Usage
                         If CboSelList.Text = "All Users" Then
                             CurrentMonth()
                             AgyInfo(21) = "All Users"
-                            Exit Sub
+                            Exit Select
                         Else
                             AgyInfo(21) = CboSelList.Text
                         End If
@@ -390,7 +390,7 @@ Partial Public Class Usage
                         If CboSelList.Text = "All Users" Then
                             AgyInfo(20) = "All Users"
                             ShowAllRecords()
-                            Exit Sub
+                            Exit Select
                         Else
                             AgyInfo(20) = CboSelList.Text
                         End If

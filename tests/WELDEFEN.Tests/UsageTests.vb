@@ -379,6 +379,11 @@ Public Class UsageTests
                             Assert.Equal("Smith|" & thisMonth, l.CboSelList.Text & "|" & l.cboSecondList.Text)
                             Assert.Equal(1, rows())
                             l.CboSelList.SelectedItem = "Administrator" : Assert.Equal(2, rows())
+                            ' Opened again on All Users, the list has the agency for its reports.
+                            l.CboSelList.SelectedItem = "All Users"
+                            l.btnExit.PerformClick()
+                            l = OpenList()
+                            Assert.Equal(1, l.WELDEFENDataSet.AgencyInfo.Count)
                         End Sub)
     End Sub
 
