@@ -216,8 +216,7 @@ Partial Public Class Training
     End Sub
     ''' <summary>
     ''' AgyInfo(21) holds month-year text, for example month 7 of 2024 as "7-2024". Text that IsDate
-    ''' rejects leaves the grid and status unchanged. The empty Catch means failures here show no
-    ''' message.
+    ''' rejects leaves the grid and status unchanged.
     ''' </summary>
     Private Sub HandlerSelectedMonth()
         Try
@@ -233,12 +232,12 @@ Partial Public Class Training
                 K9Main.lblStatus.Text = "Displaying all Training records for " & AgyInfo(20) & " for the month of " & AgyInfo(21)
             End If
         Catch ex As Exception
-
+            MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     ''' <summary>
     ''' Same as HandlerSelectedMonth, but AgyInfo(20) is passed to FillByK9MonthYear to filter by
-    ''' dog. Invalid text and errors are dropped without a message.
+    ''' dog. Invalid text is dropped without a message.
     ''' </summary>
     Private Sub K9SelectedMonth()
         Try
@@ -253,7 +252,7 @@ Partial Public Class Training
                 K9Main.lblStatus.Text = "Displaying all Training records for " & AgyInfo(20) & " for the month of " & AgyInfo(21)
             End If
         Catch ex As Exception
-
+            MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -346,6 +345,7 @@ Partial Public Class Training
                     ' The counter indexes nothing. Each pass reads CurrentRow, and the MoveNext
                     ' click at the end of the pass advances it, so that click must stay last in
                     ' the loop.
+                    BindingNavigatorMoveFirstItem.PerformClick()
                     For ctr As Integer = 0 To TrainingBindingSource.Count - 1
                         old_ID = CStr(TrainingDataGridView.CurrentRow.Cells("TNGIDDataGridViewTextBoxColumn").Value)
                         TNG_ID = old_ID
@@ -365,6 +365,12 @@ Partial Public Class Training
                             cmdSelect.Parameters.AddWithValue("@oldID", If(old_ID, ""))
                             cmdSelect.ExecuteNonQuery()
                             OleDbConnection1.Close()
+                            ' The listed row takes the new ID as well, so a later export or save
+                            ' finds the record.
+                            Dim IDRow As DataRow = CType(TrainingBindingSource.Current, DataRowView).Row
+                            Dim IDRowUnchanged As Boolean = (IDRow.RowState = DataRowState.Unchanged)
+                            IDRow("TNG_ID") = nID
+                            If IDRowUnchanged Then IDRow.AcceptChanges()
                         End If
                         ' This lookup runs against the home database at AgyInfo(11). HasRows tells
                         ' whether the record is already there.
@@ -466,6 +472,7 @@ Partial Public Class Training
             If Not cmdSelect Is Nothing Then cmdSelect.Dispose()
             If Not cmdUpdate Is Nothing Then cmdUpdate.Dispose()
             If Not cmdExport3 Is Nothing Then cmdExport3.Dispose()
+            If Not OleDbConnection1 Is Nothing Then OleDbConnection1.Close()
             If Not cnSmartApps Is Nothing Then
                 If cnSmartApps.State = ConnectionState.Open Then
                     cnSmartApps.Close()
