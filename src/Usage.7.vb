@@ -181,6 +181,7 @@ Partial Public Class Usage
 
                     ' Count is read once before the first pass, so the loop runs exactly that many
                     ' times.
+                    Me.BindingNavigatorMoveFirstItem.PerformClick()
                     For intCountUseAct = 0 To USEMainBindingSource.Count - 1
 
 

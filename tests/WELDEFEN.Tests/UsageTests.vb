@@ -482,8 +482,13 @@ Public Class UsageTests
                                 l.Close()
                                 l = OpenList()
                                 l.btnSynchHome.PerformClick()
+                                ' Started on the last of the two rows, the export still takes both.
+                                TestSupport.Query(Db, "UPDATE USEMain SET USE_ReqAgy = 'County'")
+                                l.USEMainDataGridView.CurrentCell = l.USEMainDataGridView.Rows(1).Cells(1)
                                 TestSupport.Answer(DialogResult.OK, DialogResult.OK)
                                 l.ExportAndOverwriteAllToOracleToolStripMenuItem.PerformClick()
+                                Assert.Contains(TestSupport.Shown, Function(m) m.StartsWith("(2) Records exported"))
+                                Assert.Equal(2, TestSupport.Count(oracle, "SELECT COUNT(*) FROM USEMain WHERE USE_ReqAgy = 'County'"))
                                 Assert.Equal(2, TestSupport.Count(oracle, "SELECT COUNT(*) FROM usageacts a JOIN USEMain m ON a.USE_ID = m.USE_ID"))
                             End Sub)
         Finally
