@@ -339,11 +339,11 @@ Partial Public Class UOF
     End Sub
 
     Private Sub SpellOrGrammarCheck(ByVal blnSpellOnly As Boolean)
+        Dim objWord As Object = Nothing
         Try
             If UOF_NarrativeTextBox.Text = "" Then Exit Sub
 
             Dim objDoc As Object
-            Dim objWord As Object
             Dim objSelection As Object
 
             objWord = New Microsoft.Office.Interop.Word.Application
@@ -379,6 +379,7 @@ Partial Public Class UOF
                 objSelection.Close()
                 objSelection = Nothing
                 objWord.Quit()
+                objWord = Nothing
             End With
 
             MessageBox.Show("The spelling check is complete.", "Spell Checker", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -388,6 +389,8 @@ Partial Public Class UOF
             MessageBox.Show("Microsoft Word must be installed for Spell/Grammar Check to run.", "Spell Checker")
         Catch ex As Exception
             MessageBox.Show("An error has occured.", "Spell Checker")
+        Finally
+            If objWord IsNot Nothing Then objWord.Quit(False)
         End Try
     End Sub
 
