@@ -51,7 +51,11 @@ Partial Public Class UseForm
             Dim exc As DBConcurrencyException = eu
             MyMsg = "Concurrency violation" & vbCrLf
             ' Only the first column of the conflicting row is shown.
-            MyMsg = MyMsg & CStr(exc.Row(0))
+            If exc.Row.RowState = DataRowState.Deleted Then
+                MyMsg = MyMsg & CStr(exc.Row(0, DataRowVersion.Original))
+            Else
+                MyMsg = MyMsg & CStr(exc.Row(0))
+            End If
             MessageBox.Show(MyMsg)
 
         Catch exc As System.Exception
