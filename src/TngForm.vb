@@ -192,6 +192,7 @@ Partial Public Class TngForm
                 MessageBox.Show("The save action was cancelled. You must have 'Level 3' user rights to save data to another user's profile", "CYDERIA 2006", MessageBoxButtons.OK)
             End If
         Catch ex As Exception
+            errLevel = 1
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         End Try
