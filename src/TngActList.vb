@@ -37,6 +37,8 @@ Public Class TngActList
             Dim WgtUni As String = ""
             Dim adjustmade As Integer
             btnExit.Enabled = False
+            btnMaint.Enabled = False
+            TrainingactsDataGridView.Enabled = False
             Me.TrainingactsBindingSource.MoveFirst()
             For counter = 0 To (Me.TrainingactsBindingSource.Count - 1)
                 With TrainingactsDataGridView.CurrentRow
@@ -102,8 +104,12 @@ Public Class TngActList
             txtResults.Text = "Cleanup process complete. " & adjustmade & " changes made."
             Application.DoEvents()
             btnExit.Enabled = True
+            btnMaint.Enabled = True
+            TrainingactsDataGridView.Enabled = True
         Catch ex As Exception
             btnExit.Enabled = True
+            btnMaint.Enabled = True
+            TrainingactsDataGridView.Enabled = True
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
