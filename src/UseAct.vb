@@ -362,10 +362,16 @@ Public Class UseAct
         Try
             If deletedRows IsNot Nothing Then
                 UsageactsTableAdapter.Update(deletedRows)
+                For Each delRow As DataRow In Me.WELDEFENDataSet.usageacts.Select("", "", DataViewRowState.Deleted)
+                    delRow.AcceptChanges()
+                Next
             End If
 
             If addedRows IsNot Nothing Then
                 UsageactsTableAdapter.Update(addedRows)
+                For Each addRow As DataRow In Me.WELDEFENDataSet.usageacts.Select("", "", DataViewRowState.Added)
+                    addRow.AcceptChanges()
+                Next
             End If
 
             If modifiedRows IsNot Nothing Then
@@ -376,8 +382,10 @@ Public Class UseAct
             Me.WELDEFENDataSet.AcceptChanges()
             Me.UsageactsTableAdapter.FillByUsageID(Me.WELDEFENDataSet.usageacts, myGuid)
         Catch concurrencyException As DBConcurrencyException
+            errLevel = 1
             MessageBox.Show("A concurrency violation has occurred during the save process. The information may not have been correctly saved!", "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Catch ex As Exception
+            errLevel = 1
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             If Not deletedRows Is Nothing Then deletedRows.Dispose()
