@@ -203,10 +203,11 @@ Partial Public Class TngForm
     ''' through the clipboard.
     ''' </summary>
     Private Sub SpellOrGrammarCheck(ByVal blnSpellOnly As Boolean)
+        Dim objWord As Object = Nothing
         Try
             If TNG_HandlerCommentsTextBox.Text = "" Then Exit Sub
 
-            Dim objWord As Object = New Microsoft.Office.Interop.Word.Application
+            objWord = New Microsoft.Office.Interop.Word.Application
             Dim objDoc As Object = objWord.Documents.Add
             objWord.Visible = False
             objWord.WindowState = 0
@@ -230,6 +231,7 @@ Partial Public Class TngForm
             objDoc.Saved = True
             objDoc.Close()
             objWord.Quit()
+            objWord = Nothing
 
             MessageBox.Show("The spelling check is complete.", "Spell Checker", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
@@ -237,6 +239,8 @@ Partial Public Class TngForm
             MessageBox.Show("Microsoft Word must be installed for Spell/Grammar Check to run.", "Spell Checker")
         Catch ex As Exception
             MessageBox.Show("An error has occured.", "Spell Checker")
+        Finally
+            If objWord IsNot Nothing Then objWord.Quit(False)
         End Try
     End Sub
 
