@@ -1,4 +1,0 @@
-Partial Class Expenses
-    Inherits System.Windows.Forms.Form
-
-End Class

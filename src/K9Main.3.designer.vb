@@ -1,4 +1,0 @@
-Partial Class K9Main
-    Inherits System.Windows.Forms.Form
-
-End Class

@@ -1,4 +1,0 @@
-Partial Public Class listMaint
-    Inherits System.Windows.Forms.Form
-
-End Class
