@@ -1,6 +1,7 @@
-' The piece of DsNameBase that sat between DsNameBase.2.Designer.vb and DsNameBase.3.Designer.vb:
-' the tail of tblMainDataTable, the whole EmployersDataTable and the head of PhoneDataTable (its
-' column fields, InitClass and the rest are in DsNameBase.3.Designer.vb).
+' The piece of DsNameBase that sat between DsNameBase.AddressAndTblMainTables.Designer.vb and
+' DsNameBase.PhoneAndTblAgencyTables.Designer.vb: the tail of tblMainDataTable, the whole EmployersDataTable
+' and the head of PhoneDataTable (its column fields, InitClass and the rest are in
+' DsNameBase.PhoneAndTblAgencyTables.Designer.vb).
 
 Partial Public Class DsNameBase
     Inherits Global.System.Data.DataSet

@@ -6,8 +6,8 @@ Partial Public Class listMaint
 
         Try
             Cursor.Current = Cursors.WaitCursor
-            ' Mono's grid never raises DefaultValuesNeeded (listMaint.2.vb), so the lists keyed by a
-            ' GUID get it when their new row is made.
+            ' Mono's grid never raises DefaultValuesNeeded (listMaint.GridSetupAndNewRows.vb), so the lists
+            ' keyed by a GUID get it when their new row is made.
             AddHandler Me.WELDEFENDataSet.aidtypes.TableNewRow, AddressOf newListRow
             AddHandler Me.WELDEFENDataSet.groundcond.TableNewRow, AddressOf newListRow
             AddHandler Me.WELDEFENDataSet.weather.TableNewRow, AddressOf newListRow

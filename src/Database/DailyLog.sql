@@ -45,8 +45,8 @@ CREATE TABLE LogType (
 -- its citations along (the exports delete and insert entries with them).
 CREATE TRIGGER Log_delete AFTER DELETE ON Log BEGIN DELETE FROM Cite WHERE Log_ID = old.Log_ID; END;
 
--- Named by DailyLog.7.vb (checkTable) but held by no DataSet. Its presence tells checkTable that this
--- database already has the MEMO Log_Entry and TEXT(50) Log_EntryType above.
+-- Named by DailyLog.ReportsAndTableCheck.vb (checkTable) but held by no DataSet. Its presence tells
+-- checkTable that this database already has the MEMO Log_Entry and TEXT(50) Log_EntryType above.
 CREATE TABLE tblCheckData (
     tblCheckDataID TEXT(50) COLLATE NOCASE NOT NULL,
     tblCheckData_DBlevel NUMBER,

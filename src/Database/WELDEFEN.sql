@@ -621,11 +621,12 @@ CREATE TRIGGER UOF_update AFTER UPDATE OF UOF_ID ON UOF BEGIN UPDATE UOFofficers
 CREATE TRIGGER training_delete AFTER DELETE ON training BEGIN DELETE FROM trainingacts WHERE TNG_ID = old.TNG_ID; END;
 CREATE TRIGGER training_update AFTER UPDATE OF TNG_ID ON training BEGIN UPDATE trainingacts SET TNG_ID = new.TNG_ID WHERE TNG_ID = old.TNG_ID; END;
 
--- The agency row of an unregistered copy (AgencyInfo.2.vb and AgencyInfo.3.vb blank the key fields
--- and keep the name UNREGISTERED and the level NO until a key is entered).
+-- The agency row of an unregistered copy (AgencyInfo.LoadAndDatabasePaths.vb and
+-- AgencyInfo.RestoreBackupAndClearRegistration.vb blank the key fields and keep the name UNREGISTERED and
+-- the level NO until a key is entered).
 INSERT INTO AgencyInfo (AGY_ID, AGY_AgencyName, AGY_REG1, AGY_REG2, AGY_REG3, AGY_REG4, AGY_REG5, AGY_Registered, AGY_Uses, AGY_FinalREG)
     VALUES (1, 'UNREGISTERED', '', '', '', '', '', 'NO', 0, '');
 
 -- The first user account (README: user admin, password 9999, level 3). BlankWELDEFEN.mdb, which new trainee
--- databases copy (AgencyInfo.4.vb), is built without it (WELDEFEN.vbproj).
+-- databases copy (AgencyInfo.RegistrationAndNewDatabase.vb), is built without it (WELDEFEN.vbproj).
 INSERT INTO handlerinfo (Handler_Info, Acct_Username, Acct_Pass, Acct_Level) VALUES ('Administrator', 'admin', '9999', '3');
