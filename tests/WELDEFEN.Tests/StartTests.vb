@@ -1,6 +1,6 @@
 Imports System.IO
 
-''' <summary>The start: the login, the main window's screens, log off and exit (issue 7).</summary>
+''' <summary>The start: the login, the main window's screens, log off and exit.</summary>
 Public Class StartTests
 
     <Fact>
