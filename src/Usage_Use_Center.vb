@@ -47,7 +47,7 @@ Partial Public Class Usage
 
             ' AgyInfo(19) holds the last filter mode and AgyInfo(20) to AgyInfo(22) hold its
             ' values. Which slot feeds which box changes with the mode, so each case restores them
-            ' in its own order. The combo text set here is read back by fillTngDatagridview when
+            ' in its own order. The combo text set here is read back by fillUseDatagridview when
             ' Usage_Shown runs.
             Select Case AgyInfo(19)
                 Case "BySelMonth"
@@ -160,7 +160,7 @@ Partial Public Class Usage
         Try
             ' The grid is filled here, not in Load, so the combo text restored in Load is already
             ' in place when the filter values are read.
-            fillTngDatagridview()
+            fillUseDatagridview()
             WindowState = FormWindowState.Maximized
             ' Records that the usage list is the current screen.
             AgyInfo(18) = "UseList"
@@ -214,7 +214,7 @@ Partial Public Class Usage
     Private Sub fillHandlerList()
         Try
             CboSelList.Items.Clear()
-            ' "All Users" is always the first entry. fillTngDatagridview treats that text as "no
+            ' "All Users" is always the first entry. fillUseDatagridview treats that text as "no
             ' handler filter" instead of a handler name.
             CboSelList.Items.Add("All Users")
             connectToDB()
@@ -248,7 +248,7 @@ Partial Public Class Usage
             End If
         End Try
     End Sub
-    Public Sub fillTngDatagridview()
+    Public Sub fillUseDatagridview()
         Try
             ' With constraints off, fills that bring back partial or repeated rows do not raise
             ' constraint exceptions.
