@@ -322,7 +322,7 @@ Incomplete:
                 My.Settings.Save()
                 connectToDB() 'Make sure new database connection happens before continuing.
                 Dim InitACmd As New OleDb.OleDbCommand
-                InitACmd.Connection = (OleDbConnection1)
+                InitACmd.Connection = (K9Connection)
                 'Transfer Account Login Information from old DB to the new database
                 InitACmd.CommandText = "insert into handlerinfo (Handler_Info, Acct_Username, Acct_Pass, Acct_Level, Handler_DefaultK9, Handler_LastLog) values(?,?,?,2,?,?)"
                 InitACmd.Parameters.AddWithValue("@Handler_Info", If(AgyInfo(3), ""))
@@ -338,7 +338,7 @@ Incomplete:
                 InitACmd.Parameters.Clear()
                 InitACmd.CommandText = "UPDATE AgencyInfo SET AGY_Uses = 1 WHERE AGY_AgencyName = 'UNREGISTERED'; "
                 NewAddedRows = InitACmd.ExecuteNonQuery()
-                OleDbConnection1.Close()
+                K9Connection.Close()
                 TrainerDefaultLists(oldDBPath) 'Insert master lists into the new database so user can begin with these options right away.
                 Dim newK9 As New K9info
                 newK9.MdiParent = K9Main

@@ -96,7 +96,7 @@ Public Class Cites
             ConnectToLogDB()
 
             Dim cmd As New OleDb.OleDbCommand
-            cmd.Connection = OleDbConnection3
+            cmd.Connection = LogConnection
             ' Lists every distinct non-null charge already stored, in sorted order, as
             ' suggestions. The combo box still accepts any text.
             cmd.CommandText = "Select DISTINCT Cite_Charge FROM Cite WHERE (((Cite_Charge) Is Not Null))ORDER BY Cite_Charge; "
@@ -109,7 +109,7 @@ Public Class Cites
 
             Loop
             dr.Close()
-            OleDbConnection3.Close()
+            LogConnection.Close()
 
             If Not cmd Is Nothing Then
                 cmd.Dispose()
@@ -129,9 +129,9 @@ Public Class Cites
                     dr.Close()
                 End If
             End If
-            If Not OleDbConnection3 Is Nothing Then
-                If OleDbConnection3.State = ConnectionState.Open Then
-                    OleDbConnection3.Close()
+            If Not LogConnection Is Nothing Then
+                If LogConnection.State = ConnectionState.Open Then
+                    LogConnection.Close()
 
                 End If
             End If

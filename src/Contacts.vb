@@ -270,7 +270,7 @@ Public Class Contacts
 
     ''' <summary>
     ''' The list is cleared first so repeated calls do not stack duplicates. DISTINCT with Is Not
-    ''' Null gives each non-null type once, sorted. ExecuteReader needs OleDbConnection5 open when
+    ''' Null gives each non-null type once, sorted. ExecuteReader needs ExpenseConnection open when
     ''' it runs.
     ''' </summary>
     Private Sub fillEntryType()
@@ -281,7 +281,7 @@ Public Class Contacts
             Call ConnectToExpense()
             Dim DbAnsCmd As New OleDbCommand
             With DbAnsCmd
-                .Connection = OleDbConnection5
+                .Connection = ExpenseConnection
                 .CommandText = "Select DISTINCT NAME_Type FROM tblNameList WHERE (((NAME_Type) Is Not Null))ORDER BY NAME_Type; "
             End With
             DbAnsRdr = DbAnsCmd.ExecuteReader()
@@ -289,7 +289,7 @@ Public Class Contacts
                 NAME_TypeComboBox.Items.Add(DbAnsRdr("NAME_Type"))
             Loop
             DbAnsRdr.Close()
-            OleDbConnection5.Close()
+            ExpenseConnection.Close()
             If (Not DbAnsCmd Is Nothing) Then
                 DbAnsCmd.Dispose()
             End If
@@ -304,9 +304,9 @@ Public Class Contacts
             If Not DbAnsRdr Is Nothing AndAlso Not DbAnsRdr.IsClosed Then
                 DbAnsRdr.Close()
             End If
-            If Not OleDbConnection5 Is Nothing Then
-                If OleDbConnection5.State = ConnectionState.Open Then
-                    OleDbConnection5.Close()
+            If Not ExpenseConnection Is Nothing Then
+                If ExpenseConnection.State = ConnectionState.Open Then
+                    ExpenseConnection.Close()
                 End If
             End If
         End Try
@@ -389,7 +389,7 @@ Public Class Contacts
             Call ConnectToExpense()
             Dim DbAnsCmd As New OleDbCommand
             With DbAnsCmd
-                .Connection = OleDbConnection5
+                .Connection = ExpenseConnection
                 .CommandText = "Select DISTINCT NAME_Type FROM tblNameList WHERE (((NAME_Type) Is Not Null))ORDER BY NAME_Type; "
             End With
             DbAnsRdr = DbAnsCmd.ExecuteReader()
@@ -397,7 +397,7 @@ Public Class Contacts
                 Me.CboSelList.Items.Add(DbAnsRdr("NAME_Type"))
             Loop
             DbAnsRdr.Close()
-            OleDbConnection5.Close()
+            ExpenseConnection.Close()
             If (Not DbAnsCmd Is Nothing) Then
                 DbAnsCmd.Dispose()
             End If
@@ -412,9 +412,9 @@ Public Class Contacts
             If Not DbAnsRdr Is Nothing AndAlso Not DbAnsRdr.IsClosed Then
                 DbAnsRdr.Close()
             End If
-            If Not OleDbConnection5 Is Nothing Then
-                If OleDbConnection5.State = ConnectionState.Open Then
-                    OleDbConnection5.Close()
+            If Not ExpenseConnection Is Nothing Then
+                If ExpenseConnection.State = ConnectionState.Open Then
+                    ExpenseConnection.Close()
                 End If
             End If
         End Try

@@ -87,10 +87,10 @@ MessageBoxButtons.OK, MessageBoxIcon.Error)
                 ConnectToNB()
 
 
-                objectcommand.Connection = OleDbConnection2
-                objectcommand2.Connection = OleDbConnection2
-                objectcommand3.Connection = OleDbConnection2
-                objectcommand4.Connection = OleDbConnection2
+                objectcommand.Connection = NameBaseConnection
+                objectcommand2.Connection = NameBaseConnection
+                objectcommand3.Connection = NameBaseConnection
+                objectcommand4.Connection = NameBaseConnection
                 Dim i As Integer
                 ' Skips the first three lines and the last one. With 100 lines, the upper bound is
                 ' 99, so indices 3 to 98 are processed.
@@ -213,7 +213,7 @@ MessageBoxButtons.OK, MessageBoxIcon.Error)
                 ' The grid is bound only after the loop finishes, so it stays empty until the
                 ' import completes.
                 DataGridView1.DataSource = namesDatatable
-                OleDbConnection2.Close()
+                NameBaseConnection.Close()
                 frmK9Main.lblStatus.Text = "Import Process Complete. (" & intid & ") records imported."
                 Label3.ForeColor = Color.Green
                 Label3.Text = "Import Process Complete."
@@ -221,7 +221,7 @@ MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
         Catch ex As Exception
             If datareader IsNot Nothing AndAlso Not datareader.IsClosed Then datareader.Close()
-            If OleDbConnection2 IsNot Nothing Then OleDbConnection2.Close()
+            If NameBaseConnection IsNot Nothing Then NameBaseConnection.Close()
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", _
             MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try

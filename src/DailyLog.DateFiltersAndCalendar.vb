@@ -171,13 +171,13 @@ Partial Public Class DailyLog
     Sub setRecCount()
         Try
             ConnectToLogDB()
-            Using cmd As New OleDbCommand("SELECT COUNT(*) from Log", OleDbConnection3)
+            Using cmd As New OleDbCommand("SELECT COUNT(*) from Log", LogConnection)
                 recCount = cmd.ExecuteScalar()
             End Using
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
-            If OleDbConnection3 IsNot Nothing Then OleDbConnection3.Close()
+            If LogConnection IsNot Nothing Then LogConnection.Close()
         End Try
     End Sub
 

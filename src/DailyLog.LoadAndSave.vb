@@ -280,7 +280,7 @@ Partial Public Class DailyLog
             Dim MyREADER As OleDbDataReader
 
             Dim MyCommand5 As New OleDbCommand
-            MyCommand5.Connection = OleDbConnection3
+            MyCommand5.Connection = LogConnection
             ' Only distinct, non-null references are listed, in sorted order, for the reference
             ' drop-down.
             MyCommand5.CommandText = "Select DISTINCT Log_Reference FROM Log WHERE (((Log_Reference) Is Not Null))ORDER BY Log_Reference; "
@@ -293,7 +293,7 @@ Partial Public Class DailyLog
 
             End While
             MyREADER.Close()
-            OleDbConnection3.Close()
+            LogConnection.Close()
 
             If MyCommand5 IsNot Nothing Then
                 MyCommand5.Dispose()
@@ -308,11 +308,11 @@ Partial Public Class DailyLog
         Finally
             ' The connection is closed and disposed on every path, including after an error, so
             ' ConnectToLogDB must open a usable connection on the next call.
-            If OleDbConnection3 IsNot Nothing Then
-                If OleDbConnection3.State = ConnectionState.Open Then
-                    OleDbConnection3.Close()
+            If LogConnection IsNot Nothing Then
+                If LogConnection.State = ConnectionState.Open Then
+                    LogConnection.Close()
                 End If
-                OleDbConnection3.Dispose()
+                LogConnection.Dispose()
             End If
         End Try
     End Sub

@@ -79,7 +79,7 @@ Partial Public Class DailyLog
             Dim OleDbCommand3 As New OleDbCommand
             Dim DataReader3 As OleDbDataReader = Nothing
             'populate the officer combo
-            OleDbCommand3.Connection = OleDbConnection3
+            OleDbCommand3.Connection = LogConnection
             ' DISTINCT collapses repeated users and the Is Not Null test drops entries with no
             ' user.
             OleDbCommand3.CommandText = "Select DISTINCT Log_User FROM Log WHERE (((Log_User) Is Not Null))ORDER BY Log_User; "
@@ -90,7 +90,7 @@ Partial Public Class DailyLog
                 Loop
             Finally
                 If Not DataReader3 Is Nothing Then DataReader3.Close()
-                OleDbConnection3.Close()
+                LogConnection.Close()
             End Try
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!- " & " " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -210,7 +210,7 @@ Partial Public Class DailyLog
 
                                 ConnectToLogDB()
 
-                                OleDbCommand6.Connection = OleDbConnection3
+                                OleDbCommand6.Connection = LogConnection
                                 OleDbCommand6.CommandText = "Select * FROM Log WHERE Log_ID = ? "
                                 OleDbCommand6.Parameters.Clear()
                                 OleDbCommand6.Parameters.AddWithValue("@Log_ID", ExpItem)
@@ -252,7 +252,7 @@ Partial Public Class DailyLog
                                 ItemCounter = ItemCounter + 1
 
 
-                                OleDbCommand6.Connection = OleDbConnection3
+                                OleDbCommand6.Connection = LogConnection
                                 ' A log entry can have zero, one or several Cite rows. Each one is
                                 ' copied with the same Log_ID.
                                 OleDbCommand6.CommandText = "Select * FROM Cite WHERE Log_ID = ?; "
@@ -318,11 +318,11 @@ Partial Public Class DailyLog
                 End If
                 OracleConnection1.Dispose()
             End If
-            If Not OleDbConnection3 Is Nothing Then
-                If OleDbConnection3.State = ConnectionState.Open Then
-                    OleDbConnection3.Close()
+            If Not LogConnection Is Nothing Then
+                If LogConnection.State = ConnectionState.Open Then
+                    LogConnection.Close()
                 End If
-                OleDbConnection3.Dispose()
+                LogConnection.Dispose()
             End If
             ExpItem = Nothing
             ItemCounter = 0
@@ -447,14 +447,14 @@ Partial Public Class DailyLog
                 ConnectToDB()
                 ' Attached files are matched by Pic_Process 'Log' and Pic_Misc equal to the Log_ID
                 ' text. For example, three matching PicInfo rows give "Files (3)".
-                Dim OleDbCommand3 As New OleDbCommand("SELECT COUNT(*) from PicInfo WHERE Pic_Process = 'Log' AND Pic_Misc = ?", OleDbConnection1)
+                Dim OleDbCommand3 As New OleDbCommand("SELECT COUNT(*) from PicInfo WHERE Pic_Process = 'Log' AND Pic_Misc = ?", K9Connection)
                 OleDbCommand3.Parameters.AddWithValue("@Pic_Misc", Log_IDTextBox.Text)
                 ' COUNT(*) always returns a number, so the scalar converts to Integer even when no
                 ' files match.
                 Try
                     NumOfItems = OleDbCommand3.ExecuteScalar
                 Finally
-                    OleDbConnection1.Close()
+                    K9Connection.Close()
                 End Try
                 btnPhotos.Text = "Files (" & NumOfItems & ")"
             End If

@@ -19,24 +19,24 @@ Partial Public Class DailyLog
 
             ' The restriction array is catalog, schema, table name, so only tblCheckData's columns
             ' come back. Zero rows means the table does not exist yet.
-            Dim TableInfo As DataTable = OleDbConnection3.GetOleDbSchemaTable(OleDb.OleDbSchemaGuid.Columns, New Object() {Nothing, Nothing, "tblCheckData"})
+            Dim TableInfo As DataTable = LogConnection.GetOleDbSchemaTable(OleDb.OleDbSchemaGuid.Columns, New Object() {Nothing, Nothing, "tblCheckData"})
 
 
             ' First run against this database only: create the version table, widen Log_Entry, and
             ' seed the level at 100.
             If TableInfo.Rows.Count = 0 Then
-                Cmd1.Connection = OleDbConnection3
+                Cmd1.Connection = LogConnection
                 Cmd1.CommandText = "CREATE TABLE tblCheckData (tblCheckDataID TEXT(50) PRIMARY KEY, " & _
                     "tblCheckData_DBlevel NUMBER, tblCheckData_Date DATE); "
                 Cmd1.ExecuteNonQuery()
 
-                Cmd1.Connection = OleDbConnection3
+                Cmd1.Connection = LogConnection
                 ' A MEMO column lifts the 255-character limit of an Access TEXT column on log
                 ' entries.
                 Cmd1.CommandText = "ALTER TABLE Log ALTER COLUMN Log_Entry MEMO; "
                 Cmd1.ExecuteNonQuery()
 
-                CmdUpdateDate.Connection = OleDbConnection3
+                CmdUpdateDate.Connection = LogConnection
                 CmdUpdateDate.CommandText = "INSERT INTO tblCheckData (tblCheckDataID, tblCheckData_DBlevel, " & _
                     "tblCheckData_Date)VALUES ('DBID', '100', ?); "
                 CmdUpdateDate.Parameters.AddWithValue("?", Date.Now)
@@ -53,7 +53,7 @@ Partial Public Class DailyLog
             Dim lnqstring As String
             ConnectToLogDB()
 
-            Dim cmdIDLevel As New OleDbCommand("SELECT tblCheckData_DBlevel from tblCheckData WHERE tblCheckDataID ='DBID'; ", OleDbConnection3)
+            Dim cmdIDLevel As New OleDbCommand("SELECT tblCheckData_DBlevel from tblCheckData WHERE tblCheckDataID ='DBID'; ", LogConnection)
             lnqstring = cmdIDLevel.ExecuteScalar
 
             ' Only level 100 has an upgrade step. Each step writes the next level, so a later run
@@ -61,7 +61,7 @@ Partial Public Class DailyLog
             ' row, also skips every step.
             Select Case lnqstring
                 Case 100
-                    Cmd1.Connection = OleDbConnection3
+                    Cmd1.Connection = LogConnection
                     Cmd1.CommandText = "ALTER TABLE Log ALTER COLUMN Log_EntryType Text(50); "
                     Cmd1.ExecuteNonQuery()
 
@@ -72,15 +72,15 @@ Partial Public Class DailyLog
                                     "***DB UPDATED ***", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             End Select
 
-            OleDbConnection3.Close()
+            LogConnection.Close()
 
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         Finally
             If Not Cmd1 Is Nothing Then Cmd1.Dispose()
-            If OleDbConnection3 IsNot Nothing Then
-                If OleDbConnection3.State = ConnectionState.Open Then OleDbConnection3.Close()
+            If LogConnection IsNot Nothing Then
+                If LogConnection.State = ConnectionState.Open Then LogConnection.Close()
             End If
 
         End Try

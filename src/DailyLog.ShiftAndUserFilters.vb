@@ -31,7 +31,7 @@ Partial Public Class DailyLog
             Call ConnectToLogDB()
             Dim reader As OleDbDataReader = Nothing
             Dim cmd3 As New OleDbCommand
-            cmd3.Connection = OleDbConnection3
+            cmd3.Connection = LogConnection
             ' Only completed shifts with both a start and an end are listed. DISTINCT drops
             ' repeated start times, and the list is cleared first so repeated calls do not append
             ' duplicates.
@@ -43,7 +43,7 @@ Partial Public Class DailyLog
                 Loop
             Finally
                 If Not reader Is Nothing Then reader.Close()
-                OleDbConnection3.Close()
+                LogConnection.Close()
             End Try
         Catch ex As Exception
             MessageBox.Show("ODL 2008 has encountered an error!-  " & ex.Message, "ODL 2008", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -94,7 +94,7 @@ Partial Public Class DailyLog
             Call ConnectToLogDB()
             Dim reader As OleDbDataReader = Nothing
             Dim cmd3 As New OleDbCommand
-            cmd3.Connection = OleDbConnection3
+            cmd3.Connection = LogConnection
             ' Rows with no location are skipped, so UCase never receives a database null here.
             cmd3.CommandText = "Select DISTINCT Log_Location FROM Log WHERE (((Log_Location) Is Not Null))ORDER BY Log_Location; "
             Try
@@ -105,7 +105,7 @@ Partial Public Class DailyLog
                 Loop
             Finally
                 If Not reader Is Nothing Then reader.Close()
-                OleDbConnection3.Close()
+                LogConnection.Close()
             End Try
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)

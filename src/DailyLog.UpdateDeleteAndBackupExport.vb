@@ -85,7 +85,7 @@ Partial Public Class DailyLog
             ConnectToLogDB()
             Dim getData As OleDb.OleDbDataReader = Nothing
             Dim oleDbCommand As OleDb.OleDbCommand = New OleDb.OleDbCommand
-            oleDbCommand.Connection = OleDbConnection3
+            oleDbCommand.Connection = LogConnection
             oleDbCommand.CommandText = "Select DISTINCT Log_User FROM Log WHERE (((Log_User) Is Not Null))ORDER BY Log_User; "
 
             Try
@@ -95,7 +95,7 @@ Partial Public Class DailyLog
                 Loop
             Finally
                 If Not getData Is Nothing Then getData.Close()
-                OleDbConnection3.Close()
+                LogConnection.Close()
             End Try
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -108,7 +108,7 @@ Partial Public Class DailyLog
             ConnectToLogDB()
             Dim getData As OleDb.OleDbDataReader = Nothing
             Dim oleDbCommand As OleDb.OleDbCommand = New OleDb.OleDbCommand
-            oleDbCommand.Connection = OleDbConnection3
+            oleDbCommand.Connection = LogConnection
 
             oleDbCommand.CommandText = "Select DISTINCT Log_EntryType FROM Log WHERE (((Log_EntryType) Is Not Null))ORDER BY Log_EntryType; "
 
@@ -119,7 +119,7 @@ Partial Public Class DailyLog
                 Loop
             Finally
                 If Not getData Is Nothing Then getData.Close()
-                OleDbConnection3.Close()
+                LogConnection.Close()
             End Try
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -132,7 +132,7 @@ Partial Public Class DailyLog
             ConnectToLogDB()
             Dim getData As OleDb.OleDbDataReader = Nothing
             Dim oleDbCommand As OleDb.OleDbCommand = New OleDb.OleDbCommand
-            oleDbCommand.Connection = OleDbConnection3
+            oleDbCommand.Connection = LogConnection
 
             oleDbCommand.CommandText = "Select DISTINCT Log_Reference FROM Log WHERE (((Log_Reference) Is Not Null))ORDER BY Log_Reference; "
 
@@ -143,7 +143,7 @@ Partial Public Class DailyLog
                 Loop
             Finally
                 If Not getData Is Nothing Then getData.Close()
-                OleDbConnection3.Close()
+                LogConnection.Close()
             End Try
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -470,7 +470,7 @@ Partial Public Class DailyLog
                                 'INSERT THE LOG RECORDS
 
                                 ConnectToLogDB()
-                                ocdDeleteLog.Connection = OleDbConnection3
+                                ocdDeleteLog.Connection = LogConnection
                                 ' The insert runs on the local connection and reaches the backup
                                 ' file through Jet's bracketed external database syntax, so one
                                 ' statement copies the whole Log row. The Log tables in both files
@@ -483,7 +483,7 @@ Partial Public Class DailyLog
                                 ' "new" mode records already in the backup are skipped, so
                                 ' confirming (10) records of which 3 already exist reports (7).
                                 bsCount = bsCount + 1
-                                ocdCopyCite.Connection = OleDbConnection3
+                                ocdCopyCite.Connection = LogConnection
                                 ocdCopyCite.CommandText = "INSERT INTO [;DATABASE=" & AgyInfo(14) & ";PWD=BACKUP_DB_PASSWORD].Cite Select * FROM Cite WHERE Log_ID = ?; "
                                 ocdCopyCite.Parameters.Clear()
                                 ocdCopyCite.Parameters.AddWithValue("Log_ID", If(currID, ""))
@@ -501,14 +501,14 @@ Partial Public Class DailyLog
                                     Application.DoEvents()
 
                                     ConnectToLogDB()
-                                    ocdDeleteLog.Connection = OleDbConnection3
+                                    ocdDeleteLog.Connection = LogConnection
                                     ocdDeleteLog.CommandText = "INSERT INTO [;DATABASE=" & AgyInfo(14) & ";PWD=BACKUP_DB_PASSWORD].Log Select * FROM Log WHERE Log_ID = ?; "
                                     ocdDeleteLog.Parameters.Clear()
                                     ocdDeleteLog.Parameters.AddWithValue("Log_ID", If(currID, ""))
                                     ocdDeleteLog.ExecuteNonQuery()
                                     bsCount = bsCount + 1
 
-                                    ocdCopyCite.Connection = OleDbConnection3
+                                    ocdCopyCite.Connection = LogConnection
                                     ocdCopyCite.CommandText = "INSERT INTO [;DATABASE=" & AgyInfo(14) & ";PWD=BACKUP_DB_PASSWORD].Cite Select * FROM Cite WHERE Log_ID = ?; "
                                     ocdCopyCite.Parameters.Clear()
                                     ocdCopyCite.Parameters.AddWithValue("Log_ID", If(currID, ""))

@@ -263,7 +263,7 @@ Partial Public Class Expenses
             ' ConnectToExpense is called on each fill because the Finally block below disposes the
             ' shared connection.
             ConnectToExpense()
-            sqlCmd.Connection = OleDbConnection5
+            sqlCmd.Connection = ExpenseConnection
             sqlCmd.CommandText = "Select DISTINCT SUBTYPE_Type FROM tblSubTypes WHERE (((SUBTYPE_Type) Is Not Null))ORDER BY SUBTYPE_Type; "
             sqlRead = sqlCmd.ExecuteReader
             ' Items are added in the order the query returns them, which is alphabetical by
@@ -273,7 +273,7 @@ Partial Public Class Expenses
             Loop
             sqlRead.Close()
 
-            OleDbConnection5.Close()
+            ExpenseConnection.Close()
             If sqlCmd IsNot Nothing Then
                 sqlCmd.Dispose()
             End If
@@ -286,11 +286,11 @@ Partial Public Class Expenses
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             ' Closes and disposes the connection whether the read succeeded or threw.
-            If OleDbConnection5 Is Nothing = False Then
-                If OleDbConnection5.State = ConnectionState.Open Then
-                    OleDbConnection5.Close()
+            If ExpenseConnection Is Nothing = False Then
+                If ExpenseConnection.State = ConnectionState.Open Then
+                    ExpenseConnection.Close()
                 End If
-                OleDbConnection5.Dispose()
+                ExpenseConnection.Dispose()
             End If
         End Try
     End Sub
@@ -448,14 +448,14 @@ Partial Public Class Expenses
             ' Clearing first stops repeated menu picks from adding duplicate names.
             cboSelList.Items.Clear()
             ConnectToExpense()
-            sqlCmd.Connection = OleDbConnection5
+            sqlCmd.Connection = ExpenseConnection
             sqlCmd.CommandText = "Select DISTINCT Log_Assignee FROM tblMaintLog WHERE (((Log_Assignee) Is Not Null))ORDER BY Log_Assignee; "
             sqlRead = sqlCmd.ExecuteReader
             Do While sqlRead.Read
                 cboSelList.Items.Add(sqlRead("Log_Assignee"))
             Loop
             sqlRead.Close()
-            OleDbConnection5.Close()
+            ExpenseConnection.Close()
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try

@@ -134,7 +134,7 @@ Partial Public Class Expenses
       Try
          Me.cboSelList.Items.Clear()
          Module1.ConnectToExpense()
-         thisPaidtoCmd.Connection = OleDbConnection5
+         thisPaidtoCmd.Connection = ExpenseConnection
          ' DISTINCT with the Not Null filter gives one entry per payee and no blank entry.
          thisPaidtoCmd.CommandText = "Select DISTINCT Log_Payee FROM tblMaintLog WHERE (((Log_Payee) Is Not Null))ORDER BY Log_Payee; "
          thisPaidtoReader = thisPaidtoCmd.ExecuteReader()
@@ -144,7 +144,7 @@ Partial Public Class Expenses
          thisPaidtoReader.Close()
          ' The shared connection is closed after reading so the next caller that connects does not
          ' find it still open.
-         OleDbConnection5.Close()
+         ExpenseConnection.Close()
       Catch ex As Exception
          MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
@@ -468,7 +468,7 @@ Partial Public Class Expenses
                         K9Main.lblStatus.Text = "Exporting Item # " & TblMaintLogBindingNavigator.BindingSource.Position.ToString & "."
                         Application.DoEvents()
                         ConnectToExpense()
-                        appcmd2.Connection = OleDbConnection5
+                        appcmd2.Connection = ExpenseConnection
                         ' The bracketed DATABASE/PWD prefix is Jet syntax for an external target
                         ' table. The local tblMaintLog row is selected and appended to the home
                         ' database's tblMaintLog in one statement.
@@ -477,7 +477,7 @@ Partial Public Class Expenses
                         appcmd2.Parameters.Clear()
                         appcmd2.Parameters.AddWithValue("@LOG_ID", If(aThisTable, ""))
                         appcmd2.ExecuteNonQuery()
-                        OleDbConnection5.Close()
+                        ExpenseConnection.Close()
                         ' i counts only inserted rows. It can be lower than the count shown in the
                         ' confirmation prompt when "new" skips rows that already exist.
                         i += 1
@@ -486,13 +486,13 @@ Partial Public Class Expenses
                            K9Main.lblStatus.Text = "Exporting Item # " & TblMaintLogBindingNavigator.BindingSource.Position.ToString & "."
                            Application.DoEvents()
                            ConnectToExpense()
-                           appcmd2.Connection = OleDbConnection5
+                           appcmd2.Connection = ExpenseConnection
                            appcmd2.CommandText = "INSERT INTO [;DATABASE=" & AgyInfo(13) & ";PWD=DB_PASSWORD].tblMaintLog " _
                             & "Select * FROM tblMaintLog WHERE LOG_ID = ?; "
                            appcmd2.Parameters.Clear()
                            appcmd2.Parameters.AddWithValue("@LOG_ID", If(aThisTable, ""))
                            appcmd2.ExecuteNonQuery()
-                           OleDbConnection5.Close()
+                           ExpenseConnection.Close()
                            i += 1
                         End If
                         thisRecReader.Close()
@@ -533,8 +533,8 @@ Partial Public Class Expenses
             End If
             dbconn.Dispose()
          End If
-         If Not OleDbConnection5 Is Nothing AndAlso OleDbConnection5.State = ConnectionState.Open Then
-            OleDbConnection5.Close()
+         If Not ExpenseConnection Is Nothing AndAlso ExpenseConnection.State = ConnectionState.Open Then
+            ExpenseConnection.Close()
          End If
          strProvider = Nothing
          strConn = Nothing

@@ -81,7 +81,7 @@ Partial Public Class Expenses
                                 Application.DoEvents()
                                 'Connect to access database & select *
                                 ConnectToExpense()
-                                exCmd.Connection = OleDbConnection5
+                                exCmd.Connection = ExpenseConnection
                                 exCmd.Parameters.Clear()
                                 exCmd.CommandText = "Select * FROM tblMaintLog WHERE LOG_ID = ? "
                                 exCmd.Parameters.AddWithValue("@LOG_ID", "" & strItemId)
@@ -113,7 +113,7 @@ Partial Public Class Expenses
                                     End While
                                 End If
                                 Exreader.Close()
-                                OleDbConnection5.Close()
+                                ExpenseConnection.Close()
                                 intSuccesfull += 1
                         End Select
                         'Move to the next record
@@ -159,11 +159,11 @@ Partial Public Class Expenses
                 OracleConnection1.Dispose()
             End If
 
-            If Not OleDbConnection5 Is Nothing Then
-                If OleDbConnection5.State = ConnectionState.Open Then
-                    OleDbConnection5.Close()
+            If Not ExpenseConnection Is Nothing Then
+                If ExpenseConnection.State = ConnectionState.Open Then
+                    ExpenseConnection.Close()
                 End If
-                OleDbConnection5.Dispose()
+                ExpenseConnection.Dispose()
             End If
             strItemId = Nothing
             'Clear the Items exported count to zero.
@@ -191,12 +191,12 @@ Partial Public Class Expenses
             ConnectToExpense()
             ' Asks for the column list of tblCheckData only. Zero rows means the table does not
             ' exist.
-            schemaDT = OleDbConnection5.GetOleDbSchemaTable(OleDb.OleDbSchemaGuid.Columns, New Object() {Nothing, Nothing, "tblCheckData"})
+            schemaDT = ExpenseConnection.GetOleDbSchemaTable(OleDb.OleDbSchemaGuid.Columns, New Object() {Nothing, Nothing, "tblCheckData"})
 
             If schemaDT.Rows.Count <> 0 Then
                 ConnectToExpense()
 
-                cmdPrimaryRespdtls.Connection = OleDbConnection5
+                cmdPrimaryRespdtls.Connection = ExpenseConnection
                 customerquery = _
                 "Select DISTINCT tblCheckData_DBlevel FROM tblCheckData" & _
                 " WHERE (((tblCheckData_DBlevel) Is Not Null)); "
@@ -206,7 +206,7 @@ Partial Public Class Expenses
                 ' The table exists but holds no level row, so one is added with level 100. The
                 ' date is written as text in the current culture's format.
                 If drCustomer.Read() = False Then
-                    cmdUpdtCnt.Connection = OleDbConnection5
+                    cmdUpdtCnt.Connection = ExpenseConnection
                     customerquery = "INSERT INTO tblCheckData (tblCheckDataID, tblCheckData_DBlevel, tblCheckData_Date)" & _
                     "VALUES ('DBID', '100', '" & Date.Now & "'); "
                     cmdUpdtCnt.CommandText = customerquery
@@ -216,18 +216,18 @@ Partial Public Class Expenses
 
                 drCustomer.Close()
 
-                OleDbConnection5.Close()
+                ExpenseConnection.Close()
 
             Else
                 'Create a new table for the current table.
-                cmdPrimaryRespdtls.Connection = OleDbConnection5
+                cmdPrimaryRespdtls.Connection = ExpenseConnection
                 ' Creating the marker table and widening LOG_ID are done together, so the alter
                 ' runs only on a database that has no tblCheckData yet. This branch adds no level
                 ' row; the first branch adds it on the next call.
                 cmdPrimaryRespdtls.CommandText = "CREATE TABLE tblCheckData (tblCheckDataID TEXT(50) PRIMARY KEY, tblCheckData_DBlevel NUMBER, tblCheckData_Date DATE); "
                 cmdPrimaryRespdtls.ExecuteNonQuery()
 
-                cmdPrimaryRespdtls.Connection = OleDbConnection5
+                cmdPrimaryRespdtls.Connection = ExpenseConnection
                 cmdPrimaryRespdtls.CommandText = "ALTER TABLE tblMaintLog ALTER COLUMN LOG_ID TEXT(50); "
                 cmdPrimaryRespdtls.ExecuteNonQuery()
                 ' After this change, other installs must meet the minimum version named in the
@@ -239,7 +239,7 @@ Partial Public Class Expenses
                                 "please notify other department K-9 handlers or your IT department where necessary. An error will occur on " & _
                                 "any computer that opens the Expense form without the update.", "***IMPORTANT MESSAGE***", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             End If
-            OleDbConnection5.Close()
+            ExpenseConnection.Close()
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
         Finally
@@ -249,11 +249,11 @@ Partial Public Class Expenses
             End If
 
             'Dispose of the Access connection.
-            If Not OleDbConnection5 Is Nothing Then
-                If OleDbConnection5.State = ConnectionState.Open Then
-                    OleDbConnection5.Close()
+            If Not ExpenseConnection Is Nothing Then
+                If ExpenseConnection.State = ConnectionState.Open Then
+                    ExpenseConnection.Close()
                 End If
-                OleDbConnection5.Dispose()
+                ExpenseConnection.Dispose()
             End If
         End Try
     End Sub

@@ -22,15 +22,15 @@ Public Class FixForm
             ' are already added, and a rerun fails on the first ALTER because those columns exist.
             connectToDB()
 
-            cmd2.Connection = OleDbConnection1
+            cmd2.Connection = K9Connection
             cmd2.CommandText = "ALTER TABLE Bolo ADD COLUMN Bolo_Reason TEXT(50), Bolo_Notes TEXT(250); "
             cmd2.ExecuteNonQuery()
 
-            cmd3.Connection = OleDbConnection1
+            cmd3.Connection = K9Connection
             cmd3.CommandText = "ALTER TABLE BoloVeh ADD COLUMN BoloVeh_Reason TEXT(50), BoloVeh_Notes TEXT(255); "
             cmd3.ExecuteNonQuery()
 
-            OleDbConnection1.Close()
+            K9Connection.Close()
             ' Disabling the button after success stops the columns being added twice from this
             ' form instance.
             btnBolo.Enabled = False
@@ -44,7 +44,7 @@ Public Class FixForm
             End If
             cmd2.Dispose()
             cmd3.Dispose()
-            OleDbConnection1.Close()
+            K9Connection.Close()
         End Try
     End Sub
 End Class

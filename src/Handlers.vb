@@ -29,13 +29,13 @@ Partial Public Class Handlers
                 connectToDB()
                 Dim tempResult As Integer
                 Try
-                    Dim cmd As New OleDbCommand("SELECT COUNT(*) from PicInfo WHERE Pic_Process = 'Handler'" & " AND Pic_Misc = ?", OleDbConnection1)
+                    Dim cmd As New OleDbCommand("SELECT COUNT(*) from PicInfo WHERE Pic_Process = 'Handler'" & " AND Pic_Misc = ?", K9Connection)
                     ' OLE DB binds "?" by position, not name, so parameters must follow their order in
                     ' the SQL.
                     cmd.Parameters.AddWithValue("?", Handler_InfoTextBox1.Text)
                     tempResult = cmd.ExecuteScalar()
                 Finally
-                    OleDbConnection1.Close()
+                    K9Connection.Close()
                 End Try
                 ' COUNT(*) is 0 when nothing matches, giving "Files (0)"; three matches give
                 ' "Files (3)".

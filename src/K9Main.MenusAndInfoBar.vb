@@ -67,7 +67,7 @@ Partial Public Class K9Main
         Try
             Me.reminderText = ""
             ConnectToLogDB()
-            Dim cmd As New OleDb.OleDbCommand("SELECT Log_Start, Log_Entry FROM Log WHERE Log_User = ? AND Log_EntryType LIKE ?", OleDbConnection3)
+            Dim cmd As New OleDb.OleDbCommand("SELECT Log_Start, Log_Entry FROM Log WHERE Log_User = ? AND Log_EntryType LIKE ?", LogConnection)
             cmd.Parameters.AddWithValue("?", AgyInfo(3) & "")
             cmd.Parameters.AddWithValue("?", "Reminder%")
             Dim reader As OleDb.OleDbDataReader = cmd.ExecuteReader()
@@ -77,13 +77,13 @@ Partial Public Class K9Main
                 End If
             Loop
             reader.Close()
-            OleDbConnection3.Close()
+            LogConnection.Close()
             Me.lnkReminders.Visible = (Me.reminderText <> "")
             Me.lnkEditReminders.Visible = Me.lnkReminders.Visible
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
-            If OleDbConnection3 IsNot Nothing Then OleDbConnection3.Close()
+            If LogConnection IsNot Nothing Then LogConnection.Close()
         End Try
     End Sub
 

@@ -39,13 +39,13 @@ Public Class LookUp
             ' Cleared before the query, so a failed query leaves the list empty. This method's own
             ' error box comes first, and fillAll then adds its no-items notice.
             ListBox1.Items.Clear()
-            ' connectToDB has to leave OleDbConnection1 open, because ExecuteReader throws on a
+            ' connectToDB has to leave K9Connection open, because ExecuteReader throws on a
             ' closed connection.
             connectToDB()
             Dim reader As OleDbDataReader
             Dim oledbcmd As New OleDbCommand
             With oledbcmd
-                .Connection = OleDbConnection1
+                .Connection = K9Connection
                 .CommandText = "Select DISTINCT UseType_Type FROM usagetypes WHERE (((UseType_Type) Is Not Null))" & _
                 "ORDER BY UseType_Type; "
                 reader = .ExecuteReader
@@ -61,7 +61,7 @@ Public Class LookUp
             End While
             ' The reader is closed before the connection it reads from.
             reader.Close()
-            OleDbConnection1.Close()
+            K9Connection.Close()
             If oledbcmd IsNot Nothing Then
                 oledbcmd.Dispose()
             End If
@@ -75,12 +75,12 @@ Public Class LookUp
                 MessageBoxIcon.Error)
         Finally
             ' Runs on success and failure alike. The connection is disposed after every fill, so
-            ' each later fill relies on connectToDB to hand back a usable OleDbConnection1.
-            If OleDbConnection1 IsNot Nothing Then
-                If OleDbConnection1.State = ConnectionState.Open Then
-                    OleDbConnection1.Close()
+            ' each later fill relies on connectToDB to hand back a usable K9Connection.
+            If K9Connection IsNot Nothing Then
+                If K9Connection.State = ConnectionState.Open Then
+                    K9Connection.Close()
                 End If
-                OleDbConnection1.Dispose()
+                K9Connection.Dispose()
             End If
 
         End Try
@@ -114,7 +114,7 @@ Public Class LookUp
             Dim reader As OleDbDataReader
             Dim oledbcmd As New OleDbCommand
             With oledbcmd
-                .Connection = OleDbConnection1
+                .Connection = K9Connection
                 .CommandText = "Select DISTINCT districtID FROM districts WHERE (((districtID) Is Not Null))" & _
                 "ORDER BY districtID; "
                 reader = .ExecuteReader
@@ -127,7 +127,7 @@ Public Class LookUp
 
             End While
             reader.Close()
-            OleDbConnection1.Close()
+            K9Connection.Close()
             If oledbcmd IsNot Nothing Then
                 oledbcmd.Dispose()
             End If
@@ -140,11 +140,11 @@ Public Class LookUp
                 ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, _
                 MessageBoxIcon.Error)
         Finally
-            If OleDbConnection1 IsNot Nothing Then
-                If OleDbConnection1.State = ConnectionState.Open Then
-                    OleDbConnection1.Close()
+            If K9Connection IsNot Nothing Then
+                If K9Connection.State = ConnectionState.Open Then
+                    K9Connection.Close()
                 End If
-                OleDbConnection1.Dispose()
+                K9Connection.Dispose()
             End If
 
         End Try
@@ -162,7 +162,7 @@ Public Class LookUp
             Dim reader As OleDbDataReader
             Dim oledbcmd As New OleDbCommand
             With oledbcmd
-                .Connection = OleDbConnection1
+                .Connection = K9Connection
                 .CommandText = "Select DISTINCT K9_Name, K9Info_TypeTraining FROM k9info WHERE (((K9_Name) Is Not Null))" & _
                 "ORDER BY K9_Name; "
                 reader = .ExecuteReader
@@ -175,7 +175,7 @@ Public Class LookUp
 
             End While
             reader.Close()
-            OleDbConnection1.Close()
+            K9Connection.Close()
             If oledbcmd IsNot Nothing Then
                 oledbcmd.Dispose()
             End If
@@ -188,11 +188,11 @@ Public Class LookUp
                 ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, _
                 MessageBoxIcon.Error)
         Finally
-            If OleDbConnection1 IsNot Nothing Then
-                If OleDbConnection1.State = ConnectionState.Open Then
-                    OleDbConnection1.Close()
+            If K9Connection IsNot Nothing Then
+                If K9Connection.State = ConnectionState.Open Then
+                    K9Connection.Close()
                 End If
-                OleDbConnection1.Dispose()
+                K9Connection.Dispose()
             End If
 
         End Try
@@ -211,7 +211,7 @@ Public Class LookUp
             Dim reader As OleDbDataReader
             Dim oledbcmd As New OleDbCommand
             With oledbcmd
-                .Connection = OleDbConnection1
+                .Connection = K9Connection
                 .CommandText = "Select DISTINCT Handler_Info FROM handlerinfo WHERE (((Handler_Info) Is Not Null))" & _
                 "ORDER BY Handler_Info; "
                 reader = .ExecuteReader
@@ -224,7 +224,7 @@ Public Class LookUp
 
             End While
             reader.Close()
-            OleDbConnection1.Close()
+            K9Connection.Close()
             If oledbcmd IsNot Nothing Then
                 oledbcmd.Dispose()
             End If
@@ -238,11 +238,11 @@ Public Class LookUp
                 MessageBoxIcon.Error)
 
         Finally
-            If OleDbConnection1 IsNot Nothing Then
-                If OleDbConnection1.State = ConnectionState.Open Then
-                    OleDbConnection1.Close()
+            If K9Connection IsNot Nothing Then
+                If K9Connection.State = ConnectionState.Open Then
+                    K9Connection.Close()
                 End If
-                OleDbConnection1.Dispose()
+                K9Connection.Dispose()
             End If
 
         End Try
@@ -258,7 +258,7 @@ Public Class LookUp
             Dim reader As OleDbDataReader
             Dim oledbcmd As New OleDbCommand
             With oledbcmd
-                .Connection = OleDbConnection1
+                .Connection = K9Connection
                 .CommandText = "Select DISTINCT USE_ReqMethod FROM USEMain WHERE (((USE_ReqMethod) Is Not Null)); "
                 reader = .ExecuteReader
 
@@ -269,7 +269,7 @@ Public Class LookUp
 
             End While
             reader.Close()
-            OleDbConnection1.Close()
+            K9Connection.Close()
             If oledbcmd IsNot Nothing Then
                 oledbcmd.Dispose()
             End If
@@ -284,11 +284,11 @@ Public Class LookUp
                 MessageBoxIcon.Error)
 
         Finally
-            If OleDbConnection1 IsNot Nothing Then
-                If OleDbConnection1.State = ConnectionState.Open Then
-                    OleDbConnection1.Close()
+            If K9Connection IsNot Nothing Then
+                If K9Connection.State = ConnectionState.Open Then
+                    K9Connection.Close()
                 End If
-                OleDbConnection1.Dispose()
+                K9Connection.Dispose()
             End If
 
         End Try
@@ -304,7 +304,7 @@ Public Class LookUp
             Dim reader As OleDbDataReader
             Dim oledbcmd As New OleDbCommand
             With oledbcmd
-                .Connection = OleDbConnection1
+                .Connection = K9Connection
                 .CommandText = "Select DISTINCT USE_ReqFor FROM USEMain WHERE (((ReqFor) Is Not Null)); "
                 reader = .ExecuteReader
 
@@ -316,7 +316,7 @@ Public Class LookUp
 
             End While
             reader.Close()
-            OleDbConnection1.Close()
+            K9Connection.Close()
             If oledbcmd IsNot Nothing Then
                 oledbcmd.Dispose()
             End If
@@ -330,11 +330,11 @@ Public Class LookUp
                 MessageBoxIcon.Error)
 
         Finally
-            If OleDbConnection1 IsNot Nothing Then
-                If OleDbConnection1.State = ConnectionState.Open Then
-                    OleDbConnection1.Close()
+            If K9Connection IsNot Nothing Then
+                If K9Connection.State = ConnectionState.Open Then
+                    K9Connection.Close()
                 End If
-                OleDbConnection1.Dispose()
+                K9Connection.Dispose()
             End If
 
         End Try
@@ -352,7 +352,7 @@ Public Class LookUp
             Dim reader As OleDbDataReader
             Dim oledbcmd As New OleDbCommand
             With oledbcmd
-                .Connection = OleDbConnection1
+                .Connection = K9Connection
                 .CommandText = "Select DISTINCT USE_ReqOfficer FROM USEMain WHERE (((ReqOfficer) Is Not Null)); "
                 reader = .ExecuteReader
 
@@ -364,7 +364,7 @@ Public Class LookUp
 
             End While
             reader.Close()
-            OleDbConnection1.Close()
+            K9Connection.Close()
             If oledbcmd IsNot Nothing Then
                 oledbcmd.Dispose()
             End If
@@ -378,11 +378,11 @@ Public Class LookUp
                 MessageBoxIcon.Error)
 
         Finally
-            If OleDbConnection1 IsNot Nothing Then
-                If OleDbConnection1.State = ConnectionState.Open Then
-                    OleDbConnection1.Close()
+            If K9Connection IsNot Nothing Then
+                If K9Connection.State = ConnectionState.Open Then
+                    K9Connection.Close()
                 End If
-                OleDbConnection1.Dispose()
+                K9Connection.Dispose()
             End If
 
         End Try
@@ -400,7 +400,7 @@ Public Class LookUp
             Dim reader As OleDbDataReader
             Dim oledbcmd As New OleDbCommand
             With oledbcmd
-                .Connection = OleDbConnection1
+                .Connection = K9Connection
                 .CommandText = "Select DISTINCT USE_ReqAgy FROM USEMain WHERE (((ReqAgy) Is Not Null)); "
                 reader = .ExecuteReader
 
@@ -412,7 +412,7 @@ Public Class LookUp
 
             End While
             reader.Close()
-            OleDbConnection1.Close()
+            K9Connection.Close()
             If oledbcmd IsNot Nothing Then
                 oledbcmd.Dispose()
             End If
@@ -426,11 +426,11 @@ Public Class LookUp
                 MessageBoxIcon.Error)
 
         Finally
-            If OleDbConnection1 IsNot Nothing Then
-                If OleDbConnection1.State = ConnectionState.Open Then
-                    OleDbConnection1.Close()
+            If K9Connection IsNot Nothing Then
+                If K9Connection.State = ConnectionState.Open Then
+                    K9Connection.Close()
                 End If
-                OleDbConnection1.Dispose()
+                K9Connection.Dispose()
             End If
 
         End Try
@@ -448,7 +448,7 @@ Public Class LookUp
             Dim reader As OleDbDataReader
             Dim oledbcmd As New OleDbCommand
             With oledbcmd
-                .Connection = OleDbConnection1
+                .Connection = K9Connection
                 .CommandText = "Select DISTINCT LocCity FROM USEMain WHERE (((LocCity) Is Not Null))" & _
                 "ORDER BY LocCity; "
                 reader = .ExecuteReader
@@ -461,7 +461,7 @@ Public Class LookUp
 
             End While
             reader.Close()
-            OleDbConnection1.Close()
+            K9Connection.Close()
             If oledbcmd IsNot Nothing Then
                 oledbcmd.Dispose()
             End If
@@ -476,11 +476,11 @@ Public Class LookUp
                 MessageBoxIcon.Error)
 
         Finally
-            If OleDbConnection1 IsNot Nothing Then
-                If OleDbConnection1.State = ConnectionState.Open Then
-                    OleDbConnection1.Close()
+            If K9Connection IsNot Nothing Then
+                If K9Connection.State = ConnectionState.Open Then
+                    K9Connection.Close()
                 End If
-                OleDbConnection1.Dispose()
+                K9Connection.Dispose()
             End If
 
         End Try
@@ -499,7 +499,7 @@ Public Class LookUp
             Dim reader As OleDbDataReader
             Dim oledbcmd As New OleDbCommand
             With oledbcmd
-                .Connection = OleDbConnection1
+                .Connection = K9Connection
                 .CommandText = "Select DISTINCT Ground_Condition  FROM groundcond WHERE (((Ground_Condition) Is Not Null))" & _
                 "ORDER BY Ground_Condition; "
                 reader = .ExecuteReader
@@ -512,7 +512,7 @@ Public Class LookUp
 
             End While
             reader.Close()
-            OleDbConnection1.Close()
+            K9Connection.Close()
             If oledbcmd IsNot Nothing Then
                 oledbcmd.Dispose()
             End If
@@ -526,11 +526,11 @@ Public Class LookUp
                 MessageBoxIcon.Error)
 
         Finally
-            If OleDbConnection1 IsNot Nothing Then
-                If OleDbConnection1.State = ConnectionState.Open Then
-                    OleDbConnection1.Close()
+            If K9Connection IsNot Nothing Then
+                If K9Connection.State = ConnectionState.Open Then
+                    K9Connection.Close()
                 End If
-                OleDbConnection1.Dispose()
+                K9Connection.Dispose()
             End If
 
         End Try
@@ -549,7 +549,7 @@ Public Class LookUp
             Dim reader As OleDbDataReader
             Dim oledbcmd As New OleDbCommand
             With oledbcmd
-                .Connection = OleDbConnection1
+                .Connection = K9Connection
                 .CommandText = "Select DISTINCT sessiontype FROM sessiontype WHERE (((sessiontype) Is Not Null))" & _
                 "ORDER BY sessiontype; "
                 reader = .ExecuteReader
@@ -562,7 +562,7 @@ Public Class LookUp
 
             End While
             reader.Close()
-            OleDbConnection1.Close()
+            K9Connection.Close()
             If oledbcmd IsNot Nothing Then
                 oledbcmd.Dispose()
             End If
@@ -576,11 +576,11 @@ Public Class LookUp
                 MessageBoxIcon.Error)
 
         Finally
-            If OleDbConnection1 IsNot Nothing Then
-                If OleDbConnection1.State = ConnectionState.Open Then
-                    OleDbConnection1.Close()
+            If K9Connection IsNot Nothing Then
+                If K9Connection.State = ConnectionState.Open Then
+                    K9Connection.Close()
                 End If
-                OleDbConnection1.Dispose()
+                K9Connection.Dispose()
             End If
 
         End Try
@@ -599,7 +599,7 @@ Public Class LookUp
             Dim reader As OleDbDataReader
             Dim oledbcmd As New OleDbCommand
             With oledbcmd
-                .Connection = OleDbConnection1
+                .Connection = K9Connection
                 .CommandText = "Select DISTINCT weathercond FROM weather WHERE (((weathercond) Is Not Null))" & _
                 "ORDER BY weathercond;  "
                 reader = .ExecuteReader
@@ -612,7 +612,7 @@ Public Class LookUp
 
             End While
             reader.Close()
-            OleDbConnection1.Close()
+            K9Connection.Close()
             If oledbcmd IsNot Nothing Then
                 oledbcmd.Dispose()
             End If
@@ -627,11 +627,11 @@ Public Class LookUp
                 MessageBoxIcon.Error)
 
         Finally
-            If OleDbConnection1 IsNot Nothing Then
-                If OleDbConnection1.State = ConnectionState.Open Then
-                    OleDbConnection1.Close()
+            If K9Connection IsNot Nothing Then
+                If K9Connection.State = ConnectionState.Open Then
+                    K9Connection.Close()
                 End If
-                OleDbConnection1.Dispose()
+                K9Connection.Dispose()
             End If
 
         End Try
@@ -648,7 +648,7 @@ Public Class LookUp
             Dim reader As OleDbDataReader
             Dim oledbcmd As New OleDbCommand
             With oledbcmd
-                .Connection = OleDbConnection1
+                .Connection = K9Connection
                 .CommandText = "Select DISTINCT Teamtype FROM teamtypes WHERE (((Teamtype) Is Not Null))" & _
                 "ORDER BY Teamtype;  "
                 reader = .ExecuteReader
@@ -661,7 +661,7 @@ Public Class LookUp
 
             End While
             reader.Close()
-            OleDbConnection1.Close()
+            K9Connection.Close()
             If oledbcmd IsNot Nothing Then
                 oledbcmd.Dispose()
             End If
@@ -676,11 +676,11 @@ Public Class LookUp
                 MessageBoxIcon.Error)
 
         Finally
-            If OleDbConnection1 IsNot Nothing Then
-                If OleDbConnection1.State = ConnectionState.Open Then
-                    OleDbConnection1.Close()
+            If K9Connection IsNot Nothing Then
+                If K9Connection.State = ConnectionState.Open Then
+                    K9Connection.Close()
                 End If
-                OleDbConnection1.Dispose()
+                K9Connection.Dispose()
             End If
 
         End Try
@@ -1039,7 +1039,7 @@ Public Class LookUp
             Dim reader As OleDbDataReader
             Dim oledbcmd As New OleDbCommand
             With oledbcmd
-                .Connection = OleDbConnection1
+                .Connection = K9Connection
                 .CommandText = "Select DISTINCT unittype FROM Unittable WHERE (((unittype) Is Not Null))" & _
                 "ORDER BY unittype; "
                 reader = .ExecuteReader
@@ -1052,7 +1052,7 @@ Public Class LookUp
 
             End While
             reader.Close()
-            OleDbConnection1.Close()
+            K9Connection.Close()
             If oledbcmd IsNot Nothing Then
                 oledbcmd.Dispose()
             End If
@@ -1066,11 +1066,11 @@ Public Class LookUp
                 MessageBoxIcon.Error)
 
         Finally
-            If OleDbConnection1 IsNot Nothing Then
-                If OleDbConnection1.State = ConnectionState.Open Then
-                    OleDbConnection1.Close()
+            If K9Connection IsNot Nothing Then
+                If K9Connection.State = ConnectionState.Open Then
+                    K9Connection.Close()
                 End If
-                OleDbConnection1.Dispose()
+                K9Connection.Dispose()
             End If
 
         End Try
@@ -1088,7 +1088,7 @@ Public Class LookUp
             Dim reader As OleDbDataReader
             Dim oledbcmd As New OleDbCommand
             With oledbcmd
-                .Connection = OleDbConnection1
+                .Connection = K9Connection
                 .CommandText = "Select DISTINCT hidelocsel FROM hideloc WHERE (((hidelocsel) Is Not Null))" & _
                 "ORDER BY hidelocsel; "
                 reader = .ExecuteReader
@@ -1101,7 +1101,7 @@ Public Class LookUp
 
             End While
             reader.Close()
-            OleDbConnection1.Close()
+            K9Connection.Close()
             If oledbcmd IsNot Nothing Then
                 oledbcmd.Dispose()
             End If
@@ -1115,11 +1115,11 @@ Public Class LookUp
                 MessageBoxIcon.Error)
 
         Finally
-            If OleDbConnection1 IsNot Nothing Then
-                If OleDbConnection1.State = ConnectionState.Open Then
-                    OleDbConnection1.Close()
+            If K9Connection IsNot Nothing Then
+                If K9Connection.State = ConnectionState.Open Then
+                    K9Connection.Close()
                 End If
-                OleDbConnection1.Dispose()
+                K9Connection.Dispose()
             End If
 
         End Try
@@ -1137,7 +1137,7 @@ Public Class LookUp
             Dim reader As OleDbDataReader
             Dim oledbcmd As New OleDbCommand
             With oledbcmd
-                .Connection = OleDbConnection1
+                .Connection = K9Connection
                 .CommandText = "Select DISTINCT aggressionaction FROM aggressacts WHERE (((aggressionaction) Is Not Null))" & _
                 "ORDER BY aggressionaction; "
                 reader = .ExecuteReader
@@ -1150,7 +1150,7 @@ Public Class LookUp
 
             End While
             reader.Close()
-            OleDbConnection1.Close()
+            K9Connection.Close()
             If oledbcmd IsNot Nothing Then
                 oledbcmd.Dispose()
             End If
@@ -1165,11 +1165,11 @@ Public Class LookUp
                 MessageBoxIcon.Error)
 
         Finally
-            If OleDbConnection1 IsNot Nothing Then
-                If OleDbConnection1.State = ConnectionState.Open Then
-                    OleDbConnection1.Close()
+            If K9Connection IsNot Nothing Then
+                If K9Connection.State = ConnectionState.Open Then
+                    K9Connection.Close()
                 End If
-                OleDbConnection1.Dispose()
+                K9Connection.Dispose()
             End If
 
         End Try
@@ -1187,7 +1187,7 @@ Public Class LookUp
             Dim reader As OleDbDataReader
             Dim oledbcmd As New OleDbCommand
             With oledbcmd
-                .Connection = OleDbConnection1
+                .Connection = K9Connection
                 .CommandText = "Select DISTINCT TngTypes_Type FROM trainingtypes WHERE (((TngTypes_Type) Is Not Null))" & _
                 "ORDER BY TngTypes_Type; "
                 reader = .ExecuteReader
@@ -1200,7 +1200,7 @@ Public Class LookUp
 
             End While
             reader.Close()
-            OleDbConnection1.Close()
+            K9Connection.Close()
             If oledbcmd IsNot Nothing Then
                 oledbcmd.Dispose()
             End If
@@ -1214,11 +1214,11 @@ Public Class LookUp
                 MessageBoxIcon.Error)
 
         Finally
-            If OleDbConnection1 IsNot Nothing Then
-                If OleDbConnection1.State = ConnectionState.Open Then
-                    OleDbConnection1.Close()
+            If K9Connection IsNot Nothing Then
+                If K9Connection.State = ConnectionState.Open Then
+                    K9Connection.Close()
                 End If
-                OleDbConnection1.Dispose()
+                K9Connection.Dispose()
             End If
 
         End Try
@@ -1235,7 +1235,7 @@ Public Class LookUp
             Dim reader As OleDbDataReader
             Dim oledbcmd As New OleDbCommand
             With oledbcmd
-                .Connection = OleDbConnection1
+                .Connection = K9Connection
                 .CommandText = "Select DISTINCT ACT_Type FROM activitycodes WHERE (((ACT_Type) Is Not Null))" & _
                 "ORDER BY ACT_Type; "
                 reader = .ExecuteReader
@@ -1248,7 +1248,7 @@ Public Class LookUp
 
             End While
             reader.Close()
-            OleDbConnection1.Close()
+            K9Connection.Close()
             If oledbcmd IsNot Nothing Then
                 oledbcmd.Dispose()
             End If
@@ -1262,11 +1262,11 @@ Public Class LookUp
                 MessageBoxIcon.Error)
 
         Finally
-            If OleDbConnection1 IsNot Nothing Then
-                If OleDbConnection1.State = ConnectionState.Open Then
-                    OleDbConnection1.Close()
+            If K9Connection IsNot Nothing Then
+                If K9Connection.State = ConnectionState.Open Then
+                    K9Connection.Close()
                 End If
-                OleDbConnection1.Dispose()
+                K9Connection.Dispose()
             End If
 
         End Try
@@ -1284,7 +1284,7 @@ Public Class LookUp
             Dim reader As OleDbDataReader
             Dim oledbcmd As New OleDbCommand
             With oledbcmd
-                .Connection = OleDbConnection1
+                .Connection = K9Connection
                 .CommandText = "Select DISTINCT hidelocsel FROM hideloc WHERE (((hidelocsel) Is Not Null))" & _
                 "ORDER BY hidelocsel; "
                 reader = .ExecuteReader
@@ -1297,7 +1297,7 @@ Public Class LookUp
 
             End While
             reader.Close()
-            OleDbConnection1.Close()
+            K9Connection.Close()
             If oledbcmd IsNot Nothing Then
                 oledbcmd.Dispose()
             End If
@@ -1311,11 +1311,11 @@ Public Class LookUp
                 MessageBoxIcon.Error)
 
         Finally
-            If OleDbConnection1 IsNot Nothing Then
-                If OleDbConnection1.State = ConnectionState.Open Then
-                    OleDbConnection1.Close()
+            If K9Connection IsNot Nothing Then
+                If K9Connection.State = ConnectionState.Open Then
+                    K9Connection.Close()
                 End If
-                OleDbConnection1.Dispose()
+                K9Connection.Dispose()
             End If
 
         End Try
@@ -1332,7 +1332,7 @@ Public Class LookUp
             Dim reader As OleDbDataReader
             Dim oledbcmd As New OleDbCommand
             With oledbcmd
-                .Connection = OleDbConnection1
+                .Connection = K9Connection
                 .CommandText = "Select DISTINCT findtype FROM usagefindtypes WHERE (((findtype) Is Not Null))" & _
                 "ORDER BY findtype; "
                 reader = .ExecuteReader
@@ -1345,7 +1345,7 @@ Public Class LookUp
 
             End While
             reader.Close()
-            OleDbConnection1.Close()
+            K9Connection.Close()
             If oledbcmd IsNot Nothing Then
                 oledbcmd.Dispose()
             End If
@@ -1362,11 +1362,11 @@ Public Class LookUp
                 MessageBoxIcon.Error)
 
         Finally
-            If OleDbConnection1 IsNot Nothing Then
-                If OleDbConnection1.State = ConnectionState.Open Then
-                    OleDbConnection1.Close()
+            If K9Connection IsNot Nothing Then
+                If K9Connection.State = ConnectionState.Open Then
+                    K9Connection.Close()
                 End If
-                OleDbConnection1.Dispose()
+                K9Connection.Dispose()
             End If
 
         End Try
@@ -1757,7 +1757,7 @@ Public Class LookUp
             Dim reader As OleDbDataReader
             Dim oledbcmd As New OleDbCommand
             With oledbcmd
-                .Connection = OleDbConnection1
+                .Connection = K9Connection
                 .CommandText = "Select DISTINCT Acct_Username FROM handlerinfo WHERE (((Acct_Username) Is Not Null))" & _
                 "ORDER BY Acct_Username; "
                 reader = .ExecuteReader
@@ -1770,7 +1770,7 @@ Public Class LookUp
 
             End While
             reader.Close()
-            OleDbConnection1.Close()
+            K9Connection.Close()
             If oledbcmd IsNot Nothing Then
                 oledbcmd.Dispose()
             End If
@@ -1786,11 +1786,11 @@ Public Class LookUp
                 MessageBoxIcon.Error)
 
         Finally
-            If OleDbConnection1 IsNot Nothing Then
-                If OleDbConnection1.State = ConnectionState.Open Then
-                    OleDbConnection1.Close()
+            If K9Connection IsNot Nothing Then
+                If K9Connection.State = ConnectionState.Open Then
+                    K9Connection.Close()
                 End If
-                OleDbConnection1.Dispose()
+                K9Connection.Dispose()
             End If
 
         End Try
@@ -1806,7 +1806,7 @@ Public Class LookUp
             Dim reader As OleDbDataReader
             Dim oledbcmd As New OleDbCommand
             With oledbcmd
-                .Connection = OleDbConnection1
+                .Connection = K9Connection
                 .CommandText = "Select DISTINCT aidtype FROM aidtypes WHERE (((aidtype) Is Not Null))" & _
                 "ORDER BY aidtype; "
                 reader = .ExecuteReader
@@ -1819,7 +1819,7 @@ Public Class LookUp
 
             End While
             reader.Close()
-            OleDbConnection1.Close()
+            K9Connection.Close()
             If oledbcmd IsNot Nothing Then
                 oledbcmd.Dispose()
             End If
@@ -1834,11 +1834,11 @@ Public Class LookUp
                 MessageBoxIcon.Error)
 
         Finally
-            If OleDbConnection1 IsNot Nothing Then
-                If OleDbConnection1.State = ConnectionState.Open Then
-                    OleDbConnection1.Close()
+            If K9Connection IsNot Nothing Then
+                If K9Connection.State = ConnectionState.Open Then
+                    K9Connection.Close()
                 End If
-                OleDbConnection1.Dispose()
+                K9Connection.Dispose()
             End If
 
         End Try
@@ -1855,7 +1855,7 @@ Public Class LookUp
             Dim reader As OleDbDataReader
             Dim oledbcmd As New OleDbCommand
             With oledbcmd
-                .Connection = OleDbConnection1
+                .Connection = K9Connection
                 .CommandText = "Select DISTINCT Teamtype FROM teamtypes WHERE (((Teamtype) Is Not Null))" & _
                 "ORDER BY Teamtype; "
                 reader = .ExecuteReader
@@ -1868,7 +1868,7 @@ Public Class LookUp
 
             End While
             reader.Close()
-            OleDbConnection1.Close()
+            K9Connection.Close()
             If oledbcmd IsNot Nothing Then
                 oledbcmd.Dispose()
             End If
@@ -1883,11 +1883,11 @@ Public Class LookUp
                 MessageBoxIcon.Error)
 
         Finally
-            If OleDbConnection1 IsNot Nothing Then
-                If OleDbConnection1.State = ConnectionState.Open Then
-                    OleDbConnection1.Close()
+            If K9Connection IsNot Nothing Then
+                If K9Connection.State = ConnectionState.Open Then
+                    K9Connection.Close()
                 End If
-                OleDbConnection1.Dispose()
+                K9Connection.Dispose()
             End If
 
         End Try
@@ -1895,7 +1895,7 @@ Public Class LookUp
     End Sub
     ''' <summary>
     ''' Payee names come from the expense database through ConnectToExpense, so this method reads
-    ''' through OleDbConnection5 rather than OleDbConnection1.
+    ''' through ExpenseConnection rather than K9Connection.
     ''' </summary>
     Private Sub fillNameList()
 
@@ -1906,7 +1906,7 @@ Public Class LookUp
             Dim reader As OleDbDataReader
             Dim oledbcmd As New OleDbCommand
             With oledbcmd
-                .Connection = OleDbConnection5
+                .Connection = ExpenseConnection
                 .CommandText = "Select DISTINCT NAME_Personsname FROM tblNameList WHERE (((NAME_Personsname) Is Not Null))" & _
                 "ORDER BY NAME_Personsname; "
                 reader = .ExecuteReader
@@ -1919,7 +1919,7 @@ Public Class LookUp
 
             End While
             reader.Close()
-            OleDbConnection5.Close()
+            ExpenseConnection.Close()
             If oledbcmd IsNot Nothing Then
                 oledbcmd.Dispose()
             End If
@@ -1933,16 +1933,16 @@ Public Class LookUp
                 MessageBoxIcon.Error)
 
         Finally
-            If OleDbConnection5 IsNot Nothing Then
-                If OleDbConnection5.State = ConnectionState.Open Then
-                    OleDbConnection5.Close()
+            If ExpenseConnection IsNot Nothing Then
+                If ExpenseConnection.State = ConnectionState.Open Then
+                    ExpenseConnection.Close()
                 End If
             End If
-            If OleDbConnection1 IsNot Nothing Then
-                If OleDbConnection1.State = ConnectionState.Open Then
-                    OleDbConnection1.Close()
+            If K9Connection IsNot Nothing Then
+                If K9Connection.State = ConnectionState.Open Then
+                    K9Connection.Close()
                 End If
-                OleDbConnection1.Dispose()
+                K9Connection.Dispose()
             End If
 
         End Try
@@ -1957,7 +1957,7 @@ Public Class LookUp
             Dim reader As OleDbDataReader
             Dim oledbcmd As New OleDbCommand
             With oledbcmd
-                .Connection = OleDbConnection5
+                .Connection = ExpenseConnection
                 .CommandText = "Select DISTINCT TYPE_Type FROM tblTypes WHERE (((TYPE_Type) Is Not Null))" & _
                 "ORDER BY TYPE_Type; "
                 reader = .ExecuteReader
@@ -1970,7 +1970,7 @@ Public Class LookUp
 
             End While
             reader.Close()
-            OleDbConnection5.Close()
+            ExpenseConnection.Close()
             If oledbcmd IsNot Nothing Then
                 oledbcmd.Dispose()
             End If
@@ -1984,16 +1984,16 @@ Public Class LookUp
                 MessageBoxIcon.Error)
 
         Finally
-            If OleDbConnection5 IsNot Nothing Then
-                If OleDbConnection5.State = ConnectionState.Open Then
-                    OleDbConnection5.Close()
+            If ExpenseConnection IsNot Nothing Then
+                If ExpenseConnection.State = ConnectionState.Open Then
+                    ExpenseConnection.Close()
                 End If
             End If
-            If OleDbConnection1 IsNot Nothing Then
-                If OleDbConnection1.State = ConnectionState.Open Then
-                    OleDbConnection1.Close()
+            If K9Connection IsNot Nothing Then
+                If K9Connection.State = ConnectionState.Open Then
+                    K9Connection.Close()
                 End If
-                OleDbConnection1.Dispose()
+                K9Connection.Dispose()
             End If
 
         End Try
@@ -2011,7 +2011,7 @@ Public Class LookUp
             Dim reader As OleDbDataReader
             Dim oledbcmd As New OleDbCommand
             With oledbcmd
-                .Connection = OleDbConnection5
+                .Connection = ExpenseConnection
                 ' OleDb parameters are positional. The "?" marker binds to the first parameter
                 ' added, and the name passed to AddWithValue plays no part in matching. Adding
                 ' another marker means adding its parameter in the same order.
@@ -2030,7 +2030,7 @@ Public Class LookUp
 
             End While
             reader.Close()
-            OleDbConnection5.Close()
+            ExpenseConnection.Close()
             If oledbcmd IsNot Nothing Then
                 oledbcmd.Dispose()
             End If
@@ -2044,16 +2044,16 @@ Public Class LookUp
                 MessageBoxIcon.Error)
 
         Finally
-            If OleDbConnection5 IsNot Nothing Then
-                If OleDbConnection5.State = ConnectionState.Open Then
-                    OleDbConnection5.Close()
+            If ExpenseConnection IsNot Nothing Then
+                If ExpenseConnection.State = ConnectionState.Open Then
+                    ExpenseConnection.Close()
                 End If
             End If
-            If OleDbConnection1 IsNot Nothing Then
-                If OleDbConnection1.State = ConnectionState.Open Then
-                    OleDbConnection1.Close()
+            If K9Connection IsNot Nothing Then
+                If K9Connection.State = ConnectionState.Open Then
+                    K9Connection.Close()
                 End If
-                OleDbConnection1.Dispose()
+                K9Connection.Dispose()
             End If
 
         End Try
@@ -2252,7 +2252,7 @@ Public Class LookUp
     End Sub
     ''' <summary>
     ''' Builds the building list from earlier daily-log entries of type 'Building check', reading
-    ''' the log database through ConnectToLogDB and OleDbConnection3. With no such entries yet the
+    ''' the log database through ConnectToLogDB and LogConnection. With no such entries yet the
     ''' list is empty, and fillAll shows its no-items notice.
     ''' </summary>
     Private Sub fillBldgCheckList()
@@ -2263,7 +2263,7 @@ Public Class LookUp
             Dim reader As OleDbDataReader
             Dim oledbcmd As New OleDbCommand
             With oledbcmd
-                .Connection = OleDbConnection3
+                .Connection = LogConnection
                 ' 'Building check' must match the entry type text that insertSelection writes for
                 ' Log_BuildingCheck, or saved checks stop showing up here.
                 .CommandText = "Select DISTINCT Log_Location FROM Log WHERE (((Log_Location) Is Not Null))" & _
@@ -2277,7 +2277,7 @@ Public Class LookUp
 
             End While
             reader.Close()
-            OleDbConnection3.Close()
+            LogConnection.Close()
             If oledbcmd IsNot Nothing Then
                 oledbcmd.Dispose()
             End If
@@ -2292,11 +2292,11 @@ Public Class LookUp
                 MessageBoxIcon.Error)
 
         Finally
-            If OleDbConnection3 IsNot Nothing Then
-                If OleDbConnection3.State = ConnectionState.Open Then
-                    OleDbConnection3.Close()
+            If LogConnection IsNot Nothing Then
+                If LogConnection.State = ConnectionState.Open Then
+                    LogConnection.Close()
                 End If
-                OleDbConnection3.Dispose()
+                LogConnection.Dispose()
             End If
 
         End Try

@@ -178,7 +178,7 @@ Partial Public Class Medical
             Dim dbRdr As OleDbDataReader
 
             dbCmd = New OleDbCommand
-            dbCmd.Connection = OleDbConnection1
+            dbCmd.Connection = K9Connection
             ' Distinct, non-null vet names in sorted order.
             dbCmd.CommandText = "Select DISTINCT VetRecord_Vet FROM vettreatment WHERE (((VetRecord_Vet) Is Not Null))ORDER BY VetRecord_Vet; "
 
@@ -191,7 +191,7 @@ Partial Public Class Medical
             End While
             dbRdr.Close()
             'dispose of it all..
-            OleDbConnection1.Close()
+            K9Connection.Close()
             If Not dbCmd Is Nothing Then
                 dbCmd.Dispose()
             End If
@@ -202,9 +202,9 @@ Partial Public Class Medical
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             ' The connection is closed and disposed on every path, including after a failed query.
-            If Not OleDbConnection1 Is Nothing Then
-                If OleDbConnection1.State = ConnectionState.Open Then OleDbConnection1.Close()
-                OleDbConnection1.Dispose()
+            If Not K9Connection Is Nothing Then
+                If K9Connection.State = ConnectionState.Open Then K9Connection.Close()
+                K9Connection.Dispose()
             End If
         End Try
 

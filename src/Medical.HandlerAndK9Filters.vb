@@ -34,10 +34,10 @@ Partial Public Class Medical
         Dim command As New OleDbCommand
         Try
             cboSelList.Items.Clear()
-            ' Each fill goes through connectToDB before the command is given OleDbConnection1.
+            ' Each fill goes through connectToDB before the command is given K9Connection.
             connectToDB()
 
-            command.Connection = OleDbConnection1
+            command.Connection = K9Connection
             ' The WHERE and ORDER BY pieces join with no space between them. The query still
             ' parses because the closing parenthesis ends the token before ORDER BY.
             command.CommandText = "Select DISTINCT Handler_Info FROM handlerinfo " & _
@@ -52,7 +52,7 @@ Partial Public Class Medical
             ' The reader is closed before its connection so that closing the connection does not
             ' leave an open reader behind.
             reader.Close()
-            OleDbConnection1.Close()
+            K9Connection.Close()
             If Not (command Is Nothing) Then
                 command.Dispose()
             End If
@@ -64,11 +64,11 @@ Partial Public Class Medical
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             ' Make sure our connection was opened and if it is, close it.
-            If Not (OleDbConnection1 Is Nothing) Then
-                If OleDbConnection1.State = ConnectionState.Open Then
-                    OleDbConnection1.Close()
+            If Not (K9Connection Is Nothing) Then
+                If K9Connection.State = ConnectionState.Open Then
+                    K9Connection.Close()
                 End If
-                OleDbConnection1.Dispose()
+                K9Connection.Dispose()
             End If
         End Try
     End Sub
@@ -85,7 +85,7 @@ Partial Public Class Medical
             cboSelList.Items.Clear()
             connectToDB()
 
-            command.Connection = OleDbConnection1
+            command.Connection = K9Connection
             ' DISTINCT applies to the name alone, so each K-9 appears once in the combo box.
             command.CommandText = "Select DISTINCT K9_Name FROM k9info " & _
                "WHERE (((K9_Name) Is Not Null))" & _
@@ -97,7 +97,7 @@ Partial Public Class Medical
             Loop
 
             reader.Close()
-            OleDbConnection1.Close()
+            K9Connection.Close()
             If Not (command Is Nothing) Then
                 command.Dispose()
             End If
@@ -108,11 +108,11 @@ Partial Public Class Medical
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             ' Make sure our connection was opened and if it is, close it.
-            If Not (OleDbConnection1 Is Nothing) Then
-                If OleDbConnection1.State = ConnectionState.Open Then
-                    OleDbConnection1.Close()
+            If Not (K9Connection Is Nothing) Then
+                If K9Connection.State = ConnectionState.Open Then
+                    K9Connection.Close()
                 End If
-                OleDbConnection1.Dispose()
+                K9Connection.Dispose()
             End If
         End Try
     End Sub

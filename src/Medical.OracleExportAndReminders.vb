@@ -26,7 +26,7 @@ Partial Public Class Medical
 
             'upDATE dAILY lOG
             Call ConnectToLogDB()
-            dbCom2.Connection = OleDbConnection3
+            dbCom2.Connection = LogConnection
             ' OLE DB binds the ? markers by position, not by name. The AddWithValue calls below
             ' must stay in column order: ID, Start, User, Entry, Stamp, Location, VetNum.
             ' EntryType and Reference are fixed literals and take no parameter.
@@ -44,14 +44,14 @@ Partial Public Class Medical
             dbCom2.Parameters.AddWithValue("@Log_Location", xVetLocation)
             dbCom2.Parameters.AddWithValue("@Log_VetNum", CType(VetRecord_IDTextBox.Text, String))
             dbCom2.ExecuteNonQuery()
-            OleDbConnection3.Close()
+            LogConnection.Close()
             MessageBox.Show("A reminder has been set.", "CYDERIA 2006")
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             dbCom2.Dispose()
-            If Not OleDbConnection3 Is Nothing AndAlso OleDbConnection3.State = ConnectionState.Open Then
-                OleDbConnection3.Close()
+            If Not LogConnection Is Nothing AndAlso LogConnection.State = ConnectionState.Open Then
+                LogConnection.Close()
             End If
         End Try
     End Sub
@@ -114,7 +114,7 @@ Partial Public Class Medical
                             Application.DoEvents()
                             'upDATE vETtREATMENT
                             Call connectToDB()
-                            dbCom1.Connection = OleDbConnection1
+                            dbCom1.Connection = K9Connection
                             guid = System.Guid.NewGuid().ToString
                             ' VetID must carry the new GUID. The home database lookup, the delete
                             ' and the local select all use VetID, not xrecordNum.
@@ -127,7 +127,7 @@ Partial Public Class Medical
                             dbCom1.Parameters.AddWithValue("@NewID", guid)
                             dbCom1.Parameters.AddWithValue("@OldID", xrecordNum & "")
                             dbCom1.ExecuteNonQuery()
-                            OleDbConnection1.Close()
+                            K9Connection.Close()
                             ' The loaded row takes the new ID too, so later exports and saves use it.
                             Dim IDRow As DataRow = CType(VettreatmentBindingSource.Current, DataRowView).Row
                             Dim IDRowState As DataRowState = IDRow.RowState
@@ -161,7 +161,7 @@ Partial Public Class Medical
                                 K9Main.lblStatus.Text = "Exporting Item # " & VettreatmentBindingNavigator.BindingSource.Position.ToString & "."
                                 Application.DoEvents()
                                 Call connectToDB()
-                                dbCom2.Connection = OleDbConnection1
+                                dbCom2.Connection = K9Connection
                                 dbCom2.Parameters.Clear()
                                 dbCom2.CommandText = "Select * FROM vettreatment WHERE VetRecord_ID = ?; "
                                 dbCom2.Parameters.AddWithValue("@VetRecord_ID", VetID & "")
@@ -212,7 +212,7 @@ Partial Public Class Medical
                                 ' Every processed record is counted in "all" mode, even when the
                                 ' local select returned no row.
                                 recNum = recNum + 1
-                                OleDbConnection1.Close()
+                                K9Connection.Close()
                                 ' Both connections are closed at the end of each pass. The next
                                 ' pass calls connectToDB and connectToOracle again before using
                                 ' them.
@@ -267,11 +267,11 @@ Partial Public Class Medical
                 End If
                 OracleConnection1.Dispose()
             End If
-            If Not OleDbConnection1 Is Nothing Then
-                If OleDbConnection1.State = ConnectionState.Open Then
-                    OleDbConnection1.Close()
+            If Not K9Connection Is Nothing Then
+                If K9Connection.State = ConnectionState.Open Then
+                    K9Connection.Close()
                 End If
-                OleDbConnection1.Dispose()
+                K9Connection.Dispose()
             End If
             xrecordNum = Nothing
             guid = Nothing

@@ -96,7 +96,7 @@ Partial Public Class Medical
             Call ConnectToDB()
             Dim myAccessCommand As New OleDbCommand
             Dim myAccessReader As OleDbDataReader
-            myAccessCommand.Connection = OleDbConnection1
+            myAccessCommand.Connection = K9Connection
             ' Only types that appear on existing records are listed. Null is excluded so no DBNull
             ' item is added.
             myAccessCommand.CommandText = "Select DISTINCT VetRecord_Type FROM vettreatment WHERE (((VetRecord_Type) Is Not Null))ORDER BY VetRecord_Type; "
@@ -107,7 +107,7 @@ Partial Public Class Medical
             ' Closing the reader before the connection lets the connection close cleanly. The
             ' later IsClosed check then finds it already closed.
             myAccessReader.Close()
-            OleDbConnection1.Close()
+            K9Connection.Close()
             If Not myAccessCommand Is Nothing Then
                 myAccessCommand.Dispose()
             End If
@@ -118,13 +118,13 @@ Partial Public Class Medical
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         Finally
-            ' Runs on both paths, so OleDbConnection1 is closed and disposed however the read
+            ' Runs on both paths, so K9Connection is closed and disposed however the read
             ' ends.
-            If Not OleDbConnection1 Is Nothing Then
-                If OleDbConnection1.State = ConnectionState.Open Then
-                    OleDbConnection1.Close()
+            If Not K9Connection Is Nothing Then
+                If K9Connection.State = ConnectionState.Open Then
+                    K9Connection.Close()
                 End If
-                OleDbConnection1.Dispose()
+                K9Connection.Dispose()
             End If
         End Try
     End Sub
@@ -221,7 +221,7 @@ Partial Public Class Medical
             Call ConnectToDB()
             Dim myAccessCommand As New OleDbCommand
             Dim myAccessReader As OleDbDataReader
-            myAccessCommand.Connection = OleDbConnection1
+            myAccessCommand.Connection = K9Connection
             ' Unlike fillMedTypes, this lists every defined treatment type from treatmenttypes,
             ' used or not.
             myAccessCommand.CommandText = "Select DISTINCT TreatTypes_Type FROM treatmenttypes WHERE (((TreatTypes_Type) Is Not Null))ORDER BY TreatTypes_Type; "
@@ -230,7 +230,7 @@ Partial Public Class Medical
                 Me.VetRecord_TypeComboBox.Items.Add(myAccessReader.Item("TreatTypes_Type"))
             End While
             myAccessReader.Close()
-            OleDbConnection1.Close()
+            K9Connection.Close()
             If Not myAccessCommand Is Nothing Then
                 myAccessCommand.Dispose()
             End If
@@ -241,11 +241,11 @@ Partial Public Class Medical
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         Finally
-            If Not OleDbConnection1 Is Nothing Then
-                If OleDbConnection1.State = ConnectionState.Open Then
-                    OleDbConnection1.Close()
+            If Not K9Connection Is Nothing Then
+                If K9Connection.State = ConnectionState.Open Then
+                    K9Connection.Close()
                 End If
-                OleDbConnection1.Dispose()
+                K9Connection.Dispose()
             End If
         End Try
     End Sub
@@ -373,7 +373,7 @@ Partial Public Class Medical
                             K9Main.lblStatus.Text = "Adjusting record ID for Item #" & VettreatmentBindingNavigator.BindingSource.Position.ToString & "."
                             Application.DoEvents()
                             Call ConnectToDB()
-                            myAccessCommand.Connection = OleDbConnection1
+                            myAccessCommand.Connection = K9Connection
                             Guidx = System.Guid.NewGuid
                             NewID = Guidx.ToString
                             ' From here on the row is looked up by SaveID. After the UPDATE the
@@ -386,7 +386,7 @@ Partial Public Class Medical
                             ' The loaded DataSet row is given the new ID as well, so later
                             ' passes and saves use it.
                             myAccessCommand.ExecuteNonQuery()
-                            OleDbConnection1.Close()
+                            K9Connection.Close()
                             Dim IDRow As DataRow = CType(VettreatmentBindingSource.Current, DataRowView).Row
                             Dim IDRowState As DataRowState = IDRow.RowState
                             IDRow("VetRecord_ID") = NewID
@@ -421,7 +421,7 @@ Partial Public Class Medical
                                 K9Main.lblStatus.Text = "Exporting Item # " & VettreatmentBindingNavigator.BindingSource.Position.ToString & "."
                                 Application.DoEvents()
                                 Call ConnectToDB()
-                                myAccessCommand2.Connection = OleDbConnection1
+                                myAccessCommand2.Connection = K9Connection
                                 ' This runs on the local connection. The bracketed path names the
                                 ' home database as the target table, so Jet copies the row across
                                 ' in one statement. Because of Select *, both tables must have the
@@ -433,20 +433,20 @@ Partial Public Class Medical
                                 ' ctr counts inserts only, so the final total can be lower than
                                 ' the count shown in the prompt.
                                 ctr = ctr + 1
-                                OleDbConnection1.Close()
+                                K9Connection.Close()
                             Case "new"
                                 '*** Check to see if the record is already on the other end, if not, export it
                                 If myAccessReader.HasRows = False Then
                                     K9Main.lblStatus.Text = "Exporting Item# " & VettreatmentBindingNavigator.BindingSource.Position.ToString & "."
                                     Application.DoEvents()
                                     Call ConnectToDB()
-                                    myAccessCommand2.Connection = OleDbConnection1
+                                    myAccessCommand2.Connection = K9Connection
                                     myAccessCommand2.CommandText = "INSERT INTO [;DATABASE=" & AgyInfo(11) & ";PWD=EXPORT_DB_PASSWORD].vettreatment Select * FROM vettreatment WHERE VetRecord_ID = ?; "
                                     myAccessCommand2.Parameters.Clear()
                                     myAccessCommand2.Parameters.AddWithValue("?", SaveID)
                                     myAccessCommand2.ExecuteNonQuery()
                                     ctr = ctr + 1
-                                    OleDbConnection1.Close()
+                                    K9Connection.Close()
                                 End If
                                 myAccessReader.Close()
                                 myExportConn.Close()
@@ -491,9 +491,9 @@ Partial Public Class Medical
                 End If
                 myExportConn.Dispose()
             End If
-            If Not OleDbConnection1 Is Nothing Then
-                If OleDbConnection1.State = ConnectionState.Open Then
-                    OleDbConnection1.Close()
+            If Not K9Connection Is Nothing Then
+                If K9Connection.State = ConnectionState.Open Then
+                    K9Connection.Close()
                 End If
             End If
             myExportDB = Nothing

@@ -6,11 +6,11 @@ Imports System.IO
 Imports System.Drawing
 Module Module1
 
-    Friend OleDbConnection1 As OleDbConnection
-    Friend OleDbConnection2 As OleDbConnection
-    Friend OleDbConnection3 As OleDbConnection
-    Friend OleDbConnection4 As OleDbConnection
-    Friend OleDbConnection5 As OleDbConnection
+    Friend K9Connection As OleDbConnection
+    Friend NameBaseConnection As OleDbConnection
+    Friend LogConnection As OleDbConnection
+    Friend ZipConnection As OleDbConnection
+    Friend ExpenseConnection As OleDbConnection
     Friend OracleConnection1 As Oracle.DataAccess.Client.OracleConnection
     Friend OracleConnection2 As Oracle.DataAccess.Client.OracleConnection
     Friend objCommand As OleDbCommand
@@ -57,8 +57,8 @@ Module Module1
         Try
             ' The field is assigned before Open. If Open fails, it keeps the new, closed
             ' connection, and any earlier connection is replaced without being closed.
-            OleDbConnection1 = New OleDbConnection(My.Settings.K9ConnString)
-            OleDbConnection1.Open()
+            K9Connection = New OleDbConnection(My.Settings.K9ConnString)
+            K9Connection.Open()
 
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " + ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -109,9 +109,9 @@ Module Module1
     Public Sub ConnectToNB()
         'this sub creates a connection string,creates and opens a connection to the Namebase db
         Try
-            ' Like connectToDB, a failed Open leaves OleDbConnection2 holding a closed connection.
-            OleDbConnection2 = New OleDbConnection(My.Settings.NBConnStr)
-            OleDbConnection2.Open()
+            ' Like connectToDB, a failed Open leaves NameBaseConnection holding a closed connection.
+            NameBaseConnection = New OleDbConnection(My.Settings.NBConnStr)
+            NameBaseConnection.Open()
 
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " + ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -121,8 +121,8 @@ Module Module1
     Public Sub ConnectToLogDB()
         'this sub creates a connection string,creates and opens a connection to the syslog db
         Try
-            OleDbConnection3 = New OleDbConnection(My.Settings.LogConnString)
-            OleDbConnection3.Open()
+            LogConnection = New OleDbConnection(My.Settings.LogConnString)
+            LogConnection.Open()
 
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " + ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -132,8 +132,8 @@ Module Module1
     Public Sub ConnectToZip()
         'this sub creates a connection string,creates and opens a connection to the zip code db
         Try
-            OleDbConnection4 = New OleDbConnection(My.Settings.ZipConnString)
-            OleDbConnection4.Open()
+            ZipConnection = New OleDbConnection(My.Settings.ZipConnString)
+            ZipConnection.Open()
 
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " + ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -347,8 +347,8 @@ Module Module1
     Public Sub ConnectToExpense()
         'this sub creates a connection string,creates and opens a connection to the expense db
         Try
-            OleDbConnection5 = New OleDbConnection(My.Settings.K9ExpenseConnString)
-            OleDbConnection5.Open()
+            ExpenseConnection = New OleDbConnection(My.Settings.K9ExpenseConnString)
+            ExpenseConnection.Open()
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " + ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try

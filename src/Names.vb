@@ -186,14 +186,14 @@ Public Class Names
             Address_StateComboBox.Items.Clear()
             connectToDB()
             Dim OleDbCmd1 As New OleDbCommand
-            OleDbCmd1.Connection = OleDbConnection1
+            OleDbCmd1.Connection = K9Connection
             OleDbCmd1.CommandText = ("Select DISTINCT abbreviation FROM statetable WHERE (((abbreviation) Is Not Null)) ")
             Dim OleDbDR As OleDbDataReader = OleDbCmd1.ExecuteReader
             While OleDbDR.Read = True
                 Address_StateComboBox.Items.Add(OleDbDR("abbreviation"))
             End While
             OleDbDR.Close()
-            OleDbConnection1.Close()
+            K9Connection.Close()
             ' The reader and command are released here on success. The Finally block closes and
             ' disposes the connection on every path.
             If OleDbCmd1 IsNot Nothing Then
@@ -205,11 +205,11 @@ Public Class Names
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
-            If OleDbConnection1 IsNot Nothing Then
-                If OleDbConnection1.State = ConnectionState.Open Then
-                    OleDbConnection1.Close()
+            If K9Connection IsNot Nothing Then
+                If K9Connection.State = ConnectionState.Open Then
+                    K9Connection.Close()
                 End If
-                OleDbConnection1.Dispose()
+                K9Connection.Dispose()
             End If
         End Try
     End Sub
@@ -424,14 +424,14 @@ Public Class Names
             Address_CityComboBox.Items.Clear()
             ConnectToNB()
             Dim OleDbCmd1 As New OleDbCommand
-            OleDbCmd1.Connection = OleDbConnection2
+            OleDbCmd1.Connection = NameBaseConnection
             OleDbCmd1.CommandText = ("Select DISTINCT Address_City FROM Address WHERE (((Address_City) Is Not Null))ORDER BY Address_City; ")
             Dim OleDbDR As OleDbDataReader = OleDbCmd1.ExecuteReader
             While OleDbDR.Read = True
                 Address_CityComboBox.Items.Add(OleDbDR(StrConv("Address_City", VbStrConv.ProperCase)))
             End While
             OleDbDR.Close()
-            OleDbConnection2.Close()
+            NameBaseConnection.Close()
             ' The reader and command are released here on success. The Finally block closes and
             ' disposes the connection on every path.
             If OleDbCmd1 IsNot Nothing Then
@@ -443,11 +443,11 @@ Public Class Names
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
-            If OleDbConnection2 IsNot Nothing Then
-                If OleDbConnection2.State = ConnectionState.Open Then
-                    OleDbConnection2.Close()
+            If NameBaseConnection IsNot Nothing Then
+                If NameBaseConnection.State = ConnectionState.Open Then
+                    NameBaseConnection.Close()
                 End If
-                OleDbConnection2.Dispose()
+                NameBaseConnection.Dispose()
             End If
         End Try
     End Sub
@@ -642,7 +642,7 @@ Public Class Names
         Try
             Call connectToDB()
             ' The OLE DB parameter is positional, matched to the ?, so its name has no effect.
-            Dim cmd As New OleDbCommand("SELECT COUNT(*) from PicInfo WHERE Pic_Process = 'People' AND Pic_Misc = ?", OleDbConnection1)
+            Dim cmd As New OleDbCommand("SELECT COUNT(*) from PicInfo WHERE Pic_Process = 'People' AND Pic_Misc = ?", K9Connection)
             cmd.Parameters.AddWithValue("@Pic_Misc", Main_IDTextBox.Text)
             Dim count As Integer = cmd.ExecuteScalar()
             ' The file count is shown on the Files button, e.g. "Files (3)".
@@ -650,7 +650,7 @@ Public Class Names
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
-            OleDbConnection1.Close()
+            K9Connection.Close()
         End Try
     End Sub
     Private Sub NameTableBindingSource_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TblMainBindingSource.CurrentChanged

@@ -29,13 +29,13 @@ Public Class SplashScreen1
             Me.Acct_UsernameComboBox.Items.Clear()
             Me.Acct_PassTextBox.Clear()
             connectToDB()
-            Dim cmd As New OleDbCommand("SELECT Acct_Username FROM handlerinfo ORDER BY Acct_Username", OleDbConnection1)
+            Dim cmd As New OleDbCommand("SELECT Acct_Username FROM handlerinfo ORDER BY Acct_Username", K9Connection)
             Dim reader As OleDbDataReader = cmd.ExecuteReader()
             Do While reader.Read()
                 Me.Acct_UsernameComboBox.Items.Add(reader("Acct_Username").ToString)
             Loop
             reader.Close()
-            OleDbConnection1.Close()
+            K9Connection.Close()
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -44,13 +44,13 @@ Public Class SplashScreen1
     Private Sub btnLogin_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLogin.Click
         Try
             connectToDB()
-            Dim cmd As New OleDbCommand("SELECT Handler_Info, Acct_Level, Handler_DefaultK9 FROM handlerinfo WHERE Acct_Username = ? AND Acct_Pass = ?", OleDbConnection1)
+            Dim cmd As New OleDbCommand("SELECT Handler_Info, Acct_Level, Handler_DefaultK9 FROM handlerinfo WHERE Acct_Username = ? AND Acct_Pass = ?", K9Connection)
             cmd.Parameters.AddWithValue("?", Me.Acct_UsernameComboBox.Text)
             cmd.Parameters.AddWithValue("?", Me.Acct_PassTextBox.Text)
             Dim reader As OleDbDataReader = cmd.ExecuteReader()
             If Not reader.Read() Then
                 reader.Close()
-                OleDbConnection1.Close()
+                K9Connection.Close()
                 MessageBox.Show("The user name or password is not correct. Please try again.", "**Login Failed**", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Acct_PassTextBox.Clear()
                 Me.Acct_PassTextBox.Focus()
@@ -64,7 +64,7 @@ Public Class SplashScreen1
             AgyInfo(5) = reader("Handler_DefaultK9").ToString
             reader.Close()
             'the agency's: name, licence level, times used, subscription end, and which screens level-1 users may open
-            cmd = New OleDbCommand("SELECT AGY_AgencyName, AGY_Registered, AGY_Uses, AGY_TempRegDate, AGY_Pref1, AGY_Pref2, AGY_Pref3 FROM AgencyInfo", OleDbConnection1)
+            cmd = New OleDbCommand("SELECT AGY_AgencyName, AGY_Registered, AGY_Uses, AGY_TempRegDate, AGY_Pref1, AGY_Pref2, AGY_Pref3 FROM AgencyInfo", K9Connection)
             reader = cmd.ExecuteReader()
             If reader.Read() Then
                 AgyInfo(1) = reader("AGY_AgencyName").ToString
@@ -78,14 +78,14 @@ Public Class SplashScreen1
             End If
             reader.Close()
             'count this use and stamp the user's last login
-            cmd = New OleDbCommand("UPDATE AgencyInfo SET AGY_Uses = ?", OleDbConnection1)
+            cmd = New OleDbCommand("UPDATE AgencyInfo SET AGY_Uses = ?", K9Connection)
             cmd.Parameters.AddWithValue("?", Val(AgyInfo(15)))
             cmd.ExecuteNonQuery()
-            cmd = New OleDbCommand("UPDATE handlerinfo SET Handler_LastLog = ? WHERE Acct_Username = ?", OleDbConnection1)
+            cmd = New OleDbCommand("UPDATE handlerinfo SET Handler_LastLog = ? WHERE Acct_Username = ?", K9Connection)
             cmd.Parameters.AddWithValue("?", Date.Today)
             cmd.Parameters.AddWithValue("?", AgyInfo(2))
             cmd.ExecuteNonQuery()
-            OleDbConnection1.Close()
+            K9Connection.Close()
             AgyInfo(16) = Date.Today.ToShortDateString
             'export databases of the Record Maintenance menus
             AgyInfo(11) = My.Settings.K9ExternalDB

@@ -119,7 +119,7 @@ Public Class TngActs
 
             connectToDB()
             'December Additions
-            oledbCmnd.Connection = OleDbConnection1
+            oledbCmnd.Connection = K9Connection
             oledbCmnd.CommandText = "Select DISTINCT TngAids_ID FROM trainingaids WHERE (((TngAids_ID) Is Not Null))ORDER BY TngAids_ID; "
 
             oledbReaderTmp = oledbCmnd.ExecuteReader
@@ -130,7 +130,7 @@ Public Class TngActs
             End While
             oledbReaderTmp.Close()
             'since connection already established
-            OleDbConnection1.Close()
+            K9Connection.Close()
             'December Additions
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -399,7 +399,7 @@ Public Class TngActs
             TngAct_PerformanceComboBox.Items.Clear()
             connectToDB()
 
-            oledbCmnd.Connection = OleDbConnection1
+            oledbCmnd.Connection = K9Connection
 
             oledbCmnd.CommandText = "Select DISTINCT TngAids_ID, TngAids_Type, TngAids_Wgt, TngAids_WgtUnit FROM trainingaids WHERE (((TngAids_ID) Is Not Null))ORDER BY TngAids_ID; "
             oledbReaderTmp = oledbCmnd.ExecuteReader
@@ -416,7 +416,7 @@ Public Class TngActs
             ' The reader is closed before the connection it uses.
             oledbReaderTmp.Close()
             'since connection already established
-            OleDbConnection1.Close()
+            K9Connection.Close()
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -450,7 +450,7 @@ Public Class TngActs
             TngAct_WgtUnitComboBox.Text = " "
             connectToDB()
             'December Additions
-            oledbCmnd.Connection = OleDbConnection1
+            oledbCmnd.Connection = K9Connection
             ' OleDb parameters are positional. The "?" takes the first added parameter, and its
             ' name is ignored.
             oledbCmnd.CommandText = "Select DISTINCT TngAids_ID, TngAids_Type, TngAids_Wgt, TngAids_WgtUnit FROM trainingaids WHERE TngAids_ID= ? "
@@ -472,7 +472,7 @@ Public Class TngActs
             End While
             oledbReaderTmp.Close()
             'since connection already established
-            OleDbConnection1.Close()
+            K9Connection.Close()
             'December Additions
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -156,11 +156,11 @@ Partial Public Class TngForm
                 MyAns = MessageBox.Show("Are you sure you want to delete the selected record?", "**DELETION WARNING**", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2)
                 If MyAns = DialogResult.Yes Then
                     connectToDB()
-                    delCMD.Connection = OleDbConnection1
+                    delCMD.Connection = K9Connection
                     delCMD.CommandText = "DELETE * FROM trainingacts WHERE TngAct_ID = ?; "
                     delCMD.Parameters.AddWithValue("@TngAct_ID", If(CStr(Me.TrainingactsDataGridView.CurrentRow.Cells("DataGridViewTextBoxColumn1").Value), ""))
                     delCMD.ExecuteNonQuery()
-                    OleDbConnection1.Close()
+                    K9Connection.Close()
                     removeCurrentRows(TrainingactsBindingSource)
                     TrainingactsTableAdapter.FillByTngID(Me.WELDEFENDataSet.trainingacts, TNG_IDTextBox.Text)
                     TrainingBindingNavigatorSaveItem.PerformClick()
@@ -294,10 +294,10 @@ Partial Public Class TngForm
     Private Sub countItems()
         Try
             connectToDB()
-            Dim countCMD As New OleDbCommand("SELECT COUNT(*) from PicInfo WHERE Pic_Process = 'Training' AND Pic_Misc = ?", OleDbConnection1)
+            Dim countCMD As New OleDbCommand("SELECT COUNT(*) from PicInfo WHERE Pic_Process = 'Training' AND Pic_Misc = ?", K9Connection)
             countCMD.Parameters.AddWithValue("@Pic_Misc", TNG_IDTextBox.Text)
             Dim thecount As Object = countCMD.ExecuteScalar()
-            OleDbConnection1.Close()
+            K9Connection.Close()
             btnPictures.Text = "Files (" & thecount & ")"
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -236,9 +236,9 @@ Partial Public Class TngForm
     Private Sub setRecCount()
         Try
             connectToDB()
-            Dim recCountCMD As New OleDbCommand("SELECT COUNT(*) from training", OleDbConnection1)
+            Dim recCountCMD As New OleDbCommand("SELECT COUNT(*) from training", K9Connection)
             recCount = recCountCMD.ExecuteScalar()
-            OleDbConnection1.Close()
+            K9Connection.Close()
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try

@@ -317,7 +317,7 @@ Partial Public Class Training
                     ' thread.
                     Application.DoEvents()
                     connectToDB()
-                    cmdSelect.Connection = OleDbConnection1
+                    cmdSelect.Connection = K9Connection
                     ' IDs under 20 characters are replaced with GUID strings, which are 36
                     ' characters. A converted row therefore never matches this filter again, and a
                     ' rerun only touches rows still on short IDs.
@@ -328,7 +328,7 @@ Partial Public Class Training
                         nID = System.Guid.NewGuid.ToString
                         oID = CStr((dataReader("TngAct_ID")))
 
-                        cmdUpdate.Connection = OleDbConnection1
+                        cmdUpdate.Connection = K9Connection
                         ' OLE DB parameters are positional, so the new ID must be added before the
                         ' old one to match the two ? marks in order.
                         cmdUpdate.CommandText = "UPDATE trainingacts SET TngAct_ID = ? WHERE TngAct_ID = ?; "
@@ -340,7 +340,7 @@ Partial Public Class Training
                         oID = ""
                     Loop
                     dataReader.Close()
-                    OleDbConnection1.Close()
+                    K9Connection.Close()
 
                     ' The counter indexes nothing. Each pass reads CurrentRow, and the MoveNext
                     ' click at the end of the pass advances it, so that click must stay last in
@@ -356,7 +356,7 @@ Partial Public Class Training
                             K9Main.lblStatus.Text = "Adjusting record ID for Item #" & CStr(TrainingBindingNavigator.BindingSource.Position) & "."
                             Application.DoEvents()
                             connectToDB()
-                            cmdSelect.Connection = OleDbConnection1
+                            cmdSelect.Connection = K9Connection
                             nID = System.Guid.NewGuid.ToString
                             TNG_ID = nID
                             cmdSelect.CommandText = "UPDATE training SET TNG_ID = ? WHERE TNG_ID = ?; "
@@ -364,7 +364,7 @@ Partial Public Class Training
                             cmdSelect.Parameters.AddWithValue("@newID", nID)
                             cmdSelect.Parameters.AddWithValue("@oldID", If(old_ID, ""))
                             cmdSelect.ExecuteNonQuery()
-                            OleDbConnection1.Close()
+                            K9Connection.Close()
                             ' The listed row takes the new ID as well, so a later export or save
                             ' finds the record.
                             Dim IDRow As DataRow = CType(TrainingBindingSource.Current, DataRowView).Row
@@ -401,7 +401,7 @@ Partial Public Class Training
                                 K9Main.lblStatus.Text = "Exporting Item # " & CStr(TrainingBindingNavigator.BindingSource.Position) & "."
                                 Application.DoEvents()
                                 connectToDB()
-                                cmdUpdate.Connection = OleDbConnection1
+                                cmdUpdate.Connection = K9Connection
                                 ' The bracketed [;DATABASE=...] prefix lets a Jet query on the
                                 ' local connection write straight into a table of another Access
                                 ' file. SELECT * copies every column, so both training tables need
@@ -413,14 +413,14 @@ Partial Public Class Training
                                 ' exportCtr counts training records only; the trainingacts rows
                                 ' copied with each one are not counted.
                                 exportCtr = exportCtr + 1
-                                cmdExport3.Connection = OleDbConnection1
+                                cmdExport3.Connection = K9Connection
                                 ' The trainingacts rows tied to the record by TNG_ID go along with
                                 ' it into the home trainingacts table.
                                 cmdExport3.CommandText = "INSERT INTO [;DATABASE=" & AgyInfo(11) & ";PWD=<db_password>].trainingacts Select * FROM trainingacts WHERE TNG_ID = ?; "
                                 cmdExport3.Parameters.Clear()
                                 cmdExport3.Parameters.AddWithValue("@tngID", If(TNG_ID, ""))
                                 cmdExport3.ExecuteNonQuery()
-                                OleDbConnection1.Close()
+                                K9Connection.Close()
                             Case "new"
                                 ' In "new" mode a record already in the home database is skipped
                                 ' entirely, even if its local copy has changed since.
@@ -429,18 +429,18 @@ Partial Public Class Training
                                     K9Main.lblStatus.Text = "Exporting Item# " & CStr(TrainingBindingNavigator.BindingSource.Position) & "."
                                     Application.DoEvents()
                                     connectToDB()
-                                    cmdUpdate.Connection = OleDbConnection1
+                                    cmdUpdate.Connection = K9Connection
                                     cmdUpdate.CommandText = "INSERT INTO [;DATABASE=" & AgyInfo(11) & ";PWD=<db_password>].training Select * FROM training WHERE TNG_ID = ?; "
                                     cmdUpdate.Parameters.Clear()
                                     cmdUpdate.Parameters.AddWithValue("@tngID", If(TNG_ID, ""))
                                     cmdUpdate.ExecuteNonQuery()
                                     exportCtr = exportCtr + 1
-                                    cmdExport3.Connection = OleDbConnection1
+                                    cmdExport3.Connection = K9Connection
                                     cmdExport3.CommandText = "INSERT INTO [;DATABASE=" & AgyInfo(11) & ";PWD=<db_password>].trainingacts Select * FROM trainingacts WHERE TNG_ID = ?; "
                                     cmdExport3.Parameters.Clear()
                                     cmdExport3.Parameters.AddWithValue("@tngID", If(TNG_ID, ""))
                                     cmdExport3.ExecuteNonQuery()
-                                    OleDbConnection1.Close()
+                                    K9Connection.Close()
                                 End If
                                 dataReader.Close()
                                 cnSmartApps.Close()
@@ -472,7 +472,7 @@ Partial Public Class Training
             If Not cmdSelect Is Nothing Then cmdSelect.Dispose()
             If Not cmdUpdate Is Nothing Then cmdUpdate.Dispose()
             If Not cmdExport3 Is Nothing Then cmdExport3.Dispose()
-            If Not OleDbConnection1 Is Nothing Then OleDbConnection1.Close()
+            If Not K9Connection Is Nothing Then K9Connection.Close()
             If Not cnSmartApps Is Nothing Then
                 If cnSmartApps.State = ConnectionState.Open Then
                     cnSmartApps.Close()

@@ -110,7 +110,7 @@ Partial Public Class Training
             Call connectToDB()
             cmd = New OleDbCommand
             With cmd
-                .Connection = OleDbConnection1
+                .Connection = K9Connection
                 ' Nulls are excluded, and DISTINCT with ORDER BY gives each type once, in sorted
                 ' order.
                 .CommandText = "Select DISTINCT TNG_Type FROM training WHERE (((TNG_Type) Is Not Null))ORDER BY TNG_Type; "
@@ -120,7 +120,7 @@ Partial Public Class Training
                 CboSelList.Items.Add(dr("TNG_Type"))
             End While
             dr.Close()
-            OleDbConnection1.Close()
+            K9Connection.Close()
             If (Not (cmd) Is Nothing) Then
                 cmd.Dispose()
             End If
@@ -135,11 +135,11 @@ Partial Public Class Training
             Return
         Finally
 
-            If (Not (OleDbConnection1) Is Nothing) Then
-                If (OleDbConnection1.State = ConnectionState.Open) Then
-                    OleDbConnection1.Close()
+            If (Not (K9Connection) Is Nothing) Then
+                If (K9Connection.State = ConnectionState.Open) Then
+                    K9Connection.Close()
                 End If
-                OleDbConnection1.Dispose()
+                K9Connection.Dispose()
             End If
 
         End Try

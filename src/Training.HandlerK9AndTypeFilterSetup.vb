@@ -342,7 +342,7 @@ Partial Public Class Training
             Dim HandlerReader As OleDb.OleDbDataReader
             Dim HandlerCmd As New OleDb.OleDbCommand
             With HandlerCmd
-                .Connection = OleDbConnection1
+                .Connection = K9Connection
                 ' DISTINCT and the Not Null filter keep blank and repeated handler names out of
                 ' the list. ORDER BY sorts the names that follow "All Users".
                 .CommandText = "Select DISTINCT Handler_Info FROM handlerinfo WHERE (((Handler_Info) Is Not Null))ORDER BY Handler_Info; "
@@ -354,7 +354,7 @@ Partial Public Class Training
             ' The reader is closed before its connection; closing the connection first would leave
             ' the reader unusable.
             HandlerReader.Close()
-            OleDbConnection1.Close()
+            K9Connection.Close()
 
             If Not HandlerCmd Is Nothing Then
                 HandlerCmd.Dispose()
@@ -367,13 +367,13 @@ Partial Public Class Training
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Stop)
         Finally
-            ' This runs on success and on error and disposes the shared OleDbConnection1. That is
+            ' This runs on success and on error and disposes the shared K9Connection. That is
             ' why each list filler calls connectToDB before touching it.
-            If Not OleDbConnection1 Is Nothing Then
-                If OleDbConnection1.State = ConnectionState.Open Then
-                    OleDbConnection1.Close()
+            If Not K9Connection Is Nothing Then
+                If K9Connection.State = ConnectionState.Open Then
+                    K9Connection.Close()
                 End If
-                OleDbConnection1.Dispose()
+                K9Connection.Dispose()
             End If
         End Try
 
@@ -412,7 +412,7 @@ Partial Public Class Training
             Dim HandlerReader As OleDb.OleDbDataReader
             Dim HandlerCmd As New OleDb.OleDbCommand
             With HandlerCmd
-                .Connection = OleDbConnection1
+                .Connection = K9Connection
                 .CommandText = "Select DISTINCT Handler_Info FROM handlerinfo WHERE (((Handler_Info) Is Not Null))ORDER BY Handler_Info; "
                 HandlerReader = .ExecuteReader()
             End With
@@ -420,7 +420,7 @@ Partial Public Class Training
                 cboThirdlist.Items.Add(HandlerReader.Item("Handler_Info"))
             Loop
             HandlerReader.Close()
-            OleDbConnection1.Close()
+            K9Connection.Close()
 
             If Not HandlerCmd Is Nothing Then
                 HandlerCmd.Dispose()
@@ -433,11 +433,11 @@ Partial Public Class Training
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Stop)
         Finally
-            If Not OleDbConnection1 Is Nothing Then
-                If OleDbConnection1.State = ConnectionState.Open Then
-                    OleDbConnection1.Close()
+            If Not K9Connection Is Nothing Then
+                If K9Connection.State = ConnectionState.Open Then
+                    K9Connection.Close()
                 End If
-                OleDbConnection1.Dispose()
+                K9Connection.Dispose()
             End If
         End Try
     End Sub

@@ -368,7 +368,7 @@ Partial Public Class Training
             CboSelList.Items.Clear()
             Call connectToDB()
             command = New OleDbCommand
-            command.Connection = OleDbConnection1
+            command.Connection = K9Connection
             ' DISTINCT covers only the name, so each dog appears once whatever its training
             ' types.
             command.CommandText = "Select DISTINCT K9_Name FROM k9info WHERE (((K9_Name) Is Not Null))ORDER BY K9_Name; "
@@ -377,7 +377,7 @@ Partial Public Class Training
                 CboSelList.Items.Add(reader.Item("K9_Name"))
             Loop
             reader.Close()
-            OleDbConnection1.Close()
+            K9Connection.Close()
             If command IsNot Nothing Then
                 command.Dispose()
             End If
@@ -391,13 +391,13 @@ Partial Public Class Training
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         Finally
-            If OleDbConnection1 IsNot Nothing Then
-                If OleDbConnection1.State = ConnectionState.Open Then
-                    OleDbConnection1.Close()
+            If K9Connection IsNot Nothing Then
+                If K9Connection.State = ConnectionState.Open Then
+                    K9Connection.Close()
                 End If
                 ' The shared connection is disposed here after every call, whether it succeeded or
                 ' failed.
-                OleDbConnection1.Dispose()
+                K9Connection.Dispose()
             End If
         End Try
     End Sub
@@ -425,7 +425,7 @@ Partial Public Class Training
             Me.CboSelList.Items.Add("All Users")
             Call connectToDB()
             command = New OleDbCommand
-            command.Connection = OleDbConnection1
+            command.Connection = K9Connection
             ' Only non-null handler names are listed, each once, in alphabetical order.
             command.CommandText = "Select DISTINCT Handler_Info FROM handlerinfo WHERE (((Handler_Info) Is Not Null))ORDER BY Handler_Info; "
             reader = command.ExecuteReader
@@ -433,7 +433,7 @@ Partial Public Class Training
                 CboSelList.Items.Add(reader.Item("Handler_Info"))
             Loop
             reader.Close()
-            OleDbConnection1.Close()
+            K9Connection.Close()
             If command IsNot Nothing Then
                 command.Dispose()
             End If
@@ -447,11 +447,11 @@ Partial Public Class Training
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         Finally
-            If OleDbConnection1 IsNot Nothing Then
-                If OleDbConnection1.State = ConnectionState.Open Then
-                    OleDbConnection1.Close()
+            If K9Connection IsNot Nothing Then
+                If K9Connection.State = ConnectionState.Open Then
+                    K9Connection.Close()
                 End If
-                OleDbConnection1.Dispose()
+                K9Connection.Dispose()
             End If
         End Try
     End Sub

@@ -49,7 +49,7 @@ Partial Public Class Training
 
                     'First cycle through the training activities and give any of the current TngAct_ID's that are shorter than 20 characters a GUID
                     Call connectToDB()
-                    cmdGetRecords.Connection = OleDbConnection1
+                    cmdGetRecords.Connection = K9Connection
                     ' A GUID string is 36 characters, so any ID under 20 characters is treated as
                     ' not yet a GUID. Rows already given a GUID never match this query again.
                     cmdGetRecords.CommandText = "Select * FROM trainingacts WHERE Len([TngAct_ID]) < 20; "
@@ -57,14 +57,14 @@ Partial Public Class Training
                     While oledbReader.Read()
                         strPostGUID = System.Guid.NewGuid.ToString()
                         TngAct_ID = CStr(oledbReader.Item("TngAct_ID"))
-                        cmdSendInfoOracle.Connection = OleDbConnection1
+                        cmdSendInfoOracle.Connection = K9Connection
                         cmdSendInfoOracle.CommandText = "UPDATE trainingacts SET TngAct_ID = '" & strPostGUID & "' WHERE TngAct_ID = '" & SqlText(TngAct_ID) & "'; "
                         cmdSendInfoOracle.ExecuteNonQuery()
                         strPostGUID = ""
                         TngAct_ID = ""
                     End While
                     oledbReader.Close()
-                    OleDbConnection1.Close()
+                    K9Connection.Close()
 
                     'Cylce through and update Training id's in the main Local DB
                     BindingNavigatorMoveFirstItem.PerformClick()
@@ -79,14 +79,14 @@ Partial Public Class Training
                             K9Main.lblStatus.Text = "Adjusting record ID for Item #" & TrainingBindingNavigator.BindingSource.Position.ToString() & "."
                             Application.DoEvents()
                             Call connectToDB()
-                            cmdGetRecords.Connection = OleDbConnection1
+                            cmdGetRecords.Connection = K9Connection
                             strPostGUID = System.Guid.NewGuid.ToString()
                             TNG_ID = strPostGUID
                             ' From here on, TNG_ID holds the new GUID. The Oracle lookup and the
                             ' local reads below use it.
                             cmdGetRecords.CommandText = "UPDATE training SET TNG_ID = '" & strPostGUID & "' WHERE TNG_ID = '" & SqlText(TNG_ID_oracle) & "'; "
                             cmdGetRecords.ExecuteNonQuery()
-                            OleDbConnection1.Close()
+                            K9Connection.Close()
                             ' The listed row takes the new ID as well, so a later export or save
                             ' finds the record.
                             Dim IDRow As DataRow = CType(TrainingBindingSource.Current, DataRowView).Row
@@ -132,7 +132,7 @@ Partial Public Class Training
                                 Application.DoEvents()
 
                                 Call connectToDB()
-                                cmdSendInfoOracle.Connection = OleDbConnection1
+                                cmdSendInfoOracle.Connection = K9Connection
                                 ' A missing local row is skipped quietly, and the activities below
                                 ' are still sent.
                                 cmdSendInfoOracle.CommandText = "Select * FROM training WHERE TNG_ID = '" & SqlText(TNG_ID) & "'; "
@@ -164,7 +164,7 @@ Partial Public Class Training
                                 recordCount = recordCount + 1
 
                                 'Export training activity locate records
-                                cmdSendInfoOracle.Connection = OleDbConnection1
+                                cmdSendInfoOracle.Connection = K9Connection
                                 ' Activities are matched on the TNG_ID held in the variable.
                                 cmdSendInfoOracle.CommandText = "Select * FROM trainingacts WHERE TNG_ID = '" & SqlText(TNG_ID) & "'; "
                                 oledbReaderMain = cmdSendInfoOracle.ExecuteReader
@@ -195,7 +195,7 @@ Partial Public Class Training
 
                                 ' Both connections close on every pass. The next pass reopens them
                                 ' through connectToDB and connectToOracle.
-                                OleDbConnection1.Close()
+                                K9Connection.Close()
                                 OracleConnection1.Close()
                         End Select
 
@@ -252,11 +252,11 @@ Partial Public Class Training
                 OracleConnection1.Dispose()
             End If
             'Close and destroy the connection to the Access db
-            If OleDbConnection1 IsNot Nothing Then
-                If OleDbConnection1.State = ConnectionState.Open Then
-                    OleDbConnection1.Close()
+            If K9Connection IsNot Nothing Then
+                If K9Connection.State = ConnectionState.Open Then
+                    K9Connection.Close()
                 End If
-                OleDbConnection1.Dispose()
+                K9Connection.Dispose()
             End If
             TNG_ID_oracle = Nothing
             strPostGUID = Nothing

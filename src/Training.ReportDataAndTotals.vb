@@ -201,7 +201,7 @@ Partial Public Class Training
         Try
             connectToDB()
             'Set Labels with totals
-            cmd.Connection = OleDbConnection1
+            cmd.Connection = K9Connection
             ' Only the handler is a parameter. Month and year are written into the SQL text from
             ' the clock.
             cmd.CommandText = "Select * " & _
@@ -229,7 +229,7 @@ Partial Public Class Training
             '***************************************************************************
             'Get totals by Year()
             counter = 0
-            cmd2.Connection = OleDbConnection1
+            cmd2.Connection = K9Connection
             cmd2.CommandText = "Select * " & _
                             "FROM training WHERE TNG_Handler = ?" & _
                             " AND (Year(TNG_Date) = '" & Date.Now.Year & _
@@ -255,7 +255,7 @@ Partial Public Class Training
             ' the prior year. The day is clamped to the end of a shorter month, which does not
             ' matter since only month and year are used.
             newM = DateAdd(DateInterval.Month, -1, Date.Now)
-            cmd.Connection = OleDbConnection1
+            cmd.Connection = K9Connection
             cmd.CommandText = "Select * " & _
                             "FROM training WHERE TNG_Handler = ?" & _
                             " AND (Month(TNG_Date) = '" & Month(newM) & _
@@ -275,7 +275,7 @@ Partial Public Class Training
             'Close Reader
             OleDbDataReader1.Close()
             'Dispose of Objects
-            OleDbConnection1.Close()
+            K9Connection.Close()
             If Not (cmd Is Nothing) Then
                 cmd.Dispose()
             End If
@@ -288,13 +288,13 @@ Partial Public Class Training
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
-            ' This runs on success and on error, so every call ends with OleDbConnection1 closed
+            ' This runs on success and on error, so every call ends with K9Connection closed
             ' and disposed.
-            If OleDbConnection1 IsNot Nothing Then
-                If OleDbConnection1.State = ConnectionState.Open Then
-                    OleDbConnection1.Close()
+            If K9Connection IsNot Nothing Then
+                If K9Connection.State = ConnectionState.Open Then
+                    K9Connection.Close()
                 End If
-                OleDbConnection1.Dispose()
+                K9Connection.Dispose()
             End If
         End Try
     End Sub

@@ -233,17 +233,17 @@ Partial Public Class Training
         Try
 
             connectToDB()
-            Dim mycommand As New OleDb.OleDbCommand("SELECT COUNT(*) from training", OleDbConnection1)
+            Dim mycommand As New OleDb.OleDbCommand("SELECT COUNT(*) from training", K9Connection)
             ' COUNT(*) always returns one row, so ExecuteScalar gives a value even when the table
             ' is empty, and recCount becomes 0.
             Dim test As Integer = CInt(mycommand.ExecuteScalar())
             recCount = test
             ' If the query throws, execution jumps to the Catch, which closes the connection, and
             ' recCount keeps its previous value.
-            OleDbConnection1.Close()
+            K9Connection.Close()
 
         Catch ex As Exception
-            OleDbConnection1.Close()
+            K9Connection.Close()
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub

@@ -46,7 +46,7 @@ Public Class TrainingDuplicate
                     'Get applicable record from trng table
                     Dim Period As DateTime
 
-                    checkQuery.Connection = OleDbConnection1
+                    checkQuery.Connection = K9Connection
                     checkQuery.Parameters.Clear()
                     ' The source session is read again for each ticked handler. If several rows
                     ' match, each read overwrites the slots, so the last row read wins.
@@ -238,7 +238,7 @@ Public Class TrainingDuplicate
                     txtDupResults.Text += "Duplicating Training record data to " & curHandler & vbNewLine
                     Application.DoEvents()
 
-                    checkQuery.Connection = OleDbConnection1
+                    checkQuery.Connection = K9Connection
                     checkQuery.Parameters.Clear()
                     checkQuery.CommandText = "INSERT INTO training " & _
                         "(TNG_ID, TNG_Date, TNG_Start, TNG_Finish, TNG_TotalTime, " & _
@@ -275,7 +275,7 @@ Public Class TrainingDuplicate
                     Next l
 
                     'Check for attached training acts
-                    insertTrngQuery.Connection = OleDbConnection1
+                    insertTrngQuery.Connection = K9Connection
                     insertTrngQuery.Parameters.Clear()
                     insertTrngQuery.CommandText = "Select * From trainingacts WHERE TNG_ID = ?; "
                     insertTrngQuery.Parameters.AddWithValue("?", myGuid)
@@ -442,7 +442,7 @@ Public Class TrainingDuplicate
 
                         'insert trng activity record
 
-                        OQuery.Connection = OleDbConnection1
+                        OQuery.Connection = K9Connection
                         OQuery.Parameters.Clear()
                             OQuery.CommandText = "INSERT INTO trainingacts " & _
                         "(TngAct_ID, TNG_ID, TngAct_Type, TngAct_Amount, TngAct_Unit, TngAct_Date, " & _
@@ -482,7 +482,7 @@ Public Class TrainingDuplicate
 
                 HandlerinfoBindingSource.MoveNext()
             Next
-            OleDbConnection1.Close()
+            K9Connection.Close()
 
             txtDupResults.Text += "Record duplication process complete." & vbNewLine
             Application.DoEvents()
@@ -496,7 +496,7 @@ Public Class TrainingDuplicate
         Finally
             If TrngReader3 IsNot Nothing AndAlso Not TrngReader3.IsClosed Then TrngReader3.Close()
             If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
-            If OleDbConnection1 IsNot Nothing AndAlso OleDbConnection1.State <> System.Data.ConnectionState.Closed Then OleDbConnection1.Close()
+            If K9Connection IsNot Nothing AndAlso K9Connection.State <> System.Data.ConnectionState.Closed Then K9Connection.Close()
             If Not Me.IsDisposed Then
                 btnDuplicate.Enabled = True
                 HandlerinfoDataGridView.Enabled = True

@@ -170,7 +170,7 @@ Partial Public Class Usage
             Dim myCommand As New OleDb.OleDbCommand
 
 
-            myCommand.Connection = OleDbConnection1
+            myCommand.Connection = K9Connection
             myCommand.CommandType = System.Data.CommandType.Text
             myCommand.CommandText = "Select DISTINCT UseType_Type" & _
             " FROM usagetypes WHERE (((UseType_Type) Is Not Null))" & _
@@ -181,7 +181,7 @@ Partial Public Class Usage
                 CboSelList.Items.Add(myReader.Item("UseType_Type"))
             Loop
             myReader.Close()
-            OleDbConnection1.Close()
+            K9Connection.Close()
 
             If Not myCommand Is Nothing Then
                 myCommand.Dispose()
@@ -195,11 +195,11 @@ Partial Public Class Usage
         Finally
             ' Runs on both success and failure: the shared connection is closed if it is still
             ' open, then disposed.
-            If OleDbConnection1 IsNot Nothing Then
-                If OleDbConnection1.State = ConnectionState.Open Then
-                    OleDbConnection1.Close()
+            If K9Connection IsNot Nothing Then
+                If K9Connection.State = ConnectionState.Open Then
+                    K9Connection.Close()
                 End If
-                OleDbConnection1.Dispose()
+                K9Connection.Dispose()
             End If
         End Try
     End Sub

@@ -61,13 +61,13 @@ Partial Public Class Usage
                     K9Main.lblStatus.Text = "Checking and adjusting Record ID's where necessary."
                     Application.DoEvents()
                     connectToDB()
-                    UseCmd.Connection = OleDbConnection1
+                    UseCmd.Connection = K9Connection
                     UseCmd.CommandText = "Select * FROM usageacts WHERE Len([UseAct_ID]) < 20; "
                     UseReader = UseCmd.ExecuteReader()
                     While UseReader.Read()
                         NewId = System.Guid.NewGuid.ToString()
                         OldId = CStr(UseReader("UseAct_ID"))
-                        FFCmd.Connection = OleDbConnection1
+                        FFCmd.Connection = K9Connection
                         ' A GUID string is 36 characters long, so a rewritten row no longer
                         ' matches the Len < 20 filter and a later export leaves it alone.
                         FFCmd.CommandText = "UPDATE usageacts SET useAct_ID = ? WHERE useAct_ID = ?; "
@@ -78,13 +78,13 @@ Partial Public Class Usage
                     End While
                     UseReader.Close()
 
-                    VehCmd.Connection = OleDbConnection1
+                    VehCmd.Connection = K9Connection
                     VehCmd.CommandText = "Select * FROM vehicles WHERE Len([VEH_ID]) < 20; "
                     UseReader = VehCmd.ExecuteReader()
                     While UseReader.Read()
                         NewId = System.Guid.NewGuid.ToString()
                         OldId = CStr(UseReader("VEH_ID"))
-                        FFCmd.Connection = OleDbConnection1
+                        FFCmd.Connection = K9Connection
                         FFCmd.CommandText = "UPDATE vehicles SET VEH_ID = ? WHERE VEH_ID = ?; "
                         SetIdParameters(FFCmd, NewId, OldId)
                         FFCmd.ExecuteNonQuery()
@@ -93,13 +93,13 @@ Partial Public Class Usage
                     End While
                     UseReader.Close()
                     '**********************************************************
-                    SusCmd.Connection = OleDbConnection1
+                    SusCmd.Connection = K9Connection
                     SusCmd.CommandText = "Select * FROM suspects WHERE Len([SUS_ID]) < 20; "
                     UseReader = SusCmd.ExecuteReader()
                     While UseReader.Read()
                         NewId = System.Guid.NewGuid.ToString()
                         OldId = CStr(UseReader("SUS_ID"))
-                        FFCmd.Connection = OleDbConnection1
+                        FFCmd.Connection = K9Connection
                         FFCmd.CommandText = "UPDATE suspects SET SUS_ID = ? WHERE SUS_ID = ?; "
                         SetIdParameters(FFCmd, NewId, OldId)
                         FFCmd.ExecuteNonQuery()
@@ -108,13 +108,13 @@ Partial Public Class Usage
                     End While
                     UseReader.Close()
                     '**********************************************************
-                    UseCmd.Connection = OleDbConnection1
+                    UseCmd.Connection = K9Connection
                     UseCmd.CommandText = "Select * FROM UOFofficers WHERE Len([UOFoff_ID]) < 20; "
                     UseReader = UseCmd.ExecuteReader()
                     While UseReader.Read()
                         NewId = System.Guid.NewGuid.ToString()
                         OldId = CStr(UseReader("UOFoff_ID"))
-                        FFCmd.Connection = OleDbConnection1
+                        FFCmd.Connection = K9Connection
                         FFCmd.CommandText = "UPDATE UOFofficers SET UOFoff_ID = ? WHERE UOFoff_ID = ?; "
                         SetIdParameters(FFCmd, NewId, OldId)
                         FFCmd.ExecuteNonQuery()
@@ -123,13 +123,13 @@ Partial Public Class Usage
                     End While
                     UseReader.Close()
 
-                    UseCmd.Connection = OleDbConnection1
+                    UseCmd.Connection = K9Connection
                     UseCmd.CommandText = "Select * FROM UOF WHERE Len([UOF_ID]) < 20; "
                     UseReader = UseCmd.ExecuteReader()
                     While UseReader.Read()
                         NewId = System.Guid.NewGuid.ToString()
                         OldId = CStr(UseReader("UOF_ID"))
-                        FFCmd.Connection = OleDbConnection1
+                        FFCmd.Connection = K9Connection
                         FFCmd.CommandText = "UPDATE UOF SET UOF_ID = ? WHERE UOF_ID = ?; "
                         SetIdParameters(FFCmd, NewId, OldId)
                         FFCmd.ExecuteNonQuery()
@@ -137,7 +137,7 @@ Partial Public Class Usage
                         OldId = ""
                     End While
                     UseReader.Close()
-                    OleDbConnection1.Close()
+                    K9Connection.Close()
                     Dim intCounter As Integer = 0
                     ' The loop bound only fixes how many passes are made. The record exported on
                     ' each pass is the grid's current row, which the navigator click at the end of
@@ -152,13 +152,13 @@ Partial Public Class Usage
                             K9Main.lblStatus.Text = "Adjusting record ID for Item #" & USEMainBindingNavigator.BindingSource.Position.ToString & "."
                             Application.DoEvents()
                             connectToDB()
-                            UseCmd.Connection = OleDbConnection1
+                            UseCmd.Connection = K9Connection
                             NewId = System.Guid.NewGuid.ToString()
                             RecId = NewId
                             UseCmd.CommandText = "UPDATE USEMain SET USE_ID = ? WHERE USE_ID = ?; "
                             SetIdParameters(UseCmd, NewId, SendData)
                             UseCmd.ExecuteNonQuery()
-                            OleDbConnection1.Close()
+                            K9Connection.Close()
                         End If
                         ' The destination connection is opened and closed once per record. It
                         ' serves only the existence check and the deletes; every insert runs on
@@ -204,7 +204,7 @@ Partial Public Class Usage
                                 K9Main.lblStatus.Text = "Exporting Item # " & USEMainBindingNavigator.BindingSource.Position.ToString & "."
                                 Application.DoEvents()
                                 connectToDB()
-                                FFCmd.Connection = OleDbConnection1
+                                FFCmd.Connection = K9Connection
                                 ' This Jet syntax names the destination database inside the
                                 ' brackets. The statement runs on the local connection and copies
                                 ' the matching local rows straight into the export file. Both
@@ -220,7 +220,7 @@ Partial Public Class Usage
                                 ' after it add nothing to the total.
                                 cnt = cnt + 1
                                 '************************************************
-                                UofCmd.Connection = OleDbConnection1
+                                UofCmd.Connection = K9Connection
                                 UofCmd.CommandText = "INSERT INTO [" & _
                                 ";DATABASE=" & AgyInfo(11) & ";PWD=YOUR_DB_PASSWORD].usageacts " & _
                                 "Select * FROM usageacts " & _
@@ -228,7 +228,7 @@ Partial Public Class Usage
                                 SetIdParameters(UofCmd, RecId)
                                 UofCmd.ExecuteNonQuery()
                                 '************************************************
-                                SusCmd.Connection = OleDbConnection1
+                                SusCmd.Connection = K9Connection
                                 SusCmd.CommandText = "INSERT INTO [" & _
                                 ";DATABASE=" & AgyInfo(11) & ";PWD=YOUR_DB_PASSWORD].suspects " & _
                                 "Select * FROM suspects " & _
@@ -236,7 +236,7 @@ Partial Public Class Usage
                                 SetIdParameters(SusCmd, RecId)
                                 SusCmd.ExecuteNonQuery()
                                 '************************************************
-                                VehCmd.Connection = OleDbConnection1
+                                VehCmd.Connection = K9Connection
                                 VehCmd.CommandText = "INSERT INTO [" & _
                                 ";DATABASE=" & AgyInfo(11) & ";PWD=YOUR_DB_PASSWORD].vehicles " & _
                                 "Select * FROM vehicles " & _
@@ -244,7 +244,7 @@ Partial Public Class Usage
                                 SetIdParameters(VehCmd, RecId)
                                 VehCmd.ExecuteNonQuery()
                                 '************************************************
-                                FFCmd.Connection = OleDbConnection1
+                                FFCmd.Connection = K9Connection
                                 FFCmd.CommandText = "INSERT INTO [" & _
                                 ";DATABASE=" & AgyInfo(11) & ";PWD=YOUR_DB_PASSWORD].UOF " & _
                                 "Select * FROM UOF " & _
@@ -252,7 +252,7 @@ Partial Public Class Usage
                                 SetIdParameters(FFCmd, RecId)
                                 FFCmd.ExecuteNonQuery()
                                 '************************************************
-                                UseCmd.Connection = OleDbConnection1
+                                UseCmd.Connection = K9Connection
                                 ' UOFofficers rows are matched on UOF_ID rather than USE_ID. The
                                 ' local UOF rows for this record are read first, and the officers
                                 ' for each one are copied in turn.
@@ -262,7 +262,7 @@ Partial Public Class Usage
                                 If UseReader.HasRows Then
                                     While UseReader.Read
                                         UofId = CStr(UseReader("UOF_ID"))
-                                        UofCmd.Connection = OleDbConnection1
+                                        UofCmd.Connection = K9Connection
                                         UofCmd.CommandText = "INSERT INTO [" & _
                                         ";DATABASE=" & AgyInfo(11) & ";PWD=YOUR_DB_PASSWORD].UOFofficers " & _
                                         "Select * FROM UOFofficers " & _
@@ -273,7 +273,7 @@ Partial Public Class Usage
                                 End If
                                 UseReader.Close()
                                 '************************************************
-                                OleDbConnection1.Close()
+                                K9Connection.Close()
                             Case "new"
                                 ' In this mode a record already present in the destination is
                                 ' skipped entirely and is not counted.
@@ -281,7 +281,7 @@ Partial Public Class Usage
                                     K9Main.lblStatus.Text = "Exporting Item # " & USEMainBindingNavigator.BindingSource.Position.ToString & "."
                                     Application.DoEvents()
                                     connectToDB()
-                                    FFCmd.Connection = OleDbConnection1
+                                    FFCmd.Connection = K9Connection
                                     FFCmd.CommandText = "INSERT INTO [" & _
                                         ";DATABASE=" & AgyInfo(11) & ";PWD=YOUR_DB_PASSWORD].USEMain " & _
                                         "Select * FROM USEMain " & _
@@ -290,7 +290,7 @@ Partial Public Class Usage
                                     FFCmd.ExecuteNonQuery()
                                     cnt = cnt + 1
                                     '************************************************
-                                    UofCmd.Connection = OleDbConnection1
+                                    UofCmd.Connection = K9Connection
                                     UofCmd.CommandText = "INSERT INTO [" & _
                                     ";DATABASE=" & AgyInfo(11) & ";PWD=YOUR_DB_PASSWORD].usageacts " & _
                                     "Select * FROM usageacts " & _
@@ -298,7 +298,7 @@ Partial Public Class Usage
                                     SetIdParameters(UofCmd, RecId)
                                     UofCmd.ExecuteNonQuery()
                                     '************************************************
-                                    SusCmd.Connection = OleDbConnection1
+                                    SusCmd.Connection = K9Connection
                                     SusCmd.CommandText = "INSERT INTO [" & _
                                     ";DATABASE=" & AgyInfo(11) & ";PWD=YOUR_DB_PASSWORD].suspects " & _
                                     "Select * FROM suspects " & _
@@ -306,7 +306,7 @@ Partial Public Class Usage
                                     SetIdParameters(SusCmd, RecId)
                                     SusCmd.ExecuteNonQuery()
                                     '************************************************
-                                    VehCmd.Connection = OleDbConnection1
+                                    VehCmd.Connection = K9Connection
                                     VehCmd.CommandText = "INSERT INTO [" & _
                                     ";DATABASE=" & AgyInfo(11) & ";PWD=YOUR_DB_PASSWORD].vehicles " & _
                                     "Select * FROM vehicles " & _
@@ -314,7 +314,7 @@ Partial Public Class Usage
                                     SetIdParameters(VehCmd, RecId)
                                     VehCmd.ExecuteNonQuery()
                                     '************************************************
-                                    FFCmd.Connection = OleDbConnection1
+                                    FFCmd.Connection = K9Connection
                                     FFCmd.CommandText = "INSERT INTO [" & _
                                     ";DATABASE=" & AgyInfo(11) & ";PWD=YOUR_DB_PASSWORD].UOF " & _
                                     "Select * FROM UOF " & _
@@ -322,14 +322,14 @@ Partial Public Class Usage
                                     SetIdParameters(FFCmd, RecId)
                                     FFCmd.ExecuteNonQuery()
                                     '************************************************
-                                    UseCmd.Connection = OleDbConnection1
+                                    UseCmd.Connection = K9Connection
                                     UseCmd.CommandText = "Select * FROM UOF WHERE USE_ID = ?; "
                                     SetIdParameters(UseCmd, RecId)
                                     UseReader = UseCmd.ExecuteReader()
                                     If UseReader.HasRows Then
                                         While UseReader.Read
                                             UofId = CStr(UseReader("UOF_ID"))
-                                            UofCmd.Connection = OleDbConnection1
+                                            UofCmd.Connection = K9Connection
                                             UofCmd.CommandText = "INSERT INTO [" & _
                                             ";DATABASE=" & AgyInfo(11) & ";PWD=YOUR_DB_PASSWORD].UOFofficers " & _
                                             "Select * FROM UOFofficers " & _
@@ -341,7 +341,7 @@ Partial Public Class Usage
                                 End If
                                 UseReader.Close()
                                 '************************************************
-                                OleDbConnection1.Close()
+                                K9Connection.Close()
                         End Select
                         DestinationConnection.Close()
                         BindingNavigatorMoveNextItem.PerformClick()
@@ -368,8 +368,8 @@ Partial Public Class Usage
         Finally
             If UseReader IsNot Nothing AndAlso Not UseReader.IsClosed Then UseReader.Close()
             If FFReader IsNot Nothing AndAlso Not FFReader.IsClosed Then FFReader.Close()
-            If OleDbConnection1 IsNot Nothing AndAlso OleDbConnection1.State = ConnectionState.Open Then
-                OleDbConnection1.Close()
+            If K9Connection IsNot Nothing AndAlso K9Connection.State = ConnectionState.Open Then
+                K9Connection.Close()
             End If
             If UseCmd IsNot Nothing Then UseCmd.Dispose()
             If FFCmd IsNot Nothing Then FFCmd.Dispose()

@@ -55,7 +55,7 @@ Partial Public Class Usage
                     Application.DoEvents()
                     connectToDB()
 
-                    adoCmd.Connection = OleDbConnection1
+                    adoCmd.Connection = K9Connection
                     ' Any ID shorter than 20 characters is replaced. Guid.ToString gives 36
                     ' characters, 32 hex digits joined by four hyphens, so converted rows are
                     ' passed over and running the export again does not give them new IDs a second
@@ -70,7 +70,7 @@ Partial Public Class Usage
                         Dim myGuid As Guid = System.Guid.NewGuid()
                         newguid = myGuid.ToString()
                         oldguid = adoRdr.Item("UseAct_ID")
-                        adoCmd4.Connection = OleDbConnection1
+                        adoCmd4.Connection = K9Connection
                         adoCmd4.CommandText = "UPDATE usageacts SET useAct_ID = ? WHERE useAct_ID = ?; "
                         ' AddWithValue appends to the collection. Without this Clear, the previous
                         ' row's two values would still sit ahead of the new ones.
@@ -86,7 +86,7 @@ Partial Public Class Usage
                     End While
                     adoRdr.Close()
 
-                    adoCmd8.Connection = OleDbConnection1
+                    adoCmd8.Connection = K9Connection
                     ' Same 20-character rule as usageacts; each table is rewritten on its own and
                     ' only its own ID column changes.
                     adoCmd8.CommandText = "Select * FROM vehicles WHERE Len([VEH_ID]) < 20; "
@@ -98,7 +98,7 @@ Partial Public Class Usage
                         Dim myGuid As Guid = System.Guid.NewGuid()
                         newguid = myGuid.ToString()
                         oldguid = adoRdr.Item("VEH_ID")
-                        adoCmd4.Connection = OleDbConnection1
+                        adoCmd4.Connection = K9Connection
                         adoCmd4.CommandText = "UPDATE vehicles SET VEH_ID = ? WHERE VEH_ID = ?; "
                         adoCmd4.Parameters.Clear()
                         adoCmd4.Parameters.AddWithValue("?", newguid)
@@ -109,7 +109,7 @@ Partial Public Class Usage
                     End While
                     adoRdr.Close()
 
-                    adoCmd7.Connection = OleDbConnection1
+                    adoCmd7.Connection = K9Connection
                     adoCmd7.CommandText = "Select * FROM suspects WHERE Len([SUS_ID]) < 20; "
                     adoRdr = adoCmd7.ExecuteReader
 
@@ -119,7 +119,7 @@ Partial Public Class Usage
                         Dim myGuid As Guid = System.Guid.NewGuid()
                         newguid = myGuid.ToString()
                         oldguid = adoRdr.Item("SUS_ID")
-                        adoCmd4.Connection = OleDbConnection1
+                        adoCmd4.Connection = K9Connection
                         adoCmd4.CommandText = "UPDATE suspects SET SUS_ID = ? WHERE SUS_ID = ?; "
                         adoCmd4.Parameters.Clear()
                         adoCmd4.Parameters.AddWithValue("?", newguid)
@@ -130,7 +130,7 @@ Partial Public Class Usage
                     End While
                     adoRdr.Close()
 
-                    adoCmd.Connection = OleDbConnection1
+                    adoCmd.Connection = K9Connection
                     adoCmd.CommandText = "Select * FROM UOFofficers WHERE Len([UOFoff_ID]) < 20; "
                     adoRdr = adoCmd.ExecuteReader
 
@@ -140,7 +140,7 @@ Partial Public Class Usage
                         Dim myGuid As Guid = System.Guid.NewGuid()
                         newguid = myGuid.ToString()
                         oldguid = adoRdr.Item("UOFoff_ID")
-                        adoCmd4.Connection = OleDbConnection1
+                        adoCmd4.Connection = K9Connection
                         adoCmd4.CommandText = "UPDATE UOFofficers SET UOFoff_ID = ? WHERE UOFoff_ID = ?; "
                         adoCmd4.Parameters.Clear()
                         adoCmd4.Parameters.AddWithValue("?", newguid)
@@ -152,7 +152,7 @@ Partial Public Class Usage
                     adoRdr.Close()
 
 
-                    adoCmd.Connection = OleDbConnection1
+                    adoCmd.Connection = K9Connection
                     adoCmd.CommandText = "Select * FROM UOF WHERE Len([UOF_ID]) < 20; "
                     adoRdr = adoCmd.ExecuteReader
 
@@ -162,7 +162,7 @@ Partial Public Class Usage
                         Dim myGuid As Guid = System.Guid.NewGuid()
                         newguid = myGuid.ToString()
                         oldguid = adoRdr.Item("UOF_ID")
-                        adoCmd4.Connection = OleDbConnection1
+                        adoCmd4.Connection = K9Connection
                         adoCmd4.CommandText = "UPDATE UOF SET UOF_ID = ? WHERE UOF_ID = ?; "
                         adoCmd4.Parameters.Clear()
                         adoCmd4.Parameters.AddWithValue("?", newguid)
@@ -175,7 +175,7 @@ Partial Public Class Usage
 
                     ' The local connection is closed after the ID pass, so connectToDB is called
                     ' again before any local command in the record loop.
-                    OleDbConnection1.Close()
+                    K9Connection.Close()
 
                     Dim intCountUseAct As Integer
 
@@ -203,7 +203,7 @@ Partial Public Class Usage
                             ' The local connection is closed after this update and connected again
                             ' at the export step.
                             connectToDB()
-                            adoCmd.Connection = OleDbConnection1
+                            adoCmd.Connection = K9Connection
                             Dim myGuid As Guid = System.Guid.NewGuid()
                             newguid = myGuid.ToString()
                             ' From here on oldguid holds the ID the record has now, not the one
@@ -218,7 +218,7 @@ Partial Public Class Usage
                             adoCmd.Parameters.AddWithValue("?", usid)
                             adoCmd.ExecuteNonQuery()
 
-                            OleDbConnection1.Close()
+                            K9Connection.Close()
                         End If
 
                         K9Main.lblStatus.Text = "Checking Oracle DB for an existing record" + USEMainBindingNavigator.BindingSource.Position.ToString() + "."
@@ -290,7 +290,7 @@ Partial Public Class Usage
 
                                 connectToDB()
 
-                                adoCmd4.Connection = OleDbConnection1
+                                adoCmd4.Connection = K9Connection
                                 adoCmd4.CommandText = "Select * FROM USEMain WHERE USE_ID = ?; "
                                 adoCmd4.Parameters.Clear()
                                 ' The record is read back from the local table by ID rather than
@@ -393,7 +393,7 @@ Partial Public Class Usage
 
                                 'Export the UOF if it exist for this key event!
                                 intRC = intRC + 1
-                                adoCmd4.Connection = OleDbConnection1
+                                adoCmd4.Connection = K9Connection
                                 ' Child rows are found by the record's USE_ID and inserted with
                                 ' the IDs they already have, which the ID pass has already
                                 ' lengthened where needed.
@@ -491,7 +491,7 @@ Partial Public Class Usage
                                 adoRdr.Close()
 
                                 'Export Suspect if it exist for this key event!
-                                adoCmd4.Connection = OleDbConnection1
+                                adoCmd4.Connection = K9Connection
                                 adoCmd4.CommandText = "Select * FROM suspects WHERE USE_ID = ?; "
                                 adoCmd4.Parameters.Clear()
                                 adoCmd4.Parameters.AddWithValue("?", oldguid)
@@ -541,7 +541,7 @@ Partial Public Class Usage
                                 adoRdrOff.Close()
                                 'Export Vehicles if they exist for this keyevent!
 
-                                adoCmd4.Connection = OleDbConnection1
+                                adoCmd4.Connection = K9Connection
                                 adoCmd4.CommandText = "Select * FROM vehicles WHERE USE_ID = ?; "
                                 adoCmd4.Parameters.Clear()
                                 adoCmd4.Parameters.AddWithValue("?", oldguid)
@@ -581,7 +581,7 @@ Partial Public Class Usage
                                 adoRdrOff.Close()
                                 'Export UOF Officers if they exist for this keyevent!
 
-                                adoCmd.Connection = OleDbConnection1
+                                adoCmd.Connection = K9Connection
                                 adoCmd.CommandText = "Select * FROM UOF WHERE USE_ID = ?; "
                                 adoCmd.Parameters.Clear()
                                 adoCmd.Parameters.AddWithValue("?", oldguid)
@@ -594,7 +594,7 @@ Partial Public Class Usage
                                         With adoRdrUOF
                                             Dim tempuofid As String
                                             tempuofid = CStr(adoRdrUOF.Item("UOF_ID"))
-                                            adoCmd6.Connection = OleDbConnection1
+                                            adoCmd6.Connection = K9Connection
                                             adoCmd6.CommandText = "Select * FROM UOFofficers WHERE UOF_ID = ?; "
                                             adoCmd6.Parameters.Clear()
                                             adoCmd6.Parameters.AddWithValue("?", tempuofid)
@@ -626,7 +626,7 @@ Partial Public Class Usage
 
                                 'Export usage actvity codes if they exist for this keyevent!
 
-                                adoCmd4.Connection = OleDbConnection1
+                                adoCmd4.Connection = K9Connection
                                 adoCmd4.CommandText = "Select * FROM usageacts WHERE USE_ID = ?; "
                                 adoCmd4.Parameters.Clear()
                                 adoCmd4.Parameters.AddWithValue("?", oldguid)
@@ -681,7 +681,7 @@ Partial Public Class Usage
                                 End If
                                 adoRdr.Close()
 
-                                OleDbConnection1.Close()
+                                K9Connection.Close()
                                 ' Both connections are closed at the end of each exported record.
                                 OracleConnection1.Close()
 
@@ -761,11 +761,11 @@ Partial Public Class Usage
                 End If
                 OracleConnection1.Dispose()
             End If
-            If Not (OleDbConnection1 Is Nothing) Then
-                If OleDbConnection1.State = ConnectionState.Open Then
-                    OleDbConnection1.Close()
+            If Not (K9Connection Is Nothing) Then
+                If K9Connection.State = ConnectionState.Open Then
+                    K9Connection.Close()
                 End If
-                OleDbConnection1.Dispose()
+                K9Connection.Dispose()
             End If
 
             usid = Nothing

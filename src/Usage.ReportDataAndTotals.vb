@@ -371,11 +371,11 @@ Partial Public Class Usage
         Dim dtMyDate As Date = Date.Now
         Dim tempDate As Date
         Try
-            ' The commands below run on OleDbConnection1, so it must be open once this call
+            ' The commands below run on K9Connection, so it must be open once this call
             ' returns.
             Call connectToDB()
 
-            oleMyCommand.Connection = OleDbConnection1
+            oleMyCommand.Connection = K9Connection
             ' OLE DB binds "?" placeholders by position, not by name. The "@Handler" name is
             ' ignored, so the parameter must stay in step with the single "?". Only records with a
             ' USE_TotTime value are counted.
@@ -390,7 +390,7 @@ Partial Public Class Usage
 
             ' The yearly count uses the same handler parameter and USE_TotTime rule as the monthly
             ' count, without the month condition.
-            oleMyCommand3 = New OleDbCommand("SELECT COUNT(*) FROM USEMain WHERE USE_Handler = ? AND (Year(USE_Date) = '" & Year(Date.Now) & "') AND (((USE_TotTime) Is Not Null)); ", OleDbConnection1)
+            oleMyCommand3 = New OleDbCommand("SELECT COUNT(*) FROM USEMain WHERE USE_Handler = ? AND (Year(USE_Date) = '" & Year(Date.Now) & "') AND (((USE_TotTime) Is Not Null)); ", K9Connection)
             oleMyCommand3.Parameters.AddWithValue("@Handler", If(AgyInfo(3), String.Empty))
             dblMyCount = oleMyCommand3.ExecuteScalar
             lblTngYear.Text = "This Year- " & dblMyCount.ToString
@@ -400,7 +400,7 @@ Partial Public Class Usage
             ' prior year. For example, from 15 January 2024 this gives December 2023. From 31
             ' March the result is the last day of February, which is still the right month.
             tempDate = DateAdd(DateInterval.Month, -1, Date.Now)
-            oleMyCommand4 = New OleDbCommand("SELECT COUNT(*) FROM USEMain WHERE USE_Handler = ? AND (Month(USE_Date) = '" & Month(tempDate) & "') AND (Year(USE_Date) = '" & Year(tempDate) & "') AND (((USE_TotTime) Is Not Null)); ", OleDbConnection1)
+            oleMyCommand4 = New OleDbCommand("SELECT COUNT(*) FROM USEMain WHERE USE_Handler = ? AND (Month(USE_Date) = '" & Month(tempDate) & "') AND (Year(USE_Date) = '" & Year(tempDate) & "') AND (((USE_TotTime) Is Not Null)); ", K9Connection)
             oleMyCommand4.Parameters.AddWithValue("@Handler", If(AgyInfo(3), String.Empty))
             ' Each count replaces the label text in full, so the reset to 0 after it does not
             ' carry into the next query.
@@ -408,11 +408,11 @@ Partial Public Class Usage
             lblLastMonth.Text = "Last Month- " & dblMyCount.ToString
             dblMyCount = 0
 
-            OleDbConnection1.Close()
+            K9Connection.Close()
         Catch myEx As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & myEx.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
-            OleDbConnection1.Close()
+            K9Connection.Close()
             oleMyCommand.Dispose()
             oleMyCommand2.Dispose()
             If oleMyCommand3 IsNot Nothing Then oleMyCommand3.Dispose()

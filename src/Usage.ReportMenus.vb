@@ -51,15 +51,15 @@ Partial Public Class Usage
         Try
             Module1.connectToDB()
             comm = New OleDbCommand("SELECT COUNT(*) from " & _
-                                    "USEMain", OleDbConnection1)
+                                    "USEMain", K9Connection)
             recCount = comm.ExecuteScalar
             ' The connection is closed right after the single read, so each call counts afresh.
-            OleDbConnection1.Close()
+            K9Connection.Close()
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             If comm IsNot Nothing Then comm.Dispose()
-            If OleDbConnection1 IsNot Nothing Then OleDbConnection1.Close()
+            If K9Connection IsNot Nothing Then K9Connection.Close()
         End Try
     End Sub
 

@@ -182,7 +182,7 @@ Partial Public Class Usage
             connectToDB()
             Dim readerInfo As OleDbDataReader
             Dim KeyCommand As New OleDbCommand
-            KeyCommand.Connection = OleDbConnection1
+            KeyCommand.Connection = K9Connection
             ' Only K9_Name goes into the list. DISTINCT still applies to both selected columns.
             KeyCommand.CommandText = "Select DISTINCT K9_Name, K9Info_TypeTraining FROM k9info WHERE (((K9_Name) Is Not Null))ORDER BY K9_Name; "
             readerInfo = KeyCommand.ExecuteReader
@@ -190,7 +190,7 @@ Partial Public Class Usage
                 CboSelList.Items.Add(readerInfo.Item("K9_Name"))
             Loop
             readerInfo.Close()
-            OleDbConnection1.Close()
+            K9Connection.Close()
             If KeyCommand IsNot Nothing Then
                 KeyCommand.Dispose()
             End If
@@ -202,12 +202,12 @@ Partial Public Class Usage
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
-            If OleDbConnection1 IsNot Nothing Then
-                If OleDbConnection1.State = ConnectionState.Open Then
+            If K9Connection IsNot Nothing Then
+                If K9Connection.State = ConnectionState.Open Then
 
-                    OleDbConnection1.Close()
+                    K9Connection.Close()
                 End If
-                OleDbConnection1.Dispose()
+                K9Connection.Dispose()
             End If
         End Try
     End Sub
@@ -220,14 +220,14 @@ Partial Public Class Usage
             connectToDB()
             Dim readerInfo As OleDbDataReader
             Dim KeyCommand As New OleDbCommand
-            KeyCommand.Connection = OleDbConnection1
+            KeyCommand.Connection = K9Connection
             KeyCommand.CommandText = "Select DISTINCT Handler_Info FROM handlerinfo WHERE (((Handler_Info) Is Not Null))ORDER BY Handler_Info; "
             readerInfo = KeyCommand.ExecuteReader
             Do While (readerInfo.Read)
                 CboSelList.Items.Add(readerInfo.Item("Handler_Info"))
             Loop
             readerInfo.Close()
-            OleDbConnection1.Close()
+            K9Connection.Close()
             If KeyCommand IsNot Nothing Then
                 KeyCommand.Dispose()
             End If
@@ -239,12 +239,12 @@ Partial Public Class Usage
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
-            If OleDbConnection1 IsNot Nothing Then
-                If OleDbConnection1.State = ConnectionState.Open Then
+            If K9Connection IsNot Nothing Then
+                If K9Connection.State = ConnectionState.Open Then
 
-                    OleDbConnection1.Close()
+                    K9Connection.Close()
                 End If
-                OleDbConnection1.Dispose()
+                K9Connection.Dispose()
             End If
         End Try
     End Sub

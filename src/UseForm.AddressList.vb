@@ -17,7 +17,7 @@ Partial Public Class UseForm
 
             Call connectToDB()
 
-            cmd.Connection = OleDbConnection1
+            cmd.Connection = K9Connection
 
             cmd.CommandText = "Select DISTINCT USE_LocAddress " & _
                               "FROM USEMain " & _
@@ -34,7 +34,7 @@ Partial Public Class UseForm
             End While
 
             RS.Close()
-            OleDbConnection1.Close()
+            K9Connection.Close()
 
             If cmd IsNot Nothing Then
                 cmd.Dispose()
@@ -54,13 +54,13 @@ Partial Public Class UseForm
 
             ' Runs after success or failure, so the connection is closed and disposed even when
             ' the query throws.
-            If OleDbConnection1 IsNot Nothing Then
+            If K9Connection IsNot Nothing Then
 
-                If OleDbConnection1.State = ConnectionState.Open Then
-                    OleDbConnection1.Close()
+                If K9Connection.State = ConnectionState.Open Then
+                    K9Connection.Close()
                 End If
 
-                OleDbConnection1.Dispose()
+                K9Connection.Dispose()
 
             End If
 

@@ -210,9 +210,9 @@ Partial Public Class UseForm
 
         Try
             connectToDB()
-            Dim recCountCMD As New OleDbCommand("SELECT COUNT(*) from USEMain", OleDbConnection1)
+            Dim recCountCMD As New OleDbCommand("SELECT COUNT(*) from USEMain", K9Connection)
             recCount = recCountCMD.ExecuteScalar()
-            OleDbConnection1.Close()
+            K9Connection.Close()
 
         Catch exc As System.Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & exc.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -238,7 +238,7 @@ Partial Public Class UseForm
             g = Guid.NewGuid()
             MyGuid = g.ToString
             ConnectToLogDB()
-            LogCMD.Connection = OleDbConnection3
+            LogCMD.Connection = LogConnection
             ' OleDb binds "?" placeholders by position, not by name. The nine AddWithValue calls
             ' below must stay in the same order as the nine placeholders. The 'K-9 Usage' and true
             ' values are literals and take no parameter.
@@ -258,7 +258,7 @@ Partial Public Class UseForm
             LogCMD.Parameters.AddWithValue("@Log_TngNum", USE_IDTextBox.Text)
             LogCMD.Parameters.AddWithValue("@Log_Reference", USE_TypeTextBox.Text)
             LogCMD.ExecuteNonQuery()
-            OleDbConnection3.Close()
+            LogConnection.Close()
 
         Catch exc As System.Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & exc.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -280,13 +280,13 @@ Partial Public Class UseForm
                 MyAns = MessageBox.Show("Are you sure you want to delete the selected record?", "**DELETION WARNING**", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2)
                 If MyAns = DialogResult.Yes Then
                     connectToDB()
-                    delCMD.Connection = OleDbConnection1
+                    delCMD.Connection = K9Connection
                     delCMD.CommandText = "DELETE * FROM usageacts WHERE UseAct_ID = ?; "
                     ' With no current grid row, the Nothing reference is caught by the general
                     ' handler below and nothing is deleted.
                     delCMD.Parameters.AddWithValue("@UseAct_ID", If(CStr(Me.UsageactsDataGridView.CurrentRow.Cells("DataGridViewTextBoxColumn1").Value), ""))
                     delCMD.ExecuteNonQuery()
-                    OleDbConnection1.Close()
+                    K9Connection.Close()
                     ' Re-runs the full save, including its permission and validation checks, so
                     ' the activity-present flag is recomputed.
                     UsageBindingNavigatorSaveItem.PerformClick()
@@ -358,7 +358,7 @@ Partial Public Class UseForm
 
     ''' <summary>
     ''' Fills the city list with this handler's distinct non-null past values. The reader is closed
-    ''' before the connection. OleDbConnection1 is disposed in Finally on every path, including
+    ''' before the connection. K9Connection is disposed in Finally on every path, including
     ''' success.
     ''' </summary>
     Private Sub FillLocationList()
@@ -369,7 +369,7 @@ Partial Public Class UseForm
         Try
             cboCity.Items.Clear()
             connectToDB()
-            OleDbCommand1.Connection = OleDbConnection1
+            OleDbCommand1.Connection = K9Connection
             OleDbCommand1.CommandText = "Select DISTINCT USE_LocCity FROM USEMain WHERE (((USE_LocCity) Is Not Null))AND USE_Handler = ? ORDER BY USE_LocCity; "
             OleDbCommand1.Parameters.AddWithValue("@USE_Handler", If(AgyInfo(3), ""))
 
@@ -381,7 +381,7 @@ Partial Public Class UseForm
             Loop
 
             OleDbDataReader1.Close()
-            OleDbConnection1.Close()
+            K9Connection.Close()
 
             If OleDbCommand1 IsNot Nothing Then
                 OleDbCommand1.Dispose()
@@ -396,11 +396,11 @@ Partial Public Class UseForm
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & exc.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         Finally
-            If OleDbConnection1 IsNot Nothing Then
-                If OleDbConnection1.State = ConnectionState.Open Then
-                    OleDbConnection1.Close()
+            If K9Connection IsNot Nothing Then
+                If K9Connection.State = ConnectionState.Open Then
+                    K9Connection.Close()
                 End If
-                OleDbConnection1.Dispose()
+                K9Connection.Dispose()
             End If
 
 
@@ -418,7 +418,7 @@ Partial Public Class UseForm
         Try
             cboReqOfficer.Items.Clear()
             connectToDB()
-            OleDbCommand1.Connection = OleDbConnection1
+            OleDbCommand1.Connection = K9Connection
             OleDbCommand1.CommandText = "Select DISTINCT USE_ReqOfficer FROM USEMain WHERE (((USE_ReqOfficer) Is Not Null))AND USE_Handler = ? ORDER BY USE_ReqOfficer; "
             OleDbCommand1.Parameters.AddWithValue("@USE_Handler", If(AgyInfo(3), ""))
 
@@ -430,7 +430,7 @@ Partial Public Class UseForm
             Loop
 
             OleDbDataReader1.Close()
-            OleDbConnection1.Close()
+            K9Connection.Close()
 
             If OleDbCommand1 IsNot Nothing Then
                 OleDbCommand1.Dispose()
@@ -445,11 +445,11 @@ Partial Public Class UseForm
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & exc.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         Finally
-            If OleDbConnection1 IsNot Nothing Then
-                If OleDbConnection1.State = ConnectionState.Open Then
-                    OleDbConnection1.Close()
+            If K9Connection IsNot Nothing Then
+                If K9Connection.State = ConnectionState.Open Then
+                    K9Connection.Close()
                 End If
-                OleDbConnection1.Dispose()
+                K9Connection.Dispose()
             End If
 
 
@@ -468,7 +468,7 @@ Partial Public Class UseForm
         Try
             cboReqFor.Items.Clear()
             connectToDB()
-            OleDbCommand1.Connection = OleDbConnection1
+            OleDbCommand1.Connection = K9Connection
             OleDbCommand1.CommandText = "Select DISTINCT USE_ReqFor FROM USEMain WHERE (((USE_ReqFor) Is Not Null))AND USE_Handler = ? ORDER BY USE_ReqFor; "
             OleDbCommand1.Parameters.AddWithValue("@USE_Handler", If(AgyInfo(3), ""))
 
@@ -480,7 +480,7 @@ Partial Public Class UseForm
             Loop
 
             OleDbDataReader1.Close()
-            OleDbConnection1.Close()
+            K9Connection.Close()
 
             If OleDbCommand1 IsNot Nothing Then
                 OleDbCommand1.Dispose()
@@ -495,11 +495,11 @@ Partial Public Class UseForm
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & exc.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         Finally
-            If OleDbConnection1 IsNot Nothing Then
-                If OleDbConnection1.State = ConnectionState.Open Then
-                    OleDbConnection1.Close()
+            If K9Connection IsNot Nothing Then
+                If K9Connection.State = ConnectionState.Open Then
+                    K9Connection.Close()
                 End If
-                OleDbConnection1.Dispose()
+                K9Connection.Dispose()
             End If
 
 
@@ -518,7 +518,7 @@ Partial Public Class UseForm
         Try
             cboReqAgency.Items.Clear()
             connectToDB()
-            OleDbCommand1.Connection = OleDbConnection1
+            OleDbCommand1.Connection = K9Connection
             OleDbCommand1.CommandText = "Select DISTINCT USE_ReqAgy FROM USEMain WHERE (((USE_ReqAgy) Is Not Null))AND USE_Handler = ? ORDER BY USE_ReqAgy; "
             OleDbCommand1.Parameters.AddWithValue("@USE_Handler", If(AgyInfo(3), ""))
 
@@ -530,7 +530,7 @@ Partial Public Class UseForm
             Loop
 
             OleDbDataReader1.Close()
-            OleDbConnection1.Close()
+            K9Connection.Close()
 
             If OleDbCommand1 IsNot Nothing Then
                 OleDbCommand1.Dispose()
@@ -545,11 +545,11 @@ Partial Public Class UseForm
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & exc.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         Finally
-            If OleDbConnection1 IsNot Nothing Then
-                If OleDbConnection1.State = ConnectionState.Open Then
-                    OleDbConnection1.Close()
+            If K9Connection IsNot Nothing Then
+                If K9Connection.State = ConnectionState.Open Then
+                    K9Connection.Close()
                 End If
-                OleDbConnection1.Dispose()
+                K9Connection.Dispose()
             End If
 
 
@@ -609,10 +609,10 @@ Partial Public Class UseForm
             connectToDB()
             ' Counts files attached to this record, matched by process "usage" and the record ID
             ' in Pic_Misc. Example: 3 matches give "Files (3)".
-            Dim countCMD As New OleDbCommand("SELECT COUNT(*) from PicInfo WHERE Pic_Process = 'usage' AND Pic_Misc = ?", OleDbConnection1)
+            Dim countCMD As New OleDbCommand("SELECT COUNT(*) from PicInfo WHERE Pic_Process = 'usage' AND Pic_Misc = ?", K9Connection)
             countCMD.Parameters.AddWithValue("@Pic_Misc", USE_IDTextBox.Text)
             Dim thecount As Object = countCMD.ExecuteScalar()
-            OleDbConnection1.Close()
+            K9Connection.Close()
             btnPictures.Text = "Files (" & thecount & ")"
         Catch exc As System.Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & exc.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)

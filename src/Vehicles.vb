@@ -188,7 +188,7 @@ Public Class Vehicles
             connectToDB()
             Dim OleDbDataReader1 As OleDb.OleDbDataReader
             Dim Ocmdl As New OleDb.OleDbCommand
-            Ocmdl.Connection = OleDbConnection1
+            Ocmdl.Connection = K9Connection
             ' Null makes are excluded, but empty strings still appear as a blank item.
             Ocmdl.CommandText = "Select DISTINCT VEH_Make  FROM vehicles WHERE (((VEH_Make) Is Not Null))ORDER BY VEH_Make; "
             OleDbDataReader1 = Ocmdl.ExecuteReader
@@ -196,7 +196,7 @@ Public Class Vehicles
                 VEH_MakeComboBox.Items.Add(OleDbDataReader1.Item("VEH_Make"))
             Loop
             OleDbDataReader1.Close()
-            OleDbConnection1.Close()
+            K9Connection.Close()
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -208,14 +208,14 @@ Public Class Vehicles
             connectToDB()
             Dim OleDbDataReader1 As OleDb.OleDbDataReader
             Dim Ocmdl As New OleDb.OleDbCommand
-            Ocmdl.Connection = OleDbConnection1
+            Ocmdl.Connection = K9Connection
             Ocmdl.CommandText = "Select DISTINCT VEH_Model  FROM vehicles WHERE (((VEH_Model) Is Not Null))ORDER BY VEH_Model; "
             OleDbDataReader1 = Ocmdl.ExecuteReader
             Do While OleDbDataReader1.Read
                 VEH_ModelComboBox.Items.Add(OleDbDataReader1.Item("VEH_Model"))
             Loop
             OleDbDataReader1.Close()
-            OleDbConnection1.Close()
+            K9Connection.Close()
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -227,14 +227,14 @@ Public Class Vehicles
             connectToDB()
             Dim OleDbDataReader1 As OleDb.OleDbDataReader
             Dim Ocmdl As New OleDb.OleDbCommand
-            Ocmdl.Connection = OleDbConnection1
+            Ocmdl.Connection = K9Connection
             Ocmdl.CommandText = "Select DISTINCT VEH_LICtype  FROM vehicles WHERE (((VEH_LICtype) Is Not Null))ORDER BY VEH_LICtype; "
             OleDbDataReader1 = Ocmdl.ExecuteReader
             Do While OleDbDataReader1.Read
                 VEH_LICtypeComboBox.Items.Add(OleDbDataReader1.Item("VEH_LICtype"))
             Loop
             OleDbDataReader1.Close()
-            OleDbConnection1.Close()
+            K9Connection.Close()
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -246,14 +246,14 @@ Public Class Vehicles
             connectToDB()
             Dim OleDbDataReader1 As OleDb.OleDbDataReader
             Dim Ocmdl As New OleDb.OleDbCommand
-            Ocmdl.Connection = OleDbConnection1
+            Ocmdl.Connection = K9Connection
             Ocmdl.CommandText = "Select DISTINCT VEH_Style  FROM vehicles WHERE (((VEH_Style) Is Not Null))ORDER BY VEH_Style; "
             OleDbDataReader1 = Ocmdl.ExecuteReader
             Do While OleDbDataReader1.Read
                 VEH_StyleComboBox.Items.Add(OleDbDataReader1.Item("VEH_Style"))
             Loop
             OleDbDataReader1.Close()
-            OleDbConnection1.Close()
+            K9Connection.Close()
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -495,13 +495,13 @@ Public Class Vehicles
             connectToDB()
             ' The count is keyed on the current row's USE_ID with process 'usage'. OleDb binds "?"
             ' by position, so the parameter name has no effect.
-            Dim myCommand As New OleDb.OleDbCommand("SELECT COUNT(*) from PicInfo WHERE Pic_Process = 'usage' AND Pic_Misc = ?", OleDbConnection1)
+            Dim myCommand As New OleDb.OleDbCommand("SELECT COUNT(*) from PicInfo WHERE Pic_Process = 'usage' AND Pic_Misc = ?", K9Connection)
             myCommand.Parameters.AddWithValue("@Pic_Misc", Me.USE_IDTextBox.Text)
 
             ' COUNT(*) always returns one row, so the result is a number even when nothing
             ' matches.
             Dim intResult As Integer = CInt(myCommand.ExecuteScalar())
-            OleDbConnection1.Close()
+            K9Connection.Close()
             ' For example, three matching rows give "Files (3)".
             btnPhotos.Text = "Files (" & intResult & ")"
         Catch ex As Exception
