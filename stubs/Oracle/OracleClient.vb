@@ -42,11 +42,8 @@ Namespace Global.Oracle.DataAccess.Client
 
         ' The statements run on this connection until Commit or Rollback belong to the transaction.
         Public Function BeginTransaction() As OracleTransaction
-            Transaction = New OracleTransaction(Me, Database.BeginTransaction())
-            Return Transaction
+            Return New OracleTransaction(Database.BeginTransaction())
         End Function
-
-        Friend Transaction As OracleTransaction
 
         Friend Sub Run(ByVal sql As String)
             Using cmd As SqliteCommand = Database.CreateCommand()
@@ -61,21 +58,17 @@ Namespace Global.Oracle.DataAccess.Client
     End Class
 
     Public Class OracleTransaction
-        Private ReadOnly Connection As OracleConnection
         Private ReadOnly Work As SqliteTransaction
 
-        Friend Sub New(ByVal connection As OracleConnection, ByVal work As SqliteTransaction)
-            Me.Connection = connection
+        Friend Sub New(ByVal work As SqliteTransaction)
             Me.Work = work
         End Sub
 
         Public Sub Commit()
-            Connection.Transaction = Nothing
             Work.Commit()
         End Sub
 
         Public Sub Rollback()
-            Connection.Transaction = Nothing
             Work.Rollback()
         End Sub
     End Class
@@ -118,30 +111,21 @@ Namespace Global.Oracle.DataAccess.Client
         Public ReadOnly Property Parameters As New OracleParameterCollection
 
         Public Function ExecuteNonQuery() As Integer
-            ' A statement whose date text does not fit is undone, as Oracle would not apply it. In a transaction
-            ' only the statement is undone, back to a savepoint: a transaction begun inside it would end it.
-            If Connection.Transaction IsNot Nothing Then
-                Connection.Run("SAVEPOINT statement")
-                Try
-                    Using cmd As SqliteCommand = Prepare()
-                        Dim count As Integer = cmd.ExecuteNonQuery()
-                        OracleToDate.ThrowPending()
-                        Connection.Run("RELEASE statement")
-                        Return count
-                    End Using
-                Catch
-                    Connection.Run("ROLLBACK TO statement")
+            ' A statement whose date text does not fit is undone, as Oracle would not apply it: back to a savepoint,
+            ' which also serves inside a transaction (a transaction begun there would end the outer one).
+            Connection.Run("SAVEPOINT statement")
+            Try
+                Using cmd As SqliteCommand = Prepare()
+                    Dim count As Integer = cmd.ExecuteNonQuery()
+                    OracleToDate.ThrowPending()
                     Connection.Run("RELEASE statement")
-                    Throw
-                End Try
-            End If
-            Using cmd As SqliteCommand = Prepare(), work As SqliteTransaction = Connection.Database.BeginTransaction()
-                cmd.Transaction = work
-                Dim count As Integer = cmd.ExecuteNonQuery()
-                OracleToDate.ThrowPending()
-                work.Commit()
-                Return count
-            End Using
+                    Return count
+                End Using
+            Catch
+                Connection.Run("ROLLBACK TO statement")
+                Connection.Run("RELEASE statement")
+                Throw
+            End Try
         End Function
 
         ' The rows are read at once, so the reader holds no statement open on the connection.
