@@ -54,7 +54,7 @@ Public Class AgencyInfoTests
             For Each name As String In {"WELDEFEN.mdb", "BlankWELDEFEN.mdb", "NameBase.mdb", "DailyLog.mdb", "K9Expense.mdb", "zipbase.mdb", "Updater.mde", "UPDATER INTRUCTIONS.doc"}
                 Dim target As String = Path.Combine(Application.StartupPath, name)
                 If Not File.Exists(target) Then
-                    File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, name), target)
+                    File.Copy(Path.Combine(BuildFolder, name), target)
                     added.Add(target)
                 End If
             Next

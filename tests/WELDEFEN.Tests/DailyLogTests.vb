@@ -19,7 +19,7 @@ Public Class DailyLogTests
     Private Shared Sub Start(Optional ByVal user As String = "admin", Optional ByVal pass As String = "9999")
         dataDir = TestSupport.FreshData()
         Directory.CreateDirectory(Path.Combine(dataDir, "Home"))
-        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "DailyLog.mdb"), Path.Combine(dataDir, "Home", "DailyLog.mdb"))
+        File.Copy(Path.Combine(BuildFolder, "DailyLog.mdb"), Path.Combine(dataDir, "Home", "DailyLog.mdb"))
         WELDEFEN.My.MySettings.Default.LogExternalDB = Path.Combine(dataDir, "Home", "DailyLog.mdb")
         TestSupport.Query(Path.Combine(dataDir, "WELDEFEN.mdb"), "INSERT INTO handlerinfo (Handler_Info, Acct_Username, Acct_Pass, Acct_Level) VALUES ('Smith', 'smith', '1234', '1')")
         main = TestSupport.Login(user, pass)
@@ -246,7 +246,7 @@ Public Class DailyLogTests
         TestSupport.Run(Sub()
                             Start()
                             Dim oracle As String = Path.Combine(dataDir, "OracleStandIn.db")
-                            File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "OracleStandIn.db"), oracle)
+                            File.Copy(Path.Combine(BuildFolder, "OracleStandIn.db"), oracle)
                             WELDEFEN.My.MySettings.Default.OrDsource = oracle
                             WELDEFEN.My.MySettings.Default.OrUserId = "k9"
                             WELDEFEN.My.MySettings.Default.OrPass = "k9pass"

@@ -19,7 +19,7 @@ Public Class ExpensesTests
     Private Shared Sub Start()
         dataDir = TestSupport.FreshData()
         Directory.CreateDirectory(Path.Combine(dataDir, "Home"))
-        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "K9Expense.mdb"), Path.Combine(dataDir, "Home", "K9Expense.mdb"))
+        File.Copy(Path.Combine(BuildFolder, "K9Expense.mdb"), Path.Combine(dataDir, "Home", "K9Expense.mdb"))
         WELDEFEN.My.MySettings.Default.ExpExternalDB = Path.Combine(dataDir, "Home", "K9Expense.mdb")
         TestSupport.Query(Db, "INSERT INTO tblTypes (TYPE_ID, TYPE_Type) VALUES (1, 'Food')")
         TestSupport.Query(Db, "INSERT INTO tblTypes (TYPE_ID, TYPE_Type) VALUES (2, 'Vet')")
@@ -223,7 +223,7 @@ Public Class ExpensesTests
                             Start()
                             Dim home As String = WELDEFEN.My.MySettings.Default.ExpExternalDB
                             Dim oracle As String = Path.Combine(dataDir, "OracleStandIn.db")
-                            File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "OracleStandIn.db"), oracle)
+                            File.Copy(Path.Combine(BuildFolder, "OracleStandIn.db"), oracle)
                             WELDEFEN.My.MySettings.Default.OrDsource = oracle
                             WELDEFEN.My.MySettings.Default.OrUserId = "k9"
                             WELDEFEN.My.MySettings.Default.OrPass = "k9pass"

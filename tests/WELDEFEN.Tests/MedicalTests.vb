@@ -19,7 +19,7 @@ Public Class MedicalTests
     Private Shared Sub Start()
         dataDir = TestSupport.FreshData()
         Directory.CreateDirectory(Path.Combine(dataDir, "Home"))
-        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "BlankWELDEFEN.mdb"), Path.Combine(dataDir, "Home", "WELDEFEN.mdb"))
+        File.Copy(Path.Combine(BuildFolder, "BlankWELDEFEN.mdb"), Path.Combine(dataDir, "Home", "WELDEFEN.mdb"))
         WELDEFEN.My.MySettings.Default.K9ExternalDB = Path.Combine(dataDir, "Home", "WELDEFEN.mdb")
         TestSupport.Query(Db, "INSERT INTO k9info (K9_Name) VALUES ('Rex')")
         TestSupport.Query(Db, "INSERT INTO k9info (K9_Name) VALUES ('Ace')")
@@ -180,7 +180,7 @@ Public Class MedicalTests
                             Start()
                             Dim home As String = WELDEFEN.My.MySettings.Default.K9ExternalDB
                             Dim oracle As String = Path.Combine(dataDir, "OracleStandIn.db")
-                            File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "OracleStandIn.db"), oracle)
+                            File.Copy(Path.Combine(BuildFolder, "OracleStandIn.db"), oracle)
                             WELDEFEN.My.MySettings.Default.OrDsource = oracle
                             WELDEFEN.My.MySettings.Default.OrUserId = "k9"
                             WELDEFEN.My.MySettings.Default.OrPass = "k9pass"

@@ -13,6 +13,8 @@ Public Module TestSupport
 
     ''' <summary>The text of each message box (and the type name of each other dialog) shown since FreshData.</summary>
     Public ReadOnly Shown As New List(Of String)
+    ''' <summary>The folder the build put the tests, the program and its databases in.</summary>
+    Public ReadOnly BuildFolder As String = Path.GetDirectoryName(GetType(TestSupport).Assembly.Location)
     Private ReadOnly answers As New Queue(Of DialogResult)
     Private ReadOnly dialogActions As New List(Of KeyValuePair(Of Type, Action(Of Form)))
     Private work As BlockingCollection(Of Action)
@@ -78,8 +80,10 @@ Public Module TestSupport
         Dim dir As String = Path.Combine(Path.GetTempPath(), "weldefen-tests", Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(Path.Combine(dir, "Pictures"))
         For Each db As String In {"WELDEFEN.mdb", "NameBase.mdb", "DailyLog.mdb", "K9Expense.mdb", "zipbase.mdb"}
-            File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, db), Path.Combine(dir, db))
+            File.Copy(Path.Combine(BuildFolder, db), Path.Combine(dir, db))
         Next
+        ' |DataDirectory| (the zip codes) is the build folder, as for the program itself.
+        AppDomain.CurrentDomain.SetData("DataDirectory", BuildFolder)
         WELDEFEN.My.MySettings.Default.defaultDataRoot = dir
         WELDEFEN.Module1.setDefaultDbPaths()
         Return dir

@@ -328,7 +328,7 @@ Public Class TrainingTests
         TestSupport.Run(Sub()
                             Dim home As String = Path.Combine(Path.GetTempPath(), "weldefen-tests", Guid.NewGuid().ToString("N") & ".mdb")
                             Directory.CreateDirectory(Path.GetDirectoryName(home))
-                            File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "BlankWELDEFEN.mdb"), home)
+                            File.Copy(Path.Combine(BuildFolder, "BlankWELDEFEN.mdb"), home)
                             WELDEFEN.My.MySettings.Default.K9ExternalDB = home
                             WELDEFEN.My.MySettings.Default.BackupOnExport = True
                             Start()
@@ -369,7 +369,7 @@ Public Class TrainingTests
         TestSupport.Run(Sub()
                             Start()
                             Dim oracle As String = Path.Combine(dataDir, "OracleStandIn.db")
-                            File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "OracleStandIn.db"), oracle)
+                            File.Copy(Path.Combine(BuildFolder, "OracleStandIn.db"), oracle)
                             WELDEFEN.My.MySettings.Default.OrDsource = oracle
                             WELDEFEN.My.MySettings.Default.OrUserId = "k9"
                             WELDEFEN.My.MySettings.Default.OrPass = "k9pass"

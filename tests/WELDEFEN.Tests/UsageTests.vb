@@ -423,7 +423,7 @@ Public Class UsageTests
         TestSupport.Run(Sub()
                             Start()
                             Dim home As String = Path.Combine(dataDir, "Home.mdb")
-                            File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "BlankWELDEFEN.mdb"), home)
+                            File.Copy(Path.Combine(BuildFolder, "BlankWELDEFEN.mdb"), home)
                             Module1.AgyInfo(11) = home
                             Dim id As String = EnterRecord("Track", Date.Today)
                             TestSupport.Query(Db, "INSERT INTO usageacts (UseAct_ID, USE_ID, UseAct_Type) VALUES ('a0000000-0000-0000-0000-000000000001', ?, 'Narcotics')", id)
@@ -441,7 +441,7 @@ Public Class UsageTests
                             Assert.Equal("second pass|1", CStr(TestSupport.Query(home, "SELECT UseAct_Type || '|' || COUNT(*) FROM usageacts WHERE USE_ID = ?", id)))
                             ' Into an empty home database with the last of two rows selected, each record goes once.
                             Dim id2 As String = EnterRecord("Building", Date.Today)
-                            File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "BlankWELDEFEN.mdb"), home, True)
+                            File.Copy(Path.Combine(BuildFolder, "BlankWELDEFEN.mdb"), home, True)
                             l = WaitFor(Of Usage)()
                             l.USEMainDataGridView.CurrentCell = l.USEMainDataGridView.Rows(1).Cells(1)
                             TestSupport.Answer(DialogResult.OK)
@@ -459,7 +459,7 @@ Public Class UsageTests
             TestSupport.Run(Sub()
                                 Start()
                                 Dim oracle As String = Path.Combine(dataDir, "OracleStandIn.db")
-                                File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "OracleStandIn.db"), oracle)
+                                File.Copy(Path.Combine(BuildFolder, "OracleStandIn.db"), oracle)
                                 settings.OrDsource = oracle
                                 settings.OrUserId = "k9"
                                 settings.OrPass = "k9"
