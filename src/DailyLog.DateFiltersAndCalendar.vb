@@ -381,10 +381,9 @@ Partial Public Class DailyLog
                             MessageBox.Show("Level 2 user permissions are required for this function.", "** Administrative Permissions Required **", MessageBoxButtons.OK, MessageBoxIcon.Error)
                         End If
                     Else
-                        ' Any choice other than "All Users" loads shifts for AgyInfo(3), whatever
-                        ' name was picked.
-                        LogTableAdapter.FillByShiftsSelUser(DsDailyLog.Log, AgyInfo(3))
-                        K9Main.lblStatus.Text = "Displaying all Daily Log 'Shift times' entries for " & AgyInfo(3)
+                        ' Any choice other than "All Users" loads the shifts of the user picked.
+                        LogTableAdapter.FillByShiftsSelUser(DsDailyLog.Log, cboDate.Text)
+                        K9Main.lblStatus.Text = "Displaying all Daily Log 'Shift times' entries for " & cboDate.Text
                     End If
                 Case "ByUserType"
                     If cboDate.Text = "All Users" Then

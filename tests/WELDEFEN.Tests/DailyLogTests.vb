@@ -145,6 +145,12 @@ Public Class DailyLogTests
                             f.cboLogSelect.SelectedItem = "All Users"
                             Assert.Equal("Alarm call|Lunch break|Smith break", Listed(f))
                             Assert.Equal("Displaying all Daily Log entries for all users for " & f.cboDate.Text, main.lblStatus.Text)
+                            ' Start new shift while the type filter lists the users, then pick another user: that user's shifts.
+                            TestSupport.Query(Db, "INSERT INTO Log (Log_ID, Log_Start, Log_End, Log_User, Log_EntryType, Log_Entry) VALUES ('x2', ?, ?, 'Smith', 'Shift times', 'Smith shift')", Date.Today.ToString("yyyy-MM-dd 08:00:00"), Date.Today.ToString("yyyy-MM-dd 16:00:00"))
+                            f.BySelectedTypeToolStripMenuItem.PerformClick()
+                            ClickLink(f.lnkNewShift)
+                            f.cboDate.SelectedItem = "Smith"
+                            Assert.Equal("Smith shift", Listed(f))
                             NoErrors()
                         End Sub)
     End Sub
