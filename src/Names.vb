@@ -56,9 +56,9 @@ Public Class Names
     End Sub
     Private Sub TblMainBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TblMainBindingNavigatorSaveItem.Click
         Try
-            ' Nothing is written when both the last and first name boxes are empty. That includes
-            ' pending deletions and address changes.
-            If Main_LastNameTextBox.Text <> "" Or Main_FirstNameTextBox.Text <> "" Then
+            ' Nothing is written when a name row is shown with both the last and first name boxes
+            ' empty. With no name row shown (the last one deleted), the pending deletions are written.
+            If Main_LastNameTextBox.Text <> "" Or Main_FirstNameTextBox.Text <> "" Or TblMainBindingSource.Count = 0 Then
                 ' Validate the last name ans first name field. This lets a data check then goes the to update code
                 Me.Validate()
                 ' Takes over what code, LookUp and CityLookup wrote into the bound boxes.

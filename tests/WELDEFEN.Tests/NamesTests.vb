@@ -140,6 +140,16 @@ Public Class NamesTests
                             Assert.Equal(1L, TestSupport.Query(nb, "SELECT COUNT(*) FROM tblMain"))
                             ' Close from the main menu puts the menu back.
                             Assert.True(WELDEFEN.My.MyProject.Forms.K9Main.MnuStripMain.Visible)
+                            ' Deleting the only person shown is written at close too.
+                            TestSupport.Answer(DialogResult.No)
+                            WELDEFEN.My.MyProject.Forms.K9Main.mnuNameBase.PerformClick()
+                            TestSupport.Pump()
+                            f = Module1.frmNameLookup
+                            f.btnViewAll.PerformClick()
+                            TestSupport.Answer(DialogResult.Yes)
+                            f.btnDeleteName.PerformClick()
+                            f.btnExit.PerformClick()
+                            Assert.Equal(0L, TestSupport.Query(nb, "SELECT COUNT(*) FROM tblMain"))
                         End Sub)
     End Sub
 
