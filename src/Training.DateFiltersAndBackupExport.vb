@@ -265,7 +265,7 @@ Partial Public Class Training
             ' Deletion is allowed when AgyInfo(3) matches the row's handler, when the row has no
             ' handler, or when AgyInfo(4) is "3". With no current row, the CurrentRow access
             ' throws and the Catch reports it.
-            If AgyInfo(3) = CStr(TrainingDataGridView.CurrentRow.Cells("TNGHandlerDataGridViewTextBoxColumn").Value) Or CStr(TrainingDataGridView.CurrentRow.Cells("TNGHandlerDataGridViewTextBoxColumn").Value) = "" Or AgyInfo(4) = "3" Then
+            If AgyInfo(3) = "" & TrainingDataGridView.CurrentRow.Cells("TNGHandlerDataGridViewTextBoxColumn").Value Or "" & TrainingDataGridView.CurrentRow.Cells("TNGHandlerDataGridViewTextBoxColumn").Value = "" Or AgyInfo(4) = "3" Then
                 ' Button2 makes No the default, so pressing Enter does not delete.
                 Dim choice As DialogResult = MessageBox.Show("Are you sure you want to delete the selected record?", "**DELETION WARNING**", MessageBoxButtons.YesNo, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2)
                 If choice = Windows.Forms.DialogResult.Yes Then

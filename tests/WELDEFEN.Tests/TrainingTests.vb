@@ -107,7 +107,7 @@ Public Class TrainingTests
     End Sub
 
     ''' <summary>A training record put straight into the database (for the rule tests).</summary>
-    Private Shared Sub Seed(ByVal id As String, ByVal handler As String, ByVal k9 As String, ByVal type As String, ByVal day As Date)
+    Private Shared Sub Seed(ByVal id As String, ByVal handler As Object, ByVal k9 As String, ByVal type As String, ByVal day As Date)
         TestSupport.Query(Db, "INSERT INTO training (TNG_ID, TNG_Handler, TNG_K9, TNG_Type, TNG_Date, TNG_TotalTime, TNG_District, TNG_Weather1, TNG_Weather2) VALUES (?, ?, ?, ?, ?, 2, 'North', 'Clear', 'Clear')", id, handler, k9, type, day.ToString("yyyy-MM-dd HH:mm:ss"))
     End Sub
 
@@ -309,6 +309,13 @@ Public Class TrainingTests
                             TestSupport.Answer(DialogResult.Yes)
                             t.btnDelete.PerformClick()
                             Assert.Equal(0, Count(Db, "SELECT COUNT(*) FROM training WHERE TNG_ID = ?", own))
+                            Assert.Equal(1, Count(Db, "SELECT COUNT(*) FROM training"))
+                            ' A record with no handler may be deleted by anyone.
+                            Seed("n1", DBNull.Value, "Rex", "Narcotics", Date.Today)
+                            t.mnuAllShowAll.PerformClick()
+                            SelectRow(t, "n1")
+                            TestSupport.Answer(DialogResult.Yes)
+                            t.btnDelete.PerformClick()
                             Assert.Equal(1, Count(Db, "SELECT COUNT(*) FROM training"))
 
                             Start()
