@@ -372,14 +372,14 @@ Partial Public Class Usage
                     HandlerSelectedMonth()
                 Case "HandlerThisMonth"
                     If CboSelList.Text = "Select a Handler" Then
-                        AgyInfo(21) = AgyInfo(3)
+                        AgyInfo(20) = AgyInfo(3)
                     Else
                         If CboSelList.Text = "All Users" Then
                             CurrentMonth()
-                            AgyInfo(21) = "All Users"
+                            AgyInfo(20) = "All Users"
                             Exit Select
                         Else
-                            AgyInfo(21) = CboSelList.Text
+                            AgyInfo(20) = CboSelList.Text
                         End If
                     End If
                     HandlerThisMonth()
