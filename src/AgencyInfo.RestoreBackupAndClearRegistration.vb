@@ -36,7 +36,7 @@ Partial Public Class AgencyInfo
         Try
             compactConnString = My.Settings.K9ConnString
             compactK9Path = My.Settings.DBPath
-            'Compact the K9 Expense database file
+            'Compact the K9 database file
             compactSelDB(compactConnString, compactK9Path)
         Catch ex As Exception
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
