@@ -27,6 +27,7 @@ Partial Public Class Expenses
         Dim odrReader As OracleDataReader
         Dim oDCmd As New OracleCommand
         Dim oDelCmd As New OracleCommand
+        Dim oraTrans As OracleTransaction = Nothing
         'Clear the Items exported count to zero.
         intSuccesfull = 0
         Try
@@ -58,6 +59,7 @@ Partial Public Class Expenses
                         'select from Oracle datasource
                         Select Case exptype
                             Case "all"
+                                oraTrans = OracleConnection1.BeginTransaction()
                                 ' Any existing agency row with the same LOG_ID is deleted first,
                                 ' so the insert below replaces it rather than adding a second
                                 ' copy.
@@ -69,9 +71,9 @@ Partial Public Class Expenses
                                     oDelCmd.Parameters.Clear()
                                     oDelCmd.CommandText = "DELETE FROM tblMaintLog WHERE LOG_ID = :LOG_ID "
                                     oDelCmd.Parameters.Add(New OracleParameter("LOG_ID", "" & strItemId))
-                                    ' The delete and the insert are separate statements. If the
-                                    ' insert fails, that LOG_ID stays removed from the agency
-                                    ' table and the catch below stops the export at that record.
+                                    ' The delete and the insert share one transaction. If the
+                                    ' insert fails, the catch below stops the export at that
+                                    ' record and the rollback in Finally keeps the agency row.
                                     oDelCmd.ExecuteNonQuery()
                                 End If
                                 ' The Oracle reader is closed before the command is reused for the
@@ -105,13 +107,17 @@ Partial Public Class Expenses
                                         ' position unless BindByName is set.
                                         For Each colName As String In New String() {"LOG_ID", "LOG_Assignee", "Log_Date", "Log_UserID", "TYPE_ID", "LOG_SubType", "LOG_Mileage", _
                                             "LOG_Cost", "LOG_Gallons", "LOG_MPG", "LOG_Comment", "LOG_PoTicketNum", "LOG_Miles", "LOG_RecType", "ACCOUNT_ID", "LOG_TransType", "LOG_Payee", "LOG_Deductable"}
-                                            ' Each value is bound as text, and Oracle converts it
-                                            ' to the column type.
-                                            oDCmd.Parameters.Add(New OracleParameter(colName, "" & Exreader(colName)))
+                                            ' Each value but LOG_Deductable is bound as text, and
+                                            ' Oracle converts it to the column type. LOG_Deductable
+                                            ' takes the 0 or 1 of trueFalseConvert, as Oracle reads
+                                            ' no True or False text as a number.
+                                            oDCmd.Parameters.Add(New OracleParameter(colName, If(colName = "LOG_Deductable", CObj(intDeductable), "" & Exreader(colName))))
                                         Next
                                         oDCmd.ExecuteNonQuery()
                                     End While
                                 End If
+                                oraTrans.Commit()
+                                oraTrans = Nothing
                                 Exreader.Close()
                                 ExpenseConnection.Close()
                                 intSuccesfull += 1
@@ -154,6 +160,7 @@ Partial Public Class Expenses
 
             If Not OracleConnection1 Is Nothing Then
                 If OracleConnection1.State = ConnectionState.Open Then
+                    If oraTrans IsNot Nothing Then oraTrans.Rollback()
                     OracleConnection1.Close()
                 End If
                 OracleConnection1.Dispose()

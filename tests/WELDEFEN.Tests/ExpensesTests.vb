@@ -247,7 +247,19 @@ Public Class ExpensesTests
                             f.ExportAndOverwriteAllToOracleToolStripMenuItem.PerformClick()
                             Assert.Equal(2, Count(oracle, "SELECT COUNT(*) FROM tblMaintLog"))
                             Assert.Equal(1, Count(oracle, "SELECT COUNT(*) FROM tblMaintLog WHERE LOG_ID = ? AND LOG_Payee = 'Pet Store' AND LOG_Cost = -40 AND Log_Date IS NOT NULL", id))
+                            ' Not deductible goes to Oracle's NUMBER column as 0, not as the text False.
+                            Assert.Equal(1, Count(oracle, "SELECT COUNT(*) FROM tblMaintLog WHERE LOG_ID = ? AND typeof(LOG_Deductable) = 'integer' AND LOG_Deductable = 0", id))
                             NoErrors()
+                            ' A date text Oracle can't read (year first) fails the overwrite: the copy already there stays.
+                            Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+                            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("sv-SE")
+                            Try
+                                TestSupport.Answer(DialogResult.Cancel, DialogResult.OK)
+                                f.ExportAndOverwriteAllToOracleToolStripMenuItem.PerformClick()
+                            Finally
+                                Threading.Thread.CurrentThread.CurrentCulture = culture
+                            End Try
+                            Assert.Equal(2, Count(oracle, "SELECT COUNT(*) FROM tblMaintLog"))
                         End Sub)
     End Sub
 
