@@ -346,12 +346,13 @@ Partial Public Class UseForm
                 End If
             End If
 
-            ' When the entry reads as midnight, " 12:00 PM" is appended. For example, a bare date
-            ' such as 3/4/2021 becomes 3/4/2021 12:00 PM.
+            ' When the entry reads as midnight, it is written again as its date and the midnight
+            ' time, so the box shows its time. For example, a bare date such as 3/4/2021 becomes
+            ' 3/4/2021 12:00 AM.
             If Me.USE_ArriveTimeTextBox.Text <> "" And IsDate(USE_ArriveTimeTextBox.Text) = True And IsDBNull(USE_ArriveTimeTextBox.Text) = False Then
                 Dim dated As Date = Format(Me.USE_ArriveTimeTextBox.Text, "Short time")
                 If dated = CDate("12:00 AM") Then
-                    Me.USE_ArriveTimeTextBox.Text &= " 12:00 PM"
+                    Me.USE_ArriveTimeTextBox.Text = Format(CDate(Me.USE_ArriveTimeTextBox.Text), "Short date") & " " & Format(dated, "Short time")
                 End If
             End If
             ' TimeChange is cleared so the next Enter captures a fresh value.
@@ -409,7 +410,7 @@ Partial Public Class UseForm
             If Me.USE_ClearTimeTextBox.Text <> "" And IsDate(USE_ClearTimeTextBox.Text) = True And IsDBNull(USE_ClearTimeTextBox.Text) = False Then
                 Dim dated As Date = Format(Me.USE_ClearTimeTextBox.Text, "Short time")
                 If dated = CDate("12:00 AM") Then
-                    Me.USE_ClearTimeTextBox.Text &= " 12:00 PM"
+                    Me.USE_ClearTimeTextBox.Text = Format(CDate(Me.USE_ClearTimeTextBox.Text), "Short date") & " " & Format(dated, "Short time")
                 End If
             End If
             TimeChange = Nothing
@@ -468,7 +469,7 @@ Partial Public Class UseForm
             If Me.USE_DepartTimeTextBox.Text <> "" And IsDate(USE_DepartTimeTextBox.Text) = True And IsDBNull(USE_DepartTimeTextBox.Text) = False Then
                 Dim dated As Date = Format(Me.USE_DepartTimeTextBox.Text, "Short time")
                 If dated = CDate("12:00 AM") Then
-                    Me.USE_DepartTimeTextBox.Text &= " 12:00 PM"
+                    Me.USE_DepartTimeTextBox.Text = Format(CDate(Me.USE_DepartTimeTextBox.Text), "Short date") & " " & Format(dated, "Short time")
                 End If
             End If
             TimeChange = Nothing

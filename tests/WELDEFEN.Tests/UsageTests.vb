@@ -195,6 +195,15 @@ Public Class UsageTests
                             Calendar(f, f.btnCtimeCal, Date.Today, "11:00")
                             f.UsageBindingNavigatorSaveItem.PerformClick()
                             Assert.Equal("2|0|2|3", Value("SELECT USE_TotTime || '|' || USE_CompTime || '|' || USE_UnCompTime || '|' || USE_DutyStat FROM USEMain"))
+                            ' A bare date, or a date at midnight, typed in the arrival box stays a date at midnight.
+                            For Each typed As String In {Date.Today.ToShortDateString(), Date.Today.ToString("g")}
+                                Raise(f.USE_ArriveTimeTextBox, "OnEnter")
+                                f.USE_ArriveTimeTextBox.Text = typed
+                                Raise(f.USE_ArriveTimeTextBox, "OnLeave")
+                                Assert.Equal(Date.Today, CDate(f.USE_ArriveTimeTextBox.Text))
+                            Next
+                            f.UsageBindingNavigatorSaveItem.PerformClick()
+                            Assert.Equal(Date.Today, CDate(TestSupport.Query(Db, "SELECT USE_ArriveTime FROM USEMain")))
                         End Sub)
     End Sub
 
