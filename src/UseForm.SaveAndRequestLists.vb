@@ -59,6 +59,7 @@ Partial Public Class UseForm
             MessageBox.Show(MyMsg)
 
         Catch exc As System.Exception
+            errLevel = 1
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & exc.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         End Try

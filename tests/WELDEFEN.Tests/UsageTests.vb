@@ -235,11 +235,16 @@ Public Class UsageTests
                             Dim f As UseForm = WaitFor(Of UseForm)()
                             Assert.Equal(id, f.USE_IDTextBox.Text)
                             Assert.Equal("Track", f.USE_TypeTextBox.Text)
+                            ' An agency number too long for its column fails the save: Close keeps the editor open.
+                            f.USE_AgyNumTextBox.Text = "CASE-2021-000123-NORTH-DISTRICT"
+                            f.btnExit.PerformClick()
+                            Assert.False(f.IsDisposed)
+                            f.USE_AgyNumTextBox.Text = "CASE-2021-000123"
                             f.TabControl1.SelectedTab = f.TabPage3
                             f.USE_NarrativeTextBox.Text = "Tracked 300 yards to the suspect."
                             f.btnExit.PerformClick()
                             WaitFor(Of Usage)()
-                            Assert.Equal("Tracked 300 yards to the suspect.", Value("SELECT USE_Narrative FROM USEMain WHERE USE_ID = ?", id))
+                            Assert.Equal("Tracked 300 yards to the suspect.|CASE-2021-000123", Value("SELECT USE_Narrative || '|' || USE_AgyNum FROM USEMain WHERE USE_ID = ?", id))
                         End Sub)
     End Sub
 
