@@ -360,6 +360,7 @@ Partial Public Class UseForm
         Catch cUpdate As System.Data.DBConcurrencyException
             MessageBox.Show("A concurrency violation has occurred during the save process. The information may not have been correctly saved!", "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Catch ex As Exception
+            errLevel = 1
             MessageBox.Show("CYDERIA 2006 has encountered an error!-  " & ex.Message, "CYDERIA 2006", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             ' The change tables are copies made by GetChanges and are disposed whether or not the
